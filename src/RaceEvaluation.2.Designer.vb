@@ -1,0 +1,55 @@
+Partial Class RaceEvaluation
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents DataSet1 As VelriRel.DataSet1
+    Friend WithEvents RaceProgramBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents RaceProgramTableAdapter As VelriRel.DataSet1TableAdapters.RaceProgramTableAdapter
+    Friend WithEvents TableAdapterManager As VelriRel.DataSet1TableAdapters.TableAdapterManager
+    Friend WithEvents RaceNameComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents ClockDetailDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents FKRaceProgramClockDetailBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ClockDetailTableAdapter As VelriRel.DataSet1TableAdapters.ClockDetailTableAdapter
+    Friend WithEvents ClockStartDTDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ClockStopDTDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BirdClockDateDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ReleaseDTDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents NightHoursDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents FKRaceProgramRaceResultsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents RaceResultsTableAdapter As VelriRel.DataSet1TableAdapters.RaceResultsTableAdapter
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents ClubR20CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents ClubR10CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents ClubR5CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents ClubR2CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents ClubR1CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents ClubNomCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents ClubSpecialCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Special1CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Special2CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Special3CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents AddToRaceButton As System.Windows.Forms.Button
+    Friend WithEvents VariationTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents LoftNameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents MemberNoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CancelAddToRaceButton As System.Windows.Forms.Button
+    Friend WithEvents SexTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ColourTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents YearTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents LettersTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents RingNoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DistanceTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,4 @@
+Partial Class SchemeLog
+    Inherits System.Windows.Forms.Form
+
+End Class

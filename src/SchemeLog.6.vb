@@ -1,0 +1,541 @@
+Imports CrystalDecisions.CrystalReports.Engine
+
+Partial Public Class SchemeLog
+    Inherits Form
+
+    ''' <summary>
+    ''' Builds the overall log in three passes over the same races: REGULAR results fill Kort,
+    ''' MIDDLE fill Middle and BOTTOM fill Lank. Each pass scores into GetSchemeLog, sums per
+    ''' member, then merges into GetOverallLog.
+    ''' </summary>
+    Public Sub UnionOverallSchemes()
+        Dim SchemeType As String = ""
+
+        ' "E" makes the race filters below match every SchemeType. If no radio button is checked,
+        ' SchemeType stays empty and only races whose SchemeType equals the empty string match.
+        If AllBirdsRadioButton.Checked = True Then
+            SchemeType = "E"
+        ElseIf OtherBirdsRadioButton.Checked = True Then
+            SchemeType = "OPEN"
+        ElseIf YearlingRadioButton.Checked = True Then
+            SchemeType = "YEARLINGS"
+        ElseIf TrainingRadioButton.Checked = True Then
+            SchemeType = "TRAINING"
+        End If
+
+        ' Both tables are cleared so running this again rebuilds the log instead of adding to the
+        ' previous run's rows.
+        DataSet1.GetSchemeLog.Clear()
+        DataSet1.GetOverallLog.Clear()
+
+        ' This query is deferred, so each Count and First below runs it again against the current
+        ' combo box text.
+        Dim qroles1 As IEnumerable(Of DataSet1.SchemesRow) = _
+                        From myRow6 In DataSet1.Schemes _
+                            Where myRow6.SchemeNo = SchemeComboBox.Text And myRow6.OrgNo = OrganisationComboBox.Text And myRow6.FSType = "REGULAR" _
+                                Select myRow6
+
+        If qroles1.Count = 0 Then
+            MsgBox("No Scheme for This Organisation !", MsgBoxStyle.Information, Nothing)
+            Exit Sub
+        Else
+            ' MaxPoints is both the number of birds scored per race and the points for the top
+            ' bird. With 5, the first five birds get 5, 4, 3, 2 and 1.
+            Dim BirdsScore As Integer = qroles1.First.MaxPoints
+
+            ' Always true here, because the empty case has already left the method.
+            If qroles1.Count > 0 Then
+
+
+                ' Races are limited to the chosen organisation and season, and to races dated on
+                ' or before the picker value.
+                Dim qroles2 As IEnumerable(Of DataSet1.RaceProgramRow) = _
+                        From myRow In DataSet1.RaceProgram _
+                            Where myRow.OrgNo = OrganisationComboBox.Text And myRow.RaceSeason = ComboBox2.Text _
+                      And (myRow.SchemeType = SchemeType Or SchemeType = "E") And myRow.RaceDatetime <= CDate(DateTimePicker1.Value) _
+                                 Select myRow
+
+                Dim SNo1 As Integer = 0
+                For Each Col As DataSet1.RaceProgramRow In qroles2
+
+                    Dim raceName1 As String = Col.RaceName
+                    SNo1 = SNo1 + 1
+
+                    Dim qroles7 As IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
+
+                    ' Exactly one of the three filters below applies, so qroles7 is always set
+                    ' before the loop. A league run ignores SchemeNo and filters by OrgNo. With
+                    ' IncludeJuniors set, the FSType filter is dropped and every category counts
+                    ' in this pass.
+                    If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
+
+                        ' The highest FSDistance ranks first and gets the most points. Take caps
+                        ' each race at BirdsScore birds.
+                        qroles7 = _
+                            (From myRow7 In DataSet1.RaceResults _
+                             Where myRow7.RaceName = raceName1 _
+                             And myRow7.SchemeNo = SchemeComboBox.Text _
+                             And myRow7.MemberNo = myRow7.MemberNo And myRow7.FSType = "REGULAR" _
+                             Select myRow7).OrderByDescending(Function(n) n.FSDistance).Take(BirdsScore)
+
+                    End If
+
+                    If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
+
+                        qroles7 = _
+                            (From myRow7 In DataSet1.RaceResults _
+                             Where myRow7.RaceName = raceName1 _
+                             And myRow7.SchemeNo = SchemeComboBox.Text _
+                             Select myRow7).OrderByDescending(Function(n) n.FSDistance).Take(BirdsScore)
+
+                    End If
+
+
+                    If LeagueRadioButton.Checked = True Then
+
+                        qroles7 = _
+                               (From myRow7 In DataSet1.RaceResults _
+                                Where myRow7.RaceName = raceName1 And myRow7.OrgNo = OrganisationComboBox.Text _
+                                Select myRow7).OrderByDescending(Function(n) n.FSDistance).Take(BirdsScore)
+
+                    End If
+
+
+                    ' Reset for each race, so the first-bird and single-bird rules only apply
+                    ' within one race.
+                    Dim raceBirds As New List(Of String)()
+                    Dim SNo2 As Integer = BirdsScore
+
+                    For Each col7 As DataSet1.RaceResultsRow In qroles7
+
+
+                        Dim newRow7 = DataSet1.GetSchemeLog.NewGetSchemeLogRow()
+                        newRow7.MemNo = col7.MemberNo
+                        newRow7.MemName = col7.LoftName
+
+
+                        If SNo2 < 0 Then
+                            SNo2 = 0
+                        End If
+                        newRow7.Points = SNo2
+
+                        ' With FirstBirdCounts, a member's second and later birds score 1 each.
+                        ' They still use up a rank position. With MaxPoints 3, if member A is 1st
+                        ' and 2nd and B is 3rd, A gets 3 + 1 and B gets 1.
+                        If qroles1.First.FirstBirdCounts = True Then
+                            If raceBirds.Contains(col7.MemberNo) Then
+                                newRow7.Points = 1
+                            End If
+                            raceBirds.Add(col7.MemberNo)
+
+                        End If
+
+                        ' This runs after the first-bird check, so if both flags are set, a repeat
+                        ' bird scores 0.
+                        If qroles1.First.SingleBird = True Then
+                            If raceBirds.Contains(col7.MemberNo) Then
+                                newRow7.Points = 0
+                            End If
+                            raceBirds.Add(col7.MemberNo)
+
+                        End If
+
+                        DataSet1.GetSchemeLog.Rows.Add(newRow7)
+                        ' Decremented for every bird, including repeats, so later birds score by
+                        ' their rank.
+                        SNo2 = SNo2 - 1
+                    Next
+
+                Next
+
+
+                ' Totals per member, highest first. This only covers the rows scored in this pass.
+                Dim qMember = From row In DataSet1.GetSchemeLog _
+                    Group row By row.MemNo Into Sum(row.Points) Order By Sum Descending
+
+
+                Dim qB5 As IEnumerable(Of DataSet1.MembersRow)
+                Dim gNo As String = ""
+                Dim gName As String = ""
+                Dim gTotal As Integer = 0
+
+                For Each Col5 In qMember
+
+                    Dim memNo1 As String = Col5.MemNo
+                    ' Matches the member's LoftName against MemNo. If no row matches, First throws
+                    ' and the catch branch runs.
+                    qB5 = From myRow4 In DataSet1.Members _
+                            Where myRow4.LoftName = memNo1 _
+                            Select myRow4
+
+
+                    Try
+                        ' gNo is set before the lookup, so the catch sees the current member's
+                        ' number.
+                        gNo = Col5.MemNo
+                        gName = qB5.First.LoftName
+                        gTotal = Col5.Sum
+
+                        Dim newRowGrand = DataSet1.GetOverallLog.NewGetOverallLogRow()
+                        newRowGrand.MemNo = gNo
+                        newRowGrand.MemName = gName
+                        ' Kort holds the REGULAR pass total.
+                        newRowGrand.Kort = gTotal
+                        DataSet1.GetOverallLog.Rows.Add(newRowGrand)
+                        Me.GetOverallLogBindingSource.EndEdit()
+                    Catch ex As Exception
+                        Me.GetOverallLogBindingSource.CancelEdit()
+
+                        ' The catch updates any overall row already held for this member instead
+                        ' of adding one. This is how a later pass writes its column into a row an
+                        ' earlier pass created. If no row exists yet, this member's total from
+                        ' this pass is dropped.
+                        Dim qB6 = From myRow11 In DataSet1.GetOverallLog _
+                                      Where myRow11.MemNo = gNo _
+                                            Select myRow11
+
+                        For Each Col6 In qB6
+                            Col6.Kort = gTotal
+                            Me.GetOverallLogBindingSource.EndEdit()
+                        Next
+                    End Try
+
+
+                Next
+
+
+                ' Cleared so the MIDDLE totals do not include the REGULAR points scored above.
+                DataSet1.GetSchemeLog.Clear()
+
+                Dim qroles11 As IEnumerable(Of DataSet1.RaceProgramRow) = _
+                        From myRow11 In DataSet1.RaceProgram _
+                            Where myRow11.OrgNo = OrganisationComboBox.Text And myRow11.RaceSeason = ComboBox2.Text _
+                            And (myRow11.SchemeType = SchemeType Or SchemeType = "E") And myRow11.RaceDatetime <= CDate(DateTimePicker1.Value) _
+                                Select myRow11
+
+                Dim SNo5 As Integer = 0
+
+                For Each Col11 As DataSet1.RaceProgramRow In qroles11
+
+                    Dim raceName2 As String = Col11.RaceName
+                    SNo5 = SNo5 + 1
+
+                    Dim qroles71 As IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
+
+                    ' Same three-way choice as the first pass, except the non-junior filter
+                    ' selects MIDDLE results.
+                    If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
+
+                        qroles71 = _
+                             (From myRow71 In DataSet1.RaceResults _
+                              Where myRow71.RaceName = raceName2 _
+                                       And myRow71.SchemeNo = SchemeComboBox.Text _
+                                         And myRow71.FSType = "MIDDLE" _
+                             Select myRow71).OrderByDescending(Function(n) n.FSDistance).Take(BirdsScore)
+
+                    End If
+
+                    If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
+
+                        qroles71 = _
+                             (From myRow71 In DataSet1.RaceResults _
+                              Where myRow71.RaceName = raceName2 _
+                                       And myRow71.SchemeNo = SchemeComboBox.Text _
+                             Select myRow71).OrderByDescending(Function(n) n.FSDistance).Take(BirdsScore)
+
+                    End If
+
+
+                    If LeagueRadioButton.Checked = True Then
+
+                        qroles71 = _
+                                 (From myRow71 In DataSet1.RaceResults _
+                                  Where myRow71.RaceName = raceName2 And myRow71.OrgNo = OrganisationComboBox.Text _
+                                          Select myRow71).OrderByDescending(Function(n) n.FSDistance).Take(BirdsScore)
+
+                    End If
+
+
+                    Dim raceBirds1 As New List(Of String)()
+                    Dim SNo6 As Integer = BirdsScore
+
+                    For Each col71 As DataSet1.RaceResultsRow In qroles71
+
+
+                        Dim newRow71 = DataSet1.GetSchemeLog.NewGetSchemeLogRow()
+                        newRow71.MemNo = col71.MemberNo
+                        newRow71.MemName = col71.LoftName
+
+
+                        If SNo6 < 0 Then
+                            SNo6 = 0
+                        End If
+                        newRow71.Points = SNo6
+
+                        ' Same first-bird and single-bird rules as the first pass, applied per
+                        ' race to MIDDLE results.
+                        If qroles1.First.FirstBirdCounts = True Then
+                            If raceBirds1.Contains(col71.MemberNo) Then
+                                newRow71.Points = 1
+                            End If
+                            raceBirds1.Add(col71.MemberNo)
+
+                        End If
+
+                        If qroles1.First.SingleBird = True Then
+                            If raceBirds1.Contains(col71.MemberNo) Then
+                                newRow71.Points = 0
+                            End If
+                            raceBirds1.Add(col71.MemberNo)
+
+                        End If
+
+                        DataSet1.GetSchemeLog.Rows.Add(newRow71)
+                        SNo6 = SNo6 - 1
+                    Next
+
+                Next
+
+
+                Dim qMember2 = From row In DataSet1.GetSchemeLog _
+                           Group row By row.MemNo Into Sum(row.Points) Order By Sum Descending
+
+                Dim qB8 As IEnumerable(Of DataSet1.MembersRow)
+                gNo = ""
+                gName = ""
+                gTotal = 0
+
+                For Each Col8 In qMember2
+
+                    Dim memNo2 As String = Col8.MemNo
+                    qB8 = From myRow9 In DataSet1.Members _
+                            Where myRow9.LoftName = memNo2 _
+                            Select myRow9
+
+
+                    Try
+                        gNo = Col8.MemNo
+                        gName = qB8.First.LoftName
+                        gTotal = Col8.Sum
+
+                        Dim newRowGrand1 = DataSet1.GetOverallLog.NewGetOverallLogRow()
+                        newRowGrand1.MemNo = gNo
+                        newRowGrand1.MemName = gName
+                        ' Middle holds the MIDDLE pass total.
+                        newRowGrand1.Middle = gTotal
+                        DataSet1.GetOverallLog.Rows.Add(newRowGrand1)
+                        Me.GetOverallLogBindingSource.EndEdit()
+                    Catch ex As Exception
+                        Me.GetOverallLogBindingSource.CancelEdit()
+
+                        ' Writes Middle into the member's existing overall row when the add above
+                        ' fails.
+                        Dim qB10 = From myRow11 In DataSet1.GetOverallLog _
+                                          Where myRow11.MemNo = gNo _
+                                                Select myRow11
+
+                        For Each Col10 In qB10
+                            Col10.Middle = gTotal
+                            Me.GetOverallLogBindingSource.EndEdit()
+                        Next
+                    End Try
+
+
+                Next
+
+
+                ' Cleared so the BOTTOM totals count only BOTTOM results.
+                DataSet1.GetSchemeLog.Clear()
+
+                Dim qroles21 As IEnumerable(Of DataSet1.RaceProgramRow) = _
+                       From myRow21 In DataSet1.RaceProgram _
+                           Where myRow21.OrgNo = OrganisationComboBox.Text And myRow21.RaceSeason = ComboBox2.Text _
+                           And (myRow21.SchemeType = SchemeType Or SchemeType = "E") And myRow21.RaceDatetime <= CDate(DateTimePicker1.Value) _
+                               Select myRow21
+
+                Dim SNo11 As Integer = 0
+
+                For Each Col21 As DataSet1.RaceProgramRow In qroles21
+
+                    Dim raceName3 As String = Col21.RaceName
+                    SNo11 = SNo11 + 1
+
+                    Dim qroles72 As IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
+
+                    ' Unlike the earlier passes, this runs for every non-league run. When
+                    ' IncludeJuniors is set, the next block replaces it with the query that has no
+                    ' FSType filter.
+                    If LeagueRadioButton.Checked = False Then
+
+                        qroles72 = _
+                             (From myRow72 In DataSet1.RaceResults _
+                              Where myRow72.RaceName = raceName3 _
+                                       And myRow72.SchemeNo = SchemeComboBox.Text _
+                                         And myRow72.FSType = "BOTTOM" _
+                             Select myRow72).OrderByDescending(Function(n) n.FSDistance).Take(BirdsScore)
+
+                    End If
+
+                    If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
+
+                        qroles72 = _
+                             (From myRow72 In DataSet1.RaceResults _
+                              Where myRow72.RaceName = raceName3 _
+                                       And myRow72.SchemeNo = SchemeComboBox.Text _
+                             Select myRow72).OrderByDescending(Function(n) n.FSDistance).Take(BirdsScore)
+
+                    End If
+
+                    If LeagueRadioButton.Checked = True Then
+
+                        qroles72 = _
+                                 (From myRow72 In DataSet1.RaceResults _
+                                  Where myRow72.RaceName = raceName3 And myRow72.OrgNo = OrganisationComboBox.Text _
+                                          Select myRow72).OrderByDescending(Function(n) n.FSDistance).Take(BirdsScore)
+
+                    End If
+
+
+                    Dim raceBirds2 As New List(Of String)()
+                    Dim SNo12 As Integer = BirdsScore
+
+                    For Each col72 As DataSet1.RaceResultsRow In qroles72
+
+
+                        Dim newRow72 = DataSet1.GetSchemeLog.NewGetSchemeLogRow()
+                        newRow72.MemNo = col72.MemberNo
+                        newRow72.MemName = col72.LoftName
+
+
+                        If SNo12 < 0 Then
+                            SNo12 = 0
+                        End If
+                        newRow72.Points = SNo12
+
+                        ' Same per-race rules as the earlier passes, applied to BOTTOM results.
+                        If qroles1.First.FirstBirdCounts = True Then
+                            If raceBirds2.Contains(col72.MemberNo) Then
+                                newRow72.Points = 1
+                            End If
+                            raceBirds2.Add(col72.MemberNo)
+
+                        End If
+
+                        If qroles1.First.SingleBird = True Then
+                            If raceBirds2.Contains(col72.MemberNo) Then
+                                newRow72.Points = 0
+                            End If
+                            raceBirds2.Add(col72.MemberNo)
+
+                        End If
+
+                        DataSet1.GetSchemeLog.Rows.Add(newRow72)
+                        SNo12 = SNo12 - 1
+                    Next
+
+                Next
+
+
+                Dim qMember3 = From row In DataSet1.GetSchemeLog _
+                           Group row By row.MemNo Into Sum(row.Points) Order By Sum Descending
+
+
+                Dim qB11 As IEnumerable(Of DataSet1.MembersRow)
+                gNo = ""
+                gName = ""
+                gTotal = 0
+
+                For Each Col11 In qMember3
+
+                    Dim memNo3 As String = Col11.MemNo
+                    qB11 = From myRow12 In DataSet1.Members _
+                            Where myRow12.LoftName = memNo3 _
+                            Select myRow12
+
+
+                    Try
+                        gNo = Col11.MemNo
+                        gName = qB11.First.LoftName
+                        gTotal = Col11.Sum
+
+                        Dim newRowGrand2 = DataSet1.GetOverallLog.NewGetOverallLogRow()
+                        newRowGrand2.MemNo = gNo
+                        newRowGrand2.MemName = gName
+                        ' Lank holds the BOTTOM pass total.
+                        newRowGrand2.Lank = gTotal
+                        DataSet1.GetOverallLog.Rows.Add(newRowGrand2)
+                        Me.GetOverallLogBindingSource.EndEdit()
+                    Catch ex As Exception
+                        Me.GetOverallLogBindingSource.CancelEdit()
+
+                        ' Writes Lank into the member's existing overall row when the add above
+                        ' fails.
+                        Dim qB13 = From myRow11 In DataSet1.GetOverallLog _
+                                          Where myRow11.MemNo = gNo _
+                                                Select myRow11
+
+                        For Each Col13 In qB13
+                            Col13.Lank = gTotal
+                            Me.GetOverallLogBindingSource.EndEdit()
+                        Next
+                    End Try
+
+
+                Next
+
+
+            End If
+
+
+            ' An empty log means no member scored in any pass, so no report is shown.
+            If DataSet1.GetOverallLog.Count = 0 Then
+                MsgBox("No Log for This Scheme !", MsgBoxStyle.Information, Nothing)
+                Exit Sub
+            End If
+
+            OverallSchemeRprt.SetDataSource(DataSet1)
+            ' Formula text is a Crystal string literal, so the value is wrapped in single quotes.
+            OverallSchemeRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & "'"
+            ' The ComboBox1 text is appended to the organisation name only when it is not empty.
+            If ComboBox1.Text <> "" Then
+                OverallSchemeRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & " - " & ComboBox1.Text & "'"
+            End If
+
+            Dim schemeName As String = ""
+            If AllBirdsRadioButton.Checked = True Then
+                schemeName = "ALL RACES"
+            ElseIf YearlingRadioButton.Checked = True Then
+                schemeName = "YEARLING RACES"
+            ElseIf OtherBirdsRadioButton.Checked = True Then
+                schemeName = "OPEN RACES"
+            ElseIf TrainingRadioButton.Checked = True Then
+                schemeName = "TRAINING RACES"
+            End If
+
+            OverallSchemeRprt.DataDefinition.FormulaFields("SchemeName").Text = "'OVERALL LOG - " & schemeName & "'"
+            ' League runs put the scheme number in front of the title.
+            If LeagueRadioButton.Checked = True Then
+                OverallSchemeRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text & " - OVERALL LOG - " & schemeName & "'"
+            End If
+
+            Dim schemeType1 As String = ""
+
+            ' If both flags are set, the label says first bird, even though the points above gave
+            ' repeat birds 0.
+            If qroles1.First.FirstBirdCounts = True Then
+                schemeType1 = "FIRST BIRD SYSTEM"
+            ElseIf qroles1.First.SingleBird = True Then
+                schemeType1 = "SINGLE BIRD SYSTEM"
+            Else
+                schemeType1 = "ALL BIRD SYSTEM"
+            End If
+
+            OverallSchemeRprt.DataDefinition.FormulaFields("BasedOn").Text = "'" & schemeType1 & "'"
+
+            Reports.CrystalReportViewer1.ReportSource = OverallSchemeRprt
+            Reports.Show()
+
+        End If
+    End Sub
+
+End Class
