@@ -60,4 +60,19 @@ Partial Class Admin
     Friend WithEvents MembersBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents MembersTableAdapter As VelriRel.DataSet1TableAdapters.MembersTableAdapter
     Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
+    Friend WithEvents UseNormalCasingCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Pool5TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Pool4TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Pool3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Pool2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Pool1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents MinBeforeSunriseTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents MinAfterSunsetTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DarkHoursLongTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DarkHoursLatTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
 End Class

@@ -61,4 +61,26 @@ Partial Class Members
     Friend WithEvents PrintDistancesButton As System.Windows.Forms.Button
     Friend WithEvents RacePointsBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents RacePointsTableAdapter As VelriRel.DataSet1TableAdapters.RacePointsTableAdapter
+    Friend WithEvents ComboBox4 As System.Windows.Forms.ComboBox
+    Friend WithEvents ClockUsedComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents BenzingLivePanel As System.Windows.Forms.Panel
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents CombinesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ClubAbrev As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DistancesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents RaceResultsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents RaceResultsTableAdapter As VelriRel.DataSet1TableAdapters.RaceResultsTableAdapter
+    Friend WithEvents CombinesTableAdapter As VelriRel.DataSet1TableAdapters.CombinesTableAdapter
 End Class

@@ -198,4 +198,50 @@ Module Module1
         If code = 192 Then MsgBox("The Pigeon_List Box is empty. You have to Enter something before you can edit/delete a pigeon", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Error")
         If code = 191 Then MsgBox("You must write letters in the pigeon-number box", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Error")
     End Sub
+
+    ''' <summary>
+    ''' Loads the union's settings that the screens read from the one UnionInfo row.
+    ''' </summary>
+    Public Sub LoadUnionInfo(ByVal Union As DataSet1.UnionInfoRow)
+        PW = Union.UnionAbrev.ToLower & (Now.Day + Now.Month + Now.Year)
+        Pools1 = Union.Pool1
+        Pools2 = Union.Pool2
+        Pools3 = Union.Pool3
+        Pools4 = Union.Pool4
+        Pools5 = Union.Pool5
+        DarkHoursLocationLat = Union.DarkHoursLat
+        DarkHoursLocationLong = Union.DarkHoursLong
+        MinutesAfterSunset = Union.MinAfterSunset
+        MinutesBeforeSunrise = Union.MinBeforeSunrise
+        UTCadjustment = Union.UTCtime
+    End Sub
+
+    ''' <summary>
+    ''' The distance in metres from a loft to a race point over the earth's surface (great circle).
+    ''' Co-ordinates are decimal degrees, minus for south and west.
+    ''' </summary>
+    Public Function RaceDistance(ByVal LoftLat As Decimal, ByVal LoftLong As Decimal, ByVal PointLat As Decimal, ByVal PointLong As Decimal) As Integer
+        Dim Lat1 As Double = LoftLat * Math.PI / 180
+        Dim Lat2 As Double = PointLat * Math.PI / 180
+        Dim dLat As Double = Lat2 - Lat1
+        Dim dLong As Double = (PointLong - LoftLong) * Math.PI / 180
+        Dim a As Double = Math.Sin(dLat / 2) ^ 2 + Math.Cos(Lat1) * Math.Cos(Lat2) * Math.Sin(dLong / 2) ^ 2
+        Return CInt(Math.Round(2 * 6371000 * Math.Asin(Math.Sqrt(a))))
+    End Function
+
+    ''' <summary>
+    ''' The velocity in metres per minute. The clock's variation (seconds, minus for a losing
+    ''' clock) is spread over the time from ring in to ring out, and the dark hours are taken off
+    ''' for each night between the liberation and the clocking.
+    ''' </summary>
+    Public Function RaceVelocity(ByVal Distance As Integer, ByVal ReleaseDT As DateTime, ByVal ClockStartDT As DateTime, ByVal ClockStopDT As DateTime, ByVal BirdClockDT As DateTime, ByVal Variation As Integer, ByVal DarkHours As DateTime) As Decimal
+        Dim Correction As Double = 0
+        If ClockStopDT > ClockStartDT Then
+            Correction = Variation * (BirdClockDT - ClockStartDT).TotalSeconds / (ClockStopDT - ClockStartDT).TotalSeconds
+        End If
+        Dim Nights As Integer = (BirdClockDT.Date - ReleaseDT.Date).Days
+        Dim FlyingMinutes As Double = ((BirdClockDT - ReleaseDT).TotalSeconds - Correction - Nights * DarkHours.TimeOfDay.TotalSeconds) / 60
+        If FlyingMinutes <= 0 Then Return 0
+        Return Math.Round(CDec(Distance / FlyingMinutes), 3)
+    End Function
 End Module

@@ -68,6 +68,7 @@ Partial Class RaceResults
         Me.MembersTableAdapter = New VelriRel.DataSet1TableAdapters.MembersTableAdapter
         Me.TruckRaceNameListBox = New System.Windows.Forms.ListBox
         Me.TruckRaceProgramBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.TruckRaceProgramTableAdapter = New VelriRel.DataSet1TableAdapters.TruckRaceProgramTableAdapter
         Me.HiddenTruckRaceNameTextBox = New System.Windows.Forms.TextBox
         Me.HiddenTruckCategoryTextBox = New System.Windows.Forms.TextBox
         Me.HiddenTruckRace1TextBox = New System.Windows.Forms.TextBox
@@ -123,7 +124,6 @@ Partial Class RaceResults
         '
         Me.RaceProgramBindingSource.DataMember = "RaceProgram"
         Me.RaceProgramBindingSource.DataSource = Me.DataSet1
-        Me.RaceProgramBindingSource.Sort = "RaceNo"
         '
         'RaceProgramTableAdapter
         '
@@ -675,6 +675,10 @@ Partial Class RaceResults
         Me.TruckRaceProgramBindingSource.DataMember = "TruckRaceProgram"
         Me.TruckRaceProgramBindingSource.DataSource = Me.DataSet1
         '
+        'TruckRaceProgramTableAdapter
+        '
+        Me.TruckRaceProgramTableAdapter.ClearBeforeFill = True
+        '
         'HiddenTruckRaceNameTextBox
         '
         Me.HiddenTruckRaceNameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TruckRaceProgramBindingSource, "RaceName", True))
@@ -831,6 +835,8 @@ Partial Class RaceResults
         Me.Text = "RaceResults"
         CType(Me.DataSet1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.RaceProgramBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        ' Sorted after EndInit: Mono's BindingSource refuses a sort before its list is bound.
+        Me.RaceProgramBindingSource.Sort = "RaceNo"
         Me.GroupBox4.ResumeLayout(False)
         Me.GroupBox4.PerformLayout()
         Me.GroupBox1.ResumeLayout(False)

@@ -4,9 +4,10 @@ Partial Public Class RaceResults
     Inherits Form
 
     ''' <summary>
-    ''' This builds TempRaceResults for the race in HiddenTruckRaceNameTextBox and then shows one
-    ''' Crystal report. The branch is chosen by the Union, Fed, Combine, Club and League buttons and
-    ''' by NoBoardLofts. Each branch stops with a message when no clocked rows are found.
+    ''' This builds TempRaceResults for the truck race chosen in TruckRaceNameListBox, from the
+    ''' results of its two races (Race1 and Race2), and then shows one Crystal report. The branch
+    ''' is chosen by the Union, Fed, Combine, Club and League buttons and by NoBoardLofts. Each
+    ''' branch stops with a message when no clocked rows are found.
     ''' </summary>
     Public Sub PrintTruckReport()
         Dim i As Integer
@@ -49,10 +50,10 @@ Partial Public Class RaceResults
         Dim Clubrow = From row In DataSet1.Clubs Select row
 
         ' GetClub is deferred and re-runs for every Contains call below. It holds the clubs with
-        ' any result row for the race, whatever their loft name or clock time.
+        ' any result row for either race, whatever their loft name or clock time.
         Dim GetClub = From row In DataSet1.RaceResults
-                      Where row.RaceName = HiddenTruckRaceNameTextBox.Text
-                      Select row.ClubName Distinct
+                      Where (row.RaceName = HiddenTruckRace1TextBox.Text Or row.RaceName = HiddenTruckRace2TextBox.Text)
+                      Select row.Club Distinct
 
         Dim OutstdCClubs As String
         OutstdCClubs = ""
@@ -73,7 +74,7 @@ Partial Public Class RaceResults
                 If GetClub.Contains(GetClubClub) = False Then
 
                     Dim PartFound = From row In DataSet1.Participants
-                                    Where row.Track = HiddenTruckRaceNameTextBox.Text And row.ClubName = GetClubClub
+                                    Where (row.RaceName = HiddenTruckRace1TextBox.Text Or row.RaceName = HiddenTruckRace2TextBox.Text) And row.Club = GetClubClub
                                     Select row
                     ' Count and then First each run the Participants query again. Only the first
                     ' matching row's figures are tested.
@@ -102,7 +103,7 @@ Partial Public Class RaceResults
             ' unless its time, written in the current culture's short time pattern, reads exactly
             ' "00:00". A row with an empty LoftName is never ranked.
             Dim ReportRowsFound = From row In DataSet1.RaceResults
-                                  Where row.RaceName = HiddenTruckRaceNameTextBox.Text And row.LoftName <> "" And row.BirdClockDT.ToShortTimeString <> "00:00"
+                                  Where (row.RaceName = HiddenTruckRace1TextBox.Text Or row.RaceName = HiddenTruckRace2TextBox.Text) And row.LoftName <> "" And row.BirdClockDT.ToShortTimeString <> "00:00"
                                   Order By row.Velocity Descending
                                   Select row
             If ReportRowsFound.Count = 0 Then
@@ -110,14 +111,14 @@ Partial Public Class RaceResults
                 Exit Sub
             End If
 
-            ' These totals come only from the Participants rows whose ClubName is "FederationNM"
-            ' for this race. Sum over no rows gives 0, which later leaves the Members and Birds
+            ' These totals come only from the Participants rows whose Club is "FederationNM"
+            ' for the two races. Sum over no rows gives 0, which later leaves the Members and Birds
             ' formulas blank.
             Dim Members1 = From row In DataSet1.Participants
-                           Where row.Track = HiddenTruckRaceNameTextBox.Text And row.ClubName = "FederationNM"
+                           Where (row.RaceName = HiddenTruckRace1TextBox.Text Or row.RaceName = HiddenTruckRace2TextBox.Text) And row.Club = "FederationNM"
 
             Dim Birds1 = From row In DataSet1.Participants
-                         Where row.Track = HiddenTruckRaceNameTextBox.Text And row.ClubName = "FederationNM"
+                         Where (row.RaceName = HiddenTruckRace1TextBox.Text Or row.RaceName = HiddenTruckRace2TextBox.Text) And row.Club = "FederationNM"
 
             Dim TotMembers As Integer = Members1.Sum(Function(m1) m1.Members)
             Dim TotBirds As Integer = Birds1.Sum(Function(b1) b1.Birds)
@@ -154,14 +155,14 @@ Partial Public Class RaceResults
             Next
 
 
-            ' MemBird is the rank inside each UnionName group and follows the same velocity order.
+            ' MemBird is the rank inside each Union group and follows the same velocity order.
             ' For example, unions A, B, A, A in position order get MemBird 1, 1, 2, 3.
-            Dim GetUnion = From row In DataSet1.TempRaceResults Select row.UnionName Distinct
+            Dim GetUnion = From row In DataSet1.TempRaceResults Select UnionName = row.Union Distinct
 
             For Each u In GetUnion
 
                 Dim SectionRows = From row In DataSet1.TempRaceResults
-                                  Where row.UnionName = u
+                                  Where row.Union = u
                                   Select row
 
                 Dim i3 As Integer
@@ -189,7 +190,7 @@ Partial Public Class RaceResults
                     If GetClub.Contains(GetClubClub) = False Then
 
                         Dim PartFound = From row In DataSet1.Participants
-                                        Where row.Track = HiddenTruckRaceNameTextBox.Text And row.ClubName = GetClubClub
+                                        Where (row.RaceName = HiddenTruckRace1TextBox.Text Or row.RaceName = HiddenTruckRace2TextBox.Text) And row.Club = GetClubClub
                                         Select row
                         If PartFound.Count = 0 Then
                             OutstdCClubs = OutstdCClubs & .ClubName & "  -  "
@@ -212,7 +213,7 @@ Partial Public Class RaceResults
             End If
 
             Dim ReportRowsFound = From row In DataSet1.RaceResults
-                  Where row.RaceName = HiddenTruckRaceNameTextBox.Text And row.LoftName <> "" And row.BirdClockDT.ToShortTimeString <> "00:00"
+                  Where (row.RaceName = HiddenTruckRace1TextBox.Text Or row.RaceName = HiddenTruckRace2TextBox.Text) And row.LoftName <> "" And row.BirdClockDT.ToShortTimeString <> "00:00"
                   Order By row.Velocity Descending
                   Select row
             If ReportRowsFound.Count = 0 Then
@@ -222,10 +223,10 @@ Partial Public Class RaceResults
 
             Dim TotMembers As Integer = 0
             Dim Members1 = From row In DataSet1.Participants
-                           Where row.Track = HiddenTruckRaceNameTextBox.Text And row.ClubName = "FederationNM"
+                           Where (row.RaceName = HiddenTruckRace1TextBox.Text Or row.RaceName = HiddenTruckRace2TextBox.Text) And row.Club = "FederationNM"
             Dim TotBirds As Integer = 0
             Dim Birds1 = From row In DataSet1.Participants
-                         Where row.Track = HiddenTruckRaceNameTextBox.Text And row.ClubName = "FederationNM"
+                         Where (row.RaceName = HiddenTruckRace1TextBox.Text Or row.RaceName = HiddenTruckRace2TextBox.Text) And row.Club = "FederationNM"
 
             TotMembers = Members1.Sum(Function(m1) m1.Members)
             TotBirds = Birds1.Sum(Function(b1) b1.Birds)
@@ -370,14 +371,14 @@ Partial Public Class RaceResults
 
 
 
-            ' MemBird is numbered per UnionName over the rows now in TempRaceResults, in their
+            ' MemBird is numbered per Union over the rows now in TempRaceResults, in their
             ' table order. The union rows come first, then the heading row, then one row per loft.
-            Dim GetTempRRU = From row In DataSet1.TempRaceResults Select row.UnionName Distinct
+            Dim GetTempRRU = From row In DataSet1.TempRaceResults Select UnionName = row.Union Distinct
 
             For Each u In GetTempRRU
 
                 Dim SectionRows = From row In DataSet1.TempRaceResults
-                                  Where row.UnionName = u
+                                  Where row.Union = u
                                   Select row
 
                 Dim i3 As Integer
@@ -396,7 +397,7 @@ Partial Public Class RaceResults
                 DataSet1.TempRaceResultsNoBoard.Clear()
 
             Dim ReportRowsFound = From row In DataSet1.RaceResults
-                                  Where row.RaceName = HiddenTruckRaceNameTextBox.Text And row.LoftName <> "" And row.BirdClockDT.ToShortTimeString <> "00:00"
+                                  Where (row.RaceName = HiddenTruckRace1TextBox.Text Or row.RaceName = HiddenTruckRace2TextBox.Text) And row.LoftName <> "" And row.BirdClockDT.ToShortTimeString <> "00:00"
                                   Order By row.Velocity Descending
                                   Select row
                 If ReportRowsFound.Count = 0 Then
@@ -404,10 +405,10 @@ Partial Public Class RaceResults
                     Exit Sub
                 End If
 
-            ' Member and bird totals are summed over every club that has a FedPool value. x and c
+            ' Member and bird totals are summed over every club that has a Fed. x and c
             ' are added to, not reset, so they start from the zero they were declared with.
             Dim GetClubFed = From row In DataSet1.Clubs
-                             Where row.FedPool <> ""
+                             Where row.Fed <> ""
                              Select row.ClubName
 
             For Each cf In GetClubFed
@@ -415,10 +416,10 @@ Partial Public Class RaceResults
                 Dim ClubFedPool = cf
 
                 Dim Members1 = From row In DataSet1.Participants
-                           Where row.Track = HiddenTruckRaceNameTextBox.Text And row.ClubName = ClubFedPool
+                           Where (row.RaceName = HiddenTruckRace1TextBox.Text Or row.RaceName = HiddenTruckRace2TextBox.Text) And row.Club = ClubFedPool
 
                 Dim Birds1 = From row In DataSet1.Participants
-                         Where row.Track = HiddenTruckRaceNameTextBox.Text And row.ClubName = ClubFedPool
+                         Where (row.RaceName = HiddenTruckRace1TextBox.Text Or row.RaceName = HiddenTruckRace2TextBox.Text) And row.Club = ClubFedPool
 
                 Dim ClubFedPoolMembers As Integer
                 Dim ClubFedPoolBirds As Integer
@@ -474,7 +475,7 @@ Partial Public Class RaceResults
                 DataSet1.TempRaceResultsNoBoard.Clear()
 
                 Dim ReportRowsFound = From row In DataSet1.RaceResults
-                                      Where row.RaceName = HiddenTruckRaceNameTextBox.Text And row.LoftName <> "" And row.BirdClockDT.ToShortTimeString <> "00:00"
+                                      Where (row.RaceName = HiddenTruckRace1TextBox.Text Or row.RaceName = HiddenTruckRace2TextBox.Text) And row.LoftName <> "" And row.BirdClockDT.ToShortTimeString <> "00:00"
                                       Order By row.Velocity Descending
                                       Select row
                 If ReportRowsFound.Count = 0 Then
@@ -483,17 +484,17 @@ Partial Public Class RaceResults
                 End If
 
                 Dim GetClubNBFed = From row In DataSet1.Clubs
-                                   Where row.FedPool <> ""
+                                   Where row.Fed <> ""
                                    Select row.ClubName
 
-                ' Totals come from every club with a FedPool value, added onto x and c.
+                ' Totals come from every club with a Fed, added onto x and c.
                 For Each cf In GetClubNBFed
                     Dim ClubFedPool = cf
                     Dim Members1 = From row In DataSet1.Participants
-                               Where row.Track = HiddenTruckRaceNameTextBox.Text And row.ClubName = ClubFedPool
+                               Where (row.RaceName = HiddenTruckRace1TextBox.Text Or row.RaceName = HiddenTruckRace2TextBox.Text) And row.Club = ClubFedPool
 
                     Dim Birds1 = From row In DataSet1.Participants
-                                 Where row.Track = HiddenTruckRaceNameTextBox.Text And row.ClubName = ClubFedPool
+                                 Where (row.RaceName = HiddenTruckRace1TextBox.Text Or row.RaceName = HiddenTruckRace2TextBox.Text) And row.Club = ClubFedPool
 
                     Dim ClubFedPoolMembers As Integer
                     Dim ClubFedPoolBirds As Integer
@@ -662,7 +663,7 @@ Partial Public Class RaceResults
             ' This branch does not clear TempRaceResults itself. It depends on the clear at the
             ' start of the method to keep the numbering from 1.
             Dim ReportRowsFound = From row In DataSet1.RaceResults
-                                  Where row.RaceName = HiddenTruckRaceNameTextBox.Text And row.LoftName <> "" And row.BirdClockDT.ToShortTimeString <> "00:00"
+                                  Where (row.RaceName = HiddenTruckRace1TextBox.Text Or row.RaceName = HiddenTruckRace2TextBox.Text) And row.LoftName <> "" And row.BirdClockDT.ToShortTimeString <> "00:00"
                                   Order By row.Velocity Descending
                                   Select row
             If ReportRowsFound.Count = 0 Then
@@ -671,17 +672,17 @@ Partial Public Class RaceResults
             End If
 
             Dim GetClubFederation = From row In DataSet1.Clubs
-                                    Where row.FedPool <> ""
+                                    Where row.Fed <> ""
                                     Select row.ClubName
 
-            ' Combine totals use the same FedPool club set as the federation runs.
+            ' Combine totals use the same club set as the federation runs.
             For Each cf In GetClubFederation
                 Dim ClubFedPool = cf
                 Dim Members1 = From row In DataSet1.Participants
-                           Where row.Track = HiddenTruckRaceNameTextBox.Text And row.ClubName = ClubFedPool
+                           Where (row.RaceName = HiddenTruckRace1TextBox.Text Or row.RaceName = HiddenTruckRace2TextBox.Text) And row.Club = ClubFedPool
 
                 Dim Birds1 = From row In DataSet1.Participants
-                             Where row.Track = HiddenTruckRaceNameTextBox.Text And row.ClubName = ClubFedPool
+                             Where (row.RaceName = HiddenTruckRace1TextBox.Text Or row.RaceName = HiddenTruckRace2TextBox.Text) And row.Club = ClubFedPool
 
                 Dim ClubFedPoolMembers As Integer
                 Dim ClubFedPoolBirds As Integer
@@ -756,7 +757,7 @@ Partial Public Class RaceResults
             If LeagueRadioButton.Checked = True And UnionRadioButton.Checked = True Then
 
                 Dim ReportRowsFound = From row In DataSet1.RaceResults
-                                  Where row.RaceName = HiddenTruckRaceNameTextBox.Text And row.LoftName <> "" And row.BirdClockDT.ToShortTimeString <> "00:00"
+                                  Where (row.RaceName = HiddenTruckRace1TextBox.Text Or row.RaceName = HiddenTruckRace2TextBox.Text) And row.LoftName <> "" And row.BirdClockDT.ToShortTimeString <> "00:00"
                                   Order By row.Velocity Descending
                                   Select row
                 If ReportRowsFound.Count = 0 Then
@@ -786,7 +787,7 @@ Partial Public Class RaceResults
             'Fed Run
             If LeagueRadioButton.Checked = True And FedRadioButton.Checked = True Then
                 Dim ReportRowsFound = From row In DataSet1.RaceResults
-                                  Where row.RaceName = HiddenTruckRaceNameTextBox.Text And row.LoftName <> "" And row.BirdClockDT.ToShortTimeString <> "00:00"
+                                  Where (row.RaceName = HiddenTruckRace1TextBox.Text Or row.RaceName = HiddenTruckRace2TextBox.Text) And row.LoftName <> "" And row.BirdClockDT.ToShortTimeString <> "00:00"
                                   Order By row.Velocity Descending
                                   Select row
 
@@ -817,7 +818,7 @@ Partial Public Class RaceResults
             If LeagueRadioButton.Checked = True And CombineRadioButton.Checked = True Then
 
                 Dim ReportRowsFound = From row In DataSet1.RaceResults
-                                  Where row.RaceName = HiddenTruckRaceNameTextBox.Text And row.LoftName <> "" And row.BirdClockDT.ToShortTimeString <> "00:00"
+                                  Where (row.RaceName = HiddenTruckRace1TextBox.Text Or row.RaceName = HiddenTruckRace2TextBox.Text) And row.LoftName <> "" And row.BirdClockDT.ToShortTimeString <> "00:00"
                                   Order By row.Velocity Descending
                                   Select row
                 If ReportRowsFound.Count = 0 Then
@@ -847,7 +848,7 @@ Partial Public Class RaceResults
             If LeagueRadioButton.Checked = True And ClubRadioButton.Checked = True Then
 
                 Dim ReportRowsFound = From row In DataSet1.RaceResults
-                                  Where row.RaceName = HiddenTruckRaceNameTextBox.Text And row.LoftName <> "" And row.BirdClockDT.ToShortTimeString <> "00:00"
+                                  Where (row.RaceName = HiddenTruckRace1TextBox.Text Or row.RaceName = HiddenTruckRace2TextBox.Text) And row.LoftName <> "" And row.BirdClockDT.ToShortTimeString <> "00:00"
                                   Order By row.Velocity Descending
                                   Select row
                 If ReportRowsFound.Count = 0 Then
@@ -1010,12 +1011,12 @@ Partial Public Class RaceResults
 
         End If
 
-        ' The club run also filters on ClubName, so only the selected club's birds are ranked. Its
+        ' The club run also filters on Club, so only the selected club's birds are ranked. Its
         ' totals come from that club's Participants rows alone.
         If ClubRadioButton.Checked = True And LeagueRadioButton.Checked = False Then
 
             Dim ReportRowsFound = From row In DataSet1.RaceResults
-                Where row.RaceName = HiddenTruckRaceNameTextBox.Text And row.ClubName = OrganisationComboBox.Text And row.LoftName <> "" And row.BirdClockDT.ToShortTimeString <> "00:00"
+                Where (row.RaceName = HiddenTruckRace1TextBox.Text Or row.RaceName = HiddenTruckRace2TextBox.Text) And row.Club = OrganisationComboBox.Text And row.LoftName <> "" And row.BirdClockDT.ToShortTimeString <> "00:00"
                   Order By row.Velocity Descending
                   Select row
             If ReportRowsFound.Count = 0 Then
@@ -1023,9 +1024,9 @@ Partial Public Class RaceResults
                 Exit Sub
             End If
             Dim Members1 = From row In DataSet1.Participants
-                           Where row.Track = HiddenTruckRaceNameTextBox.Text And row.ClubName = OrganisationComboBox.Text
+                           Where (row.RaceName = HiddenTruckRace1TextBox.Text Or row.RaceName = HiddenTruckRace2TextBox.Text) And row.Club = OrganisationComboBox.Text
             Dim Birds1 = From row In DataSet1.Participants
-                         Where row.Track = HiddenTruckRaceNameTextBox.Text And row.ClubName = OrganisationComboBox.Text
+                         Where (row.RaceName = HiddenTruckRace1TextBox.Text Or row.RaceName = HiddenTruckRace2TextBox.Text) And row.Club = OrganisationComboBox.Text
 
 
             Dim TotalMembers1 As Integer = Members1.Sum(Function(m1) m1.Members)
@@ -1065,14 +1066,14 @@ Partial Public Class RaceResults
 
             TempRaceResultsBindingSource.EndEdit()
 
-            ' The checklist takes its date from the first distinct receiveDT of the race;
+            ' The checklist takes its date from the first distinct liberation of the races;
             ' DateValue keeps only the date part. Its race name comes from HiddenRaceNameTextBox,
             ' not the truck race name box.
             If CheckListCheckBox.Checked = True Then
 
                 Dim d = From row In DataSet1.RaceResults
-                        Where row.RaceName = HiddenTruckRaceNameTextBox.Text
-                        Select row.receiveDT Distinct
+                        Where (row.RaceName = HiddenTruckRace1TextBox.Text Or row.RaceName = HiddenTruckRace2TextBox.Text)
+                        Select row.ReleaseDT Distinct
                 SetOverNightDetail(DateValue(d.First))
 
                 ChecklistRprt.SetDataSource(DataSet1)

@@ -17,7 +17,7 @@ Partial Public Class RaceResults
     ''' federation with league runs both the federation league block and the general league block.
     ''' Every Exit Sub also skips the NoBoardLoftsCheckBox reset at the end.
     ''' </summary>
-    Private Sub PrintReportButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PrintReportButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintReportButton.Click
 
         ' RadioButton2 hands over to PrintTruckReport, and none of the checks or results below
         ' run.
@@ -58,7 +58,7 @@ Partial Public Class RaceResults
         ' here.
         Dim qAllClubs = From Clubs In DataSet1.Clubs
         Dim qClubsWithResults = (From Results In DataSet1.RaceResults
-                                 Where Results.Race = RaceNameListBox.Text
+                                 Where Results.RaceName = RaceNameListBox.Text
                                  Select Results.Club).Distinct
 
         Dim ClubsOutstanding As String = ""
@@ -69,7 +69,7 @@ Partial Public Class RaceResults
         Dim ParticipatingMembersInt As Integer = 0
         Dim ParticipatingBirdsInt As Integer = 0
         Dim RacePrograms = From Prog In DataSet1.RaceProgram
-              Where Prog.Race = RaceNameListBox.Text
+              Where Prog.RaceName = RaceNameListBox.Text
               Select Prog
 
         ' A race with no RaceProgram row stops here, before the special names are read.
@@ -119,7 +119,7 @@ Partial Public Class RaceResults
                 If Not qClubsWithResults.Contains(Club.ClubName) Then
 
                     Dim par = From participants In DataSet1.Participants
-                         Where participants.Union = UnionAbrev And participants.Club = Clb And participants.Race = RaceNameListBox.Text
+                         Where participants.Club = Clb And participants.RaceName = RaceNameListBox.Text
                          Select participants
 
                     If par.Count = 0 Then
@@ -149,13 +149,13 @@ Partial Public Class RaceResults
             ' always left out of this ranking.
             If Settings1.Default.IncludeJuniors Then
                 OrderedTop = From Members In DataSet1.RaceResults
-                            Where Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Race = RaceNameListBox.Text And Members.Organisation = OrganisationComboBox.Text
+                            Where Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.RaceName = RaceNameListBox.Text
                             Select Members
                             Order By Members.Velocity Descending
             Else
 
                 OrderedTop = From Members In DataSet1.RaceResults
-                               Where Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Club <> "JB" And Members.Club <> "JC" And Members.Club <> "JG" And Members.Race = RaceNameListBox.Text And Members.Organisation = OrganisationComboBox.Text
+                               Where Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Club <> "JB" And Members.Club <> "JC" And Members.Club <> "JG" And Members.RaceName = RaceNameListBox.Text
                                Select Members
                                Order By Members.Velocity Descending ' changed 01/03/16
 
@@ -168,18 +168,13 @@ Partial Public Class RaceResults
                 Exit Sub
             End If
 
-            ' The union totals are filtered by race, organisation and union abbreviation. The
-            ' federation and combine blocks below instead add up per club and ignore the
-            ' organisation.
+            ' The union totals add up the Participants rows of every club for the race. The
+            ' federation and combine blocks below add up per club.
             ParticipatingMembers = (From Members In DataSet1.Participants
-                                    Where Members.Race = RaceNameListBox.Text
-                                Where Members.Organisation = OrganisationComboBox.Text
-                          Where Members.Union = UnionAbrev
+                                    Where Members.RaceName = RaceNameListBox.Text
                          Select Members.Members).Sum
             ParticipatingBirds = (From Members In DataSet1.Participants
-                                    Where Members.Race = RaceNameListBox.Text
-                                Where Members.Organisation = OrganisationComboBox.Text
-                          Where Members.Union = UnionAbrev
+                                    Where Members.RaceName = RaceNameListBox.Text
                          Select Members.Birds).Sum
             ' Assigned rather than added, because this block is the only one that fills the union
             ' totals in this click.
@@ -245,7 +240,7 @@ Partial Public Class RaceResults
                 If Not qClubsWithResults.Contains(Club.ClubName) Then
 
                     Dim par = From participants In DataSet1.Participants
-                         Where participants.Union = UnionAbrev And participants.Club = Clb And participants.Race = RaceNameListBox.Text
+                         Where participants.Club = Clb And participants.RaceName = RaceNameListBox.Text
                          Select participants
 
                     If par.Count = 0 Then
@@ -268,13 +263,13 @@ Partial Public Class RaceResults
 
             If Settings1.Default.IncludeJuniors Then
                 OrderedTop = From Members In DataSet1.RaceResults
-                            Where Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Race = RaceNameListBox.Text And Members.Organisation = OrganisationComboBox.Text
+                            Where Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.RaceName = RaceNameListBox.Text
                             Select Members
                             Order By Members.Velocity Descending
             Else
 
                 OrderedTop = From Members In DataSet1.RaceResults
-                               Where Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Club <> "JB" And Members.Club <> "JC" And Members.Club <> "JG" And Members.Race = RaceNameListBox.Text And Members.Organisation = OrganisationComboBox.Text
+                               Where Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Club <> "JB" And Members.Club <> "JC" And Members.Club <> "JG" And Members.RaceName = RaceNameListBox.Text
                                Select Members
                                Order By Members.Velocity Descending ' changed 01/03/16
 
@@ -286,14 +281,10 @@ Partial Public Class RaceResults
             End If
 
             ParticipatingMembers = (From Members In DataSet1.Participants
-                                    Where Members.Race = RaceNameListBox.Text
-                                Where Members.Organisation = OrganisationComboBox.Text
-                          Where Members.Union = UnionAbrev
+                                    Where Members.RaceName = RaceNameListBox.Text
                          Select Members.Members).Sum
             ParticipatingBirds = (From Members In DataSet1.Participants
-                                    Where Members.Race = RaceNameListBox.Text
-                                Where Members.Organisation = OrganisationComboBox.Text
-                          Where Members.Union = UnionAbrev
+                                    Where Members.RaceName = RaceNameListBox.Text
                          Select Members.Birds).Sum
             ParticipatingMembersInt = ParticipatingMembers
             ParticipatingBirdsInt = ParticipatingBirds
@@ -445,13 +436,13 @@ Partial Public Class RaceResults
 
             If Settings1.Default.IncludeJuniors Then
                 OrderedTop = From Members In DataSet1.RaceResults
-                            Where Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Race = RaceNameListBox.Text And Members.Organisation = OrganisationComboBox.Text
+                            Where Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.RaceName = RaceNameListBox.Text And Members.Fed = OrganisationComboBox.Text
                             Select Members
                             Order By Members.Velocity Descending
             Else
 
                 OrderedTop = From Members In DataSet1.RaceResults
-                               Where Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Club <> "JB" And Members.Club <> "JC" And Members.Club <> "JG" And Members.Race = RaceNameListBox.Text And Members.Organisation = OrganisationComboBox.Text
+                               Where Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Club <> "JB" And Members.Club <> "JC" And Members.Club <> "JG" And Members.RaceName = RaceNameListBox.Text And Members.Fed = OrganisationComboBox.Text
                                Select Members
                                Order By Members.Velocity Descending ' changed 01/03/16
 
@@ -462,24 +453,21 @@ Partial Public Class RaceResults
                 Exit Sub
             End If
 
-            ' Clubs with an empty name are skipped. Totals are summed per club by race, union
-            ' abbreviation and club, not by organisation, so a club listed twice in Clubs is
-            ' counted twice.
+            ' Totals are summed over the clubs of the selected division, per club by race and
+            ' club.
             Dim qAllClubsFed = From Clubs In DataSet1.Clubs
-                               Where Clubs.ClubName <> ""
+                               Where Clubs.Fed = OrganisationComboBox.Text
                                Select Clubs.ClubName
 
             For Each Club In qAllClubsFed
                 Dim ClbFed As Object = Club
 
                 ParticipatingMembers = (From Members In DataSet1.Participants
-                                        Where Members.Race = RaceNameListBox.Text
-                                    Where Members.Union = UnionAbrev
+                                        Where Members.RaceName = RaceNameListBox.Text
                                     Where Members.Club = ClbFed
                             Select Members.Members).Sum
                 ParticipatingBirds = (From Members In DataSet1.Participants
-                                        Where Members.Race = RaceNameListBox.Text
-                                    Where Members.Union = UnionAbrev
+                                        Where Members.RaceName = RaceNameListBox.Text
                                     Where Members.Club = ClbFed
                             Select Members.Birds).Sum
 
@@ -528,13 +516,13 @@ Partial Public Class RaceResults
             Dim OrderedTop As System.Data.OrderedEnumerableRowCollection(Of DataSet1.RaceResultsRow) = Nothing
             If Settings1.Default.IncludeJuniors Then
                 OrderedTop = From Members In DataSet1.RaceResults
-                            Where Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Race = RaceNameListBox.Text And Members.Organisation = OrganisationComboBox.Text
+                            Where Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.RaceName = RaceNameListBox.Text And Members.Fed = OrganisationComboBox.Text
                             Select Members
                             Order By Members.Velocity Descending
             Else
 
                 OrderedTop = From Members In DataSet1.RaceResults
-                               Where Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Club <> "JB" And Members.Club <> "JC" And Members.Club <> "JG" And Members.Race = RaceNameListBox.Text And Members.Organisation = OrganisationComboBox.Text
+                               Where Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Club <> "JB" And Members.Club <> "JC" And Members.Club <> "JG" And Members.RaceName = RaceNameListBox.Text And Members.Fed = OrganisationComboBox.Text
                                Select Members
                                Order By Members.Velocity Descending ' changed 01/03/16
 
@@ -546,20 +534,18 @@ Partial Public Class RaceResults
             End If
 
             Dim qAllClubsFed = From Clubs In DataSet1.Clubs
-                               Where Clubs.ClubName <> ""
+                               Where Clubs.Fed = OrganisationComboBox.Text
                                Select Clubs.ClubName
 
             For Each Club In qAllClubsFed
                 Dim ClbFed As Object = Club
 
                 ParticipatingMembers = (From Members In DataSet1.Participants
-                                        Where Members.Race = RaceNameListBox.Text
-                                    Where Members.Union = UnionAbrev
+                                        Where Members.RaceName = RaceNameListBox.Text
                                     Where Members.Club = ClbFed
                             Select Members.Members).Sum
                 ParticipatingBirds = (From Members In DataSet1.Participants
-                                        Where Members.Race = RaceNameListBox.Text
-                                    Where Members.Union = UnionAbrev
+                                        Where Members.RaceName = RaceNameListBox.Text
                                     Where Members.Club = ClbFed
                             Select Members.Birds).Sum
 
@@ -698,7 +684,7 @@ Partial Public Class RaceResults
 
             ' The league ranking ignores IncludeJuniors and drops only SCHOOL and SC.
             OrderedTop = From Members In DataSet1.RaceResults
-                        Where Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Race = RaceNameListBox.Text And Members.Organisation = OrganisationComboBox.Text
+                        Where Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.RaceName = RaceNameListBox.Text And Members.Fed = OrganisationComboBox.Text And Members.League = SchemeComboBox.Text
                         Select Members
                         Order By Members.Velocity Descending
 
@@ -708,20 +694,18 @@ Partial Public Class RaceResults
             End If
 
             Dim qAllClubsFed = From Clubs In DataSet1.Clubs
-                               Where Clubs.ClubName <> ""
+                               Where Clubs.Fed = OrganisationComboBox.Text
                                Select Clubs.ClubName
 
             For Each Club In qAllClubsFed
                 Dim ClbFed As Object = Club
 
                 ParticipatingMembers = (From Members In DataSet1.Participants
-                                        Where Members.Race = RaceNameListBox.Text
-                                    Where Members.Union = UnionAbrev
+                                        Where Members.RaceName = RaceNameListBox.Text
                                     Where Members.Club = ClbFed
                             Select Members.Members).Sum
                 ParticipatingBirds = (From Members In DataSet1.Participants
-                                        Where Members.Race = RaceNameListBox.Text
-                                    Where Members.Union = UnionAbrev
+                                        Where Members.RaceName = RaceNameListBox.Text
                                     Where Members.Club = ClbFed
                             Select Members.Birds).Sum
 
@@ -768,7 +752,7 @@ Partial Public Class RaceResults
             Dim OrderedTop As System.Data.OrderedEnumerableRowCollection(Of DataSet1.RaceResultsRow)
 
             OrderedTop = From Members In DataSet1.RaceResults
-                        Where Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Race = RaceNameListBox.Text And Members.Organisation = OrganisationComboBox.Text
+                        Where Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.RaceName = RaceNameListBox.Text And Members.Fed = OrganisationComboBox.Text And Members.League = SchemeComboBox.Text
                         Select Members
                         Order By Members.Velocity Descending
 
@@ -778,20 +762,18 @@ Partial Public Class RaceResults
             End If
 
             Dim qAllClubsFed = From Clubs In DataSet1.Clubs
-                               Where Clubs.ClubName <> ""
+                               Where Clubs.Fed = OrganisationComboBox.Text
                                Select Clubs.ClubName
 
             For Each Club In qAllClubsFed
                 Dim ClbFed As Object = Club
 
                 ParticipatingMembers = (From Members In DataSet1.Participants
-                                        Where Members.Race = RaceNameListBox.Text
-                                    Where Members.Union = UnionAbrev
+                                        Where Members.RaceName = RaceNameListBox.Text
                                     Where Members.Club = ClbFed
                             Select Members.Members).Sum
                 ParticipatingBirds = (From Members In DataSet1.Participants
-                                        Where Members.Race = RaceNameListBox.Text
-                                    Where Members.Union = UnionAbrev
+                                        Where Members.RaceName = RaceNameListBox.Text
                                     Where Members.Club = ClbFed
                             Select Members.Birds).Sum
 
@@ -926,13 +908,13 @@ Partial Public Class RaceResults
             Dim OrderedTop As System.Data.OrderedEnumerableRowCollection(Of DataSet1.RaceResultsRow) = Nothing
             If Settings1.Default.IncludeJuniors Then
                 OrderedTop = From Members In DataSet1.RaceResults
-                            Where Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Race = RaceNameListBox.Text And Members.Organisation = OrganisationComboBox.Text
+                            Where Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.RaceName = RaceNameListBox.Text And (Members.Combine1 = OrganisationComboBox.Text Or Members.Combine2 = OrganisationComboBox.Text)
                             Select Members
                             Order By Members.Velocity Descending
             Else
 
                 OrderedTop = From Members In DataSet1.RaceResults
-                               Where Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Club <> "JB" And Members.Club <> "JC" And Members.Club <> "JG" And Members.Race = RaceNameListBox.Text And Members.Organisation = OrganisationComboBox.Text
+                               Where Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Club <> "JB" And Members.Club <> "JC" And Members.Club <> "JG" And Members.RaceName = RaceNameListBox.Text And (Members.Combine1 = OrganisationComboBox.Text Or Members.Combine2 = OrganisationComboBox.Text)
                                Select Members
                                Order By Members.Velocity Descending ' changed 01/03/16
 
@@ -944,20 +926,18 @@ Partial Public Class RaceResults
             End If
 
             Dim qAllClubsCombine = From Clubs In DataSet1.Clubs
-                               Where Clubs.ClubName <> ""
+                               Where Clubs.Combine1 = OrganisationComboBox.Text Or Clubs.Combine2 = OrganisationComboBox.Text
                                Select Clubs.ClubName
 
             For Each Club In qAllClubsCombine
                 Dim ClbCombine As Object = Club
 
                 ParticipatingMembers = (From Members In DataSet1.Participants
-                                        Where Members.Race = RaceNameListBox.Text
-                                    Where Members.Union = UnionAbrev
+                                        Where Members.RaceName = RaceNameListBox.Text
                                     Where Members.Club = ClbCombine
                             Select Members.Members).Sum
                 ParticipatingBirds = (From Members In DataSet1.Participants
-                                        Where Members.Race = RaceNameListBox.Text
-                                    Where Members.Union = UnionAbrev
+                                        Where Members.RaceName = RaceNameListBox.Text
                                     Where Members.Club = ClbCombine
                             Select Members.Birds).Sum
 
@@ -1004,7 +984,7 @@ Partial Public Class RaceResults
 
             ' As with the federation league ranking, IncludeJuniors is not consulted here.
             OrderedTop = From Members In DataSet1.RaceResults
-                        Where Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Race = RaceNameListBox.Text And Members.Organisation = OrganisationComboBox.Text
+                        Where Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.RaceName = RaceNameListBox.Text And (Members.Combine1 = OrganisationComboBox.Text Or Members.Combine2 = OrganisationComboBox.Text) And Members.League = SchemeComboBox.Text
                         Select Members
                         Order By Members.Velocity Descending
 
@@ -1014,20 +994,18 @@ Partial Public Class RaceResults
             End If
 
             Dim qAllClubsCombine = From Clubs In DataSet1.Clubs
-                               Where Clubs.ClubName <> ""
+                               Where Clubs.Combine1 = OrganisationComboBox.Text Or Clubs.Combine2 = OrganisationComboBox.Text
                                Select Clubs.ClubName
 
             For Each Club In qAllClubsCombine
                 Dim ClbCombine As Object = Club
 
                 ParticipatingMembers = (From Members In DataSet1.Participants
-                                        Where Members.Race = RaceNameListBox.Text
-                                    Where Members.Union = UnionAbrev
+                                        Where Members.RaceName = RaceNameListBox.Text
                                     Where Members.Club = ClbCombine
                             Select Members.Members).Sum
                 ParticipatingBirds = (From Members In DataSet1.Participants
-                                        Where Members.Race = RaceNameListBox.Text
-                                    Where Members.Union = UnionAbrev
+                                        Where Members.RaceName = RaceNameListBox.Text
                                     Where Members.Club = ClbCombine
                             Select Members.Birds).Sum
 
@@ -1103,7 +1081,7 @@ Partial Public Class RaceResults
                 ' Union league results are filtered by union abbreviation and league letter, with
                 ' no club exclusions at all.
                 OrderedTop = From Members In DataSet1.RaceResults
-                            Where Members.Race = RaceNameListBox.Text And Members.Organisation = OrganisationComboBox.Text And Members.Union = UnionAbrev And Members.League = Schme
+                            Where Members.RaceName = RaceNameListBox.Text And Members.Union = UnionAbrev And Members.League = Schme
                             Select Members
                             Order By Members.Velocity Descending
 
@@ -1136,7 +1114,7 @@ Partial Public Class RaceResults
 
                 ' Club league results are filtered by the selected club and the league letter.
                 OrderedTop = From Members In DataSet1.RaceResults
-                            Where Members.Race = RaceNameListBox.Text And Members.Organisation = OrganisationComboBox.Text And Members.Club = ClubComboBox.Text And Members.League = Schme
+                            Where Members.RaceName = RaceNameListBox.Text And Members.Club = OrganisationComboBox.Text And Members.League = Schme
                             Select Members
                             Order By Members.Velocity Descending
 
@@ -1166,10 +1144,10 @@ Partial Public Class RaceResults
 
                 Dim OrderedTop As System.Data.OrderedEnumerableRowCollection(Of DataSet1.RaceResultsRow)
 
-                ' Unlike the union and club league queries, this one filters on race and
-                ' organisation only.
+                ' Section league results are filtered by the selected section and the league
+                ' letter.
                 OrderedTop = From Members In DataSet1.RaceResults
-                             Where Members.Race = RaceNameListBox.Text And Members.Organisation = OrganisationComboBox.Text
+                             Where Members.RaceName = RaceNameListBox.Text And (Members.Combine1 = OrganisationComboBox.Text Or Members.Combine2 = OrganisationComboBox.Text) And Members.League = Schme
                              Select Members
                              Order By Members.Velocity Descending
 
@@ -1199,10 +1177,10 @@ Partial Public Class RaceResults
 
                 Dim OrderedTop As System.Data.OrderedEnumerableRowCollection(Of DataSet1.RaceResultsRow)
 
-                ' This also filters on race and organisation only. Its rows are added to whatever
-                ' the federation league block above left in TempRaceResults.
+                ' Division league results are filtered by the selected division and the league
+                ' letter. They merge with the same rows the federation league block above left.
                 OrderedTop = From Members In DataSet1.RaceResults
-                             Where Members.Race = RaceNameListBox.Text And Members.Organisation = OrganisationComboBox.Text
+                             Where Members.RaceName = RaceNameListBox.Text And Members.Fed = OrganisationComboBox.Text And Members.League = Schme
                              Select Members
                              Order By Members.Velocity Descending
 
@@ -1231,21 +1209,21 @@ Partial Public Class RaceResults
 
         End If
 
-        ' Special 1 takes only rows with the Special1 flag set. The union and non-union branches
-        ' run the same query.
+        ' Special 1 takes only rows with the Special1 flag set: the whole union, or the club,
+        ' division or section named in the organisation box.
         If Sp1RadioButton.Checked Then
             If OrganisationComboBox.Text = UnionName Then
                 Dim OrderedTop As System.Data.OrderedEnumerableRowCollection(Of DataSet1.RaceResultsRow) = Nothing
 
                 If Settings1.Default.IncludeJuniors Then
                     OrderedTop = From Members In DataSet1.RaceResults
-                                Where Members.Special1 = True And Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Race = RaceNameListBox.Text And Members.Organisation = OrganisationComboBox.Text
+                                Where Members.Special1 = True And Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.RaceName = RaceNameListBox.Text
                                 Select Members
                                 Order By Members.Velocity Descending
                 Else
 
                     OrderedTop = From Members In DataSet1.RaceResults
-                                   Where Members.Special1 = True And Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Club <> "JB" And Members.Club <> "JC" And Members.Club <> "JG" And Members.Race = RaceNameListBox.Text And Members.Organisation = OrganisationComboBox.Text
+                                   Where Members.Special1 = True And Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Club <> "JB" And Members.Club <> "JC" And Members.Club <> "JG" And Members.RaceName = RaceNameListBox.Text
                                    Select Members
                                    Order By Members.Velocity Descending ' changed 01/03/16
 
@@ -1277,13 +1255,13 @@ Partial Public Class RaceResults
 
                 If Settings1.Default.IncludeJuniors Then
                     OrderedTop = From Members In DataSet1.RaceResults
-                                Where Members.Special1 = True And Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Race = RaceNameListBox.Text And Members.Organisation = OrganisationComboBox.Text
+                                Where Members.Special1 = True And Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.RaceName = RaceNameListBox.Text And (Members.Club = OrganisationComboBox.Text Or Members.Fed = OrganisationComboBox.Text Or Members.Combine1 = OrganisationComboBox.Text Or Members.Combine2 = OrganisationComboBox.Text)
                                 Select Members
                                 Order By Members.Velocity Descending
                 Else
 
                     OrderedTop = From Members In DataSet1.RaceResults
-                                   Where Members.Special1 = True And Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Club <> "JB" And Members.Club <> "JC" And Members.Club <> "JG" And Members.Race = RaceNameListBox.Text And Members.Organisation = OrganisationComboBox.Text
+                                   Where Members.Special1 = True And Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Club <> "JB" And Members.Club <> "JC" And Members.Club <> "JG" And Members.RaceName = RaceNameListBox.Text And (Members.Club = OrganisationComboBox.Text Or Members.Fed = OrganisationComboBox.Text Or Members.Combine1 = OrganisationComboBox.Text Or Members.Combine2 = OrganisationComboBox.Text)
                                    Select Members
                                    Order By Members.Velocity Descending ' changed 01/03/16
 
@@ -1319,13 +1297,13 @@ Partial Public Class RaceResults
 
                 If Settings1.Default.IncludeJuniors Then
                     OrderedTop = From Members In DataSet1.RaceResults
-                                Where Members.Special2 = True And Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Race = RaceNameListBox.Text And Members.Organisation = OrganisationComboBox.Text
+                                Where Members.Special2 = True And Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.RaceName = RaceNameListBox.Text
                                 Select Members
                                 Order By Members.Velocity Descending
                 Else
 
                     OrderedTop = From Members In DataSet1.RaceResults
-                                   Where Members.Special2 = True And Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Club <> "JB" And Members.Club <> "JC" And Members.Club <> "JG" And Members.Race = RaceNameListBox.Text And Members.Organisation = OrganisationComboBox.Text
+                                   Where Members.Special2 = True And Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Club <> "JB" And Members.Club <> "JC" And Members.Club <> "JG" And Members.RaceName = RaceNameListBox.Text
                                    Select Members
                                    Order By Members.Velocity Descending ' changed 01/03/16
 
@@ -1354,13 +1332,13 @@ Partial Public Class RaceResults
                 Dim OrderedTop As System.Data.OrderedEnumerableRowCollection(Of DataSet1.RaceResultsRow) = Nothing
                 If Settings1.Default.IncludeJuniors Then
                     OrderedTop = From Members In DataSet1.RaceResults
-                                Where Members.Special2 = True And Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Race = RaceNameListBox.Text And Members.Organisation = OrganisationComboBox.Text
+                                Where Members.Special2 = True And Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.RaceName = RaceNameListBox.Text And (Members.Club = OrganisationComboBox.Text Or Members.Fed = OrganisationComboBox.Text Or Members.Combine1 = OrganisationComboBox.Text Or Members.Combine2 = OrganisationComboBox.Text)
                                 Select Members
                                 Order By Members.Velocity Descending
                 Else
 
                     OrderedTop = From Members In DataSet1.RaceResults
-                                   Where Members.Special2 = True And Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Club <> "JB" And Members.Club <> "JC" And Members.Club <> "JG" And Members.Race = RaceNameListBox.Text And Members.Organisation = OrganisationComboBox.Text
+                                   Where Members.Special2 = True And Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Club <> "JB" And Members.Club <> "JC" And Members.Club <> "JG" And Members.RaceName = RaceNameListBox.Text And (Members.Club = OrganisationComboBox.Text Or Members.Fed = OrganisationComboBox.Text Or Members.Combine1 = OrganisationComboBox.Text Or Members.Combine2 = OrganisationComboBox.Text)
                                    Select Members
                                    Order By Members.Velocity Descending ' changed 01/03/16
 
@@ -1394,13 +1372,13 @@ Partial Public Class RaceResults
                 Dim OrderedTop As System.Data.OrderedEnumerableRowCollection(Of DataSet1.RaceResultsRow) = Nothing
                 If Settings1.Default.IncludeJuniors Then
                     OrderedTop = From Members In DataSet1.RaceResults
-                                Where Members.Special3 = True And Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Race = RaceNameListBox.Text And Members.Organisation = OrganisationComboBox.Text
+                                Where Members.Special3 = True And Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.RaceName = RaceNameListBox.Text
                                 Select Members
                                 Order By Members.Velocity Descending
                 Else
 
                     OrderedTop = From Members In DataSet1.RaceResults
-                                   Where Members.Special3 = True And Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Club <> "JB" And Members.Club <> "JC" And Members.Club <> "JG" And Members.Race = RaceNameListBox.Text And Members.Organisation = OrganisationComboBox.Text
+                                   Where Members.Special3 = True And Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Club <> "JB" And Members.Club <> "JC" And Members.Club <> "JG" And Members.RaceName = RaceNameListBox.Text
                                    Select Members
                                    Order By Members.Velocity Descending ' changed 01/03/16
 
@@ -1429,13 +1407,13 @@ Partial Public Class RaceResults
                 Dim OrderedTop As System.Data.OrderedEnumerableRowCollection(Of DataSet1.RaceResultsRow) = Nothing
                 If Settings1.Default.IncludeJuniors Then
                     OrderedTop = From Members In DataSet1.RaceResults
-                                Where Members.Special3 = True And Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Race = RaceNameListBox.Text And Members.Organisation = OrganisationComboBox.Text
+                                Where Members.Special3 = True And Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.RaceName = RaceNameListBox.Text And (Members.Club = OrganisationComboBox.Text Or Members.Fed = OrganisationComboBox.Text Or Members.Combine1 = OrganisationComboBox.Text Or Members.Combine2 = OrganisationComboBox.Text)
                                 Select Members
                                 Order By Members.Velocity Descending
                 Else
 
                     OrderedTop = From Members In DataSet1.RaceResults
-                                   Where Members.Special3 = True And Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Club <> "JB" And Members.Club <> "JC" And Members.Club <> "JG" And Members.Race = RaceNameListBox.Text And Members.Organisation = OrganisationComboBox.Text
+                                   Where Members.Special3 = True And Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Club <> "JB" And Members.Club <> "JC" And Members.Club <> "JG" And Members.RaceName = RaceNameListBox.Text And (Members.Club = OrganisationComboBox.Text Or Members.Fed = OrganisationComboBox.Text Or Members.Combine1 = OrganisationComboBox.Text Or Members.Combine2 = OrganisationComboBox.Text)
                                    Select Members
                                    Order By Members.Velocity Descending ' changed 01/03/16
 
@@ -1469,7 +1447,7 @@ Partial Public Class RaceResults
             ' Club special results use the ClubSpecial flag and skip both the SCHOOL/SC exclusions
             ' and the IncludeJuniors setting.
             OrderedTop = From Members In DataSet1.RaceResults
-                         Where Members.ClubSpecial = True And Members.Race = RaceNameListBox.Text And Members.Organisation = OrganisationComboBox.Text
+                         Where Members.ClubSpecial = True And Members.RaceName = RaceNameListBox.Text And Members.Club = OrganisationComboBox.Text
                          Select Members
                          Order By Members.Velocity Descending
 
@@ -1583,13 +1561,13 @@ Partial Public Class RaceResults
             Dim OrderedTop As System.Data.OrderedEnumerableRowCollection(Of DataSet1.RaceResultsRow) = Nothing
             If Settings1.Default.IncludeJuniors Then
                 OrderedTop = From Members In DataSet1.RaceResults
-                            Where Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Race = RaceNameListBox.Text And Members.Organisation = OrganisationComboBox.Text
+                            Where Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.RaceName = RaceNameListBox.Text And Members.Club = OrganisationComboBox.Text
                             Select Members
                             Order By Members.Velocity Descending
             Else
 
                 OrderedTop = From Members In DataSet1.RaceResults
-                               Where Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Club <> "JB" And Members.Club <> "JC" And Members.Club <> "JG" And Members.Race = RaceNameListBox.Text And Members.Organisation = OrganisationComboBox.Text
+                               Where Members.Club <> "SCHOOL" And Members.Club <> "SC" And Members.Club <> "JB" And Members.Club <> "JC" And Members.Club <> "JG" And Members.RaceName = RaceNameListBox.Text And Members.Club = OrganisationComboBox.Text
                                Select Members
                                Order By Members.Velocity Descending ' changed 01/03/16
 
@@ -1600,16 +1578,14 @@ Partial Public Class RaceResults
                 Exit Sub
             End If
 
-            ' The club totals are filtered by race, organisation and the selected club name.
+            ' The club totals are filtered by race and the selected club name.
             ParticipatingMembers = (From Members In DataSet1.Participants
-                                    Where Members.Race = RaceNameListBox.Text
-                                Where Members.Organisation = OrganisationComboBox.Text
-                          Where Members.Club = ClubComboBox.Text
+                                    Where Members.RaceName = RaceNameListBox.Text
+                          Where Members.Club = OrganisationComboBox.Text
                             Select Members.Members).Sum
             ParticipatingBirds = (From Members In DataSet1.Participants
-                                    Where Members.Race = RaceNameListBox.Text
-                                Where Members.Organisation = OrganisationComboBox.Text
-                          Where Members.Club = ClubComboBox.Text
+                                    Where Members.RaceName = RaceNameListBox.Text
+                          Where Members.Club = OrganisationComboBox.Text
                           Select Members.Birds).Sum
             ' These are assigned, not added, so the club report shows only this club's totals.
             ParticipatingMembersInt = ParticipatingMembers
@@ -1623,13 +1599,18 @@ Partial Public Class RaceResults
             OrderedTop.Take(VelocitySectionCount).CopyToDataTable(DataSet1.TempRaceResults, LoadOption.PreserveChanges)
 
             BestVelocity = OrderedTop.First.Velocity
+            Dim RecordCount As Integer = 0
+            For Each ResLine In DataSet1.TempRaceResults
+                RecordCount += 1
+                ResLine.Position = RecordCount
+            Next
 
             If CheckListCheckBox.Checked = True Then
-                ' This reads the DarkHours of RaceResults rows for the race. OrderedTop has at
-                ' least one row for this race, so First has a value here.
+                ' This reads the liberation of the race's RaceResults rows. OrderedTop has at least
+                ' one row for this race, so First has a value here.
                 Dim closeDedaultTime As IEnumerable(Of Date) = (From line In Me.DataSet1.RaceResults _
-                             Where line.Race = RaceNameListBox.Text _
-                             Select line.DarkHours).Distinct()
+                             Where line.RaceName = RaceNameListBox.Text _
+                             Select line.ReleaseDT).Distinct()
 
                 ' DateValue drops the time part, so only the date goes into SetOverNightDetail.
                 ' This call runs before the Day formula fields below are filled.
@@ -1665,10 +1646,10 @@ Partial Public Class RaceResults
                 ClubRaceResultRprt.SetDataSource(DataSet1)
 
                 If ClubRadioButton.Checked Then
-                    ' ClubComboBox.Text must match a ClubName in Clubs; First throws when nothing
-                    ' matches.
+                    ' OrganisationComboBox.Text must match a ClubName in Clubs; First throws when
+                    ' nothing matches.
                     Dim Clubrecord = From Clubs In DataSet1.Clubs
-                                     Where Clubs.ClubName = ClubComboBox.Text
+                                     Where Clubs.ClubName = OrganisationComboBox.Text
                                      Select Clubs
                     ClubRaceResultRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Clubrecord.First.ClubFullName & "'"
                 Else
@@ -1692,7 +1673,7 @@ Partial Public Class RaceResults
                 ClubRaceResultsRprtLandscape.SetDataSource(DataSet1)
                 If ClubRadioButton.Checked Then
                     Dim Clubrecord = From Clubs In DataSet1.Clubs
-                                     Where Clubs.ClubName = ClubComboBox.Text
+                                     Where Clubs.ClubName = OrganisationComboBox.Text
                                      Select Clubs
                     ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields("OrgName").Text = "'" & Clubrecord.First.ClubFullName & "'"
                 Else
@@ -1714,13 +1695,13 @@ Partial Public Class RaceResults
             End If
         End If
 
-        ' This is the club league report. Its query uses the selected club but not the league
-        ' letter, and its rows are added after those from the club league block above.
+        ' This is the club league report, of the selected club and scheme. Its rows are merged
+        ' with the same rows from the club league block above.
         If ClubRadioButton.Checked And LeagueRadioButton.Checked Then
             Dim OrderedTop As System.Data.OrderedEnumerableRowCollection(Of DataSet1.RaceResultsRow)
 
             OrderedTop = From Members In DataSet1.RaceResults
-                        Where Members.Race = RaceNameListBox.Text And Members.Organisation = OrganisationComboBox.Text And Members.Club = ClubComboBox.Text
+                        Where Members.RaceName = RaceNameListBox.Text And Members.Club = OrganisationComboBox.Text And Members.League = SchemeComboBox.Text
                         Select Members
                         Order By Members.Velocity Descending
 
@@ -1730,14 +1711,12 @@ Partial Public Class RaceResults
             End If
 
             ParticipatingMembers = (From Members In DataSet1.Participants
-                                    Where Members.Race = RaceNameListBox.Text
-                                Where Members.Organisation = OrganisationComboBox.Text
-                          Where Members.Club = ClubComboBox.Text
+                                    Where Members.RaceName = RaceNameListBox.Text
+                          Where Members.Club = OrganisationComboBox.Text
                             Select Members.Members).Sum
             ParticipatingBirds = (From Members In DataSet1.Participants
-                                    Where Members.Race = RaceNameListBox.Text
-                                Where Members.Organisation = OrganisationComboBox.Text
-                          Where Members.Club = ClubComboBox.Text
+                                    Where Members.RaceName = RaceNameListBox.Text
+                          Where Members.Club = OrganisationComboBox.Text
                           Select Members.Birds).Sum
             ParticipatingMembersInt = ParticipatingMembers
             ParticipatingBirdsInt = ParticipatingBirds
@@ -1754,8 +1733,8 @@ Partial Public Class RaceResults
             ' The checklist path is the same as for the non-league club report.
             If CheckListCheckBox.Checked = True Then
                 Dim closeDedaultTime As IEnumerable(Of Date) = (From line In Me.DataSet1.RaceResults _
-                             Where line.Race = RaceNameListBox.Text _
-                             Select line.DarkHours).Distinct()
+                             Where line.RaceName = RaceNameListBox.Text _
+                             Select line.ReleaseDT).Distinct()
 
                 SetOverNightDetail(DateValue(closeDedaultTime.First))
 
@@ -1787,7 +1766,7 @@ Partial Public Class RaceResults
 
                 If ClubRadioButton.Checked Then
                     Dim Clubrecord = From Clubs In DataSet1.Clubs
-                                     Where Clubs.ClubName = ClubComboBox.Text
+                                     Where Clubs.ClubName = OrganisationComboBox.Text
                                      Select Clubs
                     ' The portrait league heading adds the scheme text after the club's full name;
                     ' the landscape heading below does not.
@@ -1807,7 +1786,7 @@ Partial Public Class RaceResults
                 ClubRaceResultsRprtLandscape.SetDataSource(DataSet1)
                 If ClubRadioButton.Checked Then
                     Dim Clubrecord = From Clubs In DataSet1.Clubs
-                                     Where Clubs.ClubName = ClubComboBox.Text
+                                     Where Clubs.ClubName = OrganisationComboBox.Text
                                      Select Clubs
                     ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields("OrgName").Text = "'" & Clubrecord.First.ClubFullName & "'"
                 Else

@@ -1,5 +1,21 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class SchemeLog
     Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -84,6 +100,7 @@ Partial Class SchemeLog
         Me.ParticipantsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.ParticipantsTableAdapter = New VelriRel.DataSet1TableAdapters.ParticipantsTableAdapter()
         Me.TruckRaceProgramBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.TruckRaceProgramTableAdapter = New VelriRel.DataSet1TableAdapters.TruckRaceProgramTableAdapter()
         Me.GroupBox3.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
         Me.GroupBox4.SuspendLayout()
@@ -845,6 +862,10 @@ Partial Class SchemeLog
         '
         Me.TruckRaceProgramBindingSource.DataMember = "TruckRaceProgram"
         Me.TruckRaceProgramBindingSource.DataSource = Me.DataSet1
+        '
+        'TruckRaceProgramTableAdapter
+        '
+        Me.TruckRaceProgramTableAdapter.ClearBeforeFill = True
         '
         'SchemeLog
         '

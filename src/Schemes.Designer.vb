@@ -221,7 +221,6 @@ Partial Class Schemes
         '
         Me.SchemesBindingSource.DataMember = "Schemes"
         Me.SchemesBindingSource.DataSource = Me.DataSet1
-        Me.SchemesBindingSource.Sort = "Organisation"
         '
         'DataSet1
         '
@@ -624,6 +623,8 @@ Partial Class Schemes
         CType(Me.SchemesDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.SchemesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataSet1, System.ComponentModel.ISupportInitialize).EndInit()
+        ' Sorted after EndInit: Mono's BindingSource refuses a sort before its list is bound.
+        Me.SchemesBindingSource.Sort = "Organisation"
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()
         Me.GroupBox4.ResumeLayout(False)

@@ -1,0 +1,182 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Recalculate
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim RaceNameLabel As System.Windows.Forms.Label
+        Me.Button1 = New System.Windows.Forms.Button()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.RaceNameComboBox = New System.Windows.Forms.ComboBox()
+        Me.RecalculateButton = New System.Windows.Forms.Button()
+        Me.DataSet1 = New VelriRel.DataSet1()
+        Me.RaceProgramBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.RaceProgramTableAdapter = New VelriRel.DataSet1TableAdapters.RaceProgramTableAdapter()
+        Me.RaceResultsTableAdapter = New VelriRel.DataSet1TableAdapters.RaceResultsTableAdapter()
+        Me.MembersTableAdapter = New VelriRel.DataSet1TableAdapters.MembersTableAdapter()
+        Me.RacePointsTableAdapter = New VelriRel.DataSet1TableAdapters.RacePointsTableAdapter()
+        RaceNameLabel = New System.Windows.Forms.Label()
+        Me.GroupBox1.SuspendLayout()
+        CType(Me.DataSet1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RaceProgramBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'RaceNameLabel
+        '
+        RaceNameLabel.AutoSize = True
+        RaceNameLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        RaceNameLabel.Location = New System.Drawing.Point(17, 43)
+        RaceNameLabel.Name = "RaceNameLabel"
+        RaceNameLabel.Size = New System.Drawing.Size(80, 15)
+        RaceNameLabel.TabIndex = 1
+        RaceNameLabel.Text = "Select Race"
+        '
+        'Button1
+        '
+        Me.Button1.BackColor = System.Drawing.Color.SeaGreen
+        Me.Button1.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button1.ForeColor = System.Drawing.Color.White
+        Me.Button1.Location = New System.Drawing.Point(949, 4)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(58, 26)
+        Me.Button1.TabIndex = 4
+        Me.Button1.Text = "Menu"
+        Me.Button1.UseVisualStyleBackColor = False
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.ForeColor = System.Drawing.Color.Blue
+        Me.Label1.Location = New System.Drawing.Point(12, 9)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(215, 19)
+        Me.Label1.TabIndex = 62
+        Me.Label1.Text = "RECALCULATE RACE RESULTS"
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Controls.Add(Me.Label2)
+        Me.GroupBox1.Controls.Add(RaceNameLabel)
+        Me.GroupBox1.Controls.Add(Me.RaceNameComboBox)
+        Me.GroupBox1.Controls.Add(Me.RecalculateButton)
+        Me.GroupBox1.Location = New System.Drawing.Point(16, 50)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(560, 130)
+        Me.GroupBox1.TabIndex = 63
+        Me.GroupBox1.TabStop = False
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label2.ForeColor = System.Drawing.Color.Maroon
+        Me.Label2.Location = New System.Drawing.Point(14, 0)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(330, 18)
+        Me.Label2.TabIndex = 0
+        Me.Label2.Text = "Distances and Velocities From the Current Co-ordinates"
+        '
+        'RaceNameComboBox
+        '
+        Me.RaceNameComboBox.DataSource = Me.RaceProgramBindingSource
+        Me.RaceNameComboBox.DisplayMember = "RaceName"
+        Me.RaceNameComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.RaceNameComboBox.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RaceNameComboBox.ForeColor = System.Drawing.Color.MediumBlue
+        Me.RaceNameComboBox.FormattingEnabled = True
+        Me.RaceNameComboBox.Location = New System.Drawing.Point(110, 40)
+        Me.RaceNameComboBox.Name = "RaceNameComboBox"
+        Me.RaceNameComboBox.Size = New System.Drawing.Size(251, 24)
+        Me.RaceNameComboBox.TabIndex = 2
+        '
+        'RecalculateButton
+        '
+        Me.RecalculateButton.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RecalculateButton.Location = New System.Drawing.Point(110, 80)
+        Me.RecalculateButton.Name = "RecalculateButton"
+        Me.RecalculateButton.Size = New System.Drawing.Size(150, 32)
+        Me.RecalculateButton.TabIndex = 6
+        Me.RecalculateButton.Text = "Recalculate"
+        Me.RecalculateButton.UseVisualStyleBackColor = True
+        '
+        'DataSet1
+        '
+        Me.DataSet1.DataSetName = "DataSet1"
+        Me.DataSet1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'RaceProgramBindingSource
+        '
+        Me.RaceProgramBindingSource.DataMember = "RaceProgram"
+        Me.RaceProgramBindingSource.DataSource = Me.DataSet1
+        '
+        'RaceProgramTableAdapter
+        '
+        Me.RaceProgramTableAdapter.ClearBeforeFill = True
+        '
+        'RaceResultsTableAdapter
+        '
+        Me.RaceResultsTableAdapter.ClearBeforeFill = True
+        '
+        'MembersTableAdapter
+        '
+        Me.MembersTableAdapter.ClearBeforeFill = True
+        '
+        'RacePointsTableAdapter
+        '
+        Me.RacePointsTableAdapter.ClearBeforeFill = True
+        '
+        'Recalculate
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.ClientSize = New System.Drawing.Size(1012, 678)
+        Me.Controls.Add(Me.GroupBox1)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.Button1)
+        Me.Name = "Recalculate"
+        Me.Text = "Recalculate"
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
+        CType(Me.DataSet1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RaceProgramBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents RaceNameComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents RecalculateButton As System.Windows.Forms.Button
+    Friend WithEvents DataSet1 As VelriRel.DataSet1
+    Friend WithEvents RaceProgramBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents RaceProgramTableAdapter As VelriRel.DataSet1TableAdapters.RaceProgramTableAdapter
+    Friend WithEvents RaceResultsTableAdapter As VelriRel.DataSet1TableAdapters.RaceResultsTableAdapter
+    Friend WithEvents MembersTableAdapter As VelriRel.DataSet1TableAdapters.MembersTableAdapter
+    Friend WithEvents RacePointsTableAdapter As VelriRel.DataSet1TableAdapters.RacePointsTableAdapter
+
+End Class
