@@ -355,7 +355,8 @@ Partial Class DisplayExt_1920x1080
         'ClubSpecialDataGridViewCheckBoxColumn
         '
         Me.ClubSpecialDataGridViewCheckBoxColumn.DataPropertyName = "ClubSpecial"
-        Me.ClubSpecialDataGridViewCheckBoxColumn.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        ' Flat, not Popup: Mono's check box column refuses Popup, which looks the same in a read-only grid.
+        Me.ClubSpecialDataGridViewCheckBoxColumn.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.ClubSpecialDataGridViewCheckBoxColumn.HeaderText = "ClubS"
         Me.ClubSpecialDataGridViewCheckBoxColumn.Name = "ClubSpecialDataGridViewCheckBoxColumn"
         Me.ClubSpecialDataGridViewCheckBoxColumn.ReadOnly = True
@@ -364,7 +365,7 @@ Partial Class DisplayExt_1920x1080
         'Special1DataGridViewCheckBoxColumn
         '
         Me.Special1DataGridViewCheckBoxColumn.DataPropertyName = "Special1"
-        Me.Special1DataGridViewCheckBoxColumn.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.Special1DataGridViewCheckBoxColumn.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Special1DataGridViewCheckBoxColumn.HeaderText = "S1"
         Me.Special1DataGridViewCheckBoxColumn.Name = "Special1DataGridViewCheckBoxColumn"
         Me.Special1DataGridViewCheckBoxColumn.ReadOnly = True
@@ -374,7 +375,7 @@ Partial Class DisplayExt_1920x1080
         'Special2DataGridViewCheckBoxColumn
         '
         Me.Special2DataGridViewCheckBoxColumn.DataPropertyName = "Special2"
-        Me.Special2DataGridViewCheckBoxColumn.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.Special2DataGridViewCheckBoxColumn.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Special2DataGridViewCheckBoxColumn.HeaderText = "S2"
         Me.Special2DataGridViewCheckBoxColumn.Name = "Special2DataGridViewCheckBoxColumn"
         Me.Special2DataGridViewCheckBoxColumn.ReadOnly = True
@@ -383,7 +384,7 @@ Partial Class DisplayExt_1920x1080
         'Special3DataGridViewCheckBoxColumn
         '
         Me.Special3DataGridViewCheckBoxColumn.DataPropertyName = "Special3"
-        Me.Special3DataGridViewCheckBoxColumn.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.Special3DataGridViewCheckBoxColumn.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Special3DataGridViewCheckBoxColumn.HeaderText = "S3"
         Me.Special3DataGridViewCheckBoxColumn.Name = "Special3DataGridViewCheckBoxColumn"
         Me.Special3DataGridViewCheckBoxColumn.ReadOnly = True
@@ -392,7 +393,7 @@ Partial Class DisplayExt_1920x1080
         'Special4DataGridViewCheckBoxColumn
         '
         Me.Special4DataGridViewCheckBoxColumn.DataPropertyName = "Special4"
-        Me.Special4DataGridViewCheckBoxColumn.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.Special4DataGridViewCheckBoxColumn.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Special4DataGridViewCheckBoxColumn.HeaderText = "S4"
         Me.Special4DataGridViewCheckBoxColumn.Name = "Special4DataGridViewCheckBoxColumn"
         Me.Special4DataGridViewCheckBoxColumn.ReadOnly = True

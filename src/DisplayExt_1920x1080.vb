@@ -2,6 +2,8 @@ Public Class DisplayExt_1920x1080
     Public RaceToDisplay As String
     Public RaceNoToDisplay As Integer
     Public DisplayGroup As Integer
+    ' Rows per page; the smaller displays that inherit this form set their own.
+    Protected MaxRows As Integer = 15
 
 
     Private Sub DisplayExt_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -24,8 +26,8 @@ Public Class DisplayExt_1920x1080
         Else
             Label3.ForeColor = Color.White
         End If
-        ' DisplayGroup grows by MaxRows (15) per page, so this equality is reached only when
-        ' DisplayMax is 0 or a multiple of 15, e.g. 45 after three pages.
+        ' DisplayGroup grows by MaxRows (15 here) per page, so this equality is reached only when
+        ' DisplayMax is 0 or a multiple of MaxRows, e.g. 45 after three pages.
         If DisplayGroup = Settings1.Default.DisplayMax Then
             DisplayGroup = 0
             ' The second race alternates in only when DisplayRace2 is set.
@@ -56,7 +58,6 @@ Public Class DisplayExt_1920x1080
     ''' offset DisplayGroup.
     ''' </summary>
     Sub SelectResults()
-        Const MaxRows As Integer = 15
         Dim I As Integer
         If DisplayType = "Club" Then
             Dim Results = (From n In Me.DataSet1.RaceResults _

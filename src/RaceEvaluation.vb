@@ -120,12 +120,12 @@ Partial Public Class RaceEvaluation
             ' and refocused.
             If Val(ClockHoursTxt.Text) > 23 Then
                 ClockHoursTxt.Clear()
-                ClockHoursTxt.Focus()
+                Refocus(ClockHoursTxt)
             End If
             ' This also catches a single digit: "7" keeps focus until it is typed as "07". After
             ' the clear above, the empty text has length 0, so focus is held there as well.
             If Len(ClockHoursTxt.Text) <> 2 Then
-                ClockHoursTxt.Focus()
+                Refocus(ClockHoursTxt)
             End If
         End If
     End Sub
@@ -156,10 +156,10 @@ Partial Public Class RaceEvaluation
         If ClockMinutesTxt.Text <> Nothing Then
             If Val(ClockMinutesTxt.Text) > 59 Then
                 ClockMinutesTxt.Clear()
-                ClockMinutesTxt.Focus()
+                Refocus(ClockMinutesTxt)
             End If
             If Len(ClockMinutesTxt.Text) <> 2 Then
-                ClockMinutesTxt.Focus()
+                Refocus(ClockMinutesTxt)
             End If
         End If
     End Sub
@@ -176,6 +176,14 @@ Partial Public Class RaceEvaluation
         End If
     End Sub
 
+    ''' <summary>
+    ''' Gives the focus back to a box from its Leave handler. Under Mono a Focus() made inside Leave
+    ''' is undone by the focus change in progress, so the box is selected once that change is done.
+    ''' </summary>
+    Private Sub Refocus(ByVal Box As TextBox)
+        BeginInvoke(New MethodInvoker(AddressOf Box.Select))
+    End Sub
+
     ' The member whose bird is being entered, found from the member number typed.
     Private SelectedMember As DataSet1.MembersRow
 
@@ -185,6 +193,12 @@ Partial Public Class RaceEvaluation
     ''' </summary>
     Private Sub RaceNameComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RaceNameComboBox.SelectedIndexChanged
         If RaceNameComboBox.SelectedIndex < 0 Then Exit Sub
+        ' Mono finds a BindingSource's relation only once the parent list has rows, so the two child
+        ' lists are pointed at their relations again now that the races are loaded.
+        FKRaceProgramClockDetailBindingSource.DataMember = ""
+        FKRaceProgramClockDetailBindingSource.DataMember = "FK_RaceProgram_ClockDetail"
+        FKRaceProgramRaceResultsBindingSource.DataMember = ""
+        FKRaceProgramRaceResultsBindingSource.DataMember = "FK_RaceProgram_RaceResults"
         ClockDetailDataGridView.DataSource = FKRaceProgramClockDetailBindingSource
         DataGridView1.DataSource = FKRaceProgramRaceResultsBindingSource
         Panel7.Enabled = True
@@ -322,7 +336,7 @@ Partial Public Class RaceEvaluation
     Private Sub YearTextBox_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles YearTextBox.Leave
         If YearTextBox.Text <> Nothing Then
             If Len(YearTextBox.Text) <> 2 Then
-                YearTextBox.Focus()
+                Refocus(YearTextBox)
             End If
         End If
     End Sub
@@ -350,7 +364,11 @@ Partial Public Class RaceEvaluation
             e.Handled = True
         End If
     End Sub
+    ''' <summary>
+    ''' Enter moves on to the sex. A velocity already shown is worked out again for the new variation.
+    ''' </summary>
     Private Sub VariationTextBox_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles VariationTextBox.KeyUp
+        If VelocityTextBox.Text <> "" Then VelocityTextBox.Text = Format(BirdVelocity(), "0.000")
         If e.KeyCode = Keys.Enter Then Me.SexTextBox.Focus()
     End Sub
     Private Sub SexTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SexTextBox.KeyPress

@@ -835,8 +835,6 @@ Partial Class RaceResults
         Me.Text = "RaceResults"
         CType(Me.DataSet1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.RaceProgramBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
-        ' Sorted after EndInit: Mono's BindingSource refuses a sort before its list is bound.
-        Me.RaceProgramBindingSource.Sort = "RaceNo"
         Me.GroupBox4.ResumeLayout(False)
         Me.GroupBox4.PerformLayout()
         Me.GroupBox1.ResumeLayout(False)

@@ -13,6 +13,8 @@ Partial Public Class RaceResults
         ClubsTableAdapter.Fill(Me.DataSet1.Clubs)
         UnionInfoTableAdapter.Fill(Me.DataSet1.UnionInfo)
         RaceProgramTableAdapter.Fill(Me.DataSet1.RaceProgram)
+        ' Sorted once filled: under Mono an earlier sort unbinds the form's bound boxes.
+        Me.RaceProgramBindingSource.Sort = "RaceNo"
         TruckRaceProgramTableAdapter.Fill(Me.DataSet1.TruckRaceProgram)
         ' The form is borderless and pinned to the top-left corner of the screen.
         Me.FormBorderStyle = Windows.Forms.FormBorderStyle.None

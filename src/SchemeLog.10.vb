@@ -11,7 +11,7 @@ Partial Public Class SchemeLog
     Sub FedOverallSchemes()
 
         ' The race type follows the checked radio button. With none checked it stays empty, so
-        ' only a scheme whose SchemeType is empty could match below.
+        ' only races whose RaceType is empty could match below.
         Dim RaceType = ""
         If AllBirdsRadioButton.Checked = True Then
             RaceType = "E"
@@ -29,7 +29,7 @@ Partial Public Class SchemeLog
 
        
         ' GET DETAILS OF SCHEME FIRSR
-        Dim Scheme = From Row In DataSet1.Schemes Where Row.OrganisationName = OrganisationComboBox.Text And Row.SchemeType = RaceType Select Row
+        Dim Scheme = From Row In DataSet1.Schemes Where Row.Organisation = OrganisationComboBox.Text Select Row
         ' Without a scheme there is no MaxPoints, so stop here before Scheme.First would throw.
         If Scheme.Count = 0 Then
             MsgBox("No Scheme for This Organisation !", MsgBoxStyle.Information)
@@ -43,7 +43,7 @@ Partial Public Class SchemeLog
         If Scheme.Count > 0 Then
 
             'DO EACH RACE
-            Dim Races = From Row In DataSet1.RaceProgram Where Row.OrganisationName = OrganisationComboBox.Text And Row.RaceType = RaceType Select Row
+            Dim Races = From Row In DataSet1.RaceProgram Where (Row.RaceType = RaceType Or RaceType = "E") Select Row
             Dim RaceCount = 0
             ' Each race is scored on its own and its rows pile up in GetSchemeLog. These are
             ' totalled per member once all races are done.
@@ -56,15 +56,15 @@ Partial Public Class SchemeLog
                 ' Member numbers holding an upper-case "J" are dropped unless juniors are
                 ' included.
                 If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
-                    RaceResults1 = (From Row In DataSet1.RaceResults Where Row.RaceDate = tot.RaceDate And Row.LocationName = tot.LocationName And Row.OrganisationName = tot.OrganisationName And Not Row.MemberNo.Contains("J") Order By Row.InitRes Descending Select Row).Take(NoRecs)
+                    RaceResults1 = (From Row In DataSet1.RaceResults Where Row.RaceName = tot.RaceName And Row.Fed = OrganisationComboBox.Text And Not Row.MemberNo.Contains("J") Order By Row.Velocity Descending Select Row).Take(NoRecs)
                 End If
                 If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
-                    RaceResults1 = (From Row In DataSet1.RaceResults Where Row.RaceDate = tot.RaceDate And Row.LocationName = tot.LocationName And Row.OrganisationName = tot.OrganisationName Order By Row.InitRes Descending Select Row).Take(NoRecs)
+                    RaceResults1 = (From Row In DataSet1.RaceResults Where Row.RaceName = tot.RaceName And Row.Fed = OrganisationComboBox.Text Order By Row.Velocity Descending Select Row).Take(NoRecs)
                 End If
-                ' In league mode only birds of the chosen league count, ranked by LeagueRes, and
+                ' In league mode only birds of the chosen league count, ranked by Velocity, and
                 ' juniors stay in whatever the setting says.
                 If LeagueRadioButton.Checked Then
-                    RaceResults1 = (From Row In DataSet1.RaceResults Where Row.RaceDate = tot.RaceDate And Row.LocationName = tot.LocationName And Row.OrganisationName = tot.OrganisationName And Row.LeagueName = SchemeComboBox.Text Order By Row.LeagueRes Descending Select Row).Take(NoRecs)
+                    RaceResults1 = (From Row In DataSet1.RaceResults Where Row.RaceName = tot.RaceName And Row.Fed = OrganisationComboBox.Text And Row.League = SchemeComboBox.Text Order By Row.Velocity Descending Select Row).Take(NoRecs)
                 End If
                 Dim NoBirds = NoRecs
 
@@ -157,7 +157,7 @@ Partial Public Class SchemeLog
 
         If Scheme.Count > 0 Then
             'DO EACH RACE
-            Dim Races = From Row In DataSet1.RaceProgram Where Row.OrganisationName = OrganisationComboBox.Text And Row.RaceType = RaceType Select Row
+            Dim Races = From Row In DataSet1.RaceProgram Where (Row.RaceType = RaceType Or RaceType = "E") Select Row
             ' GetSchemeLog was cleared above, so the totals from this pass hold only average-speed
             ' points.
             Dim RaceCount = 0
@@ -166,16 +166,16 @@ Partial Public Class SchemeLog
 
                 ''''''''''''''''''''''''''''''' TAKE FIRST BIRDS FIRST 'X' '''''''''''''
                 Dim RaceResults1 As IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
-                ' This is the same selection as the by-result pass, but ranked by MetresPerMinute
-                ' in every mode, league included.
+                ' This is the same selection as the by-result pass, ranked by Velocity in every
+                ' mode, league included.
                 If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
-                    RaceResults1 = (From Row In DataSet1.RaceResults Where Row.RaceDate = tot.RaceDate And Row.LocationName = tot.LocationName And Row.OrganisationName = tot.OrganisationName And Not Row.MemberNo.Contains("J") Order By Row.MetresPerMinute Descending Select Row).Take(NoRecs)
+                    RaceResults1 = (From Row In DataSet1.RaceResults Where Row.RaceName = tot.RaceName And Row.Fed = OrganisationComboBox.Text And Not Row.MemberNo.Contains("J") Order By Row.Velocity Descending Select Row).Take(NoRecs)
                 End If
                 If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
-                    RaceResults1 = (From Row In DataSet1.RaceResults Where Row.RaceDate = tot.RaceDate And Row.LocationName = tot.LocationName And Row.OrganisationName = tot.OrganisationName Order By Row.MetresPerMinute Descending Select Row).Take(NoRecs)
+                    RaceResults1 = (From Row In DataSet1.RaceResults Where Row.RaceName = tot.RaceName And Row.Fed = OrganisationComboBox.Text Order By Row.Velocity Descending Select Row).Take(NoRecs)
                 End If
                 If LeagueRadioButton.Checked Then
-                    RaceResults1 = (From Row In DataSet1.RaceResults Where Row.RaceDate = tot.RaceDate And Row.LocationName = tot.LocationName And Row.OrganisationName = tot.OrganisationName And Row.LeagueName = SchemeComboBox.Text Order By Row.MetresPerMinute Descending Select Row).Take(NoRecs)
+                    RaceResults1 = (From Row In DataSet1.RaceResults Where Row.RaceName = tot.RaceName And Row.Fed = OrganisationComboBox.Text And Row.League = SchemeComboBox.Text Order By Row.Velocity Descending Select Row).Take(NoRecs)
                 End If
                 Dim NoBirds = NoRecs
 
@@ -250,7 +250,7 @@ Partial Public Class SchemeLog
 
         If Scheme.Count > 0 Then
             'DO EACH RACE
-            Dim Races = From Row In DataSet1.RaceProgram Where Row.OrganisationName = OrganisationComboBox.Text And Row.RaceType = RaceType Select Row
+            Dim Races = From Row In DataSet1.RaceProgram Where (Row.RaceType = RaceType Or RaceType = "E") Select Row
             ' GetSchemeLog was cleared again, so this pass totals only overall-speed points.
             Dim RaceCount = 0
             For Each tot As DataSet1.RaceProgramRow In Races
@@ -259,14 +259,14 @@ Partial Public Class SchemeLog
                 ''''''''''''''''''''''''''''''' TAKE FIRST BIRDS FIRST 'X' '''''''''''''
                 Dim RaceResults1 As IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
                 If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
-                    ' Ranked by OverMPM in every mode, league included.
-                    RaceResults1 = (From Row In DataSet1.RaceResults Where Row.RaceDate = tot.RaceDate And Row.LocationName = tot.LocationName And Row.OrganisationName = tot.OrganisationName And Not Row.MemberNo.Contains("J") Order By Row.OverMPM Descending Select Row).Take(NoRecs)
+                    ' Ranked by Velocity in every mode, league included.
+                    RaceResults1 = (From Row In DataSet1.RaceResults Where Row.RaceName = tot.RaceName And Row.Fed = OrganisationComboBox.Text And Not Row.MemberNo.Contains("J") Order By Row.Velocity Descending Select Row).Take(NoRecs)
                 End If
                 If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
-                    RaceResults1 = (From Row In DataSet1.RaceResults Where Row.RaceDate = tot.RaceDate And Row.LocationName = tot.LocationName And Row.OrganisationName = tot.OrganisationName Order By Row.OverMPM Descending Select Row).Take(NoRecs)
+                    RaceResults1 = (From Row In DataSet1.RaceResults Where Row.RaceName = tot.RaceName And Row.Fed = OrganisationComboBox.Text Order By Row.Velocity Descending Select Row).Take(NoRecs)
                 End If
                 If LeagueRadioButton.Checked Then
-                    RaceResults1 = (From Row In DataSet1.RaceResults Where Row.RaceDate = tot.RaceDate And Row.LocationName = tot.LocationName And Row.OrganisationName = tot.OrganisationName And Row.LeagueName = SchemeComboBox.Text Order By Row.OverMPM Descending Select Row).Take(NoRecs)
+                    RaceResults1 = (From Row In DataSet1.RaceResults Where Row.RaceName = tot.RaceName And Row.Fed = OrganisationComboBox.Text And Row.League = SchemeComboBox.Text Order By Row.Velocity Descending Select Row).Take(NoRecs)
                 End If
                 Dim NoBirds = NoRecs
 

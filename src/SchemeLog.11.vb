@@ -19,12 +19,12 @@ Partial Public Class SchemeLog
 #Region "CREATE PROGRAMME SCHEMES"
     ''' <summary>
     ''' Builds the middle-distance points log for the selected organisation. It scores each race in
-    ''' qry that is not yet concluded, writes each member's race totals into SchemeLog, then shows a
+    ''' qry, writes each member's race totals into SchemeLog, then shows a
     ''' landscape or portrait report.
     ''' </summary>
     Public Sub CombineMidScheme()
-        ' RType must match RaceProgram.RaceType exactly. With no button checked it stays empty,
-        ' and only races with an empty type match.
+        ' RType must match RaceProgram.RaceType unless it is "E" (All Races). With no button
+        ' checked it stays empty, and only races with an empty type match.
         Dim RType As String = ""
         If AllBirdsRadioButton.Checked = True Then RType = "E"
         If OtherBirdsRadioButton.Checked = True Then RType = "OPEN"
@@ -37,7 +37,7 @@ Partial Public Class SchemeLog
         ' The query is deferred, so each Count and First runs it again against Schemes. The scheme
         ' rules come from the first matching scheme only.
         Dim SchemeQuery = From SchQry In DataSet1.Schemes _
-         Where SchQry.OrganisationId = OrganisationComboBox.SelectedValue _
+         Where SchQry.Organisation = OrganisationComboBox.Text _
          Select SchQry
         If SchemeQuery.Count = 0 Then MsgBox("No Scheme for This Organisation !", MsgBoxStyle.Information) : Exit Sub
         ' MaxPoints is both how many of the fastest results count in each race and the points
@@ -51,10 +51,8 @@ Partial Public Class SchemeLog
 
 
             Dim qry = From MidSchedule In DataSet1.RaceProgram
-                                       Where MidSchedule.Category.Contains("MID RACE") _
-                                       And MidSchedule.RacePoints > 0 _
-                                       And MidSchedule.RaceType = RType _
-                                       And MidSchedule.YearConcluded = False _
+                                       Where MidSchedule.Category.Contains("MIDDLE DISTANCE") _
+                                       And (MidSchedule.RaceType = RType Or RType = "E") _
                                        Select MidSchedule
             ' This is the position of the current race, from 1 to 20.
             Dim RCount As Int32 = 0
@@ -70,22 +68,22 @@ Partial Public Class SchemeLog
                 ' is set.
                 If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
                     qryResults = (From RResults In DataSet1.RaceResults
-                    Where RResults.OrganisationId = OrganisationComboBox.SelectedValue _
+                    Where (RResults.Combine1 = OrganisationComboBox.Text Or RResults.Combine2 = OrganisationComboBox.Text) _
                     And RResults.RaceName = ch.RaceName _
                     And RResults.MemberNo.StartsWith("UNC") = False _
                     And RResults.MemberNo.StartsWith("GTA") = False _
                     Select RResults Order By RResults.Velocity Descending).Take(Maxbirds)
                 ElseIf LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                     qryResults = (From RResults In DataSet1.RaceResults
-                  Where RResults.OrganisationId = OrganisationComboBox.SelectedValue _
+                  Where (RResults.Combine1 = OrganisationComboBox.Text Or RResults.Combine2 = OrganisationComboBox.Text) _
                   And RResults.RaceName = ch.RaceName _
                   Select RResults Order By RResults.Velocity Descending).Take(Maxbirds)
                 End If
-                ' A league log scores the league's results, found by the scheme's LeagueId rather
-                ' than the selected organisation.
+                ' A league log scores the results of the scheme chosen in SchemeComboBox rather
+                ' than those of the selected organisation.
                 If LeagueRadioButton.Checked = True Then
                     qryResults = (From RResults In DataSet1.RaceResults
-                  Where RResults.OrganisationId = SchemeQuery.First.LeagueId _
+                  Where RResults.League = SchemeComboBox.Text _
                   And RResults.RaceName = ch.RaceName _
                   Select RResults Order By RResults.Velocity Descending).Take(Maxbirds)
                 End If
@@ -146,7 +144,7 @@ Partial Public Class SchemeLog
                 Dim SumValue As Int32 = 0
                 For Each Sumch In SumSchedule
                     ' The Members lookup supplies the loft name written to the log.
-                    Dim SumMbr = From MembersQuery In DataSet1.Members Where MembersQuery.MemNo = Sumch.MemNo Select MembersQuery
+                    Dim SumMbr = From MembersQuery In DataSet1.Members Where MembersQuery.MemberNo = Sumch.MemNo Select MembersQuery
                     Try
 
                         ' RaceNumber is set before SumMbr.First, which throws when the member is
@@ -222,10 +220,8 @@ Partial Public Class SchemeLog
 
             'Next Print the Report
             Dim Check = From ch In DataSet1.RaceProgram
-                                        Where ch.Duration = "MID RACE" _
-                                        And ch.RacePoints > 0 _
-                                        And ch.RaceType = RType _
-                                        And ch.YearConcluded = False _
+                                        Where ch.Category = "MIDDLE DISTANCE" _
+                                        And (ch.RaceType = RType Or RType = "E") _
                                         Select ch
             ' This counts the races in Check to pick the heading field for each.
             Dim CCount As Int32 = 0

@@ -2,7 +2,7 @@ Partial Public Class SchemeLog
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Scores each race in the chosen scheme, totals points per member into one SchemeLog row
+    ''' Scores each race of the chosen category, totals points per member into one SchemeLog row
     ''' holding columns R1 to R20, then shows the landscape report for more than eight races or the
     ''' portrait report otherwise.
     ''' </summary>
@@ -24,7 +24,7 @@ Partial Public Class SchemeLog
         DataSet1.GetSchemeLog.Clear()
         DataSet1.SchemeLog.Clear()
         Dim SchemeDtls = From SchemeDetails In DataSet1.Schemes _
-                         Where SchemeDetails.Name = SchemeComboBox.Text _
+                         Where SchemeDetails.Organisation = OrganisationComboBox.Text _
                          Select SchemeDetails
 
         If SchemeDtls.Count = 0 Then
@@ -38,9 +38,7 @@ Partial Public Class SchemeLog
 
         If SchemeDtls.Count > 0 Then
             Dim Prog = From RaceProgram In DataSet1.RaceProgram _
-             Where RaceProgram.Organisation = OrganisationComboBox.Text _
-             And RaceProgram.DesiredBirds = SelectedBirdType _
-             And RaceProgram.SchemeName = SchemeComboBox.Text _
+             Where (RaceProgram.RaceType = SelectedBirdType Or SelectedBirdType = "E") And RaceProgram.Category = "LONG DISTANCE" _
              Select RaceProgram
 
             ' SchemeLog has only twenty race columns, so a longer programme is refused rather than
@@ -57,25 +55,24 @@ Partial Public Class SchemeLog
 
                 Dim Results1 As IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
 
-                ' Rows with status "NONE" are always left out. "Old Bird" rows are kept only when
-                ' IncludeJuniors is set and the league option is off. League runs also require the
-                ' League flag.
+                ' The JUNIORS league is kept only when IncludeJuniors is set and the league option
+                ' is off. League runs also require the scheme chosen in SchemeComboBox.
                 If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
                     Results1 = (From RaceResults In DataSet1.RaceResults
-                                  Where (RaceResults.RaceName = Race.RaceName) And (RaceResults.Organisation = OrganisationComboBox.Text) And RaceResults.Status <> "NONE" And RaceResults.RaceDetails <> "Old Bird"
-                                Order By RaceResults.Points Descending
+                                  Where (RaceResults.RaceName = Race.RaceName) And (RaceResults.Combine1 = OrganisationComboBox.Text Or RaceResults.Combine2 = OrganisationComboBox.Text) And RaceResults.League <> "JUNIORS"
+                                Order By RaceResults.Velocity Descending
                                 Select RaceResults).Take(MaxBirds)
                 End If
                 If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                     Results1 = (From RaceResults In DataSet1.RaceResults
-                                  Where (RaceResults.RaceName = Race.RaceName) And (RaceResults.Organisation = OrganisationComboBox.Text) And RaceResults.Status <> "NONE"
-                                Order By RaceResults.Points Descending
+                                  Where (RaceResults.RaceName = Race.RaceName) And (RaceResults.Combine1 = OrganisationComboBox.Text Or RaceResults.Combine2 = OrganisationComboBox.Text)
+                                Order By RaceResults.Velocity Descending
                                 Select RaceResults).Take(MaxBirds)
                 End If
                 If LeagueRadioButton.Checked = True Then
                     Results1 = (From RaceResults In DataSet1.RaceResults
-                                  Where (RaceResults.RaceName = Race.RaceName) And (RaceResults.Organisation = OrganisationComboBox.Text) And RaceResults.Status <> "NONE" And RaceResults.RaceDetails <> "Old Bird" And RaceResults.League = True
-                                Order By RaceResults.Points Descending
+                                  Where (RaceResults.RaceName = Race.RaceName) And (RaceResults.Combine1 = OrganisationComboBox.Text Or RaceResults.Combine2 = OrganisationComboBox.Text) And RaceResults.League <> "JUNIORS" And RaceResults.League = SchemeComboBox.Text
+                                Order By RaceResults.Velocity Descending
                                 Select RaceResults).Take(MaxBirds)
                 End If
 
@@ -221,11 +218,9 @@ Partial Public Class SchemeLog
             Next
         End If
 
-        ' Column headings and the choice of layout come from all races for the organisation and
-        ' bird type. Prog also filtered by scheme name.
+        ' Column headings and the choice of layout come from the same races as Prog.
         Dim ProgSt = From RaceProgram In DataSet1.RaceProgram _
-                     Where RaceProgram.Organisation = OrganisationComboBox.Text _
-                     And RaceProgram.DesiredBirds = SelectedBirdType _
+                     Where (RaceProgram.RaceType = SelectedBirdType Or SelectedBirdType = "E") And RaceProgram.Category = "LONG DISTANCE" _
                      Select RaceProgram
 
         ' ProgCount is shared by both layouts, but only one of the two branches runs, so it starts

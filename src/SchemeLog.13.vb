@@ -12,7 +12,7 @@ Partial Public Class SchemeLog
 
     ''' <summary>
     ''' Builds the middle-distance points log for the organisation chosen in OrganisationComboBox.
-    ''' It scores each race of the matching SubKind under that organisation's scheme and writes each
+    ''' It scores the league's birds in each race under that organisation's scheme and writes each
     ''' member's race total into columns R1 to R20. It then labels the race columns and shows a
     ''' landscape or portrait report.
     ''' </summary>
@@ -50,8 +50,8 @@ Partial Public Class SchemeLog
         ' maxpoints caps how many birds per race score. At zero or less, no bird scores.
         Dim maxpoints As Integer = qrymaxpoints.First.MaxPoints
 
-        ' Only these three names are shortened to a single-letter SubKind. Any other organisation
-        ' name is matched against SubKind exactly as typed.
+        ' Only these three names are shortened to a single-letter League. Any other organisation
+        ' name is matched against the results' League exactly as typed.
         Dim LeagueValue As String = OrganisationComboBox.Text
         Select Case LeagueValue
             Case "A League"
@@ -64,7 +64,7 @@ Partial Public Class SchemeLog
 
         If qrymaxpoints.Count > 0 Then
             Dim qrycheck = From t In Me.DataSet1.RaceProgram
-                           Where t.SubKind = LeagueValue And t.RaceDistance = "MIDDLE DISTANCE"
+                           Where t.Category = "MIDDLE DISTANCE"
                            Select t
 
             ' Only columns R1 to R20 and report fields Race1 to Race20 exist, so a 21st race would
@@ -86,9 +86,9 @@ Partial Public Class SchemeLog
 
                 ' Velocity is converted to Decimal so ranking is numeric rather than textual. A
                 ' value that will not convert throws while the loop below enumerates, outside any
-                ' Try. Results are matched on RaceName alone, so race names must be distinct.
+                ' Try. Results are matched on RaceName and League.
                 raceresults = (From p In Me.DataSet1.RaceResults
-                              Where p.RaceName = raceno
+                              Where p.RaceName = raceno And p.League = LeagueValue
                               Select p
                               Order By CDec(p.Velocity) Descending).Take(maxpoints)
 
@@ -286,7 +286,7 @@ Partial Public Class SchemeLog
         ' use the landscape report with twenty headings; eight or fewer use the portrait report
         ' with eight.
         Dim qrychecklow = From r In Me.DataSet1.RaceProgram
-                          Where r.SubKind = LeagueValue And r.RaceDistance = "MIDDLE DISTANCE"
+                          Where r.Category = "MIDDLE DISTANCE"
                           Select r
 
         Dim racecounts2 As Integer = 0

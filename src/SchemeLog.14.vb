@@ -34,7 +34,7 @@ Partial Public Class SchemeLog
         DataSet1.SchemeLog.Clear()
         Dim query As EnumerableRowCollection(Of DataSet1.RaceProgramRow)
         ' This query is deferred, so each later Count or First reads DataSet1.Schemes again.
-        Dim schemes = From c In DataSet1.Schemes Where c.SchemeName = OrganisationComboBox.Text Select c
+        Dim schemes = From c In DataSet1.Schemes Where c.Organisation = OrganisationComboBox.Text Select c
         If schemes.Count = 0 Then
             MsgBox("No Scheme for This Organisation !", MsgBoxStyle.Information)
             Exit Sub
@@ -59,7 +59,7 @@ Partial Public Class SchemeLog
         If schemes.Count > 0 Then
 
             ' Like with * matches LS1 or LS2 anywhere in the race name.
-            query = From c In DataSet1.RaceProgram Where c.RaceType = ClubDivision And (c.RaceName Like "*LS1*" Or c.RaceName Like "*LS2*") Select c
+            query = From c In DataSet1.RaceProgram Where (c.RaceType = ClubDivision Or ClubDivision = "E") And (c.RaceName Like "*LS1*" Or c.RaceName Like "*LS2*") Select c
 
             ' The log row holds only columns R1 to R20, so more than 20 races cannot be placed.
             If query.Count > 20 Then
@@ -75,7 +75,7 @@ Partial Public Class SchemeLog
             For Each R In query
 
                 ' Fastest velocity first, limited to the top MaxPoints birds.
-                Dim Races = From RR In DataSet1.RaceResults Where RR.RaceName = R.RaceName Order By RR.Vel Descending Take MxPoints
+                Dim Races = From RR In DataSet1.RaceResults Where RR.RaceName = R.RaceName Order By RR.Velocity Descending Take MxPoints
                 ' Cleared per race so the sums below total only this race.
                 DataSet1.GetSchemeLog.Clear()
 
@@ -255,7 +255,7 @@ Partial Public Class SchemeLog
 
         ' This pattern also matches names containing LS1 or LS2, so header numbering follows this
         ' set, not the points loop.
-        Dim query2 = From c In DataSet1.RaceProgram Where c.RaceType = ClubDivision And (c.RaceName Like "*S1*" Or c.RaceName Like "*S2*") Select c
+        Dim query2 = From c In DataSet1.RaceProgram Where (c.RaceType = ClubDivision Or ClubDivision = "E") And (c.RaceName Like "*S1*" Or c.RaceName Like "*S2*") Select c
         Dim rCount2 As Integer = 0
         ' More than 8 races use the landscape report, which has headers up to Race20; races past
         ' 20 get no header.

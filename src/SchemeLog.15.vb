@@ -13,18 +13,18 @@ Partial Public Class SchemeLog
     Friend WithEvents TrainingRadioButton As System.Windows.Forms.RadioButton
 
     ''' <summary>
-    ''' Fills GetOverallLog for the league in the combo box and the scheme picked by the radio
-    ''' buttons, then shows the report. It makes three passes. Each pass scores every race the
-    ''' league organised into GetSchemeLog, then totals per member into Kort, Middle and Lank in
-    ''' turn.
+    ''' Fills GetOverallLog for the league in the combo box under its scheme and the race category
+    ''' picked by the radio buttons, then shows the report. It makes three passes. Each pass scores
+    ''' the league's birds in every race of the category into GetSchemeLog, then totals per member
+    ''' into Kort, Middle and Lank in turn.
     ''' </summary>
     Sub LeagueOverallScheme()
 
         'it will base on the Orgnated shown in the combo box
         Dim Scheme As String = ""
 
-        ' If no radio button is checked Scheme stays empty and the scheme lookup below decides
-        ' what happens.
+        ' If no radio button is checked Scheme stays empty and only races with an empty RaceType
+        ' are scored.
         If AllBirdsRadioButton.Checked = True Then
             Scheme = "E"
         ElseIf OtherBirdsRadioButton.Checked = True Then
@@ -42,10 +42,10 @@ Partial Public Class SchemeLog
         ' Schemes.
         Dim SchemeCond As EnumerableRowCollection(Of DataSet1.SchemesRow)
         SchemeCond = From myquery In DataSet1.Schemes
-                      Where myquery.SchemeCond = Scheme
+                      Where myquery.Organisation = OrganisationComboBox.Text
                                  Select myquery
 
-        ' No scheme row for the chosen category means nothing can be scored, so stop before
+        ' No scheme row for the league means nothing can be scored, so stop before
         ' touching the report.
         If SchemeCond.Count = 0 Then
             MsgBox("No Scheme for This Organisation !", MsgBoxStyle.Information)
@@ -55,7 +55,7 @@ Partial Public Class SchemeLog
             ' the first 10 birds get 10 down to 1.
             Dim NoOfBirds As Integer = SchemeCond.First().MaxPoints
             ' Combo text "A League", "B League" or "C League" becomes the single letter stored in
-            ' RaceProgram.Organised. Any other text is used as it stands.
+            ' RaceResults.League. Any other text is used as it stands.
             Dim Org As String = OrganisationComboBox.Text 'A,B,C,Leagues
             If Org = "A League" Then
                 Org = "A"
@@ -66,19 +66,19 @@ Partial Public Class SchemeLog
             End If
             If SchemeCond.Count > 0 Then
                 Dim OverallRaceRslt As EnumerableRowCollection(Of DataSet1.RaceProgramRow) = From myquery In DataSet1.RaceProgram
-                                              Where myquery.Organised = Org
+                                              Where (myquery.RaceType = Scheme Or Scheme = "E")
                                               Select myquery
 
                 Dim NoOfRaces As Integer = 0
                 For Each Draces In OverallRaceRslt
                     Dim DRaceName As String = Draces.RaceName
                     NoOfRaces = NoOfRaces + 1
-                    ' Results are sorted on Time descending, so the largest Time value takes the
+                    ' Results are sorted on Velocity descending, so the fastest bird takes the
                     ' top points. The Take limits it to NoOfBirds.
                     Dim DRacePoints = From myquery In DataSet1.RaceResults
-                                           Where myquery.RaceName = DRaceName
+                                           Where myquery.RaceName = DRaceName And myquery.League = Org
                                            Select myquery
-                                           Order By myquery.Time Descending
+                                           Order By myquery.Velocity Descending
                                            Take NoOfBirds
                     ' bkno holds the members already placed in this race only, so it starts empty
                     ' for each race.
@@ -132,7 +132,7 @@ Partial Public Class SchemeLog
                 For Each Ln In DRacePointsRslt
                     Dim DMemNo As String = Ln.MemNo
                     Dim LoftnmQry As EnumerableRowCollection(Of DataSet1.MembersRow) = From myquery In DataSet1.Members
-                                                  Where myquery.MembershipNumber = DMemNo
+                                                  Where myquery.MemberNo = DMemNo
                                                   Select myquery
 
                     ' DrPnts has to be set before anything that can throw, because the catch uses
@@ -170,7 +170,7 @@ Partial Public Class SchemeLog
                 ' Second pass, same races and scheme as the first, totals go into the Middle
                 ' column.
                 Dim OverallRaceRsltM As EnumerableRowCollection(Of DataSet1.RaceProgramRow) = From myquery In DataSet1.RaceProgram
-                                              Where myquery.Organised = Org
+                                              Where (myquery.RaceType = Scheme Or Scheme = "E")
                                               Select myquery
 
                 NoOfRaces = 0
@@ -178,9 +178,9 @@ Partial Public Class SchemeLog
                     Dim DRaceName As String = DracesM.RaceName
                     NoOfRaces = NoOfRaces + 1
                     Dim DRacePoints = From myquery In DataSet1.RaceResults
-                                           Where myquery.RaceName = DRaceName
+                                           Where myquery.RaceName = DRaceName And myquery.League = Org
                                            Select myquery
-                                           Order By myquery.Time Descending
+                                           Order By myquery.Velocity Descending
                                            Take NoOfBirds
                     Dim bkno As New List(Of String)
                     Dim NoPoints As Integer = NoOfBirds
@@ -226,7 +226,7 @@ Partial Public Class SchemeLog
                 For Each LnM In DRacePointsRsltM
                     Dim DMemNo As String = LnM.MemNo
                     Dim LoftnmQry As EnumerableRowCollection(Of DataSet1.MembersRow) = From myquery In DataSet1.Members
-                                                  Where myquery.MembershipNumber = DMemNo
+                                                  Where myquery.MemberNo = DMemNo
                                                   Select myquery
                     Try
                         DrPnts = LnM.MemNo
@@ -257,7 +257,7 @@ Partial Public Class SchemeLog
 
                 ' Third pass, same races and scheme, totals go into the Lank column.
                 Dim OverallRaceRsltL As EnumerableRowCollection(Of DataSet1.RaceProgramRow) = From myquery In DataSet1.RaceProgram
-                                              Where myquery.Organised = Org
+                                              Where (myquery.RaceType = Scheme Or Scheme = "E")
                                               Select myquery
 
                 NoOfRaces = 0
@@ -265,9 +265,9 @@ Partial Public Class SchemeLog
                     Dim DRaceName As String = DracesL.RaceName
                     NoOfRaces = NoOfRaces + 1
                     Dim DRacePoints = From myquery In DataSet1.RaceResults
-                                           Where myquery.RaceName = DRaceName
+                                           Where myquery.RaceName = DRaceName And myquery.League = Org
                                            Select myquery
-                                           Order By myquery.Time Descending
+                                           Order By myquery.Velocity Descending
                                            Take NoOfBirds
                     Dim bkno As New List(Of String)
                     Dim NoPoints As Integer = NoOfBirds
@@ -313,7 +313,7 @@ Partial Public Class SchemeLog
                 For Each LnL In DRacePointsRsltL
                     Dim DMemNo As String = LnL.MemNo
                     Dim LoftnmQry As EnumerableRowCollection(Of DataSet1.MembersRow) = From myquery In DataSet1.Members
-                                                  Where myquery.MembershipNumber = DMemNo
+                                                  Where myquery.MemberNo = DMemNo
                                                   Select myquery
                     Try
                         DrPnts = LnL.MemNo

@@ -10,7 +10,7 @@ Partial Public Class SchemeLog
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Builds the babies log for the selected scheme, scoring each race's top finishers, then shows
+    ''' Builds the babies log for the selected organisation's scheme, scoring each race's top finishers, then shows
     ''' it in the landscape report when there are more than eight races and in the portrait report
     ''' otherwise.
     ''' </summary>
@@ -29,8 +29,8 @@ Partial Public Class SchemeLog
 
         racetypemain = ""
 
-        ' These strings must equal the RaceType values stored in RaceResults. If no button is
-        ' checked the filter compares against an empty string.
+        ' These strings must equal the RaceType values stored in RaceProgram; "E" takes every
+        ' type. If no button is checked the filter compares against an empty string.
         If AllBirdsRadioButton.Checked = True Then
             racetypemain = "E"
         ElseIf (OtherBirdsRadioButton.Checked = True) Then
@@ -53,7 +53,7 @@ Partial Public Class SchemeLog
         ' send this run's birds into the catch path.
         DataSet1.BirdsLog.Clear()
 
-        Dim racedates = From rd In DataSet1.Schemes Where rd.Scheme = Me.SchemeComboBox.Text Select rd
+        Dim racedates = From rd In DataSet1.Schemes Where rd.Organisation = Me.OrganisationComboBox.Text Select rd
 
         ' Count runs the query. An unknown scheme stops here before any log is built.
         If racedates.Count = 0 Then
@@ -68,97 +68,97 @@ Partial Public Class SchemeLog
 
         If racedates.Count > 0 Then
 
-            ' Both ends of the scheme's date range are inclusive.
-            Dim rd1 = From rd In DataSet1.RaceProgram Where rd.RaceDate >= racedates.First.StartDate And rd.RaceDate <= racedates.First.EndDate Select rd
-            ' Race position in the date range, counted from 1 in the order rd1 yields rows. It
+            ' The races of the chosen type and distance.
+            Dim rd1 = From rd In DataSet1.RaceProgram Where (rd.RaceType = racetypemain Or racetypemain = "E") And rd.Category.StartsWith(distmain) Select rd
+            ' Race position in rd1, counted from 1 in the order rd1 yields rows. It
             ' picks the score column R1 to R16 and must line up with the header count further
             ' down.
             Dim raaace As Integer = 0
 
-            For Each raceday In rd1
+            For Each raceday As DataSet1.RaceProgramRow In rd1
                 raaace = raaace + 1
 
                 raceName = raceday.RaceName
                 Dim racesultsduck As IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
-                ' Each combination of organisation, league and juniors setting runs the same
-                ' query. The organisation buttons only decide whether any query runs. If none of
+                ' Each organisation button keeps the results of the chosen organisation (the union
+                ' has them all); the league and juniors settings do not change the query. If none of
                 ' Union, Club, Fed or Combine is checked, racesultsduck stays Nothing for the loop
                 ' below.
                 If UnionRadioButton.Checked = True Then
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
 
-                        ' Keeps only this race's results of the chosen race type and distance,
-                        ' orders them by Win from highest to lowest, and keeps the top bab, so the
-                        ' highest Win takes the most points.
-                        racesultsduck = (From rs In DataSet1.RaceResults Where rs.RaceDate = raceday.RaceDate And rs.RaceNo = raceday.RaceNo And rs.RaceType = racetypemain And rs.Dist = distmain _
-                                      Select rs Order By rs.Win Descending).Take(bab)
+                        ' Keeps only this race's results, orders them by Velocity from highest
+                        ' to lowest, and keeps the top bab, so the fastest bird takes the most
+                        ' points.
+                        racesultsduck = (From rs In DataSet1.RaceResults Where rs.RaceName = raceday.RaceName _
+                                      Select rs Order By rs.Velocity Descending).Take(bab)
 
                     End If
 
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
 
-                        racesultsduck = (From rs In DataSet1.RaceResults Where rs.RaceDate = raceday.RaceDate And rs.RaceNo = raceday.RaceNo And rs.RaceType = racetypemain And rs.Dist = distmain _
-                                      Select rs Order By rs.Win Descending).Take(bab)
+                        racesultsduck = (From rs In DataSet1.RaceResults Where rs.RaceName = raceday.RaceName _
+                                      Select rs Order By rs.Velocity Descending).Take(bab)
 
                     End If
                     If LeagueRadioButton.Checked = True Then
 
-                        racesultsduck = (From rs In DataSet1.RaceResults Where rs.RaceDate = raceday.RaceDate And rs.RaceNo = raceday.RaceNo And rs.RaceType = racetypemain And rs.Dist = distmain _
-                                      Select rs Order By rs.Win Descending).Take(bab)
+                        racesultsduck = (From rs In DataSet1.RaceResults Where rs.RaceName = raceday.RaceName _
+                                      Select rs Order By rs.Velocity Descending).Take(bab)
                     End If
                 ElseIf ClubRadioButton.Checked = True Then
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
 
-                        racesultsduck = (From rs In DataSet1.RaceResults Where rs.RaceDate = raceday.RaceDate And rs.RaceNo = raceday.RaceNo And rs.RaceType = racetypemain And rs.Dist = distmain _
-                                     Select rs Order By rs.Win Descending).Take(bab)
+                        racesultsduck = (From rs In DataSet1.RaceResults Where rs.RaceName = raceday.RaceName And rs.Club = OrganisationComboBox.Text _
+                                     Select rs Order By rs.Velocity Descending).Take(bab)
 
                     End If
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
 
-                        racesultsduck = (From rs In DataSet1.RaceResults Where rs.RaceDate = raceday.RaceDate And rs.RaceNo = raceday.RaceNo And rs.RaceType = racetypemain And rs.Dist = distmain _
-                                      Select rs Order By rs.Win Descending).Take(bab)
+                        racesultsduck = (From rs In DataSet1.RaceResults Where rs.RaceName = raceday.RaceName And rs.Club = OrganisationComboBox.Text _
+                                      Select rs Order By rs.Velocity Descending).Take(bab)
 
                     End If
                     If LeagueRadioButton.Checked = True Then
 
-                        racesultsduck = (From rs In DataSet1.RaceResults Where rs.RaceDate = raceday.RaceDate And rs.RaceNo = raceday.RaceNo And rs.RaceType = racetypemain And rs.Dist = distmain _
-                                      Select rs Order By rs.Win Descending).Take(bab)
+                        racesultsduck = (From rs In DataSet1.RaceResults Where rs.RaceName = raceday.RaceName And rs.Club = OrganisationComboBox.Text _
+                                      Select rs Order By rs.Velocity Descending).Take(bab)
                     End If
                 ElseIf FedRadioButton.Checked = True Then
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
 
-                        racesultsduck = (From rs In DataSet1.RaceResults Where rs.RaceDate = raceday.RaceDate And rs.RaceNo = raceday.RaceNo And rs.RaceType = racetypemain And rs.Dist = distmain _
-                                      Select rs Order By rs.Win Descending).Take(bab)
+                        racesultsduck = (From rs In DataSet1.RaceResults Where rs.RaceName = raceday.RaceName And rs.Fed = OrganisationComboBox.Text _
+                                      Select rs Order By rs.Velocity Descending).Take(bab)
 
                     End If
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
 
-                        racesultsduck = (From rs In DataSet1.RaceResults Where rs.RaceDate = raceday.RaceDate And rs.RaceNo = raceday.RaceNo And rs.RaceType = racetypemain And rs.Dist = distmain _
-                                       Select rs Order By rs.Win Descending).Take(bab)
+                        racesultsduck = (From rs In DataSet1.RaceResults Where rs.RaceName = raceday.RaceName And rs.Fed = OrganisationComboBox.Text _
+                                       Select rs Order By rs.Velocity Descending).Take(bab)
 
                     End If
                     If LeagueRadioButton.Checked = True Then
 
-                        racesultsduck = (From rs In DataSet1.RaceResults Where rs.RaceDate = raceday.RaceDate And rs.RaceNo = raceday.RaceNo And rs.RaceType = racetypemain And rs.Dist = distmain _
-                                      Select rs Order By rs.Win Descending).Take(bab)
+                        racesultsduck = (From rs In DataSet1.RaceResults Where rs.RaceName = raceday.RaceName And rs.Fed = OrganisationComboBox.Text _
+                                      Select rs Order By rs.Velocity Descending).Take(bab)
                     End If
                 ElseIf CombineRadioButton.Checked = True Then
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
 
-                        racesultsduck = (From rs In DataSet1.RaceResults Where rs.RaceDate = raceday.RaceDate And rs.RaceNo = raceday.RaceNo And rs.RaceType = racetypemain And rs.Dist = distmain _
-                                      Select rs Order By rs.Win Descending).Take(bab)
+                        racesultsduck = (From rs In DataSet1.RaceResults Where rs.RaceName = raceday.RaceName And (rs.Combine1 = OrganisationComboBox.Text Or rs.Combine2 = OrganisationComboBox.Text) _
+                                      Select rs Order By rs.Velocity Descending).Take(bab)
 
                     End If
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
 
-                        racesultsduck = (From rs In DataSet1.RaceResults Where rs.RaceDate = raceday.RaceDate And rs.RaceNo = raceday.RaceNo And rs.RaceType = racetypemain And rs.Dist = distmain _
-                                       Select rs Order By rs.Win Descending).Take(bab)
+                        racesultsduck = (From rs In DataSet1.RaceResults Where rs.RaceName = raceday.RaceName And (rs.Combine1 = OrganisationComboBox.Text Or rs.Combine2 = OrganisationComboBox.Text) _
+                                       Select rs Order By rs.Velocity Descending).Take(bab)
 
                     End If
                     If LeagueRadioButton.Checked = True Then
 
-                        racesultsduck = (From rs In DataSet1.RaceResults Where rs.RaceDate = raceday.RaceDate And rs.RaceNo = raceday.RaceNo And rs.RaceType = racetypemain And rs.Dist = distmain _
-                                      Select rs Order By rs.Win Descending).Take(bab)
+                        racesultsduck = (From rs In DataSet1.RaceResults Where rs.RaceName = raceday.RaceName And (rs.Combine1 = OrganisationComboBox.Text Or rs.Combine2 = OrganisationComboBox.Text) _
+                                      Select rs Order By rs.Velocity Descending).Take(bab)
                     End If
                 End If
 
@@ -308,7 +308,7 @@ Partial Public Class SchemeLog
 
             ' Same query as rd1, so the header columns come in the same order as the score columns
             ' filled above. Changing one query without the other misaligns headers and scores.
-            Dim rdreport = From rd In DataSet1.RaceProgram Where rd.RaceDate >= racedates.First.StartDate And rd.RaceDate <= racedates.First.EndDate Select rd
+            Dim rdreport = From rd In DataSet1.RaceProgram Where (rd.RaceType = racetypemain Or racetypemain = "E") And rd.Category.StartsWith(distmain) Select rd
             Dim rdreportcount As Integer = 0
             ' More than eight races need the landscape report with sixteen header slots. Eight or
             ' fewer fit the portrait report's eight.
@@ -367,9 +367,9 @@ Partial Public Class SchemeLog
                 Else
 
                     If ClubRadioButton.Checked = True Then
-                        Dim clubq = From cl In DataSet1.Clubs Where cl.ClubName = ComboBox1.Text Select cl
+                        Dim clubq = From cl In DataSet1.Clubs Where cl.ClubName = OrganisationComboBox.Text Select cl
 
-                        ' Takes the first club whose name matches ComboBox1. When ComboBox1 has
+                        ' Takes the selected club. When ComboBox1 has
                         ' text, the line below replaces this with the full name followed by " - "
                         ' and that text.
                         BirdsLogRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & clubq.First.ClubFullName & "'"
@@ -455,7 +455,7 @@ Partial Public Class SchemeLog
                 Else
 
                     If ClubRadioButton.Checked = True Then
-                        Dim clubq = From cl In DataSet1.Clubs Where cl.ClubName = ComboBox1.Text Select cl
+                        Dim clubq = From cl In DataSet1.Clubs Where cl.ClubName = OrganisationComboBox.Text Select cl
 
                         PortraitBirdsLogRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & clubq.First.ClubFullName & "'"
                         If Not ComboBox1.Text = "" Then

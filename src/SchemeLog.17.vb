@@ -4,15 +4,15 @@ Partial Public Class SchemeLog
     Inherits Form
 
     ''' <summary>
-    ''' Builds the babies overall log for the selected scheme, organisation, event and scope. For
-    ''' each race in the program, the top MxPts results by TotalPoints earn place points, from MxPts
-    ''' for first down to 1, and the points are summed per bird. Three passes with identical
-    ''' selections each write into one of Kort, Middle and Lank. The log is then shown through the
-    ''' Crystal report.
+    ''' Builds the babies overall log for the selected organisation's scheme, race category and scope. For
+    ''' each race in the program, the top MxPts results by Velocity earn place points, from MxPts
+    ''' for first down to 1, and the points are summed per bird. Three passes, over the short,
+    ''' middle and long distance races, write into Kort, Middle and Lank. The log is then shown
+    ''' through the Crystal report.
     ''' </summary>
     Sub BabiesOverallLog()
-        ' If no event button is checked, EvntID stays empty, and only program and result rows
-        ' whose EventID is empty are matched.
+        ' If no category button is checked, EvntID stays empty, and only races whose RaceType
+        ' is empty are matched.
         Dim EvntID As String = ""
         If AllBirdsRadioButton.Checked = True Then
             EvntID = "E"
@@ -27,9 +27,7 @@ Partial Public Class SchemeLog
         ' placing, so rows left from a previous run would be added to.
         DataSet1.BirdsOverallLog.Clear()
         Dim SelSchemes = From Sch In DataSet1.Schemes
-                         Where Sch.SchemeNo = SchemeComboBox.Text _
-                               And Sch.OrgType = OrganisationTypeComboBox.Text _
-                               And Sch.OrgName = OrganisationComboBox.Text
+                         Where Sch.Organisation = OrganisationComboBox.Text
                          Select Sch
         Dim MxPts As Integer
         If SelSchemes.Count = 0 Then
@@ -44,12 +42,9 @@ Partial Public Class SchemeLog
         End If
         If SelSchemes.Count > 0 Then
             Dim SelProgram = From A In DataSet1.RaceProgram
-                 Where A.SchemeNo = SchemeComboBox.Text _
-                       And A.OrgType = OrganisationTypeComboBox.Text _
-                       And A.OrgName = OrganisationComboBox.Text _
-                       And A.EventID = EvntID
+                 Where (A.RaceType = EvntID Or EvntID = "E") And A.Category = "SHORT DISTANCE"
                  Select A
-            ' Pass 1: place points go into Kort.
+            ' Pass 1: the short-distance races; place points go into Kort.
             For Each X As DataSet1.RaceProgramRow In SelProgram
                 Dim RaceName As String = X.RaceName
                 Dim SelRslts As IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
@@ -59,152 +54,104 @@ Partial Public Class SchemeLog
                 ' NullReferenceException.
                 If UnionRadioButton.Checked = True Then
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
-                        ' VB And does not short-circuit, so every Substring in this Where runs for
-                        ' every RaceResults row, not only those of this scheme and race. Every
-                        ' MemberNo needs at least three characters and the scheme text at least
-                        ' ten, or ArgumentOutOfRangeException is raised when the query is
-                        ' enumerated. Union scope compares the first two characters of MemberNo
-                        ' with characters nine and ten of the scheme text. A "J" as the third
-                        ' character of MemberNo marks a junior, which is excluded here.
+                        ' VB And does not short-circuit, so the Substring in this Where runs for
+                        ' every RaceResults row: every MemberNo needs at least three characters,
+                        ' or ArgumentOutOfRangeException is raised when the query is enumerated.
+                        ' A "J" as the third character of MemberNo marks a junior, which is
+                        ' excluded here.
                         SelRslts = (From A In DataSet1.RaceResults
-                        Where A.SchemeNo = SchemeComboBox.Text _
-                              And A.OrgType = OrganisationTypeComboBox.Text _
-                              And A.OrgName = OrganisationComboBox.Text _
-                              And A.EventID = EvntID _
-                              And A.RaceName = RaceName _
-                              And A.MemberNo.Substring(0, 2) = SchemeComboBox.Text.Substring(8, 2) _
+                              Where A.RaceName = RaceName _
                               And Not A.MemberNo.Substring(2, 1) = "J"
                         Select A
-                        Order By Decimal.Parse(A.TotalPoints) Descending).Take(MxPts)
+                        Order By A.Velocity Descending).Take(MxPts)
                     End If
-                    ' With juniors included, the Union prefix test stays and only the "J" test is
-                    ' dropped.
+                    ' With juniors included, the "J" test is dropped.
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                         SelRslts = (From A In DataSet1.RaceResults
-                        Where A.SchemeNo = SchemeComboBox.Text _
-                              And A.OrgType = OrganisationTypeComboBox.Text _
-                              And A.OrgName = OrganisationComboBox.Text _
-                              And A.EventID = EvntID _
-                              And A.RaceName = RaceName _
-                              And A.MemberNo.Substring(0, 2) = SchemeComboBox.Text.Substring(8, 2)
+                              Where A.RaceName = RaceName
                         Select A
-                        Order By Decimal.Parse(A.TotalPoints) Descending).Take(MxPts)
+                        Order By A.Velocity Descending).Take(MxPts)
                     End If
-                    ' League applies no member prefix and ignores IncludeJuniors: every member of
-                    ' the scheme, organisation and event in this race is ranked.
+                    ' League ignores IncludeJuniors: every bird of the chosen scheme in this
+                    ' race is ranked.
                     If LeagueRadioButton.Checked = True Then
                         SelRslts = (From A In DataSet1.RaceResults
-                        Where A.SchemeNo = SchemeComboBox.Text _
-                              And A.OrgType = OrganisationTypeComboBox.Text _
-                              And A.OrgName = OrganisationComboBox.Text _
-                              And A.EventID = EvntID _
+                        Where A.League = SchemeComboBox.Text _
                               And A.RaceName = RaceName
                         Select A
-                        Order By Decimal.Parse(A.TotalPoints) Descending).Take(MxPts)
+                        Order By A.Velocity Descending).Take(MxPts)
                     End If
                 ElseIf ClubRadioButton.Checked = True Then
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
                         SelRslts = (From A In DataSet1.RaceResults
-                        Where A.SchemeNo = SchemeComboBox.Text _
-                              And A.OrgType = OrganisationTypeComboBox.Text _
-                              And A.OrgName = OrganisationComboBox.Text _
-                              And A.EventID = EvntID _
+                        Where A.Club = OrganisationComboBox.Text _
                               And A.RaceName = RaceName _
-                              And A.MemberNo = SchemeComboBox.Text _
                               And Not A.MemberNo.Substring(2, 1) = "J"
                         Select A
-                        Order By Decimal.Parse(A.TotalPoints) Descending).Take(MxPts)
+                        Order By A.Velocity Descending).Take(MxPts)
                     End If
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                         SelRslts = (From A In DataSet1.RaceResults
-                        Where A.SchemeNo = SchemeComboBox.Text _
-                              And A.OrgType = OrganisationTypeComboBox.Text _
-                              And A.OrgName = OrganisationComboBox.Text _
-                              And A.EventID = EvntID _
-                              And A.RaceName = RaceName _
-                              And A.MemberNo.Substring(0, 3) = SchemeComboBox.Text
+                        Where A.Club = OrganisationComboBox.Text _
+                              And A.RaceName = RaceName
                         Select A
-                        Order By Decimal.Parse(A.TotalPoints) Descending).Take(MxPts)
+                        Order By A.Velocity Descending).Take(MxPts)
                     End If
                     If LeagueRadioButton.Checked = True Then
                         SelRslts = (From A In DataSet1.RaceResults
-                        Where A.SchemeNo = SchemeComboBox.Text _
-                              And A.OrgType = OrganisationTypeComboBox.Text _
-                              And A.OrgName = OrganisationComboBox.Text _
-                              And A.EventID = EvntID _
+                        Where A.League = SchemeComboBox.Text _
+                              And A.Club = OrganisationComboBox.Text _
                               And A.RaceName = RaceName
                         Select A
-                        Order By Decimal.Parse(A.TotalPoints) Descending).Take(MxPts)
+                        Order By A.Velocity Descending).Take(MxPts)
                     End If
                 ElseIf FedRadioButton.Checked = True Then
-                    ' Fed compares the first two characters of MemberNo with the first two of the
-                    ' scheme text.
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
                         SelRslts = (From A In DataSet1.RaceResults
-                        Where A.SchemeNo = SchemeComboBox.Text _
-                              And A.OrgType = OrganisationTypeComboBox.Text _
-                              And A.OrgName = OrganisationComboBox.Text _
-                              And A.EventID = EvntID _
+                        Where A.Fed = OrganisationComboBox.Text _
                               And A.RaceName = RaceName _
-                              And A.MemberNo.Substring(0, 2) = SchemeComboBox.Text.Substring(0, 2) _
                               And Not A.MemberNo.Substring(2, 1) = "J"
                         Select A
-                        Order By Decimal.Parse(A.TotalPoints) Descending).Take(MxPts)
+                        Order By A.Velocity Descending).Take(MxPts)
                     End If
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                         SelRslts = (From A In DataSet1.RaceResults
-                        Where A.SchemeNo = SchemeComboBox.Text _
-                              And A.OrgType = OrganisationTypeComboBox.Text _
-                              And A.OrgName = OrganisationComboBox.Text _
-                              And A.EventID = EvntID _
-                              And A.RaceName = RaceName _
-                              And A.MemberNo.Substring(0, 2) = SchemeComboBox.Text.Substring(0, 2)
+                        Where A.Fed = OrganisationComboBox.Text _
+                              And A.RaceName = RaceName
                         Select A
-                        Order By Decimal.Parse(A.TotalPoints) Descending).Take(MxPts)
+                        Order By A.Velocity Descending).Take(MxPts)
                     End If
                     If LeagueRadioButton.Checked = True Then
                         SelRslts = (From A In DataSet1.RaceResults
-                        Where A.SchemeNo = SchemeComboBox.Text _
-                              And A.OrgType = OrganisationTypeComboBox.Text _
-                              And A.OrgName = OrganisationComboBox.Text _
-                              And A.EventID = EvntID _
+                        Where A.League = SchemeComboBox.Text _
+                              And A.Fed = OrganisationComboBox.Text _
                               And A.RaceName = RaceName
                         Select A
-                        Order By Decimal.Parse(A.TotalPoints) Descending).Take(MxPts)
+                        Order By A.Velocity Descending).Take(MxPts)
                     End If
                 ElseIf CombineRadioButton.Checked = True Then
-                    ' Combine applies no member prefix; only the junior exclusion narrows the
-                    ' field.
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
                         SelRslts = (From A In DataSet1.RaceResults
-                        Where A.SchemeNo = SchemeComboBox.Text _
-                              And A.OrgType = OrganisationTypeComboBox.Text _
-                              And A.OrgName = OrganisationComboBox.Text _
-                              And A.EventID = EvntID _
+                        Where (A.Combine1 = OrganisationComboBox.Text Or A.Combine2 = OrganisationComboBox.Text) _
                               And A.RaceName = RaceName _
                               And Not A.MemberNo.Substring(2, 1) = "J"
                         Select A
-                        Order By Decimal.Parse(A.TotalPoints) Descending).Take(MxPts)
+                        Order By A.Velocity Descending).Take(MxPts)
                     End If
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                         SelRslts = (From A In DataSet1.RaceResults
-                        Where A.SchemeNo = SchemeComboBox.Text _
-                              And A.OrgType = OrganisationTypeComboBox.Text _
-                              And A.OrgName = OrganisationComboBox.Text _
-                              And A.EventID = EvntID _
+                        Where (A.Combine1 = OrganisationComboBox.Text Or A.Combine2 = OrganisationComboBox.Text) _
                               And A.RaceName = RaceName
                         Select A
-                        Order By Decimal.Parse(A.TotalPoints) Descending).Take(MxPts)
+                        Order By A.Velocity Descending).Take(MxPts)
                     End If
                     If LeagueRadioButton.Checked = True Then
                         SelRslts = (From A In DataSet1.RaceResults
-                        Where A.SchemeNo = SchemeComboBox.Text _
-                              And A.OrgType = OrganisationTypeComboBox.Text _
-                              And A.OrgName = OrganisationComboBox.Text _
-                              And A.EventID = EvntID _
+                        Where A.League = SchemeComboBox.Text _
+                              And (A.Combine1 = OrganisationComboBox.Text Or A.Combine2 = OrganisationComboBox.Text) _
                               And A.RaceName = RaceName
                         Select A
-                        Order By Decimal.Parse(A.TotalPoints) Descending).Take(MxPts)
+                        Order By A.Velocity Descending).Take(MxPts)
                     End If
                 End If
                 ' Declared outside the Try so the Catch can look up the existing row using the
@@ -219,10 +166,9 @@ Partial Public Class SchemeLog
                 ' Reset for each race. Example: MxPts = 10 gives 10 points for first, 9 for
                 ' second, down to 1 for tenth; Take(MxPts) keeps NBirds from going below 1.
                 Dim NBirds As Integer = MxPts
-                ' The Where and the Decimal.Parse ordering run here, outside the Try. A
-                ' TotalPoints that does not parse in the current culture throws FormatException
-                ' and stops the whole method. OrderBy is stable, so equal TotalPoints keep
-                ' RaceResults order and the earlier rows win at the MxPts cut-off.
+                ' The Where and the ordering run here, outside the Try. OrderBy is stable, so
+                ' equal velocities keep RaceResults order and the earlier rows win at the MxPts
+                ' cut-off.
                 For Each Y As DataSet1.RaceResultsRow In SelRslts
                     ' A new log row is tried first, and a failed Add is taken to mean the bird
                     ' already has a row, so the Catch adds this race's points to it. Any other
@@ -274,14 +220,11 @@ Partial Public Class SchemeLog
                     NBirds -= 1
                 Next
             Next
-            ' Pass 2 repeats pass 1's program and result selection exactly and differs only in
+            ' Pass 2 takes the middle-distance races and repeats pass 1's result selection,
             ' writing to Middle. A change to any scope query must be made in all three passes to
             ' keep Kort, Middle and Lank in step.
             Dim SelProgram1 = From A In DataSet1.RaceProgram
-                                    Where A.SchemeNo = SchemeComboBox.Text _
-                                          And A.OrgType = OrganisationTypeComboBox.Text _
-                                          And A.OrgName = OrganisationComboBox.Text _
-                                          And A.EventID = EvntID
+                                    Where (A.RaceType = EvntID Or EvntID = "E") And A.Category = "MIDDLE DISTANCE"
                                     Select A
             For Each X As DataSet1.RaceProgramRow In SelProgram1
                 Dim RaceName As String = X.RaceName
@@ -289,136 +232,95 @@ Partial Public Class SchemeLog
                 If UnionRadioButton.Checked = True Then
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
                         SelRslts = (From A In DataSet1.RaceResults
-                        Where A.SchemeNo = SchemeComboBox.Text _
-                              And A.OrgType = OrganisationTypeComboBox.Text _
-                              And A.OrgName = OrganisationComboBox.Text _
-                              And A.EventID = EvntID _
-                              And A.RaceName = RaceName _
-                              And A.MemberNo.Substring(0, 2) = SchemeComboBox.Text.Substring(8, 2) _
+                              Where A.RaceName = RaceName _
                               And Not A.MemberNo.Substring(2, 1) = "J"
                         Select A
-                        Order By Decimal.Parse(A.TotalPoints) Descending).Take(MxPts)
+                        Order By A.Velocity Descending).Take(MxPts)
                     End If
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                         SelRslts = (From A In DataSet1.RaceResults
-                        Where A.SchemeNo = SchemeComboBox.Text _
-                              And A.OrgType = OrganisationTypeComboBox.Text _
-                              And A.OrgName = OrganisationComboBox.Text _
-                              And A.EventID = EvntID _
-                              And A.RaceName = RaceName _
-                              And A.MemberNo.Substring(0, 2) = SchemeComboBox.Text.Substring(8, 2)
+                              Where A.RaceName = RaceName
                         Select A
-                        Order By Decimal.Parse(A.TotalPoints) Descending).Take(MxPts)
+                        Order By A.Velocity Descending).Take(MxPts)
                     End If
                     If LeagueRadioButton.Checked = True Then
                         SelRslts = (From A In DataSet1.RaceResults
-                        Where A.SchemeNo = SchemeComboBox.Text _
-                              And A.OrgType = OrganisationTypeComboBox.Text _
-                              And A.OrgName = OrganisationComboBox.Text _
-                              And A.EventID = EvntID _
+                        Where A.League = SchemeComboBox.Text _
                               And A.RaceName = RaceName
                         Select A
-                        Order By Decimal.Parse(A.TotalPoints) Descending).Take(MxPts)
+                        Order By A.Velocity Descending).Take(MxPts)
                     End If
                 ElseIf ClubRadioButton.Checked = True Then
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
                         SelRslts = (From A In DataSet1.RaceResults
-                        Where A.SchemeNo = SchemeComboBox.Text _
-                              And A.OrgType = OrganisationTypeComboBox.Text _
-                              And A.OrgName = OrganisationComboBox.Text _
-                              And A.EventID = EvntID _
+                        Where A.Club = OrganisationComboBox.Text _
                               And A.RaceName = RaceName _
-                              And A.MemberNo = SchemeComboBox.Text _
                               And Not A.MemberNo.Substring(2, 1) = "J"
                         Select A
-                        Order By Decimal.Parse(A.TotalPoints) Descending).Take(MxPts)
+                        Order By A.Velocity Descending).Take(MxPts)
                     End If
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                         SelRslts = (From A In DataSet1.RaceResults
-                        Where A.SchemeNo = SchemeComboBox.Text _
-                              And A.OrgType = OrganisationTypeComboBox.Text _
-                              And A.OrgName = OrganisationComboBox.Text _
-                              And A.EventID = EvntID _
-                              And A.RaceName = RaceName _
-                              And A.MemberNo.Substring(0, 3) = SchemeComboBox.Text
+                        Where A.Club = OrganisationComboBox.Text _
+                              And A.RaceName = RaceName
                         Select A
-                        Order By Decimal.Parse(A.TotalPoints) Descending).Take(MxPts)
+                        Order By A.Velocity Descending).Take(MxPts)
                     End If
                     If LeagueRadioButton.Checked = True Then
                         SelRslts = (From A In DataSet1.RaceResults
-                        Where A.SchemeNo = SchemeComboBox.Text _
-                              And A.OrgType = OrganisationTypeComboBox.Text _
-                              And A.OrgName = OrganisationComboBox.Text _
-                              And A.EventID = EvntID _
+                        Where A.League = SchemeComboBox.Text _
+                              And A.Club = OrganisationComboBox.Text _
                               And A.RaceName = RaceName
                         Select A
-                        Order By Decimal.Parse(A.TotalPoints) Descending).Take(MxPts)
+                        Order By A.Velocity Descending).Take(MxPts)
                     End If
                 ElseIf FedRadioButton.Checked = True Then
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
                         SelRslts = (From A In DataSet1.RaceResults
-                        Where A.SchemeNo = SchemeComboBox.Text _
-                              And A.OrgType = OrganisationTypeComboBox.Text _
-                              And A.OrgName = OrganisationComboBox.Text _
-                              And A.EventID = EvntID _
+                        Where A.Fed = OrganisationComboBox.Text _
                               And A.RaceName = RaceName _
-                              And A.MemberNo.Substring(0, 2) = SchemeComboBox.Text.Substring(0, 2) _
                               And Not A.MemberNo.Substring(2, 1) = "J"
                         Select A
-                        Order By Decimal.Parse(A.TotalPoints) Descending).Take(MxPts)
+                        Order By A.Velocity Descending).Take(MxPts)
                     End If
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                         SelRslts = (From A In DataSet1.RaceResults
-                        Where A.SchemeNo = SchemeComboBox.Text _
-                              And A.OrgType = OrganisationTypeComboBox.Text _
-                              And A.OrgName = OrganisationComboBox.Text _
-                              And A.EventID = EvntID _
-                              And A.RaceName = RaceName _
-                              And A.MemberNo.Substring(0, 2) = SchemeComboBox.Text.Substring(0, 2)
+                        Where A.Fed = OrganisationComboBox.Text _
+                              And A.RaceName = RaceName
                         Select A
-                        Order By Decimal.Parse(A.TotalPoints) Descending).Take(MxPts)
+                        Order By A.Velocity Descending).Take(MxPts)
                     End If
                     If LeagueRadioButton.Checked = True Then
                         SelRslts = (From A In DataSet1.RaceResults
-                        Where A.SchemeNo = SchemeComboBox.Text _
-                              And A.OrgType = OrganisationTypeComboBox.Text _
-                              And A.OrgName = OrganisationComboBox.Text _
-                              And A.EventID = EvntID _
+                        Where A.League = SchemeComboBox.Text _
+                              And A.Fed = OrganisationComboBox.Text _
                               And A.RaceName = RaceName
                         Select A
-                        Order By Decimal.Parse(A.TotalPoints) Descending).Take(MxPts)
+                        Order By A.Velocity Descending).Take(MxPts)
                     End If
                 ElseIf CombineRadioButton.Checked = True Then
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
                         SelRslts = (From A In DataSet1.RaceResults
-                        Where A.SchemeNo = SchemeComboBox.Text _
-                              And A.OrgType = OrganisationTypeComboBox.Text _
-                              And A.OrgName = OrganisationComboBox.Text _
-                              And A.EventID = EvntID _
+                        Where (A.Combine1 = OrganisationComboBox.Text Or A.Combine2 = OrganisationComboBox.Text) _
                               And A.RaceName = RaceName _
                               And Not A.MemberNo.Substring(2, 1) = "J"
                         Select A
-                        Order By Decimal.Parse(A.TotalPoints) Descending).Take(MxPts)
+                        Order By A.Velocity Descending).Take(MxPts)
                     End If
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                         SelRslts = (From A In DataSet1.RaceResults
-                        Where A.SchemeNo = SchemeComboBox.Text _
-                              And A.OrgType = OrganisationTypeComboBox.Text _
-                              And A.OrgName = OrganisationComboBox.Text _
-                              And A.EventID = EvntID _
+                        Where (A.Combine1 = OrganisationComboBox.Text Or A.Combine2 = OrganisationComboBox.Text) _
                               And A.RaceName = RaceName
                         Select A
-                        Order By Decimal.Parse(A.TotalPoints) Descending).Take(MxPts)
+                        Order By A.Velocity Descending).Take(MxPts)
                     End If
                     If LeagueRadioButton.Checked = True Then
                         SelRslts = (From A In DataSet1.RaceResults
-                        Where A.SchemeNo = SchemeComboBox.Text _
-                              And A.OrgType = OrganisationTypeComboBox.Text _
-                              And A.OrgName = OrganisationComboBox.Text _
-                              And A.EventID = EvntID _
+                        Where A.League = SchemeComboBox.Text _
+                              And (A.Combine1 = OrganisationComboBox.Text Or A.Combine2 = OrganisationComboBox.Text) _
                               And A.RaceName = RaceName
                         Select A
-                        Order By Decimal.Parse(A.TotalPoints) Descending).Take(MxPts)
+                        Order By A.Velocity Descending).Take(MxPts)
                     End If
                 End If
                 Dim MemNo As String = ""
@@ -471,12 +373,9 @@ Partial Public Class SchemeLog
                 Next
             Next
 
-            ' Pass 3 repeats the same selection again, writing into Lank.
+            ' Pass 3 takes the long-distance races with the same selection, writing into Lank.
             Dim SelProgram2 = From A In DataSet1.RaceProgram
-                                    Where A.SchemeNo = SchemeComboBox.Text _
-                                          And A.OrgType = OrganisationTypeComboBox.Text _
-                                          And A.OrgName = OrganisationComboBox.Text _
-                                          And A.EventID = EvntID
+                                    Where (A.RaceType = EvntID Or EvntID = "E") And A.Category = "LONG DISTANCE"
                                     Select A
             For Each X As DataSet1.RaceProgramRow In SelProgram2
                 Dim RaceName As String = X.RaceName
@@ -484,136 +383,95 @@ Partial Public Class SchemeLog
                 If UnionRadioButton.Checked = True Then
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
                         SelRslts = (From A In DataSet1.RaceResults
-                        Where A.SchemeNo = SchemeComboBox.Text _
-                              And A.OrgType = OrganisationTypeComboBox.Text _
-                              And A.OrgName = OrganisationComboBox.Text _
-                              And A.EventID = EvntID _
-                              And A.RaceName = RaceName _
-                              And A.MemberNo.Substring(0, 2) = SchemeComboBox.Text.Substring(8, 2) _
+                              Where A.RaceName = RaceName _
                               And Not A.MemberNo.Substring(2, 1) = "J"
                         Select A
-                        Order By Decimal.Parse(A.TotalPoints) Descending).Take(MxPts)
+                        Order By A.Velocity Descending).Take(MxPts)
                     End If
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                         SelRslts = (From A In DataSet1.RaceResults
-                        Where A.SchemeNo = SchemeComboBox.Text _
-                              And A.OrgType = OrganisationTypeComboBox.Text _
-                              And A.OrgName = OrganisationComboBox.Text _
-                              And A.EventID = EvntID _
-                              And A.RaceName = RaceName _
-                              And A.MemberNo.Substring(0, 2) = SchemeComboBox.Text.Substring(8, 2)
+                              Where A.RaceName = RaceName
                         Select A
-                        Order By Decimal.Parse(A.TotalPoints) Descending).Take(MxPts)
+                        Order By A.Velocity Descending).Take(MxPts)
                     End If
                     If LeagueRadioButton.Checked = True Then
                         SelRslts = (From A In DataSet1.RaceResults
-                        Where A.SchemeNo = SchemeComboBox.Text _
-                              And A.OrgType = OrganisationTypeComboBox.Text _
-                              And A.OrgName = OrganisationComboBox.Text _
-                              And A.EventID = EvntID _
+                        Where A.League = SchemeComboBox.Text _
                               And A.RaceName = RaceName
                         Select A
-                        Order By Decimal.Parse(A.TotalPoints) Descending).Take(MxPts)
+                        Order By A.Velocity Descending).Take(MxPts)
                     End If
                 ElseIf ClubRadioButton.Checked = True Then
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
                         SelRslts = (From A In DataSet1.RaceResults
-                        Where A.SchemeNo = SchemeComboBox.Text _
-                              And A.OrgType = OrganisationTypeComboBox.Text _
-                              And A.OrgName = OrganisationComboBox.Text _
-                              And A.EventID = EvntID _
+                        Where A.Club = OrganisationComboBox.Text _
                               And A.RaceName = RaceName _
-                              And A.MemberNo = SchemeComboBox.Text _
                               And Not A.MemberNo.Substring(2, 1) = "J"
                         Select A
-                        Order By Decimal.Parse(A.TotalPoints) Descending).Take(MxPts)
+                        Order By A.Velocity Descending).Take(MxPts)
                     End If
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                         SelRslts = (From A In DataSet1.RaceResults
-                        Where A.SchemeNo = SchemeComboBox.Text _
-                              And A.OrgType = OrganisationTypeComboBox.Text _
-                              And A.OrgName = OrganisationComboBox.Text _
-                              And A.EventID = EvntID _
-                              And A.RaceName = RaceName _
-                              And A.MemberNo.Substring(0, 3) = SchemeComboBox.Text
+                        Where A.Club = OrganisationComboBox.Text _
+                              And A.RaceName = RaceName
                         Select A
-                        Order By Decimal.Parse(A.TotalPoints) Descending).Take(MxPts)
+                        Order By A.Velocity Descending).Take(MxPts)
                     End If
                     If LeagueRadioButton.Checked = True Then
                         SelRslts = (From A In DataSet1.RaceResults
-                        Where A.SchemeNo = SchemeComboBox.Text _
-                              And A.OrgType = OrganisationTypeComboBox.Text _
-                              And A.OrgName = OrganisationComboBox.Text _
-                              And A.EventID = EvntID _
+                        Where A.League = SchemeComboBox.Text _
+                              And A.Club = OrganisationComboBox.Text _
                               And A.RaceName = RaceName
                         Select A
-                        Order By Decimal.Parse(A.TotalPoints) Descending).Take(MxPts)
+                        Order By A.Velocity Descending).Take(MxPts)
                     End If
                 ElseIf FedRadioButton.Checked = True Then
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
                         SelRslts = (From A In DataSet1.RaceResults
-                        Where A.SchemeNo = SchemeComboBox.Text _
-                              And A.OrgType = OrganisationTypeComboBox.Text _
-                              And A.OrgName = OrganisationComboBox.Text _
-                              And A.EventID = EvntID _
+                        Where A.Fed = OrganisationComboBox.Text _
                               And A.RaceName = RaceName _
-                              And A.MemberNo.Substring(0, 2) = SchemeComboBox.Text.Substring(0, 2) _
                               And Not A.MemberNo.Substring(2, 1) = "J"
                         Select A
-                        Order By Decimal.Parse(A.TotalPoints) Descending).Take(MxPts)
+                        Order By A.Velocity Descending).Take(MxPts)
                     End If
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                         SelRslts = (From A In DataSet1.RaceResults
-                        Where A.SchemeNo = SchemeComboBox.Text _
-                              And A.OrgType = OrganisationTypeComboBox.Text _
-                              And A.OrgName = OrganisationComboBox.Text _
-                              And A.EventID = EvntID _
-                              And A.RaceName = RaceName _
-                              And A.MemberNo.Substring(0, 2) = SchemeComboBox.Text.Substring(0, 2)
+                        Where A.Fed = OrganisationComboBox.Text _
+                              And A.RaceName = RaceName
                         Select A
-                        Order By Decimal.Parse(A.TotalPoints) Descending).Take(MxPts)
+                        Order By A.Velocity Descending).Take(MxPts)
                     End If
                     If LeagueRadioButton.Checked = True Then
                         SelRslts = (From A In DataSet1.RaceResults
-                        Where A.SchemeNo = SchemeComboBox.Text _
-                              And A.OrgType = OrganisationTypeComboBox.Text _
-                              And A.OrgName = OrganisationComboBox.Text _
-                              And A.EventID = EvntID _
+                        Where A.League = SchemeComboBox.Text _
+                              And A.Fed = OrganisationComboBox.Text _
                               And A.RaceName = RaceName
                         Select A
-                        Order By Decimal.Parse(A.TotalPoints) Descending).Take(MxPts)
+                        Order By A.Velocity Descending).Take(MxPts)
                     End If
                 ElseIf CombineRadioButton.Checked = True Then
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
                         SelRslts = (From A In DataSet1.RaceResults
-                        Where A.SchemeNo = SchemeComboBox.Text _
-                              And A.OrgType = OrganisationTypeComboBox.Text _
-                              And A.OrgName = OrganisationComboBox.Text _
-                              And A.EventID = EvntID _
+                        Where (A.Combine1 = OrganisationComboBox.Text Or A.Combine2 = OrganisationComboBox.Text) _
                               And A.RaceName = RaceName _
                               And Not A.MemberNo.Substring(2, 1) = "J"
                         Select A
-                        Order By Decimal.Parse(A.TotalPoints) Descending).Take(MxPts)
+                        Order By A.Velocity Descending).Take(MxPts)
                     End If
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                         SelRslts = (From A In DataSet1.RaceResults
-                        Where A.SchemeNo = SchemeComboBox.Text _
-                              And A.OrgType = OrganisationTypeComboBox.Text _
-                              And A.OrgName = OrganisationComboBox.Text _
-                              And A.EventID = EvntID _
+                        Where (A.Combine1 = OrganisationComboBox.Text Or A.Combine2 = OrganisationComboBox.Text) _
                               And A.RaceName = RaceName
                         Select A
-                        Order By Decimal.Parse(A.TotalPoints) Descending).Take(MxPts)
+                        Order By A.Velocity Descending).Take(MxPts)
                     End If
                     If LeagueRadioButton.Checked = True Then
                         SelRslts = (From A In DataSet1.RaceResults
-                        Where A.SchemeNo = SchemeComboBox.Text _
-                              And A.OrgType = OrganisationTypeComboBox.Text _
-                              And A.OrgName = OrganisationComboBox.Text _
-                              And A.EventID = EvntID _
+                        Where A.League = SchemeComboBox.Text _
+                              And (A.Combine1 = OrganisationComboBox.Text Or A.Combine2 = OrganisationComboBox.Text) _
                               And A.RaceName = RaceName
                         Select A
-                        Order By Decimal.Parse(A.TotalPoints) Descending).Take(MxPts)
+                        Order By A.Velocity Descending).Take(MxPts)
                     End If
                 End If
                 Dim MemNo As String = ""
@@ -676,10 +534,10 @@ Partial Public Class SchemeLog
         'Print Report
         '=============
         Dim SelClub = From Clb In DataSet1.Clubs
-                      Where Clb.ClubID = OrganisationComboBox.Text
+                      Where Clb.ClubName = OrganisationComboBox.Text
                        Select Clb
         ' Only the Club scope evaluates SelClub, and First throws InvalidOperationException if no
-        ' club has a ClubID equal to the organisation text. The other scopes print the
+        ' club has a ClubName equal to the organisation text. The other scopes print the
         ' organisation text as it is.
         If ClubRadioButton.Checked = True Then
             ' Formula texts are wrapped in single quotes to form Crystal string literals, so the

@@ -8,8 +8,8 @@ Partial Public Class SchemeLog
 
     Sub BirdsOverallLog()
         Dim strSection As String = ""
-        ' The section code chosen here filters both the race programme and the race results. The
-        ' report title set further down uses the same four buttons.
+        ' The category chosen here filters the race programme by RaceType. The report title set
+        ' further down uses the same four buttons.
         If AllBirdsRadioButton.Checked = True Then
             strSection = "E"
         ElseIf OtherBirdsRadioButton.Checked = True Then
@@ -24,7 +24,7 @@ Partial Public Class SchemeLog
         DataSet1.BirdsOverallLog.Clear()
 
         Dim qSchemes = From row In DataSet1.Schemes
-                        Where row.SchemeNo = strScheme And row.Organisation = OrgCode
+                        Where row.Organisation = OrganisationComboBox.Text
                         Select row
 
         Dim iMaxPoints As Integer
@@ -38,138 +38,114 @@ Partial Public Class SchemeLog
         End If
 
         If qSchemes.Count > 0 Then
-            'Overall Club Log
+            'Overall Log: short distance races
             Dim qRaceProgram = (From row In DataSet1.RaceProgram
-            Where row.SchemeNo = strScheme And row.Organisation = OrgCode And row.Section = strSection
+            Where (row.RaceType = strSection Or strSection = "E") And row.Category = "SHORT DISTANCE"
             Select row)
 
-            ' This is the first pass. It fills the Kort column from each race's club-level point
-            ' columns. Races come only from this scheme's programme for the selected section, and
-            ' results are matched to a race by name.
+            ' This is the first pass. It fills the Kort column, ranking each race's results by
+            ' Velocity. Races come from the programme's short-distance races of the selected
+            ' category, and results are matched to a race by name.
             For Each row In qRaceProgram
 
                 Dim RaceName As String = row.RaceName
                 Dim qResults As IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
                 ' One of the Union, Club, Fed or Combine buttons must be checked so that qResults
                 ' is set before the loop below. The League button takes priority over the
-                ' IncludeJuniors setting. When League is checked, the juniors setting does not
-                ' change which column is used.
+                ' IncludeJuniors setting.
                 If UnionRadioButton.Checked = True Then
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
-                        ' Only the top iMaxPoints results per race score. Birds with equal points
+                        ' Only the top iMaxPoints results per race score. Birds with equal velocity
                         ' are ordered by their row order in RaceResults, so tied birds still
                         ' receive different log points.
                         qResults = (From row2 In DataSet1.RaceResults
-                                            Where row2.SchemeNo = strScheme And _
-                                                row2.Organisation = OrgCode And _
-                                                row2.Section = strSection And _
-                                                row2.Race = RaceName
-                                            Select row2 Order By row2.ClubPoints Descending).Take(iMaxPoints)
+                                                Where row2.RaceName = RaceName
+                                            Select row2 Order By row2.Velocity Descending).Take(iMaxPoints)
 
                     End If
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                         qResults = (From row2 In DataSet1.RaceResults
-                                            Where row2.SchemeNo = strScheme And _
-                                                row2.Organisation = OrgCode And _
-                                                row2.Section = strSection And _
-                                                row2.Race = RaceName
-                                            Select row2 Order By row2.UnionPoints Descending).Take(iMaxPoints)
+                                                Where row2.RaceName = RaceName
+                                            Select row2 Order By row2.Velocity Descending).Take(iMaxPoints)
 
                     End If
                     If LeagueRadioButton.Checked = True Then
                         qResults = (From row2 In DataSet1.RaceResults
-                                            Where row2.SchemeNo = strScheme And _
-                                                row2.Organisation = OrgCode And _
-                                                row2.Section = strSection And _
-                                                row2.Race = RaceName
-                                            Select row2 Order By row2.LeaguePoints Descending).Take(iMaxPoints)
+                                            Where row2.League = SchemeComboBox.Text And _
+                                                row2.RaceName = RaceName
+                                            Select row2 Order By row2.Velocity Descending).Take(iMaxPoints)
 
                     End If
 
                 ElseIf ClubRadioButton.Checked = True Then
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
                         qResults = (From row2 In DataSet1.RaceResults
-                                            Where row2.SchemeNo = strScheme And _
-                                                row2.Organisation = OrgCode And _
-                                                row2.Section = strSection And _
-                                                row2.Race = RaceName
-                                            Select row2 Order By row2.UnionClubPoints Descending).Take(iMaxPoints)
+                                            Where row2.Club = OrganisationComboBox.Text And _
+                                                row2.RaceName = RaceName
+                                            Select row2 Order By row2.Velocity Descending).Take(iMaxPoints)
 
                     End If
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                         qResults = (From row2 In DataSet1.RaceResults
-                                            Where row2.SchemeNo = strScheme And _
-                                                row2.Organisation = OrgCode And _
-                                                row2.Section = strSection And _
-                                                row2.Race = RaceName
-                                            Select row2 Order By row2.UnionClubsPoints Descending).Take(iMaxPoints)
+                                            Where row2.Club = OrganisationComboBox.Text And _
+                                                row2.RaceName = RaceName
+                                            Select row2 Order By row2.Velocity Descending).Take(iMaxPoints)
 
                     End If
                     If LeagueRadioButton.Checked = True Then
                         qResults = (From row2 In DataSet1.RaceResults
-                                            Where row2.SchemeNo = strScheme And _
-                                                row2.Organisation = OrgCode And _
-                                                row2.Section = strSection And _
-                                                row2.Race = RaceName
-                                            Select row2 Order By row2.LeagueClubsPoints Descending).Take(iMaxPoints)
+                                            Where row2.League = SchemeComboBox.Text And _
+                                                row2.Club = OrganisationComboBox.Text And _
+                                                row2.RaceName = RaceName
+                                            Select row2 Order By row2.Velocity Descending).Take(iMaxPoints)
 
                     End If
 
                 ElseIf FedRadioButton.Checked = True Then
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
                         qResults = (From row2 In DataSet1.RaceResults
-                                            Where row2.SchemeNo = strScheme And _
-                                                row2.Organisation = OrgCode And _
-                                                row2.Section = strSection And _
-                                                row2.Race = RaceName
-                                            Select row2 Order By row2.FedPoints Descending).Take(iMaxPoints)
+                                            Where row2.Fed = OrganisationComboBox.Text And _
+                                                row2.RaceName = RaceName
+                                            Select row2 Order By row2.Velocity Descending).Take(iMaxPoints)
 
                     End If
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                         qResults = (From row2 In DataSet1.RaceResults
-                                            Where row2.SchemeNo = strScheme And _
-                                                row2.Organisation = OrgCode And _
-                                                row2.Section = strSection And _
-                                                row2.Race = RaceName
-                                            Select row2 Order By row2.FedJuniorsPoints Descending).Take(iMaxPoints)
+                                            Where row2.Fed = OrganisationComboBox.Text And _
+                                                row2.RaceName = RaceName
+                                            Select row2 Order By row2.Velocity Descending).Take(iMaxPoints)
 
                     End If
                     If LeagueRadioButton.Checked = True Then
                         qResults = (From row2 In DataSet1.RaceResults
-                                            Where row2.SchemeNo = strScheme And _
-                                                row2.Organisation = OrgCode And _
-                                                row2.Section = strSection And _
-                                                row2.Race = RaceName
-                                            Select row2 Order By row2.LeagueFedPoints Descending).Take(iMaxPoints)
+                                            Where row2.League = SchemeComboBox.Text And _
+                                                row2.Fed = OrganisationComboBox.Text And _
+                                                row2.RaceName = RaceName
+                                            Select row2 Order By row2.Velocity Descending).Take(iMaxPoints)
 
                     End If
 
                 ElseIf CombineRadioButton.Checked = True Then
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
                         qResults = (From row2 In DataSet1.RaceResults
-                                            Where row2.SchemeNo = strScheme And _
-                                                row2.Organisation = OrgCode And _
-                                                row2.Section = strSection And _
-                                                row2.Race = RaceName
-                                            Select row2 Order By row2.CombinedPoints Descending).Take(iMaxPoints)
+                                            Where (row2.Combine1 = OrganisationComboBox.Text Or row2.Combine2 = OrganisationComboBox.Text) And _
+                                                row2.RaceName = RaceName
+                                            Select row2 Order By row2.Velocity Descending).Take(iMaxPoints)
 
                     End If
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                         qResults = (From row2 In DataSet1.RaceResults
-                                            Where row2.SchemeNo = strScheme And _
-                                                row2.Organisation = OrgCode And _
-                                                row2.Section = strSection And _
-                                                row2.Race = RaceName
-                                            Select row2 Order By row2.CombinedJuniorsPoints Descending).Take(iMaxPoints)
+                                            Where (row2.Combine1 = OrganisationComboBox.Text Or row2.Combine2 = OrganisationComboBox.Text) And _
+                                                row2.RaceName = RaceName
+                                            Select row2 Order By row2.Velocity Descending).Take(iMaxPoints)
 
                     End If
                     If LeagueRadioButton.Checked = True Then
                         qResults = (From row2 In DataSet1.RaceResults
-                                            Where row2.SchemeNo = strScheme And _
-                                                row2.Organisation = OrgCode And _
-                                                row2.Section = strSection And _
-                                                row2.Race = RaceName
-                                            Select row2 Order By row2.LeagueCombinedPoints Descending).Take(iMaxPoints)
+                                            Where row2.League = SchemeComboBox.Text And _
+                                                (row2.Combine1 = OrganisationComboBox.Text Or row2.Combine2 = OrganisationComboBox.Text) And _
+                                                row2.RaceName = RaceName
+                                            Select row2 Order By row2.Velocity Descending).Take(iMaxPoints)
 
                     End If
 
@@ -240,130 +216,107 @@ Partial Public Class SchemeLog
                 Next row2
             Next
 
-            'Overall Scheme Log
+            'Overall Log: middle distance races
             qRaceProgram = (From row In DataSet1.RaceProgram
-                            Where row.SchemeNo = strScheme And row.Organisation = OrgCode And row.Section = strSection
+                            Where (row.RaceType = strSection Or strSection = "E") And row.Category = "MIDDLE DISTANCE"
                             Select row)
 
-            ' This is the second pass. It fills Middle from the scheme point columns, using the
-            ' same selection rules and the same add-or-merge logic as the first pass. A bird
-            ' already logged in the first pass has Middle added to that row.
+            ' This is the second pass. It fills Middle from the middle-distance races, with the same
+            ' selection rules, ranking and add-or-merge logic as the first pass. A bird already logged
+            ' in the first pass has Middle added to that row.
             For Each row In qRaceProgram
                 Dim RaceName As String = row.RaceName
                 Dim qResults As IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
                 If UnionRadioButton.Checked = True Then
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
                         qResults = (From row2 In DataSet1.RaceResults
-                                            Where row2.SchemeNo = strScheme And _
-                                                row2.Organisation = OrgCode And _
-                                                row2.Section = strSection And _
-                                                row2.Race = RaceName
-                                            Select row2 Order By row2.SchemePoints Descending).Take(iMaxPoints)
+                                                Where row2.RaceName = RaceName
+                                            Select row2 Order By row2.Velocity Descending).Take(iMaxPoints)
 
                     End If
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                         qResults = (From row2 In DataSet1.RaceResults
-                                            Where row2.SchemeNo = strScheme And _
-                                                row2.Organisation = OrgCode And _
-                                                row2.Section = strSection And _
-                                                row2.Race = RaceName
-                                            Select row2 Order By row2.SchemeJuniorsPoints Descending).Take(iMaxPoints)
+                                                Where row2.RaceName = RaceName
+                                            Select row2 Order By row2.Velocity Descending).Take(iMaxPoints)
 
                     End If
                     If LeagueRadioButton.Checked = True Then
                         qResults = (From row2 In DataSet1.RaceResults
-                                            Where row2.SchemeNo = strScheme And _
-                                                row2.Organisation = OrgCode And _
-                                                row2.Section = strSection And _
-                                                row2.Race = RaceName
-                                            Select row2 Order By row2.LeagueSchemePoints Descending).Take(iMaxPoints)
+                                            Where row2.League = SchemeComboBox.Text And _
+                                                row2.RaceName = RaceName
+                                            Select row2 Order By row2.Velocity Descending).Take(iMaxPoints)
 
                     End If
 
                 ElseIf ClubRadioButton.Checked = True Then
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
                         qResults = (From row2 In DataSet1.RaceResults
-                                            Where row2.SchemeNo = strScheme And _
-                                                row2.Organisation = OrgCode And _
-                                                row2.Section = strSection And _
-                                                row2.Race = RaceName
-                                            Select row2 Order By row2.SchemeClubPoints Descending).Take(iMaxPoints)
+                                            Where row2.Club = OrganisationComboBox.Text And _
+                                                row2.RaceName = RaceName
+                                            Select row2 Order By row2.Velocity Descending).Take(iMaxPoints)
 
                     End If
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                         qResults = (From row2 In DataSet1.RaceResults
-                                            Where row2.SchemeNo = strScheme And _
-                                                row2.Organisation = OrgCode And _
-                                                row2.Section = strSection And _
-                                                row2.Race = RaceName
-                                            Select row2 Order By row2.SchemeClubsPoints Descending).Take(iMaxPoints)
+                                            Where row2.Club = OrganisationComboBox.Text And _
+                                                row2.RaceName = RaceName
+                                            Select row2 Order By row2.Velocity Descending).Take(iMaxPoints)
 
                     End If
                     If LeagueRadioButton.Checked = True Then
                         qResults = (From row2 In DataSet1.RaceResults
-                                            Where row2.SchemeNo = strScheme And _
-                                                row2.Organisation = OrgCode And _
-                                                row2.Section = strSection And _
-                                                row2.Race = RaceName
-                                            Select row2 Order By row2.LeagueSchemeClubsPoints Descending).Take(iMaxPoints)
+                                            Where row2.League = SchemeComboBox.Text And _
+                                                row2.Club = OrganisationComboBox.Text And _
+                                                row2.RaceName = RaceName
+                                            Select row2 Order By row2.Velocity Descending).Take(iMaxPoints)
 
                     End If
 
                 ElseIf FedRadioButton.Checked = True Then
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
                         qResults = (From row2 In DataSet1.RaceResults
-                                            Where row2.SchemeNo = strScheme And _
-                                                row2.Organisation = OrgCode And _
-                                                row2.Section = strSection And _
-                                                row2.Race = RaceName
-                                            Select row2 Order By row2.SchemeFedPoints Descending).Take(iMaxPoints)
+                                            Where row2.Fed = OrganisationComboBox.Text And _
+                                                row2.RaceName = RaceName
+                                            Select row2 Order By row2.Velocity Descending).Take(iMaxPoints)
 
                     End If
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                         qResults = (From row2 In DataSet1.RaceResults
-                                            Where row2.SchemeNo = strScheme And _
-                                                row2.Organisation = OrgCode And _
-                                                row2.Section = strSection And _
-                                                row2.Race = RaceName
-                                            Select row2 Order By row2.SchemeFedJuniorsPoints Descending).Take(iMaxPoints)
+                                            Where row2.Fed = OrganisationComboBox.Text And _
+                                                row2.RaceName = RaceName
+                                            Select row2 Order By row2.Velocity Descending).Take(iMaxPoints)
 
                     End If
                     If LeagueRadioButton.Checked = True Then
                         qResults = (From row2 In DataSet1.RaceResults
-                                            Where row2.SchemeNo = strScheme And _
-                                                row2.Organisation = OrgCode And _
-                                                row2.Section = strSection And _
-                                                row2.Race = RaceName
-                                            Select row2 Order By row2.LeagueSchemeFedPoints Descending).Take(iMaxPoints)
+                                            Where row2.League = SchemeComboBox.Text And _
+                                                row2.Fed = OrganisationComboBox.Text And _
+                                                row2.RaceName = RaceName
+                                            Select row2 Order By row2.Velocity Descending).Take(iMaxPoints)
 
                     End If
 
                 ElseIf CombineRadioButton.Checked = True Then
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
                         qResults = (From row2 In DataSet1.RaceResults
-                                            Where row2.SchemeNo = strScheme And _
-                                                row2.Organisation = OrgCode And _
-                                                row2.Section = strSection And _
-                                                row2.Race = RaceName
-                                            Select row2 Order By row2.SchemeCombinedPoints Descending).Take(iMaxPoints)
+                                            Where (row2.Combine1 = OrganisationComboBox.Text Or row2.Combine2 = OrganisationComboBox.Text) And _
+                                                row2.RaceName = RaceName
+                                            Select row2 Order By row2.Velocity Descending).Take(iMaxPoints)
 
                     End If
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                         qResults = (From row2 In DataSet1.RaceResults
-                                            Where row2.SchemeNo = strScheme And _
-                                                row2.Organisation = OrgCode And _
-                                                row2.Section = strSection And _
-                                                row2.Race = RaceName
-                                            Select row2 Order By row2.SchemeCombinedJuniorsPoints Descending).Take(iMaxPoints)
+                                            Where (row2.Combine1 = OrganisationComboBox.Text Or row2.Combine2 = OrganisationComboBox.Text) And _
+                                                row2.RaceName = RaceName
+                                            Select row2 Order By row2.Velocity Descending).Take(iMaxPoints)
 
                     End If
                     If LeagueRadioButton.Checked = True Then
                         qResults = (From row2 In DataSet1.RaceResults
-                                            Where row2.SchemeNo = strScheme And _
-                                                row2.Organisation = OrgCode And _
-                                                row2.Section = strSection And _
-                                                row2.Race = RaceName
-                                            Select row2 Order By row2.LeagueSchemeCombinedPoints Descending).Take(iMaxPoints)
+                                            Where row2.League = SchemeComboBox.Text And _
+                                                (row2.Combine1 = OrganisationComboBox.Text Or row2.Combine2 = OrganisationComboBox.Text) And _
+                                                row2.RaceName = RaceName
+                                            Select row2 Order By row2.Velocity Descending).Take(iMaxPoints)
 
                     End If
 
@@ -415,129 +368,106 @@ Partial Public Class SchemeLog
                 Next row2
             Next
 
-            'Overall FSC Log
+            'Overall Log: long distance races
             qRaceProgram = (From row In DataSet1.RaceProgram
-                            Where row.SchemeNo = strScheme And row.Organisation = OrgCode And row.Section = strSection
+                            Where (row.RaceType = strSection Or strSection = "E") And row.Category = "LONG DISTANCE"
                             Select row)
 
-            ' This is the third pass. It fills Lank from the FSC point columns, with the same
-            ' selection rules and merge logic as the other two passes.
+            ' This is the third pass. It fills Lank from the long-distance races, with the same
+            ' selection rules, ranking and merge logic as the other two passes.
             For Each row In qRaceProgram
                 Dim RaceName As String = row.RaceName
                 Dim qResults As IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
                 If UnionRadioButton.Checked = True Then
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
                         qResults = (From row2 In DataSet1.RaceResults
-                                            Where row2.SchemeNo = strScheme And _
-                                                row2.Organisation = OrgCode And _
-                                                row2.Section = strSection And _
-                                                row2.Race = RaceName
-                                            Select row2 Order By row2.FSCPoints Descending).Take(iMaxPoints)
+                                                Where row2.RaceName = RaceName
+                                            Select row2 Order By row2.Velocity Descending).Take(iMaxPoints)
 
                     End If
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                         qResults = (From row2 In DataSet1.RaceResults
-                                            Where row2.SchemeNo = strScheme And _
-                                                row2.Organisation = OrgCode And _
-                                                row2.Section = strSection And _
-                                                row2.Race = RaceName
-                                            Select row2 Order By row2.FSCJuniorsPoints Descending).Take(iMaxPoints)
+                                                Where row2.RaceName = RaceName
+                                            Select row2 Order By row2.Velocity Descending).Take(iMaxPoints)
 
                     End If
                     If LeagueRadioButton.Checked = True Then
                         qResults = (From row2 In DataSet1.RaceResults
-                                            Where row2.SchemeNo = strScheme And _
-                                                row2.Organisation = OrgCode And _
-                                                row2.Section = strSection And _
-                                                row2.Race = RaceName
-                                            Select row2 Order By row2.LeagueFSCPoints Descending).Take(iMaxPoints)
+                                            Where row2.League = SchemeComboBox.Text And _
+                                                row2.RaceName = RaceName
+                                            Select row2 Order By row2.Velocity Descending).Take(iMaxPoints)
 
                     End If
 
                 ElseIf ClubRadioButton.Checked = True Then
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
                         qResults = (From row2 In DataSet1.RaceResults
-                                            Where row2.SchemeNo = strScheme And _
-                                                row2.Organisation = OrgCode And _
-                                                row2.Section = strSection And _
-                                                row2.Race = RaceName
-                                            Select row2 Order By row2.SchemeFSCPoints Descending).Take(iMaxPoints)
+                                            Where row2.Club = OrganisationComboBox.Text And _
+                                                row2.RaceName = RaceName
+                                            Select row2 Order By row2.Velocity Descending).Take(iMaxPoints)
 
                     End If
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                         qResults = (From row2 In DataSet1.RaceResults
-                                            Where row2.SchemeNo = strScheme And _
-                                                row2.Organisation = OrgCode And _
-                                                row2.Section = strSection And _
-                                                row2.Race = RaceName
-                                            Select row2 Order By row2.SchemeFSCJuniorsPoints Descending).Take(iMaxPoints)
+                                            Where row2.Club = OrganisationComboBox.Text And _
+                                                row2.RaceName = RaceName
+                                            Select row2 Order By row2.Velocity Descending).Take(iMaxPoints)
 
                     End If
                     If LeagueRadioButton.Checked = True Then
                         qResults = (From row2 In DataSet1.RaceResults
-                                            Where row2.SchemeNo = strScheme And _
-                                                row2.Organisation = OrgCode And _
-                                                row2.Section = strSection And _
-                                                row2.Race = RaceName
-                                            Select row2 Order By row2.LeagueSchemeFSCPoints Descending).Take(iMaxPoints)
+                                            Where row2.League = SchemeComboBox.Text And _
+                                                row2.Club = OrganisationComboBox.Text And _
+                                                row2.RaceName = RaceName
+                                            Select row2 Order By row2.Velocity Descending).Take(iMaxPoints)
 
                     End If
 
                 ElseIf FedRadioButton.Checked = True Then
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
                         qResults = (From row2 In DataSet1.RaceResults
-                                            Where row2.SchemeNo = strScheme And _
-                                                row2.Organisation = OrgCode And _
-                                                row2.Section = strSection And _
-                                                row2.Race = RaceName
-                                            Select row2 Order By row2.SchemeFSCFedPoints Descending).Take(iMaxPoints)
+                                            Where row2.Fed = OrganisationComboBox.Text And _
+                                                row2.RaceName = RaceName
+                                            Select row2 Order By row2.Velocity Descending).Take(iMaxPoints)
 
                     End If
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                         qResults = (From row2 In DataSet1.RaceResults
-                                            Where row2.SchemeNo = strScheme And _
-                                                row2.Organisation = OrgCode And _
-                                                row2.Section = strSection And _
-                                                row2.Race = RaceName
-                                            Select row2 Order By row2.SchemeFSCFedJuniorsPoints Descending).Take(iMaxPoints)
+                                            Where row2.Fed = OrganisationComboBox.Text And _
+                                                row2.RaceName = RaceName
+                                            Select row2 Order By row2.Velocity Descending).Take(iMaxPoints)
 
                     End If
                     If LeagueRadioButton.Checked = True Then
                         qResults = (From row2 In DataSet1.RaceResults
-                                            Where row2.SchemeNo = strScheme And _
-                                                row2.Organisation = OrgCode And _
-                                                row2.Section = strSection And _
-                                                row2.Race = RaceName
-                                            Select row2 Order By row2.LeagueSchemeFSCFedPoints Descending).Take(iMaxPoints)
+                                            Where row2.League = SchemeComboBox.Text And _
+                                                row2.Fed = OrganisationComboBox.Text And _
+                                                row2.RaceName = RaceName
+                                            Select row2 Order By row2.Velocity Descending).Take(iMaxPoints)
 
                     End If
 
                 ElseIf CombineRadioButton.Checked = True Then
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
                         qResults = (From row2 In DataSet1.RaceResults
-                                            Where row2.SchemeNo = strScheme And _
-                                                row2.Organisation = OrgCode And _
-                                                row2.Section = strSection And _
-                                                row2.Race = RaceName
-                                            Select row2 Order By row2.SchemeFSCCombinedPoints Descending).Take(iMaxPoints)
+                                            Where (row2.Combine1 = OrganisationComboBox.Text Or row2.Combine2 = OrganisationComboBox.Text) And _
+                                                row2.RaceName = RaceName
+                                            Select row2 Order By row2.Velocity Descending).Take(iMaxPoints)
 
                     End If
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                         qResults = (From row2 In DataSet1.RaceResults
-                                            Where row2.SchemeNo = strScheme And _
-                                                row2.Organisation = OrgCode And _
-                                                row2.Section = strSection And _
-                                                row2.Race = RaceName
-                                            Select row2 Order By row2.SchemeFSCCombinedJuniorsPoints Descending).Take(iMaxPoints)
+                                            Where (row2.Combine1 = OrganisationComboBox.Text Or row2.Combine2 = OrganisationComboBox.Text) And _
+                                                row2.RaceName = RaceName
+                                            Select row2 Order By row2.Velocity Descending).Take(iMaxPoints)
 
                     End If
                     If LeagueRadioButton.Checked = True Then
                         qResults = (From row2 In DataSet1.RaceResults
-                                            Where row2.SchemeNo = strScheme And _
-                                                row2.Organisation = OrgCode And _
-                                                row2.Section = strSection And _
-                                                row2.Race = RaceName
-                                            Select row2 Order By row2.LeagueSchemeFSCCombinedPoints Descending).Take(iMaxPoints)
+                                            Where row2.League = SchemeComboBox.Text And _
+                                                (row2.Combine1 = OrganisationComboBox.Text Or row2.Combine2 = OrganisationComboBox.Text) And _
+                                                row2.RaceName = RaceName
+                                            Select row2 Order By row2.Velocity Descending).Take(iMaxPoints)
 
                     End If
 
@@ -599,11 +529,11 @@ Partial Public Class SchemeLog
 
         If ClubRadioButton.Checked = True Then
             Dim qClubName = From row In DataSet1.Clubs
-            Where row.ClubNo = OrgCode
+            Where row.ClubName = OrganisationComboBox.Text
             Select row
             ' Formula field text is a Crystal formula, so the name is set as a single-quoted
-            ' string literal. In club mode the name comes from the Clubs row whose ClubNo equals
-            ' OrgCode.
+            ' string literal. In club mode the name comes from the Clubs row whose ClubName equals
+            ' the selected organisation.
             BirdsOverallLogRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & qClubName.First.ClubFullName & "'"
             ' When ComboBox1 has text, the title becomes "<club full name> - <ComboBox1 text>".
             ' This replaces the value set on the line above.

@@ -31,13 +31,12 @@ Partial Public Class SchemeLog
         DataSet1.GetSchemeLog.Clear()
         DataSet1.SchemeLog.Clear()
 
-        Dim TRPRows = From TRP In DataSet1.TruckRaceProgram
-                      Where TRP.Scheme = SchemeComboBox.Text And TRP.OrgName = OrganisationComboBox.Text
+        Dim TRPRows = From TRP In DataSet1.TruckRaceProgram Where TRP.Category = "SHORT DISTANCE"
                       Select TRP
 
         'Get Scheme Maximum Races in Scheme
         Dim SchemeRows = From S In DataSet1.Schemes
-                         Where S.SchemeName = SchemeComboBox.Text And S.OrgName = OrganisationComboBox.Text
+                         Where S.Organisation = OrganisationComboBox.Text
                          Select S
 
         ' After this check SchemeRows has at least one row, so the .First calls below cannot fail
@@ -73,35 +72,34 @@ Partial Public Class SchemeLog
                 ' race's results.
                 ResultsRows = Nothing
 
-                ' Non-league runs pick this club's lofts by a loft name containing the entry text
-                ' followed by " -", limited to the configured loft category.
+                ' Non-league runs take the results of the truck race's two races (Race1, Race2),
+                ' leaving out the JUNIORS league.
                 If Not LeagueRadioButton.Checked And Not Settings1.Default.IncludeJuniors Then
 
 
                     ResultsRows = (From RR In DataSet1.RaceResults
-                                      Where RR.RacingDistance = iRow.Race1 And RR.RaceDay = iRow.RaceDay And RR.RaceType = iRow.RaceType And RR.OrgName = OrganisationComboBox.Text And RR.LoftName.Contains(Entries1.MaskedTextBox2.Text & " -") And RR.LoftCategory = Settings1.Default.LoftCategory
-                                      Order By RR.Speed3 Descending
+                                      Where (RR.RaceName = Race1 Or RR.RaceName = Race2) And RR.League <> "JUNIORS"
+                                      Order By RR.Velocity Descending
                                       ).Take(MaxRaces)
 
                 End If
 
-                ' With juniors included, members whose number starts with "JRNR" also count, and
-                ' the loft category filter is dropped.
+                ' With juniors included, the JUNIORS league counts too.
                 If Not LeagueRadioButton.Checked And Settings1.Default.IncludeJuniors Then
 
 
                     ResultsRows = (From RR In DataSet1.RaceResults
-                                      Where RR.RacingDistance = iRow.Race1 And RR.RaceDay = iRow.RaceDay And RR.RaceType = iRow.RaceType And RR.OrgName = OrganisationComboBox.Text And (RR.LoftName.Contains(Entries1.MaskedTextBox2.Text & " -") Or RR.MemberNo.StartsWith("JRNR"))
-                                      Order By RR.Speed3 Descending
+                                      Where (RR.RaceName = Race1 Or RR.RaceName = Race2)
+                                      Order By RR.Velocity Descending
                                       ).Take(MaxRaces)
 
                 End If
 
-                ' League runs select by the result's Scheme field instead of loft name.
+                ' League runs take only the results of the league chosen in SchemeComboBox.
                 If LeagueRadioButton.Checked Then
                     ResultsRows = (From RR In DataSet1.RaceResults
-                                      Where RR.RacingDistance = iRow.Race1 And RR.RaceDay = iRow.RaceDay And RR.RaceType = iRow.RaceType And RR.OrgName = OrganisationComboBox.Text And RR.Scheme = SchemeComboBox.Text
-                                      Order By RR.Speed3 Descending
+                                      Where (RR.RaceName = Race1 Or RR.RaceName = Race2) And RR.League = SchemeComboBox.Text
+                                      Order By RR.Velocity Descending
                                       ).Take(MaxRaces)
 
                 End If
@@ -176,7 +174,7 @@ Partial Public Class SchemeLog
 
                     ' The printed name comes from Members, not from the loft name on the result.
                     MemberRows = (From M In DataSet1.Members
-                                         Where M.MemNo = MemNum
+                                         Where M.MemberNo = MemNum
                                          Select M
                                          )
 
@@ -298,7 +296,7 @@ Partial Public Class SchemeLog
 
         End If
 
-        Dim TRacePrograms = From TRR In DataSet1.TruckRaceProgram Where TRR.Scheme = SchemeComboBox.Text
+        Dim TRacePrograms = From TRR In DataSet1.TruckRaceProgram Where TRR.Category = "SHORT DISTANCE"
                      Select TRR
 
         Dim PTC As Integer = 0

@@ -29,23 +29,23 @@ Partial Public Class SchemeLog
         DataSet1.SchemeLog.Clear()
 
         Dim _Schemes = From Scheme In DataSet1.Schemes
-                            Where Scheme.SchemeName = SchemeComboBox.Text
+                            Where Scheme.Organisation = OrganisationComboBox.Text
                             Select Scheme
 
-        ' The scheme is matched by name; only the first match supplies MaxPoints and the scoring
+        ' The scheme is matched by organisation; only the first match supplies MaxPoints and the scoring
         ' flags.
         If _Schemes.Count = 0 Then
             MsgBox("No Scheme for This Organisation !", vbInformation)
             Exit Sub
         Else
-            ' MaxPoints is both the score of the longest-distance bird and, through Take, the
+            ' MaxPoints is both the score of the fastest bird and, through Take, the
             ' number of birds scored per race.
             Dim _MaxPoints = _Schemes.First.MaxPoints
 
             'Load Race Results
             If _Schemes.Count > 0 Then
                 Dim _RaceProgram = From Rce In DataSet1.RaceProgram
-                               Where Rce.RaceType = _BirdCat
+                               Where (Rce.RaceType = _BirdCat Or _BirdCat = "E") And Rce.Category = "LONG DISTANCE"
                            Select Rce
 
                 ' SchemeLog has only the race columns R1 to R20, and the landscape report only
@@ -66,42 +66,36 @@ Partial Public Class SchemeLog
                     'Get Race Results
                     Dim _RaceResults As IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
-                        ' Results are ranked by Distance, longest first, and only the top
+                        ' Results are ranked by Velocity, fastest first, and only the top
                         ' MaxPoints birds are kept.
                         _RaceResults = (From SchemeRecord In DataSet1.RaceResults
-                                Where SchemeRecord.ClubName = My.Settings.ClubName _
-                        And SchemeRecord.RaceType = _BirdCat _
-                        And SchemeRecord.Race = _RaceName _
-                        And SchemeRecord.SeasonCode = My.Settings.Season
-                        Select SchemeRecord Order By SchemeRecord.Distance Descending).Take(_MaxPoints)
+                                Where SchemeRecord.Club = OrganisationComboBox.Text _
+                        And SchemeRecord.RaceName = _RaceName
+                        Select SchemeRecord Order By SchemeRecord.Velocity Descending).Take(_MaxPoints)
                     End If
 
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                         _RaceResults = (From SchemeRecord In DataSet1.RaceResults
-                                                        Where SchemeRecord.ClubName = My.Settings.ClubName _
-                                And SchemeRecord.RaceType = _BirdCat _
-                                And SchemeRecord.Race = _RaceName _
-                                And SchemeRecord.SeasonCode = My.Settings.Season
-                                        Select SchemeRecord Order By SchemeRecord.Distance Descending).Take(_MaxPoints)
+                                                        Where SchemeRecord.Club = OrganisationComboBox.Text _
+                                And SchemeRecord.RaceName = _RaceName
+                                        Select SchemeRecord Order By SchemeRecord.Velocity Descending).Take(_MaxPoints)
 
                     End If
-                    ' In league mode the text of SchemeComboBox is matched as the club name.
-                    ' Results are also limited to the configured league category.
+                    ' In league mode only the club's results of the scheme chosen in
+                    ' SchemeComboBox count.
                     If LeagueRadioButton.Checked = True Then
                         _RaceResults = (From SchemeRecord In DataSet1.RaceResults
-                                Where SchemeRecord.ClubName = SchemeComboBox.Text _
-                        And SchemeRecord.Categories = My.Settings.LeagueCategory _
-                        And SchemeRecord.RaceType = _BirdCat _
-                        And SchemeRecord.Race = _RaceName _
-                        And SchemeRecord.SeasonCode = My.Settings.Season
-                        Select SchemeRecord Order By SchemeRecord.Distance Descending).Take(_MaxPoints)
+                                Where SchemeRecord.Club = OrganisationComboBox.Text _
+                        And SchemeRecord.League = SchemeComboBox.Text _
+                        And SchemeRecord.RaceName = _RaceName
+                        Select SchemeRecord Order By SchemeRecord.Velocity Descending).Take(_MaxPoints)
                     End If
 
                     ' GetSchemeLog is cleared for every race, so the grouped totals below cover
                     ' this race alone.
                     DataSet1.GetSchemeLog.Clear()
                     Dim _FlownList As New List(Of String)
-                    ' Points fall by one per bird in distance order: with MaxPoints 5 the kept
+                    ' Points fall by one per bird in velocity order: with MaxPoints 5 the kept
                     ' birds score 5, 4, 3, 2, 1.
                     Dim _Points = _MaxPoints
 
@@ -113,7 +107,7 @@ Partial Public Class SchemeLog
                         _GetSchemeLogRow.Points = _Points
                         ' Under first-bird scoring a member's second and later birds score 1 each.
                         ' The position count still drops for them, so with MaxPoints 5 and birds
-                        ' A, A, B in distance order the scores are 5, 1, 3.
+                        ' A, A, B in velocity order the scores are 5, 1, 3.
                         If _Schemes.First.FirstBirdCounts = True Then
                             If _FlownList.Contains(_ResultRow.MemberNo) Then
                                 _GetSchemeLogRow.Points = 1
@@ -147,7 +141,7 @@ Partial Public Class SchemeLog
 
                     For Each _TotalsRow In _Totals
                         Dim _MembersRow = From Members In DataSet1.Members
-                                      Where Members.MemNo = _TotalsRow.MemNo
+                                      Where Members.MemberNo = _TotalsRow.MemNo
                                       Select Members
 
                         ' Adding a new SchemeLog row is tried first. Any exception sends this
@@ -278,7 +272,7 @@ Partial Public Class SchemeLog
             ' with columns R1 to RN filled above. Changing the filter or order of either query
             ' breaks that pairing.
             Dim _RaceProgramList = From Rce In DataSet1.RaceProgram
-                           Where Rce.RaceType = _BirdCat
+                           Where (Rce.RaceType = _BirdCat Or _BirdCat = "E") And Rce.Category = "LONG DISTANCE"
                        Select Rce
 
             Dim _RaceCounterX = 0
@@ -348,10 +342,10 @@ Partial Public Class SchemeLog
 
                     Exit Sub
                 End If
-                ' A Clubs row for the configured ClubName must exist, since First throws
+                ' A Clubs row for the selected club must exist, since First throws
                 ' otherwise.
                 Dim _ClubData = From Clubs In DataSet1.Clubs
-                                          Where Clubs.ClubName = My.Settings.ClubName
+                                          Where Clubs.ClubName = OrganisationComboBox.Text
                                           Select Clubs
                 SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & _ClubData.First.ClubFullName & "'"
                 ' A non-empty ComboBox1 entry is appended to the organisation name.
@@ -432,7 +426,7 @@ Partial Public Class SchemeLog
                     Exit Sub
                 End If
                 Dim _ClubData = From Clubs In DataSet1.Clubs
-                                Where Clubs.ClubName = My.Settings.ClubName
+                                Where Clubs.ClubName = OrganisationComboBox.Text
                                 Select Clubs
                 PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & _ClubData.First.ClubFullName & "'"
                 If ComboBox1.Text <> "" Then

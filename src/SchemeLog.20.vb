@@ -15,7 +15,7 @@ Partial Public Class SchemeLog
         ' log.
         Me.DataSet1.GetSchemeLog.Clear()
         Me.DataSet1.SchemeLog.Clear()
-        Dim qr = From sc In Me.DataSet1.Schemes Where sc.OrgName = Me.OrganisationComboBox.Text _
+        Dim qr = From sc In Me.DataSet1.Schemes Where sc.Organisation = Me.OrganisationComboBox.Text _
                  Select sc
 
         If qr.Count = 0 Then
@@ -28,7 +28,7 @@ Partial Public Class SchemeLog
         NumPoints = (qr.First.MaxPoints)
 
         If qr.Count > 0 Then
-            Dim qrTrp = From rp In Me.DataSet1.TruckRaceProgram Where rp.OrgName = Me.OrganisationComboBox.Text _
+            Dim qrTrp = From rp In Me.DataSet1.TruckRaceProgram Where rp.Category = "MIDDLE DISTANCE" _
                      Select rp
 
             Dim ctr As Integer = 0
@@ -43,46 +43,34 @@ Partial Public Class SchemeLog
                 ctr = ctr + 1
 
                 Dim qRes As IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
-                ' And binds tighter than Or, so each Where reads (club, year and Race1) Or (club,
-                ' year and Race2). These three If blocks cover every combination of the two flags,
+                ' These three If blocks cover every combination of the two flags,
                 ' so qRes is always assigned.
                 If Me.LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
                     ' Ordering comes before Take, so the top NumPoints birds are chosen across
-                    ' both races together, here by distance.
-                    qRes = From r In Me.DataSet1.RaceResults Where r.ClubName = Me.OrganisationComboBox.Text _
-                           And r.YearName = Settings1.Default.WorkingYear _
-                           And r.RaceName Like N1 & "*" Or r.ClubName = Me.OrganisationComboBox.Text _
-                           And r.YearName = Settings1.Default.WorkingYear _
-                           And r.RaceName Like N2 & "*" _
+                    ' both races together, by velocity.
+                    qRes = From r In Me.DataSet1.RaceResults Where r.RaceName Like N1 & "*" Or r.RaceName Like N2 & "*" _
                            Select r _
-                           Order By r.Dist Descending _
+                           Order By r.Velocity Descending _
                            Take NumPoints
 
                 End If
                 If Me.LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
-                    ' With juniors included, the birds are ranked by SPD instead of by distance.
-                    qRes = From r In Me.DataSet1.RaceResults Where r.ClubName = Me.OrganisationComboBox.Text _
-                            And r.YearName = Settings1.Default.WorkingYear _
-                            And r.RaceName Like N1 & "*" Or r.ClubName = Me.OrganisationComboBox.Text _
-                            And r.YearName = Settings1.Default.WorkingYear _
-                            And r.RaceName Like N2 & "*" _
+                    ' With juniors included the birds are ranked the same way.
+                    qRes = From r In Me.DataSet1.RaceResults Where r.RaceName Like N1 & "*" Or r.RaceName Like N2 & "*" _
                             Select r _
-                            Order By r.SPD Descending _
+                            Order By r.Velocity Descending _
                             Take NumPoints
 
                 End If
 
                 If Me.LeagueRadioButton.Checked = True Then
 
-                    ' In league mode the Race2 results come from the league club, not from the
-                    ' selected organisation.
-                    qRes = From r In Me.DataSet1.RaceResults Where r.ClubName = Me.OrganisationComboBox.Text _
-                           And r.YearName = Settings1.Default.WorkingYear _
-                           And r.RaceName Like N1 & "*" Or r.ClubName = Settings1.Default.LeagueName _
-                           And r.YearName = Settings1.Default.WorkingYear _
-                           And r.RaceName Like N2 & "*" _
+                    ' In league mode only the birds of the league chosen in SchemeComboBox
+                    ' count.
+                    qRes = From r In Me.DataSet1.RaceResults Where (r.RaceName Like N1 & "*" Or r.RaceName Like N2 & "*") _
+                           And r.League = Me.SchemeComboBox.Text _
                            Select r _
-                           Order By r.Dist Descending _
+                           Order By r.Velocity Descending _
                            Take NumPoints
 
                 End If
@@ -143,7 +131,7 @@ Partial Public Class SchemeLog
                     Dim CurMemNo As String = s.MNo
 
                     Dim qMem = From m In Me.DataSet1.Members Where _
-                        m.MemNo = CurMemNo Select m
+                        m.MemberNo = CurMemNo Select m
 
                     ' Any exception in this block, including a member missing from Members at
                     ' First, falls back to the Catch. The Catch writes MemSum into the member's
@@ -253,7 +241,7 @@ Partial Public Class SchemeLog
         End If
 
         ' The report headers come from RaceName, not from the Race1/Race2 names used in scoring.
-        Dim qrTrpM = From r In Me.DataSet1.TruckRaceProgram Where r.OrgName = Me.OrganisationComboBox.Text _
+        Dim qrTrpM = From r In Me.DataSet1.TruckRaceProgram Where r.Category = "MIDDLE DISTANCE" _
                  Select r
         Dim ctrM As Integer = 0
         ' A programme with more than 8 races uses the landscape report, which has 16 race columns.

@@ -11,7 +11,7 @@ Partial Public Class SchemeLog
   Public Sub TruckUnionLongSchemes()
   DataSet1.GetSchemeLog.Clear()
         DataSet1.SchemeLog.Clear()
-        Dim Schemes = (From row In Me.DataSet1.Schemes Where row.OrgName = OrganisationComboBox.Text _
+        Dim Schemes = (From row In Me.DataSet1.Schemes Where row.Organisation = OrganisationComboBox.Text _
         Select row)
         ' Both logs are already emptied, so an organisation without a scheme leaves no stale log
         ' behind.
@@ -24,8 +24,8 @@ Partial Public Class SchemeLog
         Dim MaxPoints As Integer = Schemes.First.MaxPoints
         Dim RaceCount As Integer = 0
         If Schemes.Count > 0 Then
-            ' Each selected row is one race, matched to results by its Race1 and Race2 pair.
-            Dim DistinctYears = (From row In Me.DataSet1.TruckRaceProgram Where row.Select = True Select row)
+            ' Each row is one race, matched to results by its Race1 and Race2 pair.
+            Dim DistinctYears = (From row In Me.DataSet1.TruckRaceProgram Where row.Category = "LONG DISTANCE" Select row)
             For Each row In DistinctYears
                 Dim Race1 = row.Race1
                 Dim Race2 = row.Race2
@@ -37,26 +37,26 @@ Partial Public Class SchemeLog
                 If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
                     ' Takes the MaxPoints fastest birds of the race from every organisation.
                     ' OrderBy is stable, so equal speeds keep their table order.
-                    results = (From row2 In Me.DataSet1.RaceResults.AsEnumerable() Where (row2.Race1 = Race1 And row2.Race2 = Race2) _
-               Order By row2.Speed Descending Select row2 Take (MaxPoints))
+                    results = (From row2 In Me.DataSet1.RaceResults.AsEnumerable() Where (row2.RaceName = Race1 Or row2.RaceName = Race2) _
+               Order By row2.Velocity Descending Select row2 Take (MaxPoints))
                 End If
                 If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
-                    results = (From row2 In Me.DataSet1.RaceResults.AsEnumerable() Where (row2.Race1 = Race1 And row2.Race2 = Race2) _
-               Order By row2.Speed Descending Select row2 Take (MaxPoints))
+                    results = (From row2 In Me.DataSet1.RaceResults.AsEnumerable() Where (row2.RaceName = Race1 Or row2.RaceName = Race2) _
+               Order By row2.Velocity Descending Select row2 Take (MaxPoints))
                 End If
 
                 If LeagueRadioButton.Checked = True Then
-                    ' In league mode only results whose OrgName equals the selected scheme text
+                    ' In league mode only results whose League equals the selected scheme text
                     ' are ranked.
-                    results = (From row2 In Me.DataSet1.RaceResults.AsEnumerable() Where (row2.Race1 = Race1 And row2.Race2 = Race2 AndAlso row2.OrgName = SchemeComboBox.Text) _
-               Order By row2.Speed Descending Select row2 Take (MaxPoints))
+                    results = (From row2 In Me.DataSet1.RaceResults.AsEnumerable() Where ((row2.RaceName = Race1 Or row2.RaceName = Race2) AndAlso row2.League = SchemeComboBox.Text) _
+               Order By row2.Velocity Descending Select row2 Take (MaxPoints))
                 End If
 
                 '''''''''''''''''''''''
                 'Populate Points
                 DataSet1.GetSchemeLog.Clear()
                 ' GetSchemeLog holds one race at a time and is emptied for each race. SchemeLog is
-                ' cleared only at the start, so it gathers every selected race's column.
+                ' cleared only at the start, so it gathers every race's column.
                 Dim tempList As New List(Of String)()
                 Dim tempPoints As Integer = MaxPoints
                 ' Points go by finishing position. With MaxPoints 5, the five fastest birds get 5,
@@ -106,7 +106,7 @@ Partial Public Class SchemeLog
                     ' This query runs only when Mems.First is called below, after CurrentMemNo has
                     ' been set to this member. If CurrentMemNo were assigned after that call, the
                     ' lookup would fetch the previous member's loft name.
-                    Dim Mems = (From memRow In Me.DataSet1.Members Where memRow.MemNo = CurrentMemNo Select memRow)
+                    Dim Mems = (From memRow In Me.DataSet1.Members Where memRow.MemberNo = CurrentMemNo Select memRow)
                     Try
                         CurrentMemNo = mem.MemNo
                         MemName = Mems.First.LoftName
@@ -203,13 +203,13 @@ Partial Public Class SchemeLog
         End If
         '-------------------------------------------------------------------
 
-        Dim races2 As IEnumerable(Of DataSet1.TruckRaceProgramRow) = (From row2 In DataSet1.TruckRaceProgram Where row2.Select = True _
+        Dim races2 As IEnumerable(Of DataSet1.TruckRaceProgramRow) = (From row2 In DataSet1.TruckRaceProgram Where row2.Category = "LONG DISTANCE" _
         Select row2)
 
         ' Num is not reset between the two report blocks. Only one block runs, since the race
         ' count is either above eight or at most eight.
         Dim Num As Integer = 0
-        ' More than eight selected races use the landscape report, which has sixteen race headers.
+        ' More than eight races use the landscape report, which has sixteen race headers.
         ' Eight or fewer use the portrait report.
         If races2.Count > 8 Then
             For Each r In races2

@@ -6,7 +6,7 @@ Partial Public Class SchemeLog
 
 #Region "Truck Club Short Schemes"
     ''' <summary>
-    ''' Builds the truck short-distance log for the selected scheme. Each race in the program is
+    ''' Builds the truck short-distance log for the selected scheme. Each short-distance race is
     ''' ranked by velocity and points are awarded. Per-member totals fill one R column per race in
     ''' SchemeLog, and then the report is shown.
     ''' </summary>
@@ -17,8 +17,8 @@ Partial Public Class SchemeLog
 
 
         'GET the Max Points
-        Dim x = From item In DataSet1.Schemes Where item.Number = SchemeComboBox.Text
-        ' Schemes are matched on the full combo box text. With no match nothing is built and no
+        Dim x = From item In DataSet1.Schemes Where item.Organisation = OrganisationComboBox.Text
+        ' Schemes are matched on the organisation's name. With no match nothing is built and no
         ' report is shown.
         If (x.Count = 0) Then
             MsgBox("No Scheme for This Organisation !", MsgBoxStyle.Information)
@@ -30,9 +30,8 @@ Partial Public Class SchemeLog
 
         If x.Count > 0 Then
 
-            ' The race program number is the six characters starting at the eighth character of
-            ' the scheme text, e.g. "ABCDEFGHIJKLMN" gives "HIJKLM".
-            Dim z = From rc In DataSet1.TruckRaceProgram Where rc.Number = Mid(SchemeComboBox.Text, 8, 6)
+            ' Every short-distance truck race of the program is scored.
+            Dim z = From rc In DataSet1.TruckRaceProgram Where rc.Category = "SHORT DISTANCE"
             Dim y = 0
             For Each RC As DataSet1.TruckRaceProgramRow In z
 
@@ -49,27 +48,26 @@ Partial Public Class SchemeLog
 
                 'this results in a List variable qr
                 Dim qr As IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
-                ' The three filters cover every combination. Outside League mode, "SELECT" lofts
-                ' are always excluded, and juniors ("J") are excluded only when IncludeJuniors is
-                ' off. In League mode only "SELECT" lofts count, with no age filter.
+                ' The three filters cover every combination. Outside League mode juniors (the
+                ' JUNIORS league) are excluded only when IncludeJuniors is off. In League mode only
+                ' the league chosen in SchemeComboBox counts.
                 If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
                     qr = (From rsr In DataSet1.RaceResults
-                      Where rsr.RaceNo = Race1 And rsr.RefNo2 = Race2 And
-                      rsr.Age <> "J" And rsr.Loft <> "SELECT"
+                      Where (rsr.RaceName = Race1 Or rsr.RaceName = Race2) And rsr.Club = OrganisationComboBox.Text And
+                      rsr.League <> "JUNIORS"
                       Order By rsr.Velocity Descending).Take(MaxPoint)
                 End If
 
                 If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                     qr = (From rsr In DataSet1.RaceResults
-                      Where rsr.RaceNo = Race1 And rsr.RefNo2 = Race2 And
-                     rsr.Loft <> "SELECT"
+                      Where (rsr.RaceName = Race1 Or rsr.RaceName = Race2) And rsr.Club = OrganisationComboBox.Text
                       Order By rsr.Velocity Descending).Take(MaxPoint)
                 End If
 
                 If LeagueRadioButton.Checked = True Then
                     qr = (From rsr In DataSet1.RaceResults
-                   Where rsr.RaceNo = Race1 And rsr.RefNo2 = Race2 And
-                    rsr.Loft = "SELECT"
+                   Where (rsr.RaceName = Race1 Or rsr.RaceName = Race2) And rsr.Club = OrganisationComboBox.Text And
+                    rsr.League = SchemeComboBox.Text
                    Order By rsr.Velocity Descending).Take(MaxPoint)
                 End If
                 ' Cleared for every race so the grouping below totals only this race's birds.
@@ -241,7 +239,7 @@ Partial Public Class SchemeLog
 
         '    200512 to deal with the SummarySchemeLog
         'Create the RACE HEADINGS obtained from the Race Program
-        Dim qr1 = From rc1 In DataSet1.TruckRaceProgram Where rc1.Number = Mid(SchemeComboBox.Text, 8, 6)
+        Dim qr1 = From rc1 In DataSet1.TruckRaceProgram Where rc1.Category = "SHORT DISTANCE"
 
         Dim Y1 = 0
         ' More than eight races goes to SchemesRprt, which has heading formulas Race1 to Race16.
@@ -316,7 +314,7 @@ Partial Public Class SchemeLog
                 Exit Sub
             End If
             'to get the Organisation Name
-            Dim qorg = From aa In DataSet1.Clubs Where aa.ShortName = TrueMemberLabel.Text
+            Dim qorg = From aa In DataSet1.Clubs Where aa.ClubName = OrganisationComboBox.Text
             'RESULT is an object of type {DataSet1.ClubsRow}
             SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & qorg.First.ClubFullName & "'"
             Dim RaceName As String = ""
@@ -395,7 +393,7 @@ Partial Public Class SchemeLog
                 Exit Sub
             End If
             'to get the Organisation Name
-            Dim qorg = From aa In DataSet1.Clubs Where aa.ShortName = TrueMemberLabel.Text
+            Dim qorg = From aa In DataSet1.Clubs Where aa.ClubName = OrganisationComboBox.Text
             'RESULT is an object of type {DataSet1.ClubsRow}
             PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & qorg.First.ClubFullName & "'"
             Dim RaceName As String = ""

@@ -15,14 +15,14 @@ Partial Public Class SchemeLog
         Me.DataSet1.SchemeLog.Clear()
 
         Dim SchemeCurs = From Sc In DataSet1.Schemes
-    Where Sc.SchType = "TRUCKMIDDLE" And Sc.Club = Module1.OrganisationDivision
+    Where Sc.Organisation = OrganisationComboBox.Text
     Select Sc
         If SchemeCurs.Count = 0 Then
             MsgBox("No Scheme for This Organisation !", MsgBoxStyle.Information)
             Exit Sub
         End If
 
-        ' Only the first matching TRUCKMIDDLE scheme is used, both for points and for the
+        ' Only the first matching scheme is used, both for points and for the
         ' first-bird or single-bird rules.
         Dim Qualify As Integer = (SchemeCurs.First.MaxPoints)
         Dim X, Loft As String
@@ -30,8 +30,7 @@ Partial Public Class SchemeLog
         Dim ScAmount As Integer
         If SchemeCurs.Count > 0 Then
             Dim RaceCurs As EnumerableRowCollection(Of DataSet1.TruckRaceProgramRow)
-            RaceCurs = From Rr In DataSet1.TruckRaceProgram
-            Where Rr.Organisation = Module1.OrganisationDivision
+            RaceCurs = From Rr In DataSet1.TruckRaceProgram Where Rr.Category = "MIDDLE DISTANCE"
             Select Rr
             Reccount = 0
 
@@ -43,23 +42,23 @@ Partial Public Class SchemeLog
                 If Not LeagueRadioButton.Checked And Not Settings1.Default.IncludeJuniors Then
                     ' Birds with no speed are left out, so they take no place and score nothing.
                     Resultscurs = (From RC In DataSet1.RaceResults
-                    Where RC.RaceKey = K.Race1 And RC.StartChart = K.Race2 And RC.Organisation = K.Organisation And RC.Speed > 0
-                    Select RC Order By Speed Descending).Take(Qualify)
+                    Where (RC.RaceName = K.Race1 Or RC.RaceName = K.Race2) And RC.Club = OrganisationComboBox.Text And RC.Velocity > 0
+                    Select RC Order By RC.Velocity Descending).Take(Qualify)
                 End If
 
                 If Not LeagueRadioButton.Checked And Settings1.Default.IncludeJuniors Then
                     Resultscurs = (From RC In DataSet1.RaceResults
-                    Where RC.RaceKey = K.Race1 And RC.StartChart = K.Race2 And RC.Organisation = K.Organisation And RC.Speed > 0
-                    Select RC Order By Speed Descending).Take(Qualify)
+                    Where (RC.RaceName = K.Race1 Or RC.RaceName = K.Race2) And RC.Club = OrganisationComboBox.Text And RC.Velocity > 0
+                    Select RC Order By RC.Velocity Descending).Take(Qualify)
 
                 End If
 
                 If LeagueRadioButton.Checked Then
-                    ' In league mode, results are filtered by the selected scheme name instead of
-                    ' by StartChart.
+                    ' In league mode, results are also filtered by the league chosen in
+                    ' SchemeComboBox.
                     Resultscurs = (From RC In DataSet1.RaceResults
-                                   Where RC.RaceKey = K.Race1 And RC.SchemeName = SchemeComboBox.Text And RC.Organisation = K.Organisation And RC.Speed > 0
-                                    Select RC Order By Speed Descending).Take(Qualify)
+                                   Where (RC.RaceName = K.Race1 Or RC.RaceName = K.Race2) And RC.League = SchemeComboBox.Text And RC.Club = OrganisationComboBox.Text And RC.Velocity > 0
+                                    Select RC Order By RC.Velocity Descending).Take(Qualify)
 
                 End If
 
@@ -183,7 +182,7 @@ Partial Public Class SchemeLog
                       Where SC.MemNo = X
                       Select SC
 
-                        For Each Ms In Rsltrec
+                        For Each Ms As DataSet1.SchemeLogRow In Rsltrec
                             Select Case Reccount
                                 Case 1
                                     Ms.R1 = ScAmount
@@ -232,8 +231,7 @@ Partial Public Class SchemeLog
         'LANDSCAPE 
 
         Dim RaceHCurs As EnumerableRowCollection(Of DataSet1.TruckRaceProgramRow)
-        RaceHCurs = From Rr In DataSet1.TruckRaceProgram
-        Where Rr.Organisation = Module1.OrganisationDivision
+        RaceHCurs = From Rr In DataSet1.TruckRaceProgram Where Rr.Category = "MIDDLE DISTANCE"
         Select Rr
         Dim HeadName As String
         Dim Rcnt As Integer = 0
@@ -292,9 +290,9 @@ Partial Public Class SchemeLog
             End If
 
             Dim ClubsCurs = From Mb In DataSet1.Clubs
-                               Where Mb.ClubInitials = Module1.OrganisationDivision
+                               Where Mb.ClubName = OrganisationComboBox.Text
                                Select Mb
-            ' A Clubs row whose ClubInitials match the organisation must exist, or First throws.
+            ' A Clubs row named like the organisation must exist, or First throws.
             SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & ClubsCurs.First.ClubFullName & "'"
             Dim RadVal As String = ""
             If AllBirdsRadioButton.Checked Then
@@ -368,7 +366,7 @@ Partial Public Class SchemeLog
             End If
 
             Dim ClubsCurs = From Mb In DataSet1.Clubs
-                               Where Mb.ClubInitials = Module1.OrganisationDivision
+                               Where Mb.ClubName = OrganisationComboBox.Text
                                Select Mb
             PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & ClubsCurs.First.ClubFullName & "'"
             PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'TRUCK - MIDDLE DISTANCE LOG'"

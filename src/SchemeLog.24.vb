@@ -2,7 +2,7 @@ Partial Public Class SchemeLog
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Builds the truck long-distance season log: one R1 to R16 column per race in the scheme's
+    ''' Builds the truck long-distance season log: one R1 to R16 column per race in the truck
     ''' program, then fills the landscape or portrait report.
     ''' </summary>
     Public Sub TruckClubLongSchemes()
@@ -13,16 +13,16 @@ Partial Public Class SchemeLog
         DataSet1.SchemeLog.Clear()
 
         'check scheme
-        Dim sch = From s In DataSet1.Schemes Where s.SchemeId = r.SchemeId Select s
+        Dim sch = From s In DataSet1.Schemes Where s.Organisation = OrganisationComboBox.Text Select s
         If sch.Count = 0 Then MsgBox("No Scheme for This Organisation !", MsgBoxStyle.Information) : Exit Sub
         ' MaxPoints is both how many birds score per race and the points for the first bird, e.g.
         ' 5 gives 5, 4, 3, 2, 1.
         Dim Pts = sch.First.MaxPoints
 
         If sch.Count > 0 Then
-            Dim tp = From prog In DataSet1.TruckRaceProgram Where prog.SchemeId = r.SchemeId Select prog
+            Dim tp = From prog In DataSet1.TruckRaceProgram Where prog.Category = "LONG DISTANCE" Select prog
             ' x is the race's position in the program and picks its R column; a race past the 16th
-            ' gets no column. Headings further down walk the same filtered program, so columns and
+            ' gets no column. Headings further down walk the same program, so columns and
             ' headings line up.
             Dim x As Integer = 0
             For Each p In tp
@@ -32,26 +32,25 @@ Partial Public Class SchemeLog
                 ' Without juniors, only member numbers that sort below "J0000" as text are kept.
                 ' The three branches cannot all miss, so RRs is always set.
                 If Me.LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
-                    ' Ordered by distance over elapsed time; the constant divide by 1440 scales
-                    ' every bird alike and does not change the order.
+                    ' Ordered by velocity, fastest first, over both races of the truck race.
                     RRs = (From dis In DataSet1.RaceResults
-                              Where dis.RaceId = p.Race1 And dis.OrgId = r.OrgId And dis.MemberNo < "J0000" _
-                            Select dis).OrderByDescending(Function(obj) obj.Km / (obj.JulianDayTime - obj.JulianDaybasket) / 1440).Take(Pts)
+                              Where (dis.RaceName = p.Race1 Or dis.RaceName = p.Race2) And dis.Club = OrganisationComboBox.Text And dis.MemberNo < "J0000" _
+                            Select dis).OrderByDescending(Function(obj) obj.Velocity).Take(Pts)
                 End If
 
 
                 If Me.LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                     RRs = (From dis In DataSet1.RaceResults
-                              Where dis.RaceId = p.Race1 And dis.OrgId = r.OrgId _
-                            Select dis).OrderByDescending(Function(obj) obj.Km / (obj.JulianDayTime - obj.JulianDaybasket) / 1440).Take(Pts)
+                              Where (dis.RaceName = p.Race1 Or dis.RaceName = p.Race2) And dis.Club = OrganisationComboBox.Text _
+                            Select dis).OrderByDescending(Function(obj) obj.Velocity).Take(Pts)
                 End If
 
                 If Me.LeagueRadioButton.Checked Then
-                    ' A league run filters on scheme, not organisation, so every organisation's
+                    ' A league run filters on the league, not organisation, so every organisation's
                     ' birds compete together.
                     RRs = (From dis In DataSet1.RaceResults
-                              Where dis.RaceId = p.Race1 And dis.SchemeId = p.SchemeId _
-                            Select dis).OrderByDescending(Function(obj) obj.Km / (obj.JulianDayTime - obj.JulianDaybasket) / 1440).Take(Pts)
+                              Where (dis.RaceName = p.Race1 Or dis.RaceName = p.Race2) And dis.League = SchemeComboBox.Text _
+                            Select dis).OrderByDescending(Function(obj) obj.Velocity).Take(Pts)
                 End If
 
 
@@ -93,7 +92,7 @@ Partial Public Class SchemeLog
                 For Each m In Merged
                     ' The log name comes from Members, not the race result; a member missing from
                     ' Members makes First throw.
-                    Dim p1 = From mem In DataSet1.Members Where mem.MemNo = m.MemNo Select mem
+                    Dim p1 = From mem In DataSet1.Members Where mem.MemberNo = m.MemNo Select mem
                     Try
                         ' No is set first so the catch below can find this member's rows.
                         No = m.MemNo
@@ -153,7 +152,7 @@ Partial Public Class SchemeLog
         End If
 
         'crystal report
-        Dim trp = From t In DataSet1.TruckRaceProgram Where t.SchemeId = r.SchemeId Select t
+        Dim trp = From t In DataSet1.TruckRaceProgram Where t.Category = "LONG DISTANCE" Select t
         Dim x2 As Integer = 0
         ' More than 8 races uses the landscape report with up to 16 headings; otherwise the
         ' portrait one with 8. Only one branch runs, so x2 starts at 0 in either.
@@ -186,7 +185,7 @@ Partial Public Class SchemeLog
 
             ' Checked after the headings are set, so an empty log shows no report.
             If DataSet1.SchemeLog.Count = 0 Then MsgBox("No Log for This Scheme !", MsgBoxStyle.Information) : Exit Sub
-            Dim Clb = From c In DataSet1.Clubs Where c.OrgId = r.OrgId Select c
+            Dim Clb = From c In DataSet1.Clubs Where c.ClubName = OrganisationComboBox.Text Select c
             SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Clb.First.ClubFullName & "'"
             Dim rstatus As String = ""
             If AllBirdsRadioButton.Checked Then
@@ -234,7 +233,7 @@ Partial Public Class SchemeLog
 
 
             If DataSet1.SchemeLog.Count = 0 Then MsgBox("No Log for This Scheme !", MsgBoxStyle.Information) : Exit Sub
-            Dim Clb = From c In DataSet1.Clubs Where c.OrgId = r.OrgId Select c
+            Dim Clb = From c In DataSet1.Clubs Where c.ClubName = OrganisationComboBox.Text Select c
             PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Clb.First.ClubFullName & "'"
             Dim rstatus As String = ""
             If AllBirdsRadioButton.Checked Then

@@ -7,15 +7,15 @@ Partial Public Class SchemeLog
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Builds GetOverallLog for the club's scheme in three identical passes over its race
-    ''' programme, writing the per-member totals into Kort, Middle and Lank in turn, then shows the
-    ''' report. Only the first scheme found for ClubVar is used.
+    ''' Builds GetOverallLog for the club's scheme in three passes over its short, middle and long
+    ''' distance truck races, writing the per-member totals into Kort, Middle and Lank in turn,
+    ''' then shows the report. Only the first scheme found for the club is used.
     ''' </summary>
     Sub TruckClubOverallSchemes()
         ' Both work tables are emptied so a repeated run does not add to the previous log.
         DataSet1.GetSchemeLog.Clear()
         DataSet1.GetOverallLog.Clear()
-        Dim UnitsQy = From UNR In DataSet1.Schemes Where UNR.Club = ClubVar
+        Dim UnitsQy = From UNR In DataSet1.Schemes Where UNR.Organisation = OrganisationComboBox.Text
                       Select UNR
         If UnitsQy.Count = 0 Then
             MsgBox("No Scheme for This Organisation !", MsgBoxStyle.Information)
@@ -24,7 +24,7 @@ Partial Public Class SchemeLog
             ' place.
             Dim MaxPts = UnitsQy(0).MaxPoints
             If UnitsQy.Count > 0 Then
-                Dim Racing3QueryRace = From PR In DataSet1.TruckRaceProgram Where PR.TR4ID = UnitsQy(0).TR4ID _
+                Dim Racing3QueryRace = From PR In DataSet1.TruckRaceProgram Where PR.Category = "SHORT DISTANCE" _
                                        Select PR
                 Dim NewSubID As Integer = 0
                 For Each PRR In Racing3QueryRace
@@ -33,18 +33,17 @@ Partial Public Class SchemeLog
                     Dim Race2Qy As IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
                     NewSubID = NewSubID + 1
                     ' These three conditions cover every combination, so Race2Qy is always set.
-                    ' The league option ranks by LeagueTotalDistSpeed; otherwise IncludeJuniors
-                    ' picks TotalDistSpeedAge over TotalDistSpeed.
+                    ' All three rank the club's birds of both races by Velocity.
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
-                        Race2Qy = (From RRO In DataSet1.RaceResults Where RRO.SchemeID = UnitsQy(0).TR4ID And RRO.RaceID = DDR1 And RRO.SubRaceID = DDR2 Order By RRO.TotalDistSpeed Descending
+                        Race2Qy = (From RRO In DataSet1.RaceResults Where RRO.Club = UnitsQy(0).Organisation And (RRO.RaceName = DDR1 Or RRO.RaceName = DDR2) Order By RRO.Velocity Descending
                                    Select RRO).Take(MaxPts)
                     End If
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
-                        Race2Qy = (From RRO In DataSet1.RaceResults Where RRO.SchemeID = UnitsQy(0).TR4ID And RRO.RaceID = DDR1 And RRO.SubRaceID = DDR2 Order By RRO.TotalDistSpeedAge Descending
+                        Race2Qy = (From RRO In DataSet1.RaceResults Where RRO.Club = UnitsQy(0).Organisation And (RRO.RaceName = DDR1 Or RRO.RaceName = DDR2) Order By RRO.Velocity Descending
                                   Select RRO).Take(MaxPts)
                     End If
                     If LeagueRadioButton.Checked = True Then
-                        Race2Qy = (From RRO In DataSet1.RaceResults Where RRO.SchemeID = UnitsQy(0).TR4ID And RRO.RaceID = DDR1 And RRO.SubRaceID = DDR2 Order By RRO.LeagueTotalDistSpeed Descending
+                        Race2Qy = (From RRO In DataSet1.RaceResults Where RRO.Club = UnitsQy(0).Organisation And (RRO.RaceName = DDR1 Or RRO.RaceName = DDR2) Order By RRO.Velocity Descending
                                    Select RRO).Take(MaxPts)
                     End If
                     ' FastList is rebuilt for every race, so the first-bird and single-bird rules
@@ -92,7 +91,7 @@ Partial Public Class SchemeLog
                 Dim NumbGet As Integer = 0
                 For Each RR In AverageQuery
                     Dim MemGet = RR.MemNo
-                    Dim Mem1Qy = From MQ In DataSet1.Members Where MQ.OrgMemberNo = MemGet
+                    Dim Mem1Qy = From MQ In DataSet1.Members Where MQ.MemberNo = MemGet
                                  Select MQ
                     ' If adding the row throws, the catch writes the total onto any row already
                     ' held for this member, so a member met in an earlier pass ends up with one
@@ -121,8 +120,8 @@ Partial Public Class SchemeLog
                 ' GetSchemeLog is emptied so the next pass's totals do not include this pass's
                 ' points.
                 DataSet1.GetSchemeLog.Clear()
-                ' Second pass, totals go to Middle.
-                Dim Racing3QueryRace2 = From PR In DataSet1.TruckRaceProgram Where PR.TR4ID = UnitsQy(0).TR4ID _
+                ' Second pass, the middle-distance races; totals go to Middle.
+                Dim Racing3QueryRace2 = From PR In DataSet1.TruckRaceProgram Where PR.Category = "MIDDLE DISTANCE" _
                                         Select PR
                 NewSubID = 0
                 For Each PRR In Racing3QueryRace2
@@ -131,15 +130,15 @@ Partial Public Class SchemeLog
                     Dim Race2Qy As IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
                     NewSubID = NewSubID + 1
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
-                        Race2Qy = (From RRO In DataSet1.RaceResults Where RRO.SchemeID = UnitsQy(0).TR4ID And RRO.RaceID = DDR1 And RRO.SubRaceID = DDR2 Order By RRO.TotalDistSpeed Descending
+                        Race2Qy = (From RRO In DataSet1.RaceResults Where RRO.Club = UnitsQy(0).Organisation And (RRO.RaceName = DDR1 Or RRO.RaceName = DDR2) Order By RRO.Velocity Descending
                                    Select RRO).Take(MaxPts)
                     End If
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
-                        Race2Qy = (From RRO In DataSet1.RaceResults Where RRO.SchemeID = UnitsQy(0).TR4ID And RRO.RaceID = DDR1 And RRO.SubRaceID = DDR2 Order By RRO.TotalDistSpeedAge Descending
+                        Race2Qy = (From RRO In DataSet1.RaceResults Where RRO.Club = UnitsQy(0).Organisation And (RRO.RaceName = DDR1 Or RRO.RaceName = DDR2) Order By RRO.Velocity Descending
                                   Select RRO).Take(MaxPts)
                     End If
                     If LeagueRadioButton.Checked = True Then
-                        Race2Qy = (From RRO In DataSet1.RaceResults Where RRO.SchemeID = UnitsQy(0).TR4ID And RRO.RaceID = DDR1 And RRO.SubRaceID = DDR2 Order By RRO.LeagueTotalDistSpeed Descending
+                        Race2Qy = (From RRO In DataSet1.RaceResults Where RRO.Club = UnitsQy(0).Organisation And (RRO.RaceName = DDR1 Or RRO.RaceName = DDR2) Order By RRO.Velocity Descending
                                                     Select RRO).Take(MaxPts)
                     End If
                     Dim FastList As New List(Of String)
@@ -175,7 +174,7 @@ Partial Public Class SchemeLog
                 NumbGet = 0
                 For Each RR In AverageQuery2
                     Dim MemGet = RR.MemNo
-                    Dim Mem1Qy = From MQ In DataSet1.Members Where MQ.OrgMemberNo = MemGet
+                    Dim Mem1Qy = From MQ In DataSet1.Members Where MQ.MemberNo = MemGet
                                  Select MQ
                     Try
                         GetMem = RR.MemNo
@@ -199,8 +198,8 @@ Partial Public Class SchemeLog
                 Next
                 ' Emptied again so the third pass starts from zero.
                 DataSet1.GetSchemeLog.Clear()
-                ' Third pass, totals go to Lank.
-                Dim Racing3QueryRace3 = From PR In DataSet1.TruckRaceProgram Where PR.TR4ID = UnitsQy(0).TR4ID _
+                ' Third pass, the long-distance races; totals go to Lank.
+                Dim Racing3QueryRace3 = From PR In DataSet1.TruckRaceProgram Where PR.Category = "LONG DISTANCE" _
                                         Select PR
                 NewSubID = 0
                 For Each PRR In Racing3QueryRace3
@@ -209,15 +208,15 @@ Partial Public Class SchemeLog
                     Dim Race2Qy As IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
                     NewSubID = NewSubID + 1
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
-                        Race2Qy = (From RRO In DataSet1.RaceResults Where RRO.SchemeID = UnitsQy(0).TR4ID And RRO.RaceID = DDR1 And RRO.SubRaceID = DDR2 Order By RRO.TotalDistSpeed Descending
+                        Race2Qy = (From RRO In DataSet1.RaceResults Where RRO.Club = UnitsQy(0).Organisation And (RRO.RaceName = DDR1 Or RRO.RaceName = DDR2) Order By RRO.Velocity Descending
                                    Select RRO).Take(MaxPts)
                     End If
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
-                        Race2Qy = (From RRO In DataSet1.RaceResults Where RRO.SchemeID = UnitsQy(0).TR4ID And RRO.RaceID = DDR1 And RRO.SubRaceID = DDR2 Order By RRO.TotalDistSpeedAge Descending
+                        Race2Qy = (From RRO In DataSet1.RaceResults Where RRO.Club = UnitsQy(0).Organisation And (RRO.RaceName = DDR1 Or RRO.RaceName = DDR2) Order By RRO.Velocity Descending
                                   Select RRO).Take(MaxPts)
                     End If
                     If LeagueRadioButton.Checked = True Then
-                        Race2Qy = (From RRO In DataSet1.RaceResults Where RRO.SchemeID = UnitsQy(0).TR4ID And RRO.RaceID = DDR1 And RRO.SubRaceID = DDR2 Order By RRO.LeagueTotalDistSpeed Descending
+                        Race2Qy = (From RRO In DataSet1.RaceResults Where RRO.Club = UnitsQy(0).Organisation And (RRO.RaceName = DDR1 Or RRO.RaceName = DDR2) Order By RRO.Velocity Descending
                                                     Select RRO).Take(MaxPts)
                     End If
                     Dim FastList As New List(Of String)
@@ -253,7 +252,7 @@ Partial Public Class SchemeLog
                 NumbGet = 0
                 For Each RR In AverageQuery3
                     Dim MemGet = RR.MemNo
-                    Dim Mem1Qy = From MQ In DataSet1.Members Where MQ.OrgMemberNo = MemGet
+                    Dim Mem1Qy = From MQ In DataSet1.Members Where MQ.MemberNo = MemGet
                                  Select MQ
                     Try
                         GetMem = RR.MemNo
@@ -285,7 +284,7 @@ Partial Public Class SchemeLog
                 ' the finished totals.
                 OverallSchemeRprt.SetDataSource(DataSet1)
 
-                Dim Clubs1x = From ORG In DataSet1.Clubs Where ORG.ClubID = ClubVar
+                Dim Clubs1x = From ORG In DataSet1.Clubs Where ORG.ClubName = OrganisationComboBox.Text
                               Select ORG
                 ' Crystal formula text must be wrapped in single quotes to be read as a string
                 ' literal.

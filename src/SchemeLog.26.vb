@@ -9,9 +9,9 @@ Partial Public Class SchemeLog
         Me.DataSet1.GetSchemeLog.Clear()
         Me.DataSet1.SchemeLog.Clear()
 
-        ' Only the first scheme matching the year is used, for both the points scale and the rule
+        ' Only the first scheme of the organisation is used, for both the points scale and the rule
         ' that gets printed in the report.
-        Dim mySchemes = From Cx In DataSet1.Schemes Where Cx.FlightPeriod = Me.SchemeYearNumericUpDown.Text Select Cx
+        Dim mySchemes = From Cx In DataSet1.Schemes Where Cx.Organisation = Me.OrganisationComboBox.Text Select Cx
         If mySchemes.Count = 0 Then
             MsgBox("No Scheme for This Organisation !", MsgBoxStyle.Information)
             Exit Sub
@@ -21,7 +21,7 @@ Partial Public Class SchemeLog
         Dim Pts As Integer = mySchemes.First.MaxPoints
 
         If mySchemes.Count > 0 Then
-            Dim QryRace = From P In DataSet1.TruckRaceProgram Where P.RaceOrganisation = Me.OrganisationComboBox.Text And P.UsePts = True Select P
+            Dim QryRace = From P In DataSet1.TruckRaceProgram Where P.Category = "SHORT DISTANCE" Select P
             Dim RaceCount As Integer = 0
             ' RaceCount gives each race its column: the first race fills R1, the second fills R2,
             ' and so on. A race after the sixteenth has no column, so its points are not kept.
@@ -32,18 +32,18 @@ Partial Public Class SchemeLog
 
                 Dim QryRaceResults As IEnumerable(Of VelriRel.DataSet1.RaceResultsRow) = Nothing
 
-                ' The bird types taken depend on the league choice and on the IncludeJuniors
-                ' setting. In every case only the best Pts results by PtsCorrect are kept.
+                ' The birds taken depend on the league choice and on the IncludeJuniors
+                ' setting. In every case only the best Pts results by Velocity are kept.
                 If Me.LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
-                    QryRaceResults = (From R In DataSet1.RaceResults Where R.Race_No = row.RaceName And R.BirdType = 1 Or R.BirdType = 2 Order By R.PtsCorrect Descending).Take(Pts)
+                    QryRaceResults = (From R In DataSet1.RaceResults Where (R.RaceName = DivPointsFlown Or R.RaceName = DivPointsOpen) And R.Fed = Me.OrganisationComboBox.Text And R.League <> "JUNIORS" Order By R.Velocity Descending).Take(Pts)
                 End If
 
                 If Me.LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
-                    QryRaceResults = (From R In DataSet1.RaceResults Where R.Race_No = row.RaceName And R.BirdType = 1 Or R.BirdType = 2 Or R.BirdType = 3 Order By R.PtsCorrect Descending).Take(Pts)
+                    QryRaceResults = (From R In DataSet1.RaceResults Where (R.RaceName = DivPointsFlown Or R.RaceName = DivPointsOpen) And R.Fed = Me.OrganisationComboBox.Text Order By R.Velocity Descending).Take(Pts)
                 End If
 
                 If LeagueRadioButton.Checked = True Then
-                    QryRaceResults = (From R In DataSet1.RaceResults Where R.Race_No = row.RaceName And R.BirdType = 7 Or R.BirdType = 8 Or R.BirdType = 9 Or R.BirdType = 11 Order By R.PtsCorrect Descending).Take(Pts)
+                    QryRaceResults = (From R In DataSet1.RaceResults Where (R.RaceName = DivPointsFlown Or R.RaceName = DivPointsOpen) And R.Fed = Me.OrganisationComboBox.Text And R.League = SchemeComboBox.Text Order By R.Velocity Descending).Take(Pts)
                 End If
 
                 ' The work table holds one race at a time, so the grouped sums below cover only
@@ -97,7 +97,7 @@ Partial Public Class SchemeLog
 
                 For Each g In groups
                     Dim NewPos As String = g.MemNo
-                    Dim QryNames = From NN In DataSet1.Members Where NN.Member_No = NewPos Select NN
+                    Dim QryNames = From NN In DataSet1.Members Where NN.MemberNo = NewPos Select NN
                     ' A member gets a new SchemeLog row the first time they score. If the row
                     ' cannot be added, the catch block writes this race's sum into the member's
                     ' existing row instead.
@@ -195,7 +195,7 @@ Partial Public Class SchemeLog
 
         ' This is the same filter as QryRace, so header Race N names the same race whose points
         ' went into column RN.
-        Dim QryRac = From P In DataSet1.TruckRaceProgram Where P.RaceOrganisation = Me.OrganisationComboBox.Text And P.UsePts = True Select P
+        Dim QryRac = From P In DataSet1.TruckRaceProgram Where P.Category = "SHORT DISTANCE" Select P
         Dim RaceCnt As Integer = 0
 
         ' More than 8 races uses the landscape report, which has 16 columns. Eight or fewer uses

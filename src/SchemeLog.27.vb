@@ -10,7 +10,7 @@ Partial Public Class SchemeLog
         Me.DataSet1.SchemeLog.Clear()
 
         Dim Schemes = (From Scheme In Me.DataSet1.Schemes
-                       Where Scheme.OrgName = OrganisationComboBox.Text
+                       Where Scheme.Organisation = OrganisationComboBox.Text
                        Select Scheme)
         If Schemes.Count = 0 Then
             MsgBox("No Scheme for This Organisation !", MsgBoxStyle.Information)
@@ -26,7 +26,7 @@ Partial Public Class SchemeLog
             ' Races marked "X" are skipped. The order of the remaining program rows decides which
             ' R column each race fills.
             Dim Schemes1 = (From race In Me.DataSet1.TruckRaceProgram
-                            Where race.Race1 <> "X" AndAlso race.Org = OrganisationComboBox.Text
+                            Where race.Race1 <> "X" And race.Category = "LONG DISTANCE"
                             Select
                             race)
             Dim RaceCounter = 0
@@ -44,28 +44,28 @@ Partial Public Class SchemeLog
                 ' Without juniors, rows whose MemberNo does not start with a positive number (Val
                 ' gives 0 or less) are left out.
                 If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
-                    ' Points are converted with CDec so the sort is numeric and "10" ranks above
-                    ' "9". A value CDec cannot convert raises an exception here.
+                    ' The results of both races of the truck race are ranked together by
+                    ' Velocity, fastest first.
                     ResultR1 = (From result1 In Me.DataSet1.RaceResults
-                                Where result1.Org = OrganisationComboBox.Text AndAlso result1.RaceNo = Race1 AndAlso result1.Race = Race2 AndAlso Val(result1.MemberNo) > 0
-                                Order By CDec(result1.Points) Descending
+                                Where result1.Fed = OrganisationComboBox.Text AndAlso (result1.RaceName = Race1 OrElse result1.RaceName = Race2) AndAlso Val(result1.MemberNo) > 0
+                                Order By result1.Velocity Descending
                                Select result1).Take(NumberOfBirds)
                 End If
 
                 If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                     ResultR1 = (From result1 In Me.DataSet1.RaceResults
-                                Where result1.Org = OrganisationComboBox.Text AndAlso result1.RaceNo = Race1 AndAlso result1.Race = Race2
-                                Order By CDec(result1.Points) Descending
+                                Where result1.Fed = OrganisationComboBox.Text AndAlso (result1.RaceName = Race1 OrElse result1.RaceName = Race2)
+                                Order By result1.Velocity Descending
                                Select result1).Take(NumberOfBirds)
                 End If
 
 
-                ' League mode matches every race whose name starts with the scheme text, not one
-                ' exact race. Like treats * ? # [ in that text as pattern characters.
+                ' League mode matches every league whose name starts with the scheme text, not one
+                ' exact league. Like treats * ? # [ in that text as pattern characters.
                 If LeagueRadioButton.Checked = True Then
                     ResultR1 = (From result1 In Me.DataSet1.RaceResults
-                                Where result1.Org = OrganisationComboBox.Text AndAlso result1.RaceNo = Race1 AndAlso (result1.Race Like (SchemeComboBox.Text & "*"))
-                                Order By CDec(result1.Points) Descending
+                                Where result1.Fed = OrganisationComboBox.Text AndAlso (result1.RaceName = Race1 OrElse result1.RaceName = Race2) AndAlso (result1.League Like (SchemeComboBox.Text & "*"))
+                                Order By result1.Velocity Descending
                                Select result1).Take(NumberOfBirds)
                 End If
 
@@ -208,7 +208,7 @@ Partial Public Class SchemeLog
 
         'LANDSCAPE
         Dim raceHeaders = (From raceC In Me.DataSet1.TruckRaceProgram
-                           Where raceC.Race1 <> "X"
+                           Where raceC.Race1 <> "X" And raceC.Category = "LONG DISTANCE"
                            Select
          raceC)
 

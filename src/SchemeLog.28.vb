@@ -6,9 +6,9 @@ Partial Public Class SchemeLog
 
 
     ''' <summary>
-    ''' Builds the overall truck log for the selected organisation. It scores every race in the
-    ''' organisation's truck programme in three passes, writes each member's totals into the Kort,
-    ''' Middle and Lank columns of GetOverallLog, and then shows the report.
+    ''' Builds the overall truck log for the selected organisation. It scores the short, middle and
+    ''' long distance races of the truck programme in three passes, writes each member's totals into
+    ''' the Kort, Middle and Lank columns of GetOverallLog, and then shows the report.
     ''' </summary>
     Sub TruckFedOverallSchemes()
 
@@ -17,7 +17,7 @@ Partial Public Class SchemeLog
         DataSet1.GetOverallLog.Clear()
 
         Dim Founddata = From data In DataSet1.Schemes
-                        Where (data.OrgNo = OrganisationComboBox.SelectedValue)
+                        Where (data.Organisation = OrganisationComboBox.Text)
                         Select data
 
         ' Founddata is a deferred query, so this Count and every First below run it again against
@@ -41,8 +41,7 @@ Partial Public Class SchemeLog
 
                 With DataSet1
 
-                    Dim myRace = From data In DataSet1.TruckRaceProgram
-                            Where data.OrgNo = OrganisationComboBox.SelectedValue
+                    Dim myRace = From data In DataSet1.TruckRaceProgram Where data.Category = "SHORT DISTANCE"
                             Select data
 
                     RaceCounter = 0
@@ -64,7 +63,7 @@ Partial Public Class SchemeLog
                             ' Ordered fastest first, so the quickest birds take the highest
                             ' points.
                             Foundrace1 = From data In DataSet1.RaceResults
-                               Where (data.RaceNo = race1num) And data.YearSwitch = YearSwitchForm.YearTextBox.Text And data.Loftname.Contains("JUNIOR") = False And data.OrgNo = OrganisationComboBox.SelectedValue
+                               Where (data.RaceName = race1num Or data.RaceName = race2num) And data.Loftname.Contains("JUNIOR") = False And data.Fed = OrganisationComboBox.Text
                                Select data
                                Order By data.Velocity Descending
                                Take NumberKoreFlights
@@ -75,7 +74,7 @@ Partial Public Class SchemeLog
                         ' member number contains the upper-case text JUNIOR.
                         If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                             Foundrace1 = From data In DataSet1.RaceResults
-                               Where (data.RaceNo = race1num) And data.YearSwitch = YearSwitchForm.YearTextBox.Text And (data.Loftname.ToUpper.Contains("JUNIOR") = True Or data.MemberNo.Contains("JUNIOR")) And data.OrgNo = OrganisationComboBox.SelectedValue
+                               Where (data.RaceName = race1num Or data.RaceName = race2num) And (data.Loftname.ToUpper.Contains("JUNIOR") = True Or data.MemberNo.Contains("JUNIOR")) And data.Fed = OrganisationComboBox.Text
                                Select data
                                Order By data.Velocity Descending
                                Take NumberKoreFlights
@@ -85,7 +84,7 @@ Partial Public Class SchemeLog
                         ' league chosen in SchemeComboBox.
                         If LeagueRadioButton.Checked = True Then
                             Foundrace1 = From data In DataSet1.RaceResults
-                               Where (data.RaceNo = race1num) And data.YearSwitch = YearSwitchForm.YearTextBox.Text And (data.LeagueNo = SchemeComboBox.SelectedValue) And data.OrgNo = OrganisationComboBox.SelectedValue
+                               Where (data.RaceName = race1num Or data.RaceName = race2num) And (data.League = SchemeComboBox.Text) And data.Fed = OrganisationComboBox.Text
                                Select data
                                Order By data.Velocity Descending
                                Take NumberKoreFlights
@@ -199,8 +198,7 @@ Partial Public Class SchemeLog
                 ' Middle.
                 With DataSet1
 
-                    Dim myRace = From data In DataSet1.TruckRaceProgram
-                            Where data.OrgNo = OrganisationComboBox.SelectedValue
+                    Dim myRace = From data In DataSet1.TruckRaceProgram Where data.Category = "MIDDLE DISTANCE"
                             Select data
 
 
@@ -217,7 +215,7 @@ Partial Public Class SchemeLog
 
                         If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
                             Foundrace1 = From data In DataSet1.RaceResults
-                               Where (data.RaceNo = race1num) And data.YearSwitch = YearSwitchForm.YearTextBox.Text And data.Loftname.Contains("JUNIOR") = False And data.OrgNo = OrganisationComboBox.SelectedValue
+                               Where (data.RaceName = race1num Or data.RaceName = race2num) And data.Loftname.Contains("JUNIOR") = False And data.Fed = OrganisationComboBox.Text
                                Select data
                                Order By data.Velocity Descending
                                Take NumberKoreFlights
@@ -225,7 +223,7 @@ Partial Public Class SchemeLog
 
                         If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                             Foundrace1 = From data In DataSet1.RaceResults
-                               Where (data.RaceNo = race1num) And data.YearSwitch = YearSwitchForm.YearTextBox.Text And (data.Loftname.ToUpper.Contains("JUNIOR") = True Or data.MemberNo.Contains("JUNIOR")) And data.OrgNo = OrganisationComboBox.SelectedValue
+                               Where (data.RaceName = race1num Or data.RaceName = race2num) And (data.Loftname.ToUpper.Contains("JUNIOR") = True Or data.MemberNo.Contains("JUNIOR")) And data.Fed = OrganisationComboBox.Text
                                Select data
                                Order By data.Velocity Descending
                                Take NumberKoreFlights
@@ -233,7 +231,7 @@ Partial Public Class SchemeLog
 
                         If LeagueRadioButton.Checked = True Then
                             Foundrace1 = From data In DataSet1.RaceResults
-                               Where (data.RaceNo = race1num) And data.YearSwitch = YearSwitchForm.YearTextBox.Text And (data.LeagueNo = SchemeComboBox.SelectedValue) And data.OrgNo = OrganisationComboBox.SelectedValue
+                               Where (data.RaceName = race1num Or data.RaceName = race2num) And (data.League = SchemeComboBox.Text) And data.Fed = OrganisationComboBox.Text
                                Select data
                                Order By data.Velocity Descending
                                Take NumberKoreFlights
@@ -323,8 +321,7 @@ Partial Public Class SchemeLog
 
                 With DataSet1
 
-                    Dim myRace = From data In DataSet1.TruckRaceProgram
-                            Where data.OrgNo = OrganisationComboBox.SelectedValue
+                    Dim myRace = From data In DataSet1.TruckRaceProgram Where data.Category = "LONG DISTANCE"
                             Select data
 
 
@@ -341,7 +338,7 @@ Partial Public Class SchemeLog
 
                         If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
                             Foundrace1 = From data In DataSet1.RaceResults
-                               Where (data.RaceNo = race1num) And data.YearSwitch = YearSwitchForm.YearTextBox.Text And data.Loftname.Contains("JUNIOR") = False And data.OrgNo = OrganisationComboBox.SelectedValue
+                               Where (data.RaceName = race1num Or data.RaceName = race2num) And data.Loftname.Contains("JUNIOR") = False And data.Fed = OrganisationComboBox.Text
                                Select data
                                Order By data.Velocity Descending
                                Take NumberKoreFlights
@@ -349,7 +346,7 @@ Partial Public Class SchemeLog
 
                         If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                             Foundrace1 = From data In DataSet1.RaceResults
-                               Where (data.RaceNo = race1num) And data.YearSwitch = YearSwitchForm.YearTextBox.Text And (data.Loftname.ToUpper.Contains("JUNIOR") = True Or data.MemberNo.Contains("JUNIOR")) And data.OrgNo = OrganisationComboBox.SelectedValue
+                               Where (data.RaceName = race1num Or data.RaceName = race2num) And (data.Loftname.ToUpper.Contains("JUNIOR") = True Or data.MemberNo.Contains("JUNIOR")) And data.Fed = OrganisationComboBox.Text
                                Select data
                                Order By data.Velocity Descending
                                Take NumberKoreFlights
@@ -357,7 +354,7 @@ Partial Public Class SchemeLog
 
                         If LeagueRadioButton.Checked = True Then
                             Foundrace1 = From data In DataSet1.RaceResults
-                               Where (data.RaceNo = race1num) And data.YearSwitch = YearSwitchForm.YearTextBox.Text And (data.LeagueNo = SchemeComboBox.SelectedValue) And data.OrgNo = OrganisationComboBox.SelectedValue
+                               Where (data.RaceName = race1num Or data.RaceName = race2num) And (data.League = SchemeComboBox.Text) And data.Fed = OrganisationComboBox.Text
                                Select data
                                Order By data.Velocity Descending
                                Take NumberKoreFlights

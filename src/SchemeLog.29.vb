@@ -15,7 +15,7 @@ Partial Public Class SchemeLog
         '============================================================================================================================================================================================================
         '   SCHEME INFO
         '============================================================================================================================================================================================================
-        Dim SchemeQ = From X In Me.DataSet1.Schemes Where X.SchemeName = SchemeComboBox.Text And X.League = LeagueRadioButton.Checked And X.Organisation = OrganisationComboBox.Text Select X
+        Dim SchemeQ = From X In Me.DataSet1.Schemes Where X.Organisation = OrganisationComboBox.Text Select X
         ' SchemeQ is a deferred LINQ query, so each Count or First re-runs the filter over
         ' Schemes. Only the first matching scheme is used.
         If SchemeQ.Count = 0 Then
@@ -27,15 +27,15 @@ Partial Public Class SchemeLog
             Dim Max As Integer = SchemeQ.First.MaxPoints
 
             '===========================================================================================================================================================================================================
-            '   LOOP THRU TRUCK RACE PROGRAM TABLE TO GET THE RACE NUMBER
+            '   LOOP THRU TRUCK RACE PROGRAM TABLE TO GET ITS TWO RACES
             '===========================================================================================================================================================================================================
             If SchemeQ.Count > 0 Then
-                Dim TruckQ = From X In Me.DataSet1.TruckRaceProgram Where X.Schemes2ID = SchemeQ.First.Schemes2ID Select X
+                Dim TruckQ = From X In Me.DataSet1.TruckRaceProgram Where X.Category = "SHORT DISTANCE" Select X
 
                 Dim RaceCount As Integer = 0
                 For Each Ro In TruckQ
-                    Dim Race1 As Integer = Ro.Race1
-                    Dim Race2 As Integer = Ro.Race2
+                    Dim Race1 As String = Ro.Race1
+                    Dim Race2 As String = Ro.Race2
 
                     RaceCount = RaceCount + 1
                     '===========================================================================================================================================================================================================
@@ -43,18 +43,17 @@ Partial Public Class SchemeLog
                     '=========================================================================================================================================================================================================
                     Dim ResultsQuery As IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
 
-                    ' Outside a league, results come from the Race1 number. Rows with Distance "Y"
-                    ' are dropped unless IncludeJuniors is set. A league scheme uses Race2 and
-                    ' takes every row.
+                    ' Results come from both races. The JUNIORS league is dropped unless
+                    ' IncludeJuniors is set. A league scheme takes every row of the combine.
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
-                        ResultsQuery = (From X In Me.DataSet1.RaceResults Where X.RaceNumber = Race1 And X.Distance <> "Y" Select X Order By X.Vel Descending).Take(Max)
+                        ResultsQuery = (From X In Me.DataSet1.RaceResults Where (X.RaceName = Race1 Or X.RaceName = Race2) And (X.Combine1 = OrganisationComboBox.Text Or X.Combine2 = OrganisationComboBox.Text) And X.League <> "JUNIORS" Select X Order By X.Velocity Descending).Take(Max)
                     End If
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
-                        ResultsQuery = (From X In Me.DataSet1.RaceResults Where X.RaceNumber = Race1 Select X Order By X.Vel Descending).Take(Max)
+                        ResultsQuery = (From X In Me.DataSet1.RaceResults Where (X.RaceName = Race1 Or X.RaceName = Race2) And (X.Combine1 = OrganisationComboBox.Text Or X.Combine2 = OrganisationComboBox.Text) Select X Order By X.Velocity Descending).Take(Max)
                     End If
 
                     If LeagueRadioButton.Checked = True Then
-                        ResultsQuery = (From X In Me.DataSet1.RaceResults Where X.RaceNumber = Race2 Select X Order By X.Vel Descending).Take(Max)
+                        ResultsQuery = (From X In Me.DataSet1.RaceResults Where (X.RaceName = Race1 Or X.RaceName = Race2) And (X.Combine1 = OrganisationComboBox.Text Or X.Combine2 = OrganisationComboBox.Text) Select X Order By X.Velocity Descending).Take(Max)
                     End If
 
                     '===========================================================================================================================================================================================================
@@ -113,7 +112,7 @@ Partial Public Class SchemeLog
 
                     For Each M In LogQuery
                         Dim MemberNo As String = M.MemNo
-                        Dim Mem = From X In Me.DataSet1.Members Where X.MembersNumber = MemberNo Select X
+                        Dim Mem = From X In Me.DataSet1.Members Where X.MemberNo = MemberNo Select X
 
                         ' A member who cannot be added as a new row, or who has no Members entry
                         ' (First throws), falls to the Catch, which writes this race's sum into
@@ -225,7 +224,7 @@ Partial Public Class SchemeLog
             '  'GET RACE NUMBER - PLACE IN COLUMN FOR TITLES
 
 
-            Dim QueryTrkRace1 = From X In Me.DataSet1.TruckRaceProgram Where X.Schemes2ID = SchemeQ.First.Schemes2ID Select X
+            Dim QueryTrkRace1 = From X In Me.DataSet1.TruckRaceProgram Where X.Category = "SHORT DISTANCE" Select X
 
             Dim Numb As Integer
             Numb = 0

@@ -30,7 +30,7 @@ Partial Public Class SchemeLog
         DataSet1.SchemeLog.Clear()
         DataSet1.TempRaceResults.Clear()
 
-        Dim SchemeRows = From mn In DataSet1.Schemes Where mn.SchemeName = SchemeComboBox.Text
+        Dim SchemeRows = From mn In DataSet1.Schemes Where mn.Organisation = OrganisationComboBox.Text
 
         ' Without a matching scheme, no points limit or rule flags exist, so nothing can be
         ' scored.
@@ -44,9 +44,8 @@ Partial Public Class SchemeLog
         Dim maxpoints As Integer = SchemeRows.First.MaxPoints
 
         If SchemeRows.Count > 0 Then
-            ' Both ends of the date range are inclusive. Only short-distance races of the chosen
-            ' organisation are counted.
-            Dim RacesList As EnumerableRowCollection(Of DataSet1.RaceProgramRow) = From rc In DataSet1.RaceProgram Where rc.RaceOrg = OrganisationComboBox.Text And rc.LossDate <= xDate.Value And rc.LossDate >= FromxDate.Value And rc.RaceCategory = "SHORT DISTANCE" Select rc
+            ' Only short-distance races are counted.
+            Dim RacesList As EnumerableRowCollection(Of DataSet1.RaceProgramRow) = From rc In DataSet1.RaceProgram Where rc.Category = "SHORT DISTANCE" Select rc
             ' SchemeLog has only R1..R20 and the landscape report has only Race1..Race20, so more
             ' than 20 races cannot be shown. By this point the tables above are already cleared,
             ' so the earlier log is lost.
@@ -65,18 +64,18 @@ Partial Public Class SchemeLog
                 Dim results As IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
                 ' The three branches cover every combination of the league flag and
                 ' IncludeJuniors, so results is always assigned. Each branch takes the fastest
-                ' maxpoints birds by velocity. Without juniors, any bird whose Age contains "Y" is
+                ' maxpoints birds by velocity. Without juniors, the JUNIORS league is
                 ' left out.
                 If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
-                    results = (From bz In DataSet1.RaceResults Where bz.RaceName = Referto And bz.RaceOrg = OrganisationComboBox.Text And bz.ArrivalTime.Value <= xDate.Value And bz.ArrivalTime.Value >= FromxDate.Value And Not bz.Age.Contains("Y") Select bz Order By bz.Velocity Descending).Take(maxpoints)
+                    results = (From bz In DataSet1.RaceResults Where bz.RaceName = Referto And bz.League <> "JUNIORS" Select bz Order By bz.Velocity Descending).Take(maxpoints)
                 End If
                 If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
-                    results = (From bz In DataSet1.RaceResults Where bz.RaceName = Referto And bz.RaceOrg = OrganisationComboBox.Text And bz.ArrivalTime.Value <= xDate.Value And bz.ArrivalTime.Value >= FromxDate.Value Select bz Order By bz.Velocity Descending).Take(maxpoints)
+                    results = (From bz In DataSet1.RaceResults Where bz.RaceName = Referto Select bz Order By bz.Velocity Descending).Take(maxpoints)
                 End If
-                ' In league mode the results are matched on the scheme name as RaceOrg, not on the
-                ' organisation.
+                ' In league mode only the results of the scheme chosen in SchemeComboBox
+                ' count.
                 If LeagueRadioButton.Checked = True Then
-                    results = (From bz In DataSet1.RaceResults Where bz.RaceName = Referto And bz.RaceOrg = SchemeComboBox.Text And bz.ArrivalTime.Value <= xDate.Value And bz.ArrivalTime.Value >= FromxDate.Value Select bz Order By bz.Velocity Descending).Take(maxpoints)
+                    results = (From bz In DataSet1.RaceResults Where bz.RaceName = Referto And bz.League = SchemeComboBox.Text Select bz Order By bz.Velocity Descending).Take(maxpoints)
                 End If
 
 
@@ -260,7 +259,7 @@ Partial Public Class SchemeLog
             Next
         End If
         ' Reporting
-        Dim raceNames = From rc In DataSet1.RaceProgram Where rc.RaceOrg = OrganisationComboBox.Text And rc.LossDate <= xDate.Value And rc.LossDate >= FromxDate.Value And rc.RaceCategory = "SHORT DISTANCE" Select rc
+        Dim raceNames = From rc In DataSet1.RaceProgram Where rc.Category = "SHORT DISTANCE" Select rc
 
         ' d is only ever advanced by one of the two blocks below, because their race-count tests
         ' exclude each other.

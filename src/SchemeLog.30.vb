@@ -13,7 +13,7 @@ Partial Public Class SchemeLog
         Me.DataSet1.SchemeLog.Clear()
 
         Dim s = From q In Me.DataSet1.Schemes
-                Where q.Organisation = OrganisationComboBox.Text And q.SchemeName = SchemeComboBox.Text
+                Where q.Organisation = OrganisationComboBox.Text
                 Select q
 
         If s.Count = 0 Then
@@ -26,8 +26,7 @@ Partial Public Class SchemeLog
         ' 3, 2, 1.
         Dim Pos = s.First.MaxPoints
         If s.Count > 0 Then
-            Dim dbyr = From p In Me.DataSet1.TruckRaceProgram
-              Where p.Organisation = SchemeComboBox.Text
+            Dim dbyr = From p In Me.DataSet1.TruckRaceProgram Where p.Category = "MIDDLE DISTANCE"
                       Select p
             ' Ct is the position of the program row and picks the column R1 to R16; rows after the
             ' sixteenth get no column.
@@ -37,27 +36,27 @@ Partial Public Class SchemeLog
                 Dim Race2 = r.Race2
                 Ct = Ct + 1
                 Dim rslt As IEnumerable(Of VelriRel.DataSet1.RaceResultsRow) = Nothing
-                ' Outside league mode, results are matched on Organisation, and birds ranked "YNG"
-                ' are left out unless IncludeJuniors is set.
+                ' Outside league mode, results are matched on the section (Combine1 or Combine2), and
+                ' the JUNIORS league is left out unless IncludeJuniors is set.
                 If Not LeagueRadioButton.Checked And Not Settings1.Default.IncludeJuniors Then
                     rslt = (From p In Me.DataSet1.RaceResults
-                         Where p.Organisation = SchemeComboBox.Text _
-                         And (p.RaceNo = Race1 Or p.RaceNo = Race2) _
-                         And p.Ranking <> "YNG" Select p
+                         Where (p.Combine1 = OrganisationComboBox.Text Or p.Combine2 = OrganisationComboBox.Text) _
+                         And (p.RaceName = Race1 Or p.RaceName = Race2) _
+                         And p.League <> "JUNIORS" Select p
                          Order By p.Velocity Descending).Take(Pos)
                 End If
                 If Not LeagueRadioButton.Checked And Settings1.Default.IncludeJuniors Then
                     rslt = (From p In Me.DataSet1.RaceResults
-                       Where p.Organisation = SchemeComboBox.Text _
-                       And (p.RaceNo = Race1 Or p.RaceNo = Race2) _
+                       Where (p.Combine1 = OrganisationComboBox.Text Or p.Combine2 = OrganisationComboBox.Text) _
+                       And (p.RaceName = Race1 Or p.RaceName = Race2) _
                        Select p
                        Order By p.Velocity Descending).Take(Pos)
                 End If
-                ' League mode matches on Society and keeps every ranking.
+                ' League mode matches on the League chosen in SchemeComboBox.
                 If LeagueRadioButton.Checked Then
                     rslt = (From p In Me.DataSet1.RaceResults
-                           Where p.Society = SchemeComboBox.Text _
-                           And (p.RaceNo = Race1 Or p.RaceNo = Race2) _
+                           Where p.League = SchemeComboBox.Text _
+                           And (p.RaceName = Race1 Or p.RaceName = Race2) _
                            Select p
                            Order By p.Velocity Descending).Take(Pos)
                 End If
@@ -107,7 +106,7 @@ Partial Public Class SchemeLog
                 Dim lMemNo = "" : Dim lMemName = "" : Dim lSum = 0
                 For Each mbr In sb
                     Dim mNo = mbr.MemNo
-                    Dim m = Me.DataSet1.Members.Where(Function(p) p.MemNo = mNo).Select(Function(p) p)
+                    Dim m = Me.DataSet1.Members.Where(Function(p) p.MemberNo = mNo).Select(Function(p) p)
                     ' A failure while building or adding the new row is handled by the catch,
                     ' which writes the sum into rows already held for this member.
                     Try
@@ -209,8 +208,7 @@ Partial Public Class SchemeLog
 
         ' The number of program rows picks the layout: more than 8 uses the landscape report with
         ' 16 race columns, and up to 8 uses the portrait report with 8.
-        Dim cbyr = From p In Me.DataSet1.TruckRaceProgram
-           Where p.Organisation = SchemeComboBox.Text
+        Dim cbyr = From p In Me.DataSet1.TruckRaceProgram Where p.Category = "MIDDLE DISTANCE"
                    Select p
 
         Dim Cnt = 0

@@ -9,7 +9,7 @@ Partial Public Class SchemeLog
 #Region "TruckLeagueShortScheme"
     ''' <summary>
     ''' Builds the short-distance truck league log for the selected organisation: one SchemeLog row
-    ''' per member, with that member's points for the Nth "Short" race in column RN. Then it binds a
+    ''' per member, with that member's points for the Nth short race in column RN. Then it binds a
     ''' landscape or portrait report. Both working tables are cleared first, so a rerun for another
     ''' organisation starts empty.
     ''' </summary>
@@ -17,7 +17,7 @@ Partial Public Class SchemeLog
         DataSet1.GetSchemeLog.Clear()
         DataSet1.SchemeLog.Clear()
 
-        Dim Schm = From in1 In DataSet1.Schemes Where in1.Name = OrganisationComboBox.Text Select in1
+        Dim Schm = From in1 In DataSet1.Schemes Where in1.Organisation = OrganisationComboBox.Text Select in1
         ' Nothing is built when no scheme has this organisation's name. Because the tables were
         ' already cleared, an earlier log does not survive.
         If Schm.Count = 0 Then MsgBox("No Scheme for This Organisation !", MsgBoxStyle.Information) : Exit Sub
@@ -26,18 +26,18 @@ Partial Public Class SchemeLog
         ' points given to the first result taken.
         Dim p1 As Integer = Schm.First.MaxPoints
         If Schm.Count > 0 Then
-            Dim RecCnt = From in1 In DataSet1.TruckRaceProgram Where in1.TruckLeague = "Short" Select in1
+            Dim RecCnt = From in1 In DataSet1.TruckRaceProgram Where in1.Category = "SHORT DISTANCE" Select in1
             Dim Rp = 0
             Dim OrgName As String = OrganisationComboBox.Text
             ' Rp counts races in enumeration order and picks the RN column. Races after the 16th
             ' match no Case, so their points are not recorded.
             For Each TruckRaces In RecCnt
                 Rp = Rp + 1
-                Dim RaceNo As Date = TruckRaces.Race1
-                Dim TLeagueNo As Date = TruckRaces.Race2
-                ' Only results with this race date and organisation count, ordered by distance,
+                Dim RaceNo As String = TruckRaces.Race1
+                Dim TLeagueNo As String = TruckRaces.Race2
+                ' Only this league's results of the truck race's two races count, ordered by distance,
                 ' highest first. With MaxPoints 0 or below, Take yields nothing.
-                Dim Rslts = (From in1 In DataSet1.RaceResults Where in1.Race = RaceNo And in1.Organisation = OrgName Order By in1.Distance Descending).Take(p1)
+                Dim Rslts = (From in1 In DataSet1.RaceResults Where (in1.RaceName = RaceNo Or in1.RaceName = TLeagueNo) And in1.League = OrgName Order By in1.Distance Descending).Take(p1)
                 ' Cleared for every race, so the grouping below sums this race only.
                 DataSet1.GetSchemeLog.Clear()
                 Dim MeNoDup As New List(Of String)
@@ -174,7 +174,7 @@ Partial Public Class SchemeLog
 
         ' The race count chooses the layout. More than 8 races uses the landscape report with 16
         ' headers; 8 or fewer uses the portrait report with 8.
-        Dim RecCnt1 = From in1 In DataSet1.TruckRaceProgram Where in1.TruckLeague = "Short" Select in1
+        Dim RecCnt1 = From in1 In DataSet1.TruckRaceProgram Where in1.Category = "SHORT DISTANCE" Select in1
 
         Dim Rp1 As Integer = 0
         If RecCnt1.Count > 8 Then

@@ -12,7 +12,7 @@ Partial Public Class SchemeLog
         Dim NoBirds As Integer
 
         Dim SelectedScheme = From p In DataSet1.Schemes
-                            Where p.OrgName = Me.OrganisationComboBox.Text
+                            Where p.Organisation = Me.OrganisationComboBox.Text
                             Select p
 
         If SelectedScheme.Count = 0 Then
@@ -27,7 +27,7 @@ Partial Public Class SchemeLog
         Dim Div As String
         Div = Me.OrganisationComboBox.Text
 
-        ' RaceResults stores the division as a single letter, so the three league names are mapped
+        ' RaceResults stores the league as a single letter, so the three league names are mapped
         ' to it. Any other organisation name is used unchanged.
         If Div = "A League" Then
             Div = "A"
@@ -40,20 +40,18 @@ Partial Public Class SchemeLog
         If SelectedScheme.Count > 0 Then
 
             Dim Races = From p In DataSet1.TruckRaceProgram
-                        Where p.OrgName = OrganisationComboBox.Text
                         Select p
 
             Dim pos As Integer = 0
             For Each Race In Races
                 pos += 1
 
-                ' Results are matched by division letter and by race position, not by race name.
-                ' Race n here is the nth program row for this organisation, in the order the query
-                ' returns them, so RaceResults.Race must use the same numbering.
+                ' Results are matched by league letter and by the truck race's two races (Race1,
+                ' Race2). Race n here is the nth program row, in the order the query returns them.
                 Dim Top = From p In DataSet1.RaceResults
-                          Where p.OrgName = Div And p.Race = pos
+                          Where p.League = Div And (p.RaceName = Race.Race1 Or p.RaceName = Race.Race2)
                           Select p
-                          Order By p.Speed_mpm Descending
+                          Order By p.Velocity Descending
                           Take NoBirds
 
                 ' Emptied for every race so the grouping below sums only this race's birds.
@@ -110,7 +108,7 @@ Partial Public Class SchemeLog
                 ' points across races.
                 For Each r In Logs
                     Dim Temp = From q In DataSet1.Members
-                               Where q.MemNo = r.LogMemNo
+                               Where q.MemberNo = r.LogMemNo
                                Select q
                     Try
                         ' MemNo is set before the lookup so the catch can still find this member's
@@ -211,7 +209,6 @@ Partial Public Class SchemeLog
             Next
 
             Dim AllRace = From p In DataSet1.TruckRaceProgram
-             Where p.OrgName = OrganisationComboBox.Text
              Select p
 
             Dim ctr1 As Integer = 0

@@ -2,6 +2,7 @@ Partial Public Class SchemeLog
     Inherits Form
 
     Partial Friend Class fz
+        Public dfq As SchemeLog
 
         Partial Friend Class gb
             ''' <summary>

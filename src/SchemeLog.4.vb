@@ -30,7 +30,7 @@ Partial Public Class SchemeLog
         DataSet1.GetSchemeLog.Clear()
         DataSet1.SchemeLog.Clear()
 
-        Dim OrgScheme = From sc In DataSet1.Schemes.Where(Function(r) r.Program.Substring(0, 3) = rprt And r.OrgName = OrganisationComboBox.Text) _
+        Dim OrgScheme = From sc In DataSet1.Schemes.Where(Function(r) r.Organisation = OrganisationComboBox.Text) _
                             Select sc
 
         ' With no matching scheme there is nothing to score, so no report is built.
@@ -48,8 +48,7 @@ Partial Public Class SchemeLog
         Dim TRProgram As IEnumerable(Of DataSet1.RaceProgramRow)
 
         If OrgScheme.Count > 0 Then
-            TRProgram = From c In DataSet1.RaceProgram.Where(Function(r) r.RaceType = rprt And r.HoldingStation = OrgScheme.First.HoldingStation And r.HoldingCountry = OrgScheme.First.HoldingCountry And
-                                                            r.OrgName = OrgScheme.First.OrgName And r.Program.Substring(0, 3) = OrgScheme.First.Program.Substring(0, 3)) _
+            TRProgram = From c In DataSet1.RaceProgram.Where(Function(r) (r.RaceType = rprt Or rprt = "E") And r.Category = "MIDDLE DISTANCE") _
                             Select c
 
             ' The log and the landscape report only have columns R1 to R20, so a programme with
@@ -65,34 +64,31 @@ Partial Public Class SchemeLog
                 ' column receives this race's points.
                 intr += 1
 
-                ' AllSc keeps only rows with Sequence 0, while JrScheme and TRScheme take every
-                ' sequence for the race.
-                Dim AllSc = From sc In DataSet1.RaceResults.Where(Function(r) r.HoldingCountry = OrgScheme.First.HoldingCountry And r.HoldingStation = OrgScheme.First.HoldingStation _
-                        And r.Combi.Substring(0, 3) = OrgScheme.First.Program.Substring(0, 3) And r.OrgName = OrgScheme.First.OrgName And r.RaceName = tr.RaceName _
-                         And r.Sequence = 0) _
+                ' AllSc leaves out the JUNIORS league, while JrScheme and TRScheme take every
+                ' bird of the race.
+                Dim AllSc = From sc In DataSet1.RaceResults.Where(Function(r) r.RaceName = tr.RaceName _
+                        And r.League <> "JUNIORS") _
                         Select sc
 
-                Dim JrScheme = From sc In DataSet1.RaceResults.Where(Function(r) r.HoldingCountry = OrgScheme.First.HoldingCountry And r.HoldingStation = OrgScheme.First.HoldingStation _
-                                        And r.Combi.Substring(0, 3) = OrgScheme.First.Program.Substring(0, 3) And r.OrgName = OrgScheme.First.OrgName And r.RaceName = tr.RaceName) _
+                Dim JrScheme = From sc In DataSet1.RaceResults.Where(Function(r) r.RaceName = tr.RaceName) _
                         Select sc
 
-                Dim TRScheme = From sc In DataSet1.RaceResults.Where(Function(r) r.HoldingCountry = OrgScheme.First.HoldingCountry And r.HoldingStation = OrgScheme.First.HoldingStation _
-                        And r.Combi.Substring(0, 3) = OrgScheme.First.Program.Substring(0, 3) And r.OrgName = OrgScheme.First.OrgName And r.RaceName = tr.RaceName) _
+                Dim TRScheme = From sc In DataSet1.RaceResults.Where(Function(r) r.RaceName = tr.RaceName) _
                         Select sc
 
                 Dim RsScheme As IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
                 If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
-                    ' Results are ranked by Dist, highest first, and only the top ptx rows are
+                    ' Results are ranked by Velocity, highest first, and only the top ptx rows are
                     ' scored.
-                    RsScheme = (From r In AllSc Order By r.Dist Descending Select r).Take(ptx)
+                    RsScheme = (From r In AllSc Order By r.Velocity Descending Select r).Take(ptx)
                 End If
 
                 If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
-                    RsScheme = (From r In JrScheme Order By r.Dist Descending Select r).Take(ptx)
+                    RsScheme = (From r In JrScheme Order By r.Velocity Descending Select r).Take(ptx)
                 End If
 
                 If LeagueRadioButton.Checked = True Then
-                    RsScheme = (From r In TRScheme Order By r.Dist Descending Select r).Take(ptx)
+                    RsScheme = (From r In TRScheme Order By r.Velocity Descending Select r).Take(ptx)
                 End If
 
                 ' GetSchemeLog is emptied for each race so the grouping below totals this race
@@ -140,7 +136,7 @@ Partial Public Class SchemeLog
 
                 Dim xJens As String = "", Memb As String = "", MemPt As Integer = 0
                 For Each t In LogQry
-                    Dim SchMemb = From m In DataSet1.Members.Where(Function(ss) ss.MemNo = t.MemNo)
+                    Dim SchMemb = From m In DataSet1.Members.Where(Function(ss) ss.MemberNo = t.MemNo)
                     ' A member who already has a log row from an earlier race makes this insert
                     ' fail. The catch then writes this race's total into that row instead. If the
                     ' member has no existing row, nothing is written for this race.
@@ -219,7 +215,7 @@ Partial Public Class SchemeLog
 
         Dim RProgram As IEnumerable(Of DataSet1.RaceProgramRow)
 
-        RProgram = From c In DataSet1.RaceProgram.Where(Function(r) r.Program.Substring(0, 3) = OrgScheme.First.Program And r.HoldingStation = OrgScheme.First.HoldingStation And r.HoldingCountry = OrgScheme.First.HoldingCountry) _
+        RProgram = From c In DataSet1.RaceProgram.Where(Function(r) (r.RaceType = rprt Or rprt = "E") And r.Category = "MIDDLE DISTANCE") _
                        Select c
 
         Dim RCount As Integer = 0

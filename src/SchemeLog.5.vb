@@ -31,10 +31,10 @@ Partial Public Class SchemeLog
         DataSet1.GetSchemeLog.Clear()
         DataSet1.SchemeLog.Clear()
 
-        ' Matches the selected organisation and scheme name. The deferred query reruns each time
+        ' Matches the selected organisation. The deferred query reruns each time
         ' Schms.First is read below.
         Dim Schms = From schms_row In DataSet1.Schemes
-                         Where schms_row.OrgID = OrganisationComboBox.SelectedValue And schms_row.SchemeName = SchemeComboBox.Text
+                         Where schms_row.Organisation = OrganisationComboBox.Text
                          Select schms_row
 
         If Schms.Count = 0 Then
@@ -46,7 +46,7 @@ Partial Public Class SchemeLog
         Dim AllowedPts As Integer = Schms.First.MaxPoints
         If Schms.Count > 0 Then
             Dim RaceProg = From RaceProgram_row In DataSet1.RaceProgram
-                           Where RaceProgram_row.SchID = Schms.First.SchID And RaceProgram_row.RaceType = RaceMode
+                           Where (RaceProgram_row.RaceType = RaceMode Or RaceMode = "E") And RaceProgram_row.Category = "LONG DISTANCE"
                            Select RaceProgram_row
 
             ' The log has only the columns R1 to R20, so more races than that stop the run before
@@ -66,53 +66,53 @@ Partial Public Class SchemeLog
                 Dim SchResult As IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
 
                 ' The three conditions cover every combination of LeagueRadioButton and
-                ' IncludeJuniors, so SchResult is always assigned. They differ only in the Status
-                ' bit 32 filter, which is dropped only outside league mode with IncludeJuniors
+                ' IncludeJuniors, so SchResult is always assigned. They differ only in the JUNIORS
+                ' league filter, which is dropped only outside league mode with IncludeJuniors
                 ' set.
                 If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
-                    ' Results are ordered by LBU, highest first, then cut to MaxPoints rows, so
-                    ' the top bird gets the most points. LINQ ordering is stable, so tied LBU
+                    ' Results are ordered by Velocity, highest first, then cut to MaxPoints rows, so
+                    ' the top bird gets the most points. LINQ ordering is stable, so tied
                     ' values keep table order.
                     SchResult = (From rc_rslt In DataSet1.RaceResults
                     Where (rc_rslt.LoftName <> "") And _
-                    (rc_rslt.Race_ID = RaceID) And _
-                    ((rc_rslt.Status And 32) = 0) And _
+                    (rc_rslt.RaceName = RaceID) And _
+                    (rc_rslt.League <> "JUNIORS") And _
                     (rc_rslt.MemberNo <> "X~X") And _
                     (rc_rslt.MemberNo <> "X~X N") And _
-                    (rc_rslt.CodeNo <> "XXXXXXXX") And _
-                    (rc_rslt.CodeNo <> "99999999") And _
-                    (rc_rslt.Bird_Club <> "") And _
-                    (rc_rslt.LBU <> 0)
-                    Order By rc_rslt.LBU Descending
+                    (rc_rslt.RingNo <> "XXXXXXXX") And _
+                    (rc_rslt.RingNo <> "99999999") And _
+                    (rc_rslt.Club <> "") And _
+                    (rc_rslt.Velocity <> 0)
+                    Order By rc_rslt.Velocity Descending
                     Select rc_rslt).Take(AllowedPts)
                 End If
 
                 If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                     SchResult = (From rc_rslt In DataSet1.RaceResults
                   Where (rc_rslt.LoftName <> "") And _
-                  (rc_rslt.Race_ID = RaceID) And _
+                  (rc_rslt.RaceName = RaceID) And _
                   (rc_rslt.MemberNo <> "X~X") And _
                   (rc_rslt.MemberNo <> "X~X N") And _
-                  (rc_rslt.CodeNo <> "XXXXXXXX") And _
-                  (rc_rslt.CodeNo <> "99999999") And _
-                  (rc_rslt.Bird_Club <> "") And _
-                  (rc_rslt.LBU <> 0)
-                  Order By rc_rslt.LBU Descending
+                  (rc_rslt.RingNo <> "XXXXXXXX") And _
+                  (rc_rslt.RingNo <> "99999999") And _
+                  (rc_rslt.Club <> "") And _
+                  (rc_rslt.Velocity <> 0)
+                  Order By rc_rslt.Velocity Descending
                   Select rc_rslt).Take(AllowedPts)
                 End If
 
                 If LeagueRadioButton.Checked = True Then
                     SchResult = (From rc_rslt In DataSet1.RaceResults
                  Where (rc_rslt.LoftName <> "") And _
-                 (rc_rslt.Race_ID = RaceID) And _
-                 ((rc_rslt.Status And 32) = 0) And _
+                 (rc_rslt.RaceName = RaceID) And _
+                 (rc_rslt.League <> "JUNIORS") And _
                  (rc_rslt.MemberNo <> "X~X") And _
                  (rc_rslt.MemberNo <> "X~X N") And _
-                 (rc_rslt.CodeNo <> "XXXXXXXX") And _
-                 (rc_rslt.CodeNo <> "99999999") And _
-                 (rc_rslt.Bird_Club <> "") And _
-                 (rc_rslt.LBU <> 0)
-                 Order By rc_rslt.LBU Descending
+                 (rc_rslt.RingNo <> "XXXXXXXX") And _
+                 (rc_rslt.RingNo <> "99999999") And _
+                 (rc_rslt.Club <> "") And _
+                 (rc_rslt.Velocity <> 0)
+                 Order By rc_rslt.Velocity Descending
                  Select rc_rslt).Take(AllowedPts)
                 End If
                 ' Cleared for each race so the grouping below sums only this race's birds.
@@ -288,7 +288,7 @@ Partial Public Class SchemeLog
 
         ' This uses the same filter as RaceProg, so header slot p lines up with data column R<p>.
         Dim SchRows = From schm_row In DataSet1.RaceProgram
-                         Where schm_row.SchID = Schms.First.SchID And schm_row.RaceType = RaceMode
+                         Where (schm_row.RaceType = RaceMode Or RaceMode = "E") And schm_row.Category = "LONG DISTANCE"
                          Select schm_row
         Dim p As Integer = 0
         ' More than 8 races uses SchemesRprt, which has headers for 20; up to 8 uses

@@ -4,15 +4,15 @@ Partial Public Class SchemeLog
     Inherits Form
 
     ''' <summary>
-    ''' Builds the overall log in three passes over the same races: REGULAR results fill Kort,
-    ''' MIDDLE fill Middle and BOTTOM fill Lank. Each pass scores into GetSchemeLog, sums per
+    ''' Builds the overall log in three passes over the same races: short-distance races fill Kort,
+    ''' middle-distance Middle and long-distance Lank. Each pass scores into GetSchemeLog, sums per
     ''' member, then merges into GetOverallLog.
     ''' </summary>
     Public Sub UnionOverallSchemes()
         Dim SchemeType As String = ""
 
-        ' "E" makes the race filters below match every SchemeType. If no radio button is checked,
-        ' SchemeType stays empty and only races whose SchemeType equals the empty string match.
+        ' "E" makes the race filters below match every RaceType. If no radio button is checked,
+        ' SchemeType stays empty and only races whose RaceType equals the empty string match.
         If AllBirdsRadioButton.Checked = True Then
             SchemeType = "E"
         ElseIf OtherBirdsRadioButton.Checked = True Then
@@ -32,7 +32,7 @@ Partial Public Class SchemeLog
         ' combo box text.
         Dim qroles1 As IEnumerable(Of DataSet1.SchemesRow) = _
                         From myRow6 In DataSet1.Schemes _
-                            Where myRow6.SchemeNo = SchemeComboBox.Text And myRow6.OrgNo = OrganisationComboBox.Text And myRow6.FSType = "REGULAR" _
+                            Where myRow6.Organisation = OrganisationComboBox.Text _
                                 Select myRow6
 
         If qroles1.Count = 0 Then
@@ -47,12 +47,10 @@ Partial Public Class SchemeLog
             If qroles1.Count > 0 Then
 
 
-                ' Races are limited to the chosen organisation and season, and to races dated on
-                ' or before the picker value.
+                ' Races are limited to the chosen category.
                 Dim qroles2 As IEnumerable(Of DataSet1.RaceProgramRow) = _
                         From myRow In DataSet1.RaceProgram _
-                            Where myRow.OrgNo = OrganisationComboBox.Text And myRow.RaceSeason = ComboBox2.Text _
-                      And (myRow.SchemeType = SchemeType Or SchemeType = "E") And myRow.RaceDatetime <= CDate(DateTimePicker1.Value) _
+                            Where (myRow.RaceType = SchemeType Or SchemeType = "E") _
                                  Select myRow
 
                 Dim SNo1 As Integer = 0
@@ -64,19 +62,17 @@ Partial Public Class SchemeLog
                     Dim qroles7 As IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
 
                     ' Exactly one of the three filters below applies, so qroles7 is always set
-                    ' before the loop. A league run ignores SchemeNo and filters by OrgNo. With
-                    ' IncludeJuniors set, the FSType filter is dropped and every category counts
-                    ' in this pass.
+                    ' before the loop. With IncludeJuniors set, or in a league run, the distance
+                    ' filter is dropped and every distance counts in this pass.
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
 
-                        ' The highest FSDistance ranks first and gets the most points. Take caps
+                        ' The highest Velocity ranks first and gets the most points. Take caps
                         ' each race at BirdsScore birds.
                         qroles7 = _
                             (From myRow7 In DataSet1.RaceResults _
                              Where myRow7.RaceName = raceName1 _
-                             And myRow7.SchemeNo = SchemeComboBox.Text _
-                             And myRow7.MemberNo = myRow7.MemberNo And myRow7.FSType = "REGULAR" _
-                             Select myRow7).OrderByDescending(Function(n) n.FSDistance).Take(BirdsScore)
+                             And myRow7.MemberNo = myRow7.MemberNo And Col.Category = "SHORT DISTANCE" _
+                             Select myRow7).OrderByDescending(Function(n) n.Velocity).Take(BirdsScore)
 
                     End If
 
@@ -85,8 +81,7 @@ Partial Public Class SchemeLog
                         qroles7 = _
                             (From myRow7 In DataSet1.RaceResults _
                              Where myRow7.RaceName = raceName1 _
-                             And myRow7.SchemeNo = SchemeComboBox.Text _
-                             Select myRow7).OrderByDescending(Function(n) n.FSDistance).Take(BirdsScore)
+                             Select myRow7).OrderByDescending(Function(n) n.Velocity).Take(BirdsScore)
 
                     End If
 
@@ -95,8 +90,8 @@ Partial Public Class SchemeLog
 
                         qroles7 = _
                                (From myRow7 In DataSet1.RaceResults _
-                                Where myRow7.RaceName = raceName1 And myRow7.OrgNo = OrganisationComboBox.Text _
-                                Select myRow7).OrderByDescending(Function(n) n.FSDistance).Take(BirdsScore)
+                                Where myRow7.RaceName = raceName1 _
+                                Select myRow7).OrderByDescending(Function(n) n.Velocity).Take(BirdsScore)
 
                     End If
 
@@ -179,7 +174,7 @@ Partial Public Class SchemeLog
                         Dim newRowGrand = DataSet1.GetOverallLog.NewGetOverallLogRow()
                         newRowGrand.MemNo = gNo
                         newRowGrand.MemName = gName
-                        ' Kort holds the REGULAR pass total.
+                        ' Kort holds the short-distance pass total.
                         newRowGrand.Kort = gTotal
                         DataSet1.GetOverallLog.Rows.Add(newRowGrand)
                         Me.GetOverallLogBindingSource.EndEdit()
@@ -204,13 +199,12 @@ Partial Public Class SchemeLog
                 Next
 
 
-                ' Cleared so the MIDDLE totals do not include the REGULAR points scored above.
+                ' Cleared so the middle-distance totals do not include the short-distance points scored above.
                 DataSet1.GetSchemeLog.Clear()
 
                 Dim qroles11 As IEnumerable(Of DataSet1.RaceProgramRow) = _
                         From myRow11 In DataSet1.RaceProgram _
-                            Where myRow11.OrgNo = OrganisationComboBox.Text And myRow11.RaceSeason = ComboBox2.Text _
-                            And (myRow11.SchemeType = SchemeType Or SchemeType = "E") And myRow11.RaceDatetime <= CDate(DateTimePicker1.Value) _
+                            Where (myRow11.RaceType = SchemeType Or SchemeType = "E") _
                                 Select myRow11
 
                 Dim SNo5 As Integer = 0
@@ -223,15 +217,14 @@ Partial Public Class SchemeLog
                     Dim qroles71 As IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
 
                     ' Same three-way choice as the first pass, except the non-junior filter
-                    ' selects MIDDLE results.
+                    ' selects middle-distance races.
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
 
                         qroles71 = _
                              (From myRow71 In DataSet1.RaceResults _
                               Where myRow71.RaceName = raceName2 _
-                                       And myRow71.SchemeNo = SchemeComboBox.Text _
-                                         And myRow71.FSType = "MIDDLE" _
-                             Select myRow71).OrderByDescending(Function(n) n.FSDistance).Take(BirdsScore)
+                                         And Col11.Category = "MIDDLE DISTANCE" _
+                             Select myRow71).OrderByDescending(Function(n) n.Velocity).Take(BirdsScore)
 
                     End If
 
@@ -240,8 +233,7 @@ Partial Public Class SchemeLog
                         qroles71 = _
                              (From myRow71 In DataSet1.RaceResults _
                               Where myRow71.RaceName = raceName2 _
-                                       And myRow71.SchemeNo = SchemeComboBox.Text _
-                             Select myRow71).OrderByDescending(Function(n) n.FSDistance).Take(BirdsScore)
+                             Select myRow71).OrderByDescending(Function(n) n.Velocity).Take(BirdsScore)
 
                     End If
 
@@ -250,8 +242,8 @@ Partial Public Class SchemeLog
 
                         qroles71 = _
                                  (From myRow71 In DataSet1.RaceResults _
-                                  Where myRow71.RaceName = raceName2 And myRow71.OrgNo = OrganisationComboBox.Text _
-                                          Select myRow71).OrderByDescending(Function(n) n.FSDistance).Take(BirdsScore)
+                                  Where myRow71.RaceName = raceName2 _
+                                          Select myRow71).OrderByDescending(Function(n) n.Velocity).Take(BirdsScore)
 
                     End If
 
@@ -273,7 +265,7 @@ Partial Public Class SchemeLog
                         newRow71.Points = SNo6
 
                         ' Same first-bird and single-bird rules as the first pass, applied per
-                        ' race to MIDDLE results.
+                        ' race to middle-distance races.
                         If qroles1.First.FirstBirdCounts = True Then
                             If raceBirds1.Contains(col71.MemberNo) Then
                                 newRow71.Points = 1
@@ -321,7 +313,7 @@ Partial Public Class SchemeLog
                         Dim newRowGrand1 = DataSet1.GetOverallLog.NewGetOverallLogRow()
                         newRowGrand1.MemNo = gNo
                         newRowGrand1.MemName = gName
-                        ' Middle holds the MIDDLE pass total.
+                        ' Middle holds the middle-distance pass total.
                         newRowGrand1.Middle = gTotal
                         DataSet1.GetOverallLog.Rows.Add(newRowGrand1)
                         Me.GetOverallLogBindingSource.EndEdit()
@@ -344,13 +336,12 @@ Partial Public Class SchemeLog
                 Next
 
 
-                ' Cleared so the BOTTOM totals count only BOTTOM results.
+                ' Cleared so the long-distance totals count only long-distance races.
                 DataSet1.GetSchemeLog.Clear()
 
                 Dim qroles21 As IEnumerable(Of DataSet1.RaceProgramRow) = _
                        From myRow21 In DataSet1.RaceProgram _
-                           Where myRow21.OrgNo = OrganisationComboBox.Text And myRow21.RaceSeason = ComboBox2.Text _
-                           And (myRow21.SchemeType = SchemeType Or SchemeType = "E") And myRow21.RaceDatetime <= CDate(DateTimePicker1.Value) _
+                           Where (myRow21.RaceType = SchemeType Or SchemeType = "E") _
                                Select myRow21
 
                 Dim SNo11 As Integer = 0
@@ -364,15 +355,14 @@ Partial Public Class SchemeLog
 
                     ' Unlike the earlier passes, this runs for every non-league run. When
                     ' IncludeJuniors is set, the next block replaces it with the query that has no
-                    ' FSType filter.
+                    ' distance filter.
                     If LeagueRadioButton.Checked = False Then
 
                         qroles72 = _
                              (From myRow72 In DataSet1.RaceResults _
                               Where myRow72.RaceName = raceName3 _
-                                       And myRow72.SchemeNo = SchemeComboBox.Text _
-                                         And myRow72.FSType = "BOTTOM" _
-                             Select myRow72).OrderByDescending(Function(n) n.FSDistance).Take(BirdsScore)
+                                         And Col21.Category = "LONG DISTANCE" _
+                             Select myRow72).OrderByDescending(Function(n) n.Velocity).Take(BirdsScore)
 
                     End If
 
@@ -381,8 +371,7 @@ Partial Public Class SchemeLog
                         qroles72 = _
                              (From myRow72 In DataSet1.RaceResults _
                               Where myRow72.RaceName = raceName3 _
-                                       And myRow72.SchemeNo = SchemeComboBox.Text _
-                             Select myRow72).OrderByDescending(Function(n) n.FSDistance).Take(BirdsScore)
+                             Select myRow72).OrderByDescending(Function(n) n.Velocity).Take(BirdsScore)
 
                     End If
 
@@ -390,8 +379,8 @@ Partial Public Class SchemeLog
 
                         qroles72 = _
                                  (From myRow72 In DataSet1.RaceResults _
-                                  Where myRow72.RaceName = raceName3 And myRow72.OrgNo = OrganisationComboBox.Text _
-                                          Select myRow72).OrderByDescending(Function(n) n.FSDistance).Take(BirdsScore)
+                                  Where myRow72.RaceName = raceName3 _
+                                          Select myRow72).OrderByDescending(Function(n) n.Velocity).Take(BirdsScore)
 
                     End If
 
@@ -412,7 +401,7 @@ Partial Public Class SchemeLog
                         End If
                         newRow72.Points = SNo12
 
-                        ' Same per-race rules as the earlier passes, applied to BOTTOM results.
+                        ' Same per-race rules as the earlier passes, applied to long-distance races.
                         If qroles1.First.FirstBirdCounts = True Then
                             If raceBirds2.Contains(col72.MemberNo) Then
                                 newRow72.Points = 1
@@ -461,7 +450,7 @@ Partial Public Class SchemeLog
                         Dim newRowGrand2 = DataSet1.GetOverallLog.NewGetOverallLogRow()
                         newRowGrand2.MemNo = gNo
                         newRowGrand2.MemName = gName
-                        ' Lank holds the BOTTOM pass total.
+                        ' Lank holds the long-distance pass total.
                         newRowGrand2.Lank = gTotal
                         DataSet1.GetOverallLog.Rows.Add(newRowGrand2)
                         Me.GetOverallLogBindingSource.EndEdit()

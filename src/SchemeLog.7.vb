@@ -15,8 +15,8 @@ Partial Public Class SchemeLog
     ''' </summary>
     Sub FedShortSchemes()
 
-        ' Stays empty if no category radio button is checked, and every query then matches only
-        ' RaceCat = "".
+        ' Stays empty if no category radio button is checked, and the race queries then match only
+        ' RaceType = "".
         Dim RaceCategory As String = ""
         '----------------------------------------------------------------------
         If AllBirdsRadioButton.Checked = True Then
@@ -33,7 +33,7 @@ Partial Public Class SchemeLog
         Me.DataSet1.SchemeLog.Clear()
         '----------------------------------------------------------------------
         Dim SchemeRows = (From Schm In DataSet1.Schemes
-                          Where Schm.SchemeName = SchemeComboBox.Text
+                          Where Schm.Organisation = OrganisationComboBox.Text
                           Select Schm)
 
         ' Without a scheme row there is no MaxPoints or counting system, so the method stops here.
@@ -48,10 +48,7 @@ Partial Public Class SchemeLog
         If SchemeRows.Count > 0 Then
 
             Dim Schemeprogram = (From Race In DataSet1.RaceProgram
-                                 Where Race.RaceCat = RaceCategory And
-                                                  Race.SchemeName = SchemeComboBox.Text And
-                                                  Race.Club = OrganisationComboBox.Text And
-                                                  RTrim(Race.Association) = ComboBox1.Text
+                                 Where (Race.RaceType = RaceCategory Or RaceCategory = "E") And Race.Category = "SHORT DISTANCE"
                                  Select Race)
 
             ' SchemeLog holds only R1 to R20, one column per race, so more than 20 races cannot be
@@ -74,43 +71,32 @@ Partial Public Class SchemeLog
                 ' before use.
                 Dim RaceMemberResults As IEnumerable(Of VelriRel.DataSet1.RaceResultsRow) = Nothing
 
-                ' Non-league results need no schedule number, more than one bird entered, and a
-                ' date from Racedate2 to Racedate1 inclusive. They are matched to the race by Re
-                ' equal to the race name. Juniors are left out unless IncludeJuniors is set.
-                ' Highest Dec comes first, and only the top MaxPoints birds are kept.
+                ' Non-league results are the division's birds, matched to the race by RaceName.
+                ' Juniors are left out unless IncludeJuniors is set.
+                ' Highest Velocity comes first, and only the top MaxPoints birds are kept.
                 If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
                     RaceMemberResults = (From res In DataSet1.RaceResults
-                                         Where res.EventDate >= TheRace.Racedate2 And
-                                          res.EventDate <= TheRace.Racedate1 And
-                                          res.MemberName <> "JUNIOR" And
-                                          res.ScheduleNo = "" And
-                                          res.Re = sPts And
-                                          res.RaceCat = RaceCategory And
-                                          res.NoBirdsEntered > 1
-                                         Order By res.Dec Descending).Take(PointsToCount)
+                                         Where res.Fed = OrganisationComboBox.Text And
+                                          res.League <> "JUNIORS" And
+                                          res.RaceName = sPts
+                                         Order By res.Velocity Descending).Take(PointsToCount)
                 End If
 
                 If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                     RaceMemberResults = (From res In DataSet1.RaceResults
-                                         Where res.EventDate >= TheRace.Racedate2 And
-                                          res.EventDate <= TheRace.Racedate1 And
-                                          res.ScheduleNo = "" And
-                                          res.Re = sPts And
-                                          res.RaceCat = RaceCategory And
-                                          res.NoBirdsEntered > 1
-                                         Order By res.Dec Descending).Take(PointsToCount)
+                                         Where res.Fed = OrganisationComboBox.Text And
+                                          res.RaceName = sPts
+                                         Order By res.Velocity Descending).Take(PointsToCount)
                 End If
 
-                ' League results need a schedule number and skip the junior and bird-count
-                ' filters.
+                ' League results are the division's birds of the scheme chosen in SchemeComboBox,
+                ' juniors included.
                 If LeagueRadioButton.Checked = True Then
                     RaceMemberResults = (From res In DataSet1.RaceResults
-                    Where res.EventDate >= TheRace.Racedate2 And
-                                             res.EventDate <= TheRace.Racedate1 And
-                                             res.ScheduleNo <> "" And
-                                             res.Re = sPts And
-                                             res.RaceCat = RaceCategory
-                                         Order By res.Dec Descending).Take(PointsToCount)
+                    Where res.Fed = OrganisationComboBox.Text And
+                                             res.League = SchemeComboBox.Text And
+                                             res.RaceName = sPts
+                                         Order By res.Velocity Descending).Take(PointsToCount)
                 End If
 
                 ' Cleared for each race so the grouping below sums only this race's birds.
@@ -291,15 +277,10 @@ Partial Public Class SchemeLog
             Next
         End If
 
-        ' Headings come from this query, which filters by SchemeYear and not by Association, while
-        ' the points columns were numbered from Schemeprogram. Heading N only matches column RN if
-        ' both queries return the same races in the same order. ComboBox1.Text must be numeric
-        ' here or CInt throws.
+        ' Headings come from this query, which has the same filter as Schemeprogram, so heading N
+        ' matches column RN.
         Dim Schemeraces = (From Race In DataSet1.RaceProgram
-                                 Where Race.RaceCat = RaceCategory And
-                                                  Race.SchemeName = SchemeComboBox.Text And
-                                                  Race.SchemeYear = CInt(ComboBox1.Text) And
-                                                  Race.Club = OrganisationComboBox.Text
+                                 Where (Race.RaceType = RaceCategory Or RaceCategory = "E") And Race.Category = "SHORT DISTANCE"
                                  Select Race)
 
         '----------Populate layout-------------------------------------------------

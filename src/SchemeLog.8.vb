@@ -28,7 +28,7 @@ Partial Public Class SchemeLog
 
         Dim MaxPoints As Integer
         ' The query is lazy, so Count and each First re-run it against the current combo text.
-        Dim Schemes = From all In DataSet1.Schemes Where all.SchemeName = SchemeComboBox.Text Select all
+        Dim Schemes = From all In DataSet1.Schemes Where all.Organisation = OrganisationComboBox.Text Select all
         If Schemes.Count = 0 Then MsgBox("No Scheme for This Organisation !", vbInformation) : Exit Sub
 
         ' Only the first matching scheme supplies the points and the counting rules.
@@ -38,8 +38,7 @@ Partial Public Class SchemeLog
         ' Always true here, because an empty scheme list has already exited.
         If Schemes.Count > 0 Then
             Races = From all In DataSet1.RaceProgram _
-                     Where all.Organisation = OrganisationComboBox.Text And all.SeasonYear = SeasonYearComboBox.Text _
-                    And all.RaceType = Zone _
+                    Where (all.RaceType = Zone Or Zone = "E") And all.Category = "MIDDLE DISTANCE" _
                     Select all
             ' Only columns R1 to R20 exist. Both tables are already cleared by this point, so
             ' exiting here leaves no log.
@@ -63,7 +62,7 @@ Partial Public Class SchemeLog
                                      Or all.RaceName = row.RaceName And all.Sex = "COCK" _
                                      Or all.RaceName = row.RaceName And all.Sex = "HEN" _
                                      Or all.RaceName = row.RaceName And all.Sex = "COCKHEN" _
-                                      Order By all.TotalSpeed Descending Take MaxPoints
+                                      Where all.Fed = OrganisationComboBox.Text Order By all.Velocity Descending Take MaxPoints
                 End If
                 ' Same as above with the junior classes added. A class string must equal
                 ' RaceResults.Sex exactly to be counted.
@@ -80,13 +79,13 @@ Partial Public Class SchemeLog
                                      Or all.RaceName = row.RaceName And all.Sex = "COCK" _
                                      Or all.RaceName = row.RaceName And all.Sex = "HEN" _
                                      Or all.RaceName = row.RaceName And all.Sex = "COCKHEN" _
-                                      Order By all.TotalSpeed Descending Take MaxPoints
+                                      Where all.Fed = OrganisationComboBox.Text Order By all.Velocity Descending Take MaxPoints
                 End If
                 ' League logs rank every result for the race, whatever the class.
                 If LeagueRadioButton.Checked = True Then
                     Result = From all In DataSet1.RaceResults _
                               Where all.RaceName = row.RaceName _
-                              Order By all.TotalSpeed Descending Take MaxPoints
+                              Where all.Fed = OrganisationComboBox.Text Order By all.Velocity Descending Take MaxPoints
                 End If
 
                 ' Cleared for each race, so the grouping below totals only the current race's
@@ -254,8 +253,7 @@ Partial Public Class SchemeLog
 
         ' //////////////// PRINT SCHEMES LOG /////////////////
         RaceList = From all In DataSet1.RaceProgram _
-             Where all.Organisation = OrganisationComboBox.Text And all.SeasonYear = SeasonYearComboBox.Text _
-            And all.RaceType = Zone _
+            Where (all.RaceType = Zone Or Zone = "E") And all.Category = "MIDDLE DISTANCE" _
                 Select all
         ' RaceList repeats the Races filter, so the headers are numbered in the same order the
         ' races were logged and RaceN heads column RN.

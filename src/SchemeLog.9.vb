@@ -29,7 +29,7 @@ Partial Public Class SchemeLog
         Dim clubname As String = OrganisationComboBox.Text
 
         ' Select Scheme Details
-        Dim scheme = From row In DataSet1.Schemes Where row.SchemeName = schemename And row.OrgName = clubname Select row
+        Dim scheme = From row In DataSet1.Schemes Where row.Organisation = clubname Select row
         ' Check there is a scheme
         If scheme.Count = 0 Then
             ' The scheme query is deferred, so each Count and First below runs it again over
@@ -43,9 +43,8 @@ Partial Public Class SchemeLog
         If scheme.Count > 0 Then
             ' The same race filter is used again below for the report headers. Keep the three
             ' copies identical so the columns and headers line up.
-            Dim raceAR = From row In DataSet1.RaceProgram Where row.OrgName = clubname And _
-                row.RaceName Like schemename & "%" And _
-                row.RaceType = RaceType Select row
+            Dim raceAR = From row In DataSet1.RaceProgram Where _
+                (row.RaceType = RaceType Or RaceType = "E") And row.Category = "LONG DISTANCE" Select row
             ' Check race count for max of 20 races
 
             If raceAR.Count > 20 Then
@@ -61,30 +60,30 @@ Partial Public Class SchemeLog
             ' result column and the header formula.
             For Each row In raceAR
                 racecounter += 1
-                ' The race name is matched against RacNo in the results.
+                ' The race name is matched against RaceName in the results.
                 Dim RacName As String = row.RaceName
                 ' Which race are we looking at (1 - 20)
                 Dim race As Integer = racecounter
                 ' Get the race results into the schemelog dataset. If a junior series then dont include junior results
                 Dim items As IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
                 ' Exactly one of these three branches sets items. Outside a league, the
-                ' IncludeJuniors setting decides whether JUNIOR division birds count. A league
+                ' IncludeJuniors setting decides whether JUNIORS league birds count. A league
                 ' always counts every bird. Each branch keeps only the fastest MaxPoints birds by
-                ' MattsAVSpeed.
+                ' Velocity.
                 If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
                     items = (From raceItem In DataSet1.RaceResults
-                                    Where raceItem.RacNo = RacName And _
-                                    raceItem.Division <> "JUNIOR" Select raceItem Order By raceItem.MattsAVSpeed Descending).Take(maxpoints)
+                                    Where raceItem.RaceName = RacName And raceItem.Fed = clubname And _
+                                    raceItem.League <> "JUNIORS" Select raceItem Order By raceItem.Velocity Descending).Take(maxpoints)
                 End If
                 ' Get the race results into the schemelog dataset. If a not a junior series then include all results
                 If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                     items = (From raceItem In DataSet1.RaceResults
-                                    Where raceItem.RacNo = RacName Select raceItem Order By raceItem.MattsAVSpeed Descending).Take(maxpoints)
+                                    Where raceItem.RaceName = RacName And raceItem.Fed = clubname Select raceItem Order By raceItem.Velocity Descending).Take(maxpoints)
                 End If
                 ' Get the community race results into the schemelog dataset
                 If LeagueRadioButton.Checked Then
                     items = (From raceItem In DataSet1.RaceResults
-                                    Where raceItem.RacNo = RacName Select raceItem Order By raceItem.MattsAVSpeed Descending).Take(maxpoints)
+                                    Where raceItem.RaceName = RacName And raceItem.Fed = clubname Select raceItem Order By raceItem.Velocity Descending).Take(maxpoints)
                 End If
                 ' GetSchemeLog is cleared for each race, so the totals below sum only the current
                 ' race.
@@ -129,7 +128,7 @@ Partial Public Class SchemeLog
                 ' column of SchemeLog.
                 For Each row1 In memberTotals
                     ' The loft name is taken from Members, not from the race result row.
-                    Dim fldrec = From row2 In DataSet1.Members Where row2.MemNo = row1.MemNumber Select row2
+                    Dim fldrec = From row2 In DataSet1.Members Where row2.MemberNo = row1.MemNumber Select row2
                     ' If adding the new row throws, the Catch writes this race's total into the
                     ' member's existing SchemeLog rows instead.
                     Try
@@ -245,9 +244,8 @@ Partial Public Class SchemeLog
 
         ' Next Section Is For Long Log Results ==================================================
         ' Select Races for Scheme. Limited to 20 Races
-        Dim raceArray = From row In DataSet1.RaceProgram Where row.OrgName = clubname And _
-        row.RaceName Like schemename & "%" And _
-        row.RaceType = RaceType Select row
+        Dim raceArray = From row In DataSet1.RaceProgram Where _
+        (row.RaceType = RaceType Or RaceType = "E") And row.Category = "LONG DISTANCE" Select row
 
         ' Continue if there are more than 8 races
         Dim racecount = 0
@@ -362,9 +360,8 @@ Partial Public Class SchemeLog
         '****************************************************************
         ' Start Portrait Long Distance Code
         ' Select Races for Scheme. Limited to 8 Races
-        Dim raceArray1 = From row In DataSet1.RaceProgram Where row.OrgName = clubname And _
-       row.RaceName Like schemename & "%" And _
-       row.RaceType = RaceType Select row
+        Dim raceArray1 = From row In DataSet1.RaceProgram Where _
+       (row.RaceType = RaceType Or RaceType = "E") And row.Category = "LONG DISTANCE" Select row
 
         ' Continue if there are less than 9 races
         Dim racecount1 = 0

@@ -10,15 +10,15 @@ Partial Public Class SchemeLog
 
 
     ''' <summary>
-    ''' Builds the middle-distance log for the selected scheme and category. It scores each race in
-    ''' the scheme's week, year and distance band, writes each member's points into R1 to R20, then
+    ''' Builds the middle-distance log for the selected organisation's scheme and category. It scores
+    ''' each middle-distance race of the category, writes each member's points into R1 to R20, then
     ''' fills and shows the landscape or portrait report.
     ''' </summary>
     Sub ClubMidSchemes()
 
         Dim ClubNo As String = ""
-        ' The chosen category becomes the ClubNo filter for schemes, races, results and the club
-        ' name.
+        ' The chosen category filters the races by RaceType; "E" (All Races) takes every
+        ' type.
         If AllBirdsRadioButton.Checked Then
             ClubNo = "E"
         ElseIf OtherBirdsRadioButton.Checked Then
@@ -33,8 +33,8 @@ Partial Public Class SchemeLog
         DataSet1.GetSchemeLog.Clear()
         DataSet1.SchemeLog.Clear()
 
-        ' Only the first matching scheme supplies points, week, year and distance band.
-        Dim SchemesQuery = From mSchemes In DataSet1.Schemes Where mSchemes.ClubNo = ClubNo And mSchemes.SchemeName = SchemeComboBox.Text Select mSchemes
+        ' Only the first matching scheme supplies points and the scoring rule.
+        Dim SchemesQuery = From mSchemes In DataSet1.Schemes Where mSchemes.Organisation = OrganisationComboBox.Text Select mSchemes
         If SchemesQuery.Count = 0 Then
             MsgBox("No Scheme for This Organisation !", MsgBoxStyle.Information)
             Exit Sub
@@ -46,9 +46,8 @@ Partial Public Class SchemeLog
 
         If SchemesQuery.Count > 0 Then
 
-            ' The distance band excludes StartDist and includes EndDist: with 100 and 200, a race
-            ' of 100 is left out and one of 200 counts.
-            Dim RaceQuery = From mRace In DataSet1.RaceProgram Where mRace.ClubNo = ClubNo And mRace.Week = SchemesQuery.First.Week And mRace.Year = SchemesQuery.First.Year And mRace.Distance > SchemesQuery.First.StartDist And mRace.Distance <= SchemesQuery.First.EndDist Select mRace
+            ' Only the middle-distance races of the category are scored.
+            Dim RaceQuery = From mRace In DataSet1.RaceProgram Where (mRace.RaceType = ClubNo Or ClubNo = "E") And mRace.Category = "MIDDLE DISTANCE" Select mRace
 
             ' The log holds only columns R1 to R20, one per race. This check also keeps RaceNo
             ' within the Select Case below.
@@ -63,18 +62,18 @@ Partial Public Class SchemeLog
                 ' points.
                 RaceNo = RaceNo + 1
                 Dim ResultsQuery As IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
-                ' Outside league mode the top MaxPoints birds by Ypm score. Without IncludeJuniors
-                ' only rows with BirdofYear set are considered.
+                ' Outside league mode the top MaxPoints birds by Velocity score. Without IncludeJuniors
+                ' the JUNIORS league is left out.
                 If Not LeagueRadioButton.Checked And Not Settings1.Default.IncludeJuniors Then
-                    ResultsQuery = (From mResults In DataSet1.RaceResults Where mResults.ClubNo = ClubNo And mResults.Week = SchemesQuery.First.Week And mResults.Year = SchemesQuery.First.Year And mResults.RaceName = RaceName And mResults.BirdofYear = True And mResults.Distance > SchemesQuery.First.StartDist And mResults.Distance <= SchemesQuery.First.EndDist Select mResults Order By mResults.Ypm Descending).Take(TopPoints)
+                    ResultsQuery = (From mResults In DataSet1.RaceResults Where mResults.Club = OrganisationComboBox.Text And mResults.RaceName = RaceName And mResults.League <> "JUNIORS" Select mResults Order By mResults.Velocity Descending).Take(TopPoints)
                 End If
                 If Not LeagueRadioButton.Checked And Settings1.Default.IncludeJuniors Then
-                    ResultsQuery = (From mResults In DataSet1.RaceResults Where mResults.ClubNo = ClubNo And mResults.Week = SchemesQuery.First.Week And mResults.Year = SchemesQuery.First.Year And mResults.RaceName = RaceName And mResults.Distance > SchemesQuery.First.StartDist And mResults.Distance <= SchemesQuery.First.EndDist Select mResults Order By mResults.Ypm Descending).Take(TopPoints)
+                    ResultsQuery = (From mResults In DataSet1.RaceResults Where mResults.Club = OrganisationComboBox.Text And mResults.RaceName = RaceName Select mResults Order By mResults.Velocity Descending).Take(TopPoints)
                 End If
-                ' League mode ranks by Yards instead of Ypm and ignores BirdofYear. Order By is
+                ' League mode counts the juniors too. Order By is
                 ' stable, so tied birds keep their table order.
                 If LeagueRadioButton.Checked Then
-                    ResultsQuery = (From mResults In DataSet1.RaceResults Where mResults.ClubNo = ClubNo And mResults.Week = SchemesQuery.First.Week And mResults.Year = SchemesQuery.First.Year And mResults.RaceName = RaceName And mResults.Distance > SchemesQuery.First.StartDist And mResults.Distance <= SchemesQuery.First.EndDist Select mResults Order By mResults.Yards Descending).Take(TopPoints)
+                    ResultsQuery = (From mResults In DataSet1.RaceResults Where mResults.Club = OrganisationComboBox.Text And mResults.RaceName = RaceName Select mResults Order By mResults.Velocity Descending).Take(TopPoints)
                 End If
 
                 ' Cleared for every race so the grouping below sums only this race's points;
@@ -134,7 +133,7 @@ Partial Public Class SchemeLog
                 For Each z In GroupMembers
 
                     ' The name comes from Members rather than from the result's LoftName.
-                    Dim SelQuery = From mMem In DataSet1.Members Where mMem.MemNo = z.GrpMemNo Select mMem
+                    Dim SelQuery = From mMem In DataSet1.Members Where mMem.MemberNo = z.GrpMemNo Select mMem
 
                     Try
                         MemNo = z.GrpMemNo
@@ -248,15 +247,14 @@ Partial Public Class SchemeLog
         End If
 
         ' Print Logsheet
-        Dim RaceProgQuery = From mProg In DataSet1.RaceProgram Where mProg.ClubNo = ClubNo And mProg.Week = SchemesQuery.First.Week And mProg.Year = SchemesQuery.First.Year Select mProg
+        Dim RaceProgQuery = From mProg In DataSet1.RaceProgram Where (mProg.RaceType = ClubNo Or ClubNo = "E") And mProg.Category = "MIDDLE DISTANCE" Select mProg
         ' RaceCount starts at zero in whichever branch runs, because the two branches exclude each
         ' other.
         Dim RaceCount As Integer = 0
 
 
         ' More than eight races uses the landscape report, with up to twenty race headers; eight
-        ' or fewer use the portrait one. This count covers the whole week and year, not only the
-        ' scheme's distance band.
+        ' or fewer use the portrait one.
         If RaceProgQuery.Count > 8 Then
 
             For Each n In RaceProgQuery
@@ -318,7 +316,7 @@ Partial Public Class SchemeLog
                 Exit Sub
             End If
 
-            Dim OrgQuery = From mOrg In DataSet1.Clubs Where mOrg.ClubNo = ClubNo Select mOrg
+            Dim OrgQuery = From mOrg In DataSet1.Clubs Where mOrg.ClubName = OrganisationComboBox.Text Select mOrg
 
             SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrgQuery.First.ClubFullName & "'"
 
@@ -389,7 +387,7 @@ Partial Public Class SchemeLog
                 Exit Sub
             End If
 
-            Dim OrgQuery = From mOrg In DataSet1.Clubs Where mOrg.ClubNo = ClubNo Select mOrg
+            Dim OrgQuery = From mOrg In DataSet1.Clubs Where mOrg.ClubName = OrganisationComboBox.Text Select mOrg
 
             PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrgQuery.First.ClubFullName & "'"
 

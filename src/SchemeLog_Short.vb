@@ -6,7 +6,7 @@ Partial Public Class SchemeLog
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Builds the short distance log: scores each programmed race of the season into SchemeLog,
+    ''' Builds the short distance log: scores each programmed race of the category into SchemeLog,
     ''' then fills the race headings and shows the landscape or portrait report.
     ''' </summary>
     Sub CombineShortScheme()
@@ -15,21 +15,20 @@ Partial Public Class SchemeLog
         If OtherBirdsRadioButton.Checked = True Then Raceless = "OPEN"
         If YearlingRadioButton.Checked = True Then Raceless = "YEARLINGS"
         If TrainingRadioButton.Checked = True Then Raceless = "TRAINING"
-        ' Both log tables are refilled before scoring so rows are added to freshly loaded data.
-        GetSchemeLogTableAdapter.Fill(DataSet1.GetSchemeLog)
-        SchemeLogTableAdapter.Fill(DataSet1.SchemeLog)
+        ' Both log tables are emptied before scoring so a rerun does not add to the previous log.
+        DataSet1.GetSchemeLog.Clear()
+        DataSet1.SchemeLog.Clear()
         Dim mSchemes = From row In Me.DataSet1.Schemes
-                Where row.SchemeName = SchemeComboBox.Text And row.OrgCode = SchCode And row.Racing = Raceless
+                Where row.Organisation = OrganisationComboBox.Text
                 Select row
-        ' Nothing is scored or shown when no scheme matches the name, organisation and race
-        ' category.
+        ' Nothing is scored or shown when the organisation has no scheme.
         If mSchemes.Count = 0 Then MsgBox("No Scheme for This Organisation !", MsgBoxStyle.Information) : Exit Sub
         ' MaxPoints is both the points for the best result and the number of results scored per
         ' race.
         Dim mPoints As Integer = mSchemes.First.MaxPoints
         If mSchemes.Count > 0 Then
             Dim sRace = From rd In Me.DataSet1.RaceProgram 'Select Races for short scheme
-                        Where rd.Code = SchCode And rd.Season = SeasonComboBox.Text
+                        Where (rd.RaceType = Raceless Or Raceless = "E") And rd.Category = "SHORT DISTANCE"
                         Select rd
             ' Only 20 race columns (R1 to R20) and 20 heading fields exist, so a longer programme
             ' stops the whole log rather than dropping races.
@@ -42,30 +41,30 @@ Partial Public Class SchemeLog
                 ' both queries must keep the same filter.
                 x = x + 1
                 Dim bResults As IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
-                ' Without the league option and with juniors excluded, only rows whose LoftNo
-                ' equals MemberNo are scored. The other two branches keep every row. One of the
+                ' Without the league option and with juniors excluded, the JUNIORS league is
+                ' left out. The other two branches keep every row of the section. One of the
                 ' three always assigns bResults.
                 If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then bResults = (From Brw In Me.DataSet1.RaceResults
-                    Where Brw.LoftNo = Brw.MemberNo And
-                    Brw.OrgCode = ComboBox1.SelectedValue.ToString And Brw.SeasonCode = SeasonComboBox.Text And
+                    Where Brw.League <> "JUNIORS" And
+                    (Brw.Combine1 = OrganisationComboBox.Text Or Brw.Combine2 = OrganisationComboBox.Text) And
                     Brw.RaceName = sRac
-                    Select Brw Order By Brw.LoftDistance Descending).Take(mPoints)
+                    Select Brw Order By Brw.Velocity Descending).Take(mPoints)
 
                 If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then bResults = (From Brw In Me.DataSet1.RaceResults Where
-                    Brw.OrgCode = ComboBox1.SelectedValue.ToString And Brw.SeasonCode = SeasonComboBox.Text And
+                    (Brw.Combine1 = OrganisationComboBox.Text Or Brw.Combine2 = OrganisationComboBox.Text) And
                     Brw.RaceName = sRac
-                    Select Brw Order By Brw.LoftDistance Descending).Take(mPoints)
+                    Select Brw Order By Brw.Velocity Descending).Take(mPoints)
 
                 If LeagueRadioButton.Checked = True Then bResults = (From Brw In Me.DataSet1.RaceResults
-                Where Brw.OrgCode = ComboBox1.SelectedValue.ToString And Brw.SeasonCode = SeasonComboBox.Text And
+                Where (Brw.Combine1 = OrganisationComboBox.Text Or Brw.Combine2 = OrganisationComboBox.Text) And
                     Brw.RaceName = sRac
-                 Select Brw Order By Brw.LoftDistance Descending).Take(mPoints)
+                 Select Brw Order By Brw.Velocity Descending).Take(mPoints)
                 ' GetSchemeLog is cleared for every race, so the sums grouped below cover this
                 ' race only.
                 Me.DataSet1.GetSchemeLog.Clear()
                 Dim Bird1 As New List(Of String)
-                ' Points fall by one per result down the distance order. With MaxPoints 5, the
-                ' five best distances get 5, 4, 3, 2 and 1.
+                ' Points fall by one per result down the velocity order. With MaxPoints 5, the
+                ' five best velocities get 5, 4, 3, 2 and 1.
                 Dim Mypoints As Integer = mPoints
                 For Each brd As DataSet1.RaceResultsRow In bResults
                     Dim gSchRow As DataSet1.GetSchemeLogRow = Me.DataSet1.GetSchemeLog.NewGetSchemeLogRow
@@ -98,7 +97,7 @@ Partial Public Class SchemeLog
                 Dim p1Points As Integer = 0
                 For Each c In mem
                     Dim Pth = From row In Me.DataSet1.Members
-                    Where row.MemberNumber = c.MemNo
+                    Where row.MemberNo = c.MemNo
                     Select row
                     ' Adding a new row is tried first, and any exception here (including a member
                     ' number missing from Members at Pth.First) falls back to the Catch, which
@@ -172,7 +171,7 @@ Partial Public Class SchemeLog
         End If
         If mSchemes.Count > 0 Then
             Dim sRace = From rd In Me.DataSet1.RaceProgram
-                        Where rd.Code = SchCode And rd.Season = SeasonComboBox.Text
+                        Where (rd.RaceType = Raceless Or Raceless = "E") And rd.Category = "SHORT DISTANCE"
                         Select rd
             Dim x As Integer = 0
             ' More than 8 races use the landscape report with 20 heading fields. Up to 8 use the

@@ -623,8 +623,6 @@ Partial Class Schemes
         CType(Me.SchemesDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.SchemesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataSet1, System.ComponentModel.ISupportInitialize).EndInit()
-        ' Sorted after EndInit: Mono's BindingSource refuses a sort before its list is bound.
-        Me.SchemesBindingSource.Sort = "Organisation"
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()
         Me.GroupBox4.ResumeLayout(False)

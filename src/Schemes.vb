@@ -7,6 +7,8 @@ Public Class Schemes
         Me.ClubsTableAdapter.Fill(Me.DataSet1.Clubs)
         Me.UnionInfoTableAdapter.Fill(Me.DataSet1.UnionInfo)
         Me.SchemesTableAdapter.Fill(Me.DataSet1.Schemes)
+        ' Sorted once filled: under Mono an earlier sort unbinds the form's bound boxes.
+        Me.SchemesBindingSource.Sort = "Organisation"
         Me.FormBorderStyle = Windows.Forms.FormBorderStyle.None
         Me.Location = New Point(0, 0)
 

@@ -42,6 +42,8 @@ Namespace CrystalDecisions.Windows.Forms
         End Property
 
         Private Sub ShowReport(ByVal report As ReportClass)
+            ' Back to the first column first: Mono's grid fails to bind a narrower table while scrolled.
+            _grid.HorizontalScrollingOffset = 0
             _grid.DataSource = Nothing
             If report Is Nothing Then
                 _headings.Text = ""

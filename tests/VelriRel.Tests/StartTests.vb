@@ -22,6 +22,8 @@ Public Class StartTests
         End Using
         Settings1.Default.Reload()
         Assert.Equal(Not Before, Settings1.Default.IncludeJuniors)
+        Settings1.Default.IncludeJuniors = Before
+        Settings1.Default.Save()
     End Sub
 
     <Fact>
