@@ -157,10 +157,10 @@ Partial Public Class SchemeLog
                 For Each Col5 In qMember
 
                     Dim memNo1 As String = Col5.MemNo
-                    ' Matches the member's LoftName against MemNo. If no row matches, First throws
+                    ' Looks the member up by MemNo. If no row matches, First throws
                     ' and the catch branch runs.
                     qB5 = From myRow4 In DataSet1.Members _
-                            Where myRow4.LoftName = memNo1 _
+                            Where myRow4.MemberNo = memNo1 _
                             Select myRow4
 
 
@@ -301,7 +301,7 @@ Partial Public Class SchemeLog
 
                     Dim memNo2 As String = Col8.MemNo
                     qB8 = From myRow9 In DataSet1.Members _
-                            Where myRow9.LoftName = memNo2 _
+                            Where myRow9.MemberNo = memNo2 _
                             Select myRow9
 
 
@@ -438,7 +438,7 @@ Partial Public Class SchemeLog
 
                     Dim memNo3 As String = Col11.MemNo
                     qB11 = From myRow12 In DataSet1.Members _
-                            Where myRow12.LoftName = memNo3 _
+                            Where myRow12.MemberNo = memNo3 _
                             Select myRow12
 
 
