@@ -89,9 +89,9 @@ Partial Public Class RaceEvaluation
     End Sub
     ''' <summary>
     ''' Only digits and backspace reach the hours box. Every other key is swallowed by setting
-    ''' Handled.
+    ''' Handled. The ring, year and race number boxes take digits the same way.
     ''' </summary>
-    Private Sub ClockHoursTxt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ClockHoursTxt.KeyPress
+    Private Sub ClockHoursTxt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ClockHoursTxt.KeyPress, RingNoTextBox.KeyPress, YearTextBox.KeyPress, TPraceNumberTextBox.KeyPress
 
         ' Character code 8 is backspace. It is let through so the user can still delete digits.
         If Asc(e.KeyChar) = 8 Then
@@ -283,14 +283,6 @@ Partial Public Class RaceEvaluation
         Next
         If e.KeyCode = Keys.Enter Then RingNoTextBox.Focus()
     End Sub
-    Private Sub RingNoTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles RingNoTextBox.KeyPress
-        If Asc(e.KeyChar) = 8 Then
-            Exit Sub
-        ElseIf Not IsNumeric(e.KeyChar) Then
-            e.KeyChar = ""
-            e.Handled = True
-        End If
-    End Sub
     ''' <summary>
     ''' Enter moves on to the letters. A ring that is one of the member's known birds fills its
     ''' letters, year, colour and sex from TempBirds.
@@ -316,14 +308,6 @@ Partial Public Class RaceEvaluation
     End Sub
     Private Sub LettersTextBox_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles LettersTextBox.KeyUp
         If e.KeyCode = Keys.Enter Then Me.YearTextBox.Focus()
-    End Sub
-    Private Sub YearTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles YearTextBox.KeyPress
-        If Asc(e.KeyChar) = 8 Then
-            Exit Sub
-        ElseIf Not IsNumeric(e.KeyChar) Then
-            e.KeyChar = ""
-            e.Handled = True
-        End If
     End Sub
     Private Sub YearTextBox_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles YearTextBox.KeyUp
         If Len(YearTextBox.Text) = 2 Then
@@ -514,14 +498,6 @@ Partial Public Class RaceEvaluation
     ''' </summary>
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         CurrentUnikonFancier = ComboBox1.SelectedIndex
-    End Sub
-    Private Sub TPraceNumberTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TPraceNumberTextBox.KeyPress
-        If Asc(e.KeyChar) = 8 Then
-            Exit Sub
-        ElseIf Not IsNumeric(e.KeyChar) Then
-            e.KeyChar = ""
-            e.Handled = True
-        End If
     End Sub
 
 End Class
