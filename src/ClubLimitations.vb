@@ -18,7 +18,7 @@ Public Class ClubLimitations
 
     Private Sub SaveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton.Click
         Try
-            Me.Validate()
+            ClubLimitsDataGridView.EndEdit()
             ClubLimitsBindingSource.EndEdit()
             ClubLimitsTableAdapter.Update(Me.DataSet1.ClubLimits)
         Catch ex As Exception

@@ -50,8 +50,9 @@ Partial Class DisplayExt_1280x720
         DataGridViewCellStyle2.BackColor = System.Drawing.Color.Gainsboro
         DataGridViewCellStyle2.Font = New System.Drawing.Font("Arial", 16.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         DataGridViewCellStyle2.ForeColor = System.Drawing.Color.DarkBlue
-        DataGridViewCellStyle2.Padding = New System.Windows.Forms.Padding(0, 6, 0, 6)
+        DataGridViewCellStyle2.Padding = New System.Windows.Forms.Padding(0, 4, 0, 4)
         Me.RaceResultsForDisplayDataGridView.RowsDefaultCellStyle = DataGridViewCellStyle2
+        Me.RaceResultsForDisplayDataGridView.RowTemplate.Height = 36
         Me.RaceResultsForDisplayDataGridView.Location = New System.Drawing.Point(3, 83)
         Me.RaceResultsForDisplayDataGridView.Size = New System.Drawing.Size(1268, 584)
         '
@@ -66,14 +67,14 @@ Partial Class DisplayExt_1280x720
         '
         'Label2
         '
-        Me.Label2.Font = New System.Drawing.Font("Arial", 24.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label2.Location = New System.Drawing.Point(0, 40)
-        Me.Label2.Size = New System.Drawing.Size(1074, 38)
+        Me.Label2.Font = New System.Drawing.Font("Arial", 20.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label2.Location = New System.Drawing.Point(0, 37)
+        Me.Label2.Size = New System.Drawing.Size(1074, 37)
         '
         'Label1
         '
-        Me.Label1.Font = New System.Drawing.Font("Arial", 24.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label1.Size = New System.Drawing.Size(1074, 40)
+        Me.Label1.Font = New System.Drawing.Font("Arial", 20.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.Size = New System.Drawing.Size(1074, 37)
         '
         'Label3
         '

@@ -136,6 +136,9 @@ Partial Class DisplayExt_1920x1080
         DataGridViewCellStyle4.ForeColor = System.Drawing.Color.DarkBlue
         DataGridViewCellStyle4.Padding = New System.Windows.Forms.Padding(0, 9, 0, 9)
         Me.RaceResultsForDisplayDataGridView.RowsDefaultCellStyle = DataGridViewCellStyle4
+        ' The height the rows' font and padding need: Mono sizes no row to its cells, and leaves out text
+        ' that a row is too low for.
+        Me.RaceResultsForDisplayDataGridView.RowTemplate.Height = 57
         Me.RaceResultsForDisplayDataGridView.ScrollBars = System.Windows.Forms.ScrollBars.None
         Me.RaceResultsForDisplayDataGridView.Size = New System.Drawing.Size(1908, 913)
         Me.RaceResultsForDisplayDataGridView.TabIndex = 0

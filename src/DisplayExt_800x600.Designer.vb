@@ -52,6 +52,7 @@ Partial Class DisplayExt_800x600
         DataGridViewCellStyle2.ForeColor = System.Drawing.Color.DarkBlue
         DataGridViewCellStyle2.Padding = New System.Windows.Forms.Padding(0, 2, 0, 2)
         Me.RaceResultsForDisplayDataGridView.RowsDefaultCellStyle = DataGridViewCellStyle2
+        Me.RaceResultsForDisplayDataGridView.RowTemplate.Height = 23
         Me.RaceResultsForDisplayDataGridView.Location = New System.Drawing.Point(3, 63)
         Me.RaceResultsForDisplayDataGridView.Size = New System.Drawing.Size(788, 487)
         '

@@ -120,6 +120,8 @@ Public Class Schemes
 
             End If
             DataSet1.Schemes.Rows.Add(newRow)
+            ' Under Mono the bound change boxes miss the first row of an empty list until reset.
+            SchemesBindingSource.ResetBindings(False)
             SchemesBindingSource.EndEdit()
             ' Update sends only the rows added, changed or deleted since the last save.
             SchemesTableAdapter.Update(Me.DataSet1.Schemes)
