@@ -1,4 +1,0 @@
-Partial Class SchemeLog
-    Inherits System.Windows.Forms.Form
-
-End Class
