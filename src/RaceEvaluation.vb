@@ -298,7 +298,10 @@ Partial Public Class RaceEvaluation
         End If
         LettersTextBox.Focus()
     End Sub
-    Private Sub LettersTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles LettersTextBox.KeyPress
+    ''' <summary>
+    ''' Letters and backspace only, for the letters, colour and sex boxes.
+    ''' </summary>
+    Private Sub LettersTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles LettersTextBox.KeyPress, ColourTextBox.KeyPress, SexTextBox.KeyPress
         If Asc(e.KeyChar) = 8 Then
             Exit Sub
         ElseIf Not Char.IsLetter(e.KeyChar) Then
@@ -324,14 +327,6 @@ Partial Public Class RaceEvaluation
             End If
         End If
     End Sub
-    Private Sub ColourTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ColourTextBox.KeyPress
-        If Asc(e.KeyChar) = 8 Then
-            Exit Sub
-        ElseIf Not Char.IsLetter(e.KeyChar) Then
-            e.KeyChar = ""
-            e.Handled = True
-        End If
-    End Sub
     Private Sub ColourTextBox_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ColourTextBox.KeyUp
         If e.KeyCode = Keys.Enter Or Len(ColourTextBox.Text) = 4 Then
             Me.VariationTextBox.Focus()
@@ -354,14 +349,6 @@ Partial Public Class RaceEvaluation
     Private Sub VariationTextBox_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles VariationTextBox.KeyUp
         If VelocityTextBox.Text <> "" Then VelocityTextBox.Text = Format(BirdVelocity(), "0.000")
         If e.KeyCode = Keys.Enter Then Me.SexTextBox.Focus()
-    End Sub
-    Private Sub SexTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SexTextBox.KeyPress
-        If Asc(e.KeyChar) = 8 Then
-            Exit Sub
-        ElseIf Not Char.IsLetter(e.KeyChar) Then
-            e.KeyChar = ""
-            e.Handled = True
-        End If
     End Sub
     Private Sub SexTextBox_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles SexTextBox.KeyUp
         If Len(SexTextBox.Text) = 1 Then
