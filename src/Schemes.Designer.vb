@@ -444,7 +444,7 @@ Partial Class Schemes
         'SingleBirdRadioButton1
         '
         Me.SingleBirdRadioButton1.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.SingleBirdRadioButton1.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SchemesBindingSource, "SingleBird", True))
+        Me.SingleBirdRadioButton1.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SchemesBindingSource, "SingleBird", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SingleBirdRadioButton1.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SingleBirdRadioButton1.ForeColor = System.Drawing.Color.GreenYellow
         Me.SingleBirdRadioButton1.Location = New System.Drawing.Point(12, 140)
@@ -458,7 +458,7 @@ Partial Class Schemes
         'FirstBirdCountsRadioButton
         '
         Me.FirstBirdCountsRadioButton.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.FirstBirdCountsRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SchemesBindingSource, "FirstBirdCounts", True))
+        Me.FirstBirdCountsRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SchemesBindingSource, "FirstBirdCounts", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.FirstBirdCountsRadioButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FirstBirdCountsRadioButton.ForeColor = System.Drawing.Color.GreenYellow
         Me.FirstBirdCountsRadioButton.Location = New System.Drawing.Point(12, 116)
@@ -472,7 +472,7 @@ Partial Class Schemes
         'AllBirdRadioButton1
         '
         Me.AllBirdRadioButton1.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.AllBirdRadioButton1.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SchemesBindingSource, "AllBird", True))
+        Me.AllBirdRadioButton1.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SchemesBindingSource, "AllBird", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.AllBirdRadioButton1.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AllBirdRadioButton1.ForeColor = System.Drawing.Color.GreenYellow
         Me.AllBirdRadioButton1.Location = New System.Drawing.Point(12, 92)

@@ -33,6 +33,22 @@ Public Class DataTests
     End Sub
 
     <Fact>
+    Public Sub ChangedSchemeKeepsOnlyTheChosenMethod()
+        NewDatabase()
+        Exec("INSERT INTO Schemes (Organisation, MaxPoints, SingleBird) VALUES ('Alpha', 8, 1)")
+        Using Screen As New Schemes
+            Screen.Show()
+            For Each Method As RadioButton In {Screen.AllBirdRadioButton1, Screen.FirstBirdCountsRadioButton}
+                Method.PerformClick()
+                Screen.Button2.PerformClick()
+                Dim Saved As DataRow = Query("SELECT SingleBird, FirstBirdCounts, AllBird FROM Schemes").Rows(0)
+                Assert.Equal({Method Is Screen.FirstBirdCountsRadioButton, Method Is Screen.AllBirdRadioButton1}, {CBool(Saved(1)), CBool(Saved(2))})
+                Assert.False(CBool(Saved(0)))
+            Next
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ChangedPrimaryKeyIsSaved()
         NewDatabase()
         Dim Data As New DataSet1
