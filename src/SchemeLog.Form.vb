@@ -101,6 +101,8 @@ Partial Public Class SchemeLog
             Exit Sub
         End If
 
+        ' Filled again for each log, so that a babies log's Ring Year leaves the other logs all results.
+        RaceResultsTableAdapter.Fill(Me.DataSet1.RaceResults)
         If RadioButton2.Checked Then
             If Not MembersLogRadioButton.Checked Then Exit Sub
             If UnionRadioButton.Checked And ShortRadioButton.Checked Then TruckUnionShortSchemes()
@@ -116,6 +118,12 @@ Partial Public Class SchemeLog
             If CombineRadioButton.Checked And ShortRadioButton.Checked Then TruckCombineShortScheme()
             If CombineRadioButton.Checked And MidRadioButton.Checked Then TruckCombineMidScheme()
         ElseIf BabiesLogRadioButton.Checked Then
+            ' The babies logs score only the birds of the Ring Year, when one is given.
+            If BabyYearTextBox.Text <> "" Then
+                For Each Result In DataSet1.RaceResults.Where(Function(r) r.Year <> BabyYearTextBox.Text).ToList()
+                    DataSet1.RaceResults.RemoveRaceResultsRow(Result)
+                Next
+            End If
             ' BabiesLog reads the distance radios itself.
             If OverallRadioButton.Checked Then BabiesOverallLog() Else BabiesLog()
         ElseIf BirdsLogRadioButton.Checked Then

@@ -125,6 +125,20 @@ Public Class SchemeLogTests
     End Sub
 
     <Fact>
+    Public Sub BabiesLogScoresOnlyTheRingYearsBirds()
+        SeedClub("AllBird")
+        Exec("UPDATE RaceResults SET [Year] = CASE RingNo WHEN '1003' THEN '23' ELSE '24' END")
+        Dim Form = Open()
+        Form.BabyYearTextBox.Text = "24"
+        Dim Report = Print(Form.BabiesLogRadioButton, Form.ClubRadioButton, "AC", Form.MidRadioButton)
+        Assert.Equal({"1001 5", "1002 4", "2001 3"}, Rows(Report, "BirdsLog", "RingNo", "R1"))
+        ' A log printed next still counts the birds of every year.
+        Report = Print(Form.BirdsLogRadioButton, Form.ClubRadioButton, "AC", Form.OverallRadioButton)
+        Assert.Equal({"2001 3", "1001 5", "1002 4", "1003 2"}, Rows(Report, "BirdsOverallLog", "RingNo", "Middle"))
+        Form.Close()
+    End Sub
+
+    <Fact>
     Public Sub DistanceLogsTakeOnlyTheirDistancesRacesByVelocity()
         SeedClub("AllBird")
         ' A slower bird of member 2 in the long race, from a farther loft.
