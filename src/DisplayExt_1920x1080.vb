@@ -26,8 +26,8 @@ Public Class DisplayExt_1920x1080
         Else
             Label3.ForeColor = Color.White
         End If
-        ' DisplayGroup grows by MaxRows (15 here) per page, so this equality is reached only when
-        ' DisplayMax is 0 or a multiple of MaxRows, e.g. 45 after three pages.
+        ' DisplayGroup grows by MaxRows (15 here) per page and is set to DisplayMax by an empty
+        ' page, which ends the race's turn: the other race then shows from its first page.
         If DisplayGroup = Settings1.Default.DisplayMax Then
             DisplayGroup = 0
             ' The second race alternates in only when DisplayRace2 is set.
@@ -59,13 +59,14 @@ Public Class DisplayExt_1920x1080
     ''' </summary>
     Sub SelectResults()
         Dim I As Integer
+        ' A race's first page never keeps the rows of the race shown before it.
+        If DisplayGroup = 0 Then Me.DataSet1.RaceResultsForDisplay.Clear()
         If DisplayType = "Club" Then
             Dim Results = (From n In Me.DataSet1.RaceResults _
                        Where n.RaceName = RaceToDisplay AndAlso n.Club = DisplayOrg Order By n.Velocity Descending Select n).Skip(DisplayGroup).Take(MaxRows)
-            ' An empty page resets paging and leaves the grid showing the previous page; the race
-            ' does not switch on this path.
+            ' An empty page ends the race's turn and leaves the grid showing the race's last page.
             If Results.Count = 0 Then
-                DisplayGroup = 0
+                DisplayGroup = Settings1.Default.DisplayMax
                 Exit Sub
             End If
             ' Clearing first keeps only the current page in the display table.
@@ -89,7 +90,7 @@ Public Class DisplayExt_1920x1080
             Dim Results = (From n In Me.DataSet1.RaceResults _
                        Where n.RaceName = RaceToDisplay Order By n.Velocity Descending Select n).Skip(DisplayGroup).Take(MaxRows)
             If Results.Count = 0 Then
-                DisplayGroup = 0
+                DisplayGroup = Settings1.Default.DisplayMax
                 Exit Sub
             End If
             Me.DataSet1.RaceResultsForDisplay.Clear()
@@ -111,7 +112,7 @@ Public Class DisplayExt_1920x1080
             Dim Results = (From n In Me.DataSet1.RaceResults _
                        Where n.RaceName = RaceToDisplay AndAlso n.Fed = DisplayOrg Order By n.Velocity Descending Select n).Skip(DisplayGroup).Take(MaxRows)
             If Results.Count = 0 Then
-                DisplayGroup = 0
+                DisplayGroup = Settings1.Default.DisplayMax
                 Exit Sub
             End If
             Me.DataSet1.RaceResultsForDisplay.Clear()
@@ -130,9 +131,9 @@ Public Class DisplayExt_1920x1080
 
         If DisplayType = "Combine" Then
             Dim Results = (From n In Me.DataSet1.RaceResults _
-                       Where (n.RaceName = RaceToDisplay AndAlso n.Combine1 = DisplayOrg) Or (n.RaceName = DisplayRace AndAlso n.Combine2 = DisplayOrg) Order By n.Velocity Descending Select n).Skip(DisplayGroup).Take(MaxRows)
+                       Where (n.RaceName = RaceToDisplay AndAlso n.Combine1 = DisplayOrg) Or (n.RaceName = RaceToDisplay AndAlso n.Combine2 = DisplayOrg) Order By n.Velocity Descending Select n).Skip(DisplayGroup).Take(MaxRows)
             If Results.Count = 0 Then
-                DisplayGroup = 0
+                DisplayGroup = Settings1.Default.DisplayMax
                 Exit Sub
             End If
             Me.DataSet1.RaceResultsForDisplay.Clear()

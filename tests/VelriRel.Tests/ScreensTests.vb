@@ -43,6 +43,35 @@ Public Class ScreensTests
     End Sub
 
     <Fact>
+    Public Sub DisplayShowsTheOtherRaceAfterARacesLastPage()
+        NewDatabase()
+        For i As Integer = 1 To 20
+            Exec("INSERT INTO RaceResults (RaceName, MemberNo, LoftName, RingNo, Letters, [Year], Club, [Union], Velocity) VALUES ('KIMBERLEY 1', @p0, 'LOFT', @p0, 'ZA', '24', 'ALPHA', 'UNION', @p1)", CStr(i), 1500 - i)
+        Next
+        Exec("INSERT INTO RaceResults (RaceName, MemberNo, LoftName, RingNo, Letters, [Year], Club, [Union], Velocity) VALUES ('DE AAR 2', '1', 'LOFT', '1', 'ZA', '24', 'BETA', 'UNION', 1400)")
+        VelriRel.Module1.DisplayType = "Club"
+        VelriRel.Module1.DisplayOrg = "ALPHA"
+        VelriRel.Module1.DisplayRace = "KIMBERLEY 1"
+        VelriRel.Module1.DisplayRace2 = "DE AAR 2"
+        VelriRel.Settings1.Default.DisplayMax = 45
+        Dim Form As New VelriRel.DisplayExt_1920x1080
+        Form.RaceResultsTableAdapter.Fill(Form.DataSet1.RaceResults)
+        Form.RaceNoToDisplay = 1
+        Dim Tick = GetType(VelriRel.DisplayExt_1920x1080).GetMethod("Timer1_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim Shown As New List(Of String)
+        For i As Integer = 1 To 5
+            Tick.Invoke(Form, {Nothing, EventArgs.Empty})
+            Dim Rows = Form.DataSet1.RaceResultsForDisplay
+            ' No race's rows stand under the other race's name.
+            Assert.All(Rows, Sub(Row) Assert.Equal(Form.Label1.Text, Row.RaceName))
+            Shown.Add(Form.Label1.Text & " " & Rows.Count)
+        Next
+        ' The third tick finds race 1's pages ended and keeps its last rows.
+        Assert.Equal({"KIMBERLEY 1 15", "KIMBERLEY 1 5", "KIMBERLEY 1 5", "DE AAR 2 0", "KIMBERLEY 1 15"}, Shown)
+        Form.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub ClubLimitsAreSaved()
         NewDatabase()
         Exec("INSERT INTO Clubs (ClubName) VALUES ('ACE'), ('BEE')")
