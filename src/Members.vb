@@ -280,6 +280,29 @@ Public Class Members
         Reports.Show()
     End Sub
 
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        ' The union register reads Members: every member of the union.
+        MemberRegisterAllRprt.SetDataSource(DataSet1)
+        MemberRegisterAllRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & DataSet1.UnionInfo.First().UnionName & "'"
+        Reports.CrystalReportViewer1.ReportSource = MemberRegisterAllRprt
+        Reports.Show()
+    End Sub
+
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        ' The report reads TempMembers, so it lists there the members whose loft has no
+        ' co-ordinates; the viewer keeps a copy, and the screen's list is then built again.
+        Dim Member As DataSet1.MembersRow = CurrentMember()
+        DataSet1.TempMembers.Clear()
+        For Each m In From x In DataSet1.Members Where x.RowState <> DataRowState.Deleted AndAlso (x.Latitude = 0 OrElse x.Longitude = 0) Order By x.MemberNo
+            DataSet1.TempMembers.Rows.Add(m.ItemArray)
+        Next
+        MembersWithoutCoordinatesRprt.SetDataSource(DataSet1)
+        MembersWithoutCoordinatesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & DataSet1.UnionInfo.First().UnionName & "'"
+        Reports.CrystalReportViewer1.ReportSource = MembersWithoutCoordinatesRprt
+        Reports.Show()
+        ShowMembers(If(Member Is Nothing, "", Member.MemberNo))
+    End Sub
+
     Private Sub PrintDistancesButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintDistancesButton.Click
         ' The distance of each listed member's loft to each race point.
         DataSet1.Distances.Clear()

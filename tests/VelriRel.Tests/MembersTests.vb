@@ -89,6 +89,19 @@ Public Class MembersTests
     End Sub
 
     <Fact>
+    Public Sub MembersWithoutCoordinatesListsOnlyThose()
+        NewDatabase()
+        Exec("INSERT INTO Members (MemberNo, LoftName, Latitude, Longitude) VALUES ('1', 'A ONE', -26.5, 28.1), ('2', 'B TWO', 0, 28.1), ('3', 'C THREE', -26.5, 0), ('4', 'D FOUR', 0, 0)")
+        Dim Form = OpenMembers()
+        Form.Button7.PerformClick()
+        Dim Shown = CType(VelriRel.My.MyProject.Forms.Reports.CrystalReportViewer1.Controls.OfType(Of DataGridView).First().DataSource, DataTable)
+        Assert.Equal({"2", "3", "4"}, Shown.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("MemberNo"))).ToArray())
+        ' The screen lists every member again.
+        Assert.Equal("4", Form.TextBox2.Text)
+        Form.Close()
+    End Sub
+
+    <Fact>
     Public Sub TheDistanceTableHoldsEachLoftToEachRacePoint()
         NewDatabase()
         Exec("INSERT INTO RacePoints (RacePointName, Latitude, Longitude) VALUES ('EAST', 0, 1), ('NORTH', 2, 0)")
