@@ -6,6 +6,14 @@ Public Class Menu
 
     Private Sub Menu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.UnionInfoTableAdapter.Fill(Me.DataSet1.UnionInfo)
+        ' At the first start, while the union is the database's placeholder, the union is chosen
+        ' from the web list before the Menu is used; Cancel there ends the program.
+        If DataSet1.UnionInfo.First().UnionName = "Not Set" Then
+            Using FirstStart As New SetUnionName
+                FirstStart.ShowDialog()
+            End Using
+            Me.UnionInfoTableAdapter.Fill(Me.DataSet1.UnionInfo)
+        End If
         Me.Location = New Point(0, 0)
         LoadUnionInfo(DataSet1.UnionInfo.First())
     End Sub

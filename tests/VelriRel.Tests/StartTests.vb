@@ -3,9 +3,15 @@ Imports VelriRel
 <Collection("UI")>
 Public Class StartTests
 
+    ''' <summary>A database whose union has been chosen, as after the first start.</summary>
+    Private Sub NewDatabaseWithUnion()
+        NewDatabase()
+        Exec("UPDATE UnionInfo SET UnionName = 'North Union', UnionAbrev = 'NU'")
+    End Sub
+
     <Fact>
     Public Sub StartOpensTheMenu()
-        NewDatabase()
+        NewDatabaseWithUnion()
         Using Main As New Form1
             Main.Show()
             Assert.Contains(Main.MdiChildren, Function(Child) Child.Name = "Menu")
@@ -14,7 +20,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub IncludeJuniorsTogglesTheSavedSetting()
-        NewDatabase()
+        NewDatabaseWithUnion()
         Dim Before As Boolean = Settings1.Default.IncludeJuniors
         Using Main As New Form1
             Main.Show()
@@ -24,6 +30,41 @@ Public Class StartTests
         Assert.Equal(Not Before, Settings1.Default.IncludeJuniors)
         Settings1.Default.IncludeJuniors = Before
         Settings1.Default.Save()
+    End Sub
+
+    <Fact>
+    Public Sub FirstStartAsksForTheUnion()
+        NewDatabase()
+        Dim Root As String = Path.Combine(Path.GetTempPath(), "VelriRel-web-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Path.Combine(Root, "FlightRaceFiles"))
+        File.WriteAllText(Path.Combine(Root, "FlightRaceFiles", "SamUserUnions.xml"),
+            "<Unions><Union><Name>North Union</Name><Abbrev>NU</Abbrev></Union><Union><Name>South Union</Name><Abbrev>SU</Abbrev></Union></Unions>")
+        Dim Server = StartWebServer(Root)
+        ' The user's choice in the dialog that opens before the Menu.
+        Dim Chooser As New Timer With {.Interval = 100}
+        AddHandler Chooser.Tick,
+            Sub()
+                Dim Dialog = Application.OpenForms.OfType(Of SetUnionName).FirstOrDefault()
+                If Dialog Is Nothing OrElse Not Dialog.Visible Then Exit Sub
+                Chooser.Stop()
+                Dialog.Button1.PerformClick()
+                Dialog.ComboBox1.SelectedItem = "South Union"
+                Dialog.Button3.PerformClick()
+            End Sub
+        Chooser.Start()
+        Try
+            Using Main As New Form1
+                Main.Show()
+                Assert.False(Chooser.Enabled)
+                Assert.Contains(Main.MdiChildren, Function(Child) Child.Name = "Menu")
+            End Using
+        Finally
+            Chooser.Dispose()
+            Server.Kill()
+        End Try
+        Dim Saved = Query("SELECT UnionName, UnionAbrev FROM UnionInfo").Rows(0)
+        Assert.Equal({"South Union", "SU"}, {Saved(0), Saved(1)})
+        Assert.Equal("su" & (Now.Day + Now.Month + Now.Year), VelriRel.Module1.PW)
     End Sub
 
     <Fact>
