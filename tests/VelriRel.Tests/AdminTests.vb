@@ -114,11 +114,7 @@ Public Class AdminTests
     <Fact>
     Public Sub SetUnionNameAcceptWritesThePickedUnion()
         NewDatabase()
-        Dim Root As String = Path.Combine(Path.GetTempPath(), "VelriRel-web-" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(Path.Combine(Root, "FlightRaceFiles"))
-        File.WriteAllText(Path.Combine(Root, "FlightRaceFiles", "MyUserUnions.xml"),
-            "<Unions><Union><Name>North Union</Name><Abbrev>NU</Abbrev></Union><Union><Name>West Union</Name><Abbrev>WU</Abbrev></Union></Unions>")
-        Dim Server = StartWebServer(Root)
+        Dim Server = StartUnionServer("MyUserUnions.xml")
         Try
             VelriRel.Module1.SelectedUI = "ChangeUnion"
             VelriRel.Module1.fAdmin = New VelriRel.Admin

@@ -35,11 +35,7 @@ Public Class StartTests
     <Fact>
     Public Sub FirstStartAsksForTheUnion()
         NewDatabase()
-        Dim Root As String = Path.Combine(Path.GetTempPath(), "VelriRel-web-" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(Path.Combine(Root, "FlightRaceFiles"))
-        File.WriteAllText(Path.Combine(Root, "FlightRaceFiles", "SamUserUnions.xml"),
-            "<Unions><Union><Name>North Union</Name><Abbrev>NU</Abbrev></Union><Union><Name>South Union</Name><Abbrev>SU</Abbrev></Union></Unions>")
-        Dim Server = StartWebServer(Root)
+        Dim Server = StartUnionServer("SamUserUnions.xml")
         ' The user's choice in the dialog that opens before the Menu.
         Dim Chooser As New Timer With {.Interval = 100}
         AddHandler Chooser.Tick,
@@ -48,7 +44,7 @@ Public Class StartTests
                 If Dialog Is Nothing OrElse Not Dialog.Visible Then Exit Sub
                 Chooser.Stop()
                 Dialog.Button1.PerformClick()
-                Dialog.ComboBox1.SelectedItem = "South Union"
+                Dialog.ComboBox1.SelectedItem = "West Union"
                 Dialog.Button3.PerformClick()
             End Sub
         Chooser.Start()
@@ -63,8 +59,8 @@ Public Class StartTests
             Server.Kill()
         End Try
         Dim Saved = Query("SELECT UnionName, UnionAbrev FROM UnionInfo").Rows(0)
-        Assert.Equal({"South Union", "SU"}, {Saved(0), Saved(1)})
-        Assert.Equal("su" & (Now.Day + Now.Month + Now.Year), VelriRel.Module1.PW)
+        Assert.Equal({"West Union", "WU"}, {Saved(0), Saved(1)})
+        Assert.Equal("wu" & (Now.Day + Now.Month + Now.Year), VelriRel.Module1.PW)
     End Sub
 
     <Fact>

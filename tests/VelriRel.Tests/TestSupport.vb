@@ -82,6 +82,18 @@ Public Module TestSupport
     End Function
 
     ''' <summary>
+    ''' Starts the web server stand-in serving one union list, FlightRaceFiles/FileName: North Union
+    ''' (NU) and West Union (WU).
+    ''' </summary>
+    Public Function StartUnionServer(ByVal FileName As String) As Process
+        Dim Root As String = Path.Combine(Path.GetTempPath(), "VelriRel-web-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Path.Combine(Root, "FlightRaceFiles"))
+        File.WriteAllText(Path.Combine(Root, "FlightRaceFiles", FileName),
+            "<Unions><Union><Name>North Union</Name><Abbrev>NU</Abbrev></Union><Union><Name>West Union</Name><Abbrev>WU</Abbrev></Union></Unions>")
+        Return StartWebServer(Root)
+    End Function
+
+    ''' <summary>
     ''' A timer on the test's own thread that records and answers each message box as it opens.
     ''' </summary>
     Private Sub StartCloser()
