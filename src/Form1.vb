@@ -45,16 +45,19 @@ Public Class Form1
 
 
         ' Only the first mismatch is reported. Application.Exit does not return from this handler,
-        ' so the lines after this block still run.
+        ' so each branch returns after it.
         If CultureInfo.CurrentCulture.DateTimeFormat.ShortDatePattern <> "dd/MM/yyyy" Then
             MsgBox("Your PC is not set to the correct Date Format. Please change your date format settings in 'Control Panel'" & vbCrLf & "Contact your Race Secretary for more info")
             Application.Exit()
+            Return
         ElseIf CultureInfo.CurrentCulture.DateTimeFormat.LongTimePattern <> "HH:mm:ss" Then
             MsgBox("Your PC is not set to the correct Time Format. Please change your Time format settings in 'Control Panel'" & vbCrLf & "Contact your Race Secretary for more info")
             Application.Exit()
+            Return
         ElseIf CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator <> "." Then
             MsgBox("Your PC is not set to the correct Number Format. Please change your Number format settings in 'Control Panel'" & vbCrLf & "Contact your Race Secretary for more info")
             Application.Exit()
+            Return
         End If
 
 
