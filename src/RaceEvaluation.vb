@@ -81,7 +81,7 @@ Partial Public Class RaceEvaluation
         FedR5CheckBox.Text = Pools3
         FedR10CheckBox.Text = Pools4
         FedR20CheckBox.Text = Pools5
-        InputModeComboBox.SelectedText = "Manual Input"
+        InputModeComboBox.SelectedIndex = InputModeComboBox.FindStringExact("Manual Input")
         DataGridView1.DataSource = Nothing
     End Sub
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
