@@ -94,7 +94,7 @@ Partial Public Class SchemeLog
                         End If
                         FirstBirdCounts.Add(idv.MemberNo)
                     End If
-                    If Scheme.First.SingleBird = True Then
+                    If Scheme.First.SingleBird = True AndAlso Scheme.First.FirstBirdCounts = False Then
                         ' Single-bird rule: a member's later birds in this race score nothing.
                         If FirstBirdCounts.Contains(idv.MemberNo) Then
                             TotRow.Points = 0
@@ -123,10 +123,8 @@ Partial Public Class SchemeLog
             Dim TotalPoints As Integer = 0
             For Each x In GetTotals
                 Dim MemberNos = (From Row In DataSet1.Members Where Row.MemberNo = x.MemNo Select Row)
-                ' MemberNos.First throws when the member number is missing from Members. The catch
-                ' then has no row to update, so that member gets no total.
                 Try
-                    schemename = x.MemNo : OrgName = MemberNos.First.LoftName
+                    schemename = x.MemNo : OrgName = If(MemberNos.Any, MemberNos.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = x.MemNo).First.MemName)
                     TotalPoints = x.Sum
                     Dim row2 As DataSet1.GetOverallLogRow = Me.DataSet1.GetOverallLog.NewGetOverallLogRow
                     row2.MemNo = schemename
@@ -199,7 +197,7 @@ Partial Public Class SchemeLog
                         End If
                         FirstBirdCounts.Add(idv.MemberNo)
                     End If
-                    If Scheme.First.SingleBird = True Then
+                    If Scheme.First.SingleBird = True AndAlso Scheme.First.FirstBirdCounts = False Then
                         If FirstBirdCounts.Contains(idv.MemberNo) Then
                             TotRow.Points = 0
                         End If
@@ -220,7 +218,7 @@ Partial Public Class SchemeLog
             For Each x In GetTotals
                 Dim MemberNos = (From Row In DataSet1.Members Where Row.MemberNo = x.MemNo Select Row)
                 Try
-                    schemename = x.MemNo : OrgName = MemberNos.First.LoftName
+                    schemename = x.MemNo : OrgName = If(MemberNos.Any, MemberNos.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = x.MemNo).First.MemName)
                     TotalPoints = x.Sum
                     Dim row2 As DataSet1.GetOverallLogRow = Me.DataSet1.GetOverallLog.NewGetOverallLogRow
                     row2.MemNo = schemename
@@ -290,7 +288,7 @@ Partial Public Class SchemeLog
                         End If
                         FirstBirdCounts.Add(idv.MemberNo)
                     End If
-                    If Scheme.First.SingleBird = True Then
+                    If Scheme.First.SingleBird = True AndAlso Scheme.First.FirstBirdCounts = False Then
                         If FirstBirdCounts.Contains(idv.MemberNo) Then
                             TotRow.Points = 0
                         End If
@@ -311,7 +309,7 @@ Partial Public Class SchemeLog
             For Each x In GetTotals
                 Dim MemberNos = (From Row In DataSet1.Members Where Row.MemberNo = x.MemNo Select Row)
                 Try
-                    schemename = x.MemNo : OrgName = MemberNos.First.LoftName
+                    schemename = x.MemNo : OrgName = If(MemberNos.Any, MemberNos.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = x.MemNo).First.MemName)
                     TotalPoints = x.Sum
                     Dim row2 As DataSet1.GetOverallLogRow = Me.DataSet1.GetOverallLog.NewGetOverallLogRow
                     row2.MemNo = schemename
@@ -350,9 +348,9 @@ Partial Public Class SchemeLog
 
         ' The single quotes make the text a string literal in the Crystal formula. The second
         ' combo's text is appended only when it is filled in.
-        OverallSchemeRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & "'"
+        OverallSchemeRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text.Replace("'", "''") & "'"
         If ComboBox1.Text <> "" Then
-            OverallSchemeRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & " - " & ComboBox1.Text & "'"
+            OverallSchemeRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text.Replace("'", "''") & " - " & ComboBox1.Text.Replace("'", "''") & "'"
         End If
 
         Dim ScName As String = ""
@@ -368,7 +366,7 @@ Partial Public Class SchemeLog
         ' In league mode the chosen league name goes in front of the title.
         OverallSchemeRprt.DataDefinition.FormulaFields("SchemeName").Text = "'OVERALL LOG - " & ScName & "'"
         If LeagueRadioButton.Checked Then
-            OverallSchemeRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text & " - OVERALL LOG - " & ScName & "'"
+            OverallSchemeRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text.Replace("'", "''") & " - OVERALL LOG - " & ScName & "'"
         End If
 
         Dim Basedon As String = ""
