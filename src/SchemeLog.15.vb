@@ -107,7 +107,7 @@ Partial Public Class SchemeLog
 
                         ' Single bird system, only a member's first bird in a race scores and any
                         ' later bird of theirs scores 0.
-                        If SchemeCond.First().SingleBird = True Then
+                        If SchemeCond.First().SingleBird = True AndAlso SchemeCond.First().FirstBirdCounts = False Then
                             If bkno.Contains(RacePointsRslt.MemberNo) = True Then
                                 DRacePointsCmp.Points = 0
                             End If
@@ -139,7 +139,7 @@ Partial Public Class SchemeLog
                     ' it to find the member's row.
                     Try
                         DrPnts = Ln.MemNo
-                        sName = LoftnmQry.First().LoftName
+                        sName = If(LoftnmQry.Any(), LoftnmQry.First().LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = DMemNo).First().MemName)
                         DNoOfPoints = Ln.Sum
 
                         Dim SchOverallCmp = DataSet1.GetOverallLog.NewGetOverallLogRow
@@ -203,7 +203,7 @@ Partial Public Class SchemeLog
 
                         End If
 
-                        If SchemeCond.First().SingleBird = True Then
+                        If SchemeCond.First().SingleBird = True AndAlso SchemeCond.First().FirstBirdCounts = False Then
                             If bkno.Contains(RacePointsRslt.MemberNo) = True Then
                                 DRacePointsCmp.Points = 0
                             End If
@@ -230,7 +230,7 @@ Partial Public Class SchemeLog
                                                   Select myquery
                     Try
                         DrPnts = LnM.MemNo
-                        sName = LoftnmQry.First().LoftName
+                        sName = If(LoftnmQry.Any(), LoftnmQry.First().LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = DMemNo).First().MemName)
                         DNoOfPoints = LnM.Sum
 
                         Dim SchOverallCmp = DataSet1.GetOverallLog.NewGetOverallLogRow
@@ -290,7 +290,7 @@ Partial Public Class SchemeLog
 
                         End If
 
-                        If SchemeCond.First().SingleBird = True Then
+                        If SchemeCond.First().SingleBird = True AndAlso SchemeCond.First().FirstBirdCounts = False Then
                             If bkno.Contains(RacePointsRslt.MemberNo) = True Then
                                 DRacePointsCmp.Points = 0
                             End If
@@ -317,7 +317,7 @@ Partial Public Class SchemeLog
                                                   Select myquery
                     Try
                         DrPnts = LnL.MemNo
-                        sName = LoftnmQry.First().LoftName
+                        sName = If(LoftnmQry.Any(), LoftnmQry.First().LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = DMemNo).First().MemName)
                         DNoOfPoints = LnL.Sum
 
                         Dim SchOverallCmp = DataSet1.GetOverallLog.NewGetOverallLogRow
