@@ -171,13 +171,13 @@ Partial Public Class SchemeLog
                     Try
                         ' The values are held in locals declared outside the Try, so the Catch can
                         ' find the bird's existing row with them.
-                        MemberNo = row2.MemberNo
-                        strLoftName = row2.LoftName
-                        RingNo = row2.RingNo
-                        Letters = row2.Letters
-                        Year = row2.Year
-                        Colour = row2.Colour
-                        Sex = row2.Sex
+                        MemberNo = ReadText(Function() row2.MemberNo)
+                        strLoftName = ReadText(Function() row2.LoftName)
+                        RingNo = ReadText(Function() row2.RingNo)
+                        Letters = ReadText(Function() row2.Letters)
+                        Year = ReadText(Function() row2.Year)
+                        Colour = ReadText(Function() row2.Colour)
+                        Sex = ReadText(Function() row2.Sex)
 
                         ' NewBirdsOverallLogRow returns a detached row. The table only changes
                         ' when Rows.Add succeeds.
@@ -334,13 +334,13 @@ Partial Public Class SchemeLog
                 Dim iMiddle As Integer = iMaxPoints
                 For Each row2 In qResults
                     Try
-                        MemberNo = row2.MemberNo
-                        strLoftName = row2.LoftName
-                        RingNo = row2.RingNo
-                        Letters = row2.Letters
-                        Year = row2.Year
-                        Colour = row2.Colour
-                        Sex = row2.Sex
+                        MemberNo = ReadText(Function() row2.MemberNo)
+                        strLoftName = ReadText(Function() row2.LoftName)
+                        RingNo = ReadText(Function() row2.RingNo)
+                        Letters = ReadText(Function() row2.Letters)
+                        Year = ReadText(Function() row2.Year)
+                        Colour = ReadText(Function() row2.Colour)
+                        Sex = ReadText(Function() row2.Sex)
 
                         Dim DataSetRow As DataSet1.BirdsOverallLogRow = DataSet1.BirdsOverallLog.NewBirdsOverallLogRow()
                         DataSetRow.MemNo = MemberNo
@@ -484,13 +484,13 @@ Partial Public Class SchemeLog
                 Dim iLank As Integer = iMaxPoints
                 For Each row2 In qResults
                     Try
-                        MemberNo = row2.MemberNo
-                        strLoftName = row2.LoftName
-                        RingNo = row2.RingNo
-                        Letters = row2.Letters
-                        Year = row2.Year
-                        Colour = row2.Colour
-                        Sex = row2.Sex
+                        MemberNo = ReadText(Function() row2.MemberNo)
+                        strLoftName = ReadText(Function() row2.LoftName)
+                        RingNo = ReadText(Function() row2.RingNo)
+                        Letters = ReadText(Function() row2.Letters)
+                        Year = ReadText(Function() row2.Year)
+                        Colour = ReadText(Function() row2.Colour)
+                        Sex = ReadText(Function() row2.Sex)
 
                         Dim DataSetRow As DataSet1.BirdsOverallLogRow = DataSet1.BirdsOverallLog.NewBirdsOverallLogRow()
                         DataSetRow.MemNo = MemberNo
@@ -534,15 +534,15 @@ Partial Public Class SchemeLog
             ' Formula field text is a Crystal formula, so the name is set as a single-quoted
             ' string literal. In club mode the name comes from the Clubs row whose ClubName equals
             ' the selected organisation.
-            BirdsOverallLogRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & qClubName.First.ClubFullName & "'"
+            BirdsOverallLogRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & qClubName.First.ClubFullName.Replace("'", "''") & "'"
             ' When ComboBox1 has text, the title becomes "<club full name> - <ComboBox1 text>".
             ' This replaces the value set on the line above.
-            If ComboBox1.Text <> "" Then BirdsOverallLogRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & qClubName.First.ClubFullName & " - " & ComboBox1.Text & "'"
+            If ComboBox1.Text <> "" Then BirdsOverallLogRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & qClubName.First.ClubFullName.Replace("'", "''") & " - " & ComboBox1.Text.Replace("'", "''") & "'"
         Else
             ' For every level other than Club, the organisation name is taken from the combo box
             ' text as shown, not looked up.
-            BirdsOverallLogRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & "'"
-            If ComboBox1.Text <> "" Then BirdsOverallLogRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & " - " & ComboBox1.Text & "'"
+            BirdsOverallLogRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text.Replace("'", "''") & "'"
+            If ComboBox1.Text <> "" Then BirdsOverallLogRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text.Replace("'", "''") & " - " & ComboBox1.Text.Replace("'", "''") & "'"
         End If
         Dim strSchemeName As String = ""
         If AllBirdsRadioButton.Checked Then
@@ -562,7 +562,7 @@ Partial Public Class SchemeLog
         ' For league logs, the selected scheme's text is put in front of the log name. This
         ' replaces the default set above.
         If LeagueRadioButton.Checked = True Then
-            BirdsOverallLogRprt.DataDefinition.FormulaFields("LogName").Text = "'" & SchemeComboBox.Text & " - BIRDS LOG'"
+            BirdsOverallLogRprt.DataDefinition.FormulaFields("LogName").Text = "'" & SchemeComboBox.Text.Replace("'", "''") & " - BIRDS LOG'"
         End If
 
         ' The whole DataSet1 is given to the report, and the report reads the BirdsOverallLog rows
@@ -573,5 +573,13 @@ Partial Public Class SchemeLog
         Reports.Show()
 
     End Sub
+
+    Private Function ReadText(ByVal read As Func(Of String)) As String
+        Try
+            Return read()
+        Catch ex As System.Data.StrongTypingException
+            Return ""
+        End Try
+    End Function
 
 End Class
