@@ -116,7 +116,7 @@ Partial Public Class SchemeLog
                         End If
                         ' Under single-bird scoring a member's later birds score 0, again without
                         ' closing up the positions: A, A, B gives 5, 0, 3.
-                        If _Schemes.First.SingleBird = True Then
+                        If _Schemes.First.SingleBird = True AndAlso _Schemes.First.FirstBirdCounts = False Then
                             If _FlownList.Contains(_ResultRow.MemberNo) Then
                                 _GetSchemeLogRow.Points = 0
                             End If
@@ -146,14 +146,13 @@ Partial Public Class SchemeLog
 
                         ' Adding a new SchemeLog row is tried first. Any exception sends this
                         ' race's total to the catch, which writes it onto the member's existing
-                        ' SchemeLog rows instead: from First when the member has no Members row,
-                        ' or from Rows.Add. If the member has no existing row there, nothing is
+                        ' SchemeLog rows instead, from Rows.Add. If the member has no existing row there, nothing is
                         ' recorded for this race.
                         Try
                             ' MemNo is assigned before anything that can throw, because the catch
                             ' finds the member's row by it.
                             _MemberNo = _TotalsRow.MemNo
-                            _LoftName = _MembersRow.First.LoftName
+                            _LoftName = If(_MembersRow.Any, _MembersRow.First.LoftName, (From _Row In DataSet1.GetSchemeLog Where _Row.MemNo = _TotalsRow.MemNo).First.MemName)
                             _TotalPoints = _TotalsRow.Sum
 
                             Dim _SchemeLogRow As DataSet1.SchemeLogRow = DataSet1.SchemeLog.NewSchemeLogRow
@@ -283,7 +282,7 @@ Partial Public Class SchemeLog
                 'LANDSCAPE REPORT
                 For Each _RaceRow In _RaceProgramList
                     ' Headings show at most the first six characters of the race name.
-                    Dim _RaceName = Mid(_RaceRow.RaceName, 1, 6)
+                    Dim _RaceName = Replace(Mid(_RaceRow.RaceName, 1, 6), "'", "''")
 
                     Dim _RaceType = _RaceRow.RaceType
                     If _RaceType = "YEARLINGS" Then _RaceType = "YO"
@@ -367,7 +366,7 @@ Partial Public Class SchemeLog
                 ' In league mode the heading is prefixed with the scheme name taken from
                 ' SchemeComboBox.
                 If LeagueRadioButton.Checked = True Then
-                    SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text & " - LONG DISTANCE LOG - " & _CategoryList & "'"
+                    SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Replace(SchemeComboBox.Text, "'", "''") & " - LONG DISTANCE LOG - " & _CategoryList & "'"
                 End If
                 Dim _BasedOn = ""
                 ' When both scoring flags are set, the label reads first-bird system.
@@ -395,7 +394,7 @@ Partial Public Class SchemeLog
             If _RaceProgramList.Count <= 8 Then
                 'PORTRAIT REPORT
                 For Each _RaceRow In _RaceProgramList
-                    Dim _RaceName = Mid(_RaceRow.RaceName, 1, 6)
+                    Dim _RaceName = Replace(Mid(_RaceRow.RaceName, 1, 6), "'", "''")
                     Dim _RaceType = _RaceRow.RaceType
                     If _RaceType = "YEARLINGS" Then _RaceType = "YO"
                     _RaceCounterX += 1
@@ -445,7 +444,7 @@ Partial Public Class SchemeLog
                 End If
                 PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'LONG DISTANCE LOG - " & _CategoryList & "'"
                 If LeagueRadioButton.Checked = True Then
-                    PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text & " - LONG DISTANCE LOG - " & _CategoryList & "'"
+                    PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Replace(SchemeComboBox.Text, "'", "''") & " - LONG DISTANCE LOG - " & _CategoryList & "'"
                 End If
                 Dim _BasedOn = ""
                 If _Schemes.First.FirstBirdCounts = True Then
