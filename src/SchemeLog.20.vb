@@ -106,7 +106,7 @@ Partial Public Class SchemeLog
 
                     ' Single-bird rule: a member's later birds score 0 but still use up their
                     ' position, so the next member's bird gets that position's points.
-                    If qr.First.SingleBird = True Then
+                    If qr.First.SingleBird = True And qr.First.FirstBirdCounts = False Then
                         If List.Contains(s.MemberNo) Then
                             r.Points = 0
                         End If
@@ -133,15 +133,14 @@ Partial Public Class SchemeLog
                     Dim qMem = From m In Me.DataSet1.Members Where _
                         m.MemberNo = CurMemNo Select m
 
-                    ' Any exception in this block, including a member missing from Members at
-                    ' First, falls back to the Catch. The Catch writes MemSum into the member's
+                    ' Any exception in this block falls back to the Catch. The Catch writes MemSum into the member's
                     ' existing SchemeLog rows. If there are none, this race's total is not
                     ' recorded for that member.
                     Try
                         ' MemNo is set before the lookups that can throw, so the Catch searches
                         ' for this member.
                         MemNo = s.MNo
-                        Mem = qMem.First.LoftName
+                        Mem = If(qMem.Any, qMem.First.LoftName, (From g In Me.DataSet1.GetSchemeLog Where g.MemNo = s.MNo).First.MemName)
                         MemSum = s.Sum
                         Dim r As DataSet1.SchemeLogRow = Me.DataSet1.SchemeLog.NewSchemeLogRow
 
@@ -249,7 +248,7 @@ Partial Public Class SchemeLog
 
             For Each r In qrTrpM
                 ' The header is the first 6 characters of the name. A shorter name is used whole.
-                Dim RPHead As String = Microsoft.VisualBasic.Mid(r.RaceName, 1, 6)
+                Dim RPHead As String = Microsoft.VisualBasic.Mid(r.RaceName, 1, 6).Replace("'", "''")
                 ctrM = ctrM + 1
                 Select Case ctrM
                     Case 1
@@ -299,7 +298,7 @@ Partial Public Class SchemeLog
 
 
 
-            SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Me.OrganisationComboBox.Text & "'"
+            SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Me.OrganisationComboBox.Text.Replace("'", "''") & "'"
             Dim rbSt As String = ""
             If Me.AllBirdsRadioButton.Checked = True Then
                 rbSt = "ALL RACES"
@@ -312,7 +311,7 @@ Partial Public Class SchemeLog
             ' selected scheme's text.
             SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'TRUCK - MIDDLE DISTANCE LOG'"
             If Me.LeagueRadioButton.Checked = True Then
-                SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Me.SchemeComboBox.Text & " - TRUCK - MIDDLE DISTANCE LOG'"
+                SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Me.SchemeComboBox.Text.Replace("'", "''") & " - TRUCK - MIDDLE DISTANCE LOG'"
             End If
 
             Dim BasedOnSt As String = ""
@@ -341,7 +340,7 @@ Partial Public Class SchemeLog
         If qrTrpM.Count <= 8 Then
 
             For Each r In qrTrpM
-                Dim RPHead As String = Microsoft.VisualBasic.Mid(r.RaceName, 1, 6)
+                Dim RPHead As String = Microsoft.VisualBasic.Mid(r.RaceName, 1, 6).Replace("'", "''")
                 ctrM = ctrM + 1
                 Select Case ctrM
                     Case 1
@@ -370,10 +369,10 @@ Partial Public Class SchemeLog
                 Exit Sub
             End If
 
-            PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Me.OrganisationComboBox.Text & "'"
+            PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Me.OrganisationComboBox.Text.Replace("'", "''") & "'"
             PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'TRUCK - MIDDLE DISTANCE LOG'"
             If Me.LeagueRadioButton.Checked = True Then
-                PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Me.SchemeComboBox.Text & " - TRUCK - MIDDLE DISTANCE LOG'"
+                PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Me.SchemeComboBox.Text.Replace("'", "''") & " - TRUCK - MIDDLE DISTANCE LOG'"
             End If
 
             Dim BasedOnSt As String = ""
