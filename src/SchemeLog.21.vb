@@ -70,14 +70,14 @@ Partial Public Class SchemeLog
                     ' With MaxPoints 5 and birds A, A, B in that order, first bird system gives A
                     ' 5 then 1 and B 3, so A totals 6. Under single bird A's second bird scores 0
                     ' and A totals 5. Both rules share tempList; if both flags are set, repeat
-                    ' birds end at 0.
+                    ' birds score as first bird.
                     If Schemes.First.FirstBirdCounts = True Then
                         If tempList.Contains(r.MemberNo) Then
                             gsl.Points = 1
                         End If
                         tempList.Add(r.MemberNo)
                     End If
-                    If Schemes.First.SingleBird = True Then
+                    If Schemes.First.SingleBird = True AndAlso Schemes.First.FirstBirdCounts = False Then
                         If tempList.Contains(r.MemberNo) Then
                             gsl.Points = 0
                         End If
@@ -109,7 +109,7 @@ Partial Public Class SchemeLog
                     Dim Mems = (From memRow In Me.DataSet1.Members Where memRow.MemberNo = CurrentMemNo Select memRow)
                     Try
                         CurrentMemNo = mem.MemNo
-                        MemName = Mems.First.LoftName
+                        MemName = If(Mems.Any(), Mems.First.LoftName, (From g In Me.DataSet1.GetSchemeLog Where g.MemNo = CurrentMemNo).First().MemName)
                         MemPoints = mem.Sum
                         Dim slr = Me.DataSet1.SchemeLog.NewSchemeLogRow()
                         slr.MemNo = CurrentMemNo
@@ -215,7 +215,7 @@ Partial Public Class SchemeLog
             For Each r In races2
                 ' Headers show only the first six characters of the race name. Shorter names pass
                 ' through unchanged.
-                Dim Race As String = Mid(r.RaceName, 1, 6)
+                Dim Race As String = Mid(r.RaceName, 1, 6).Replace("'", "''")
                 Num = Num + 1
                 Select Case Num
                     Case 1
@@ -258,11 +258,11 @@ Partial Public Class SchemeLog
                 MsgBox("No Log for This Scheme !", MsgBoxStyle.Information)
                 Exit Sub
             Else
-                SchemesRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & OrganisationComboBox.Text & "'"
+                SchemesRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & OrganisationComboBox.Text.Replace("'", "''") & "'"
                 SchemesRprt.DataDefinition.FormulaFields.Item("SchemeName").Text = "'TRUCK - LONG DISTANCE LOG'"
                 If LeagueRadioButton.Checked = True Then
                     ' In league mode the title is prefixed with the selected scheme text.
-                    SchemesRprt.DataDefinition.FormulaFields.Item("SchemeName").Text = "'" & SchemeComboBox.Text & " - TRUCK - LONG DISTANCE LOG'"
+                    SchemesRprt.DataDefinition.FormulaFields.Item("SchemeName").Text = "'" & SchemeComboBox.Text.Replace("'", "''") & " - TRUCK - LONG DISTANCE LOG'"
                 End If
                 Dim BasedOn As String = ""
                 ' The label follows the scheme flags, with first bird checked before single bird.
@@ -286,7 +286,7 @@ Partial Public Class SchemeLog
         '----------------------------------------------------------------------------------------------------------------
         If races2.Count <= 8 Then
             For Each r In races2
-                Dim Race As String = Mid(r.RaceName, 1, 6)
+                Dim Race As String = Mid(r.RaceName, 1, 6).Replace("'", "''")
                 Num = Num + 1
                 Select Case Num
                     Case 1
@@ -311,7 +311,7 @@ Partial Public Class SchemeLog
                 MsgBox("No Log for This Scheme !", MsgBoxStyle.Information)
                 Exit Sub
             Else
-                PortraitSchemesRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & OrganisationComboBox.Text & "'"
+                PortraitSchemesRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & OrganisationComboBox.Text.Replace("'", "''") & "'"
                 Dim Race As String = ""
                 If AllBirdsRadioButton.Checked = True Then
                     Race = "ALL RACES"
@@ -323,7 +323,7 @@ Partial Public Class SchemeLog
 
                 PortraitSchemesRprt.DataDefinition.FormulaFields.Item("SchemeName").Text = "'TRUCK - LONG DISTANCE LOG'"
                 If LeagueRadioButton.Checked = True Then
-                    PortraitSchemesRprt.DataDefinition.FormulaFields.Item("SchemeName").Text = "'" & SchemeComboBox.Text & " - TRUCK - LONG DISTANCE LOG'"
+                    PortraitSchemesRprt.DataDefinition.FormulaFields.Item("SchemeName").Text = "'" & SchemeComboBox.Text.Replace("'", "''") & " - TRUCK - LONG DISTANCE LOG'"
                 End If
                 Dim BasedOn As String = ""
                 If Schemes.First.FirstBirdCounts = True Then
