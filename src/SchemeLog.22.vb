@@ -101,7 +101,7 @@ Partial Public Class SchemeLog
                     End If
 
                     'SingleBird System takes the best Bird Only to the SchemeLog Table
-                    If x.First.SingleBird = True Then
+                    If x.First.SingleBird = True And x.First.FirstBirdCounts = False Then
                         ' Under SingleBird a member's later birds are still written, but with 0
                         ' points, so the member's race total is only the best bird's points.
                         If BirdList.Contains(drr.MemberNo) = True Then
@@ -140,9 +140,14 @@ Partial Public Class SchemeLog
                         ' MemNo and MemPoints are set before the Add so the Catch branch can find
                         ' the member's existing row and write this race's total into it.
                         MemNo = m.MNo
-                        MemName = (From fb In DataSet1.Members
-                                   Where fb.MemberNo = m.MNo).First.LoftName
                         MemPoints = m.Sum
+                        Dim mem = (From fb In DataSet1.Members
+                                   Where fb.MemberNo = m.MNo).FirstOrDefault
+                        If mem IsNot Nothing Then
+                            MemName = mem.LoftName
+                        Else
+                            MemName = (From g In DataSet1.GetSchemeLog Where g.MemNo = m.MNo).First.MemName
+                        End If
 
                         Dim rows1 As DataSet1.SchemeLogRow
                         rows1 = Me.DataSet1.SchemeLog.NewSchemeLogRow()
@@ -249,7 +254,7 @@ Partial Public Class SchemeLog
             For Each rc1 In qr1
                 ' Headings keep only the first six characters of the race name, e.g. "ABCDEFGHIJ"
                 ' becomes "ABCDEF".
-                Dim Race = Mid(rc1.RaceName, 1, 6)
+                Dim Race = Replace(Mid(rc1.RaceName, 1, 6), "'", "''")
                 Y1 = Y1 + 1
 
                 Select Case Y1
@@ -316,7 +321,7 @@ Partial Public Class SchemeLog
             'to get the Organisation Name
             Dim qorg = From aa In DataSet1.Clubs Where aa.ClubName = OrganisationComboBox.Text
             'RESULT is an object of type {DataSet1.ClubsRow}
-            SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & qorg.First.ClubFullName & "'"
+            SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(qorg.First.ClubFullName, "'", "''") & "'"
             Dim RaceName As String = ""
             If AllBirdsRadioButton.Checked = True Then
                 RaceName = "ALL RACES"
@@ -329,7 +334,7 @@ Partial Public Class SchemeLog
             If LeagueRadioButton.Checked = True Then
                 ' In League mode the scheme text is put in front of the default title set just
                 ' above.
-                SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text & " - TRUCK - SHORT DISTANCE LOG'"
+                SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Replace(SchemeComboBox.Text, "'", "''") & " - TRUCK - SHORT DISTANCE LOG'"
             End If
 
             Dim BasedOn As String = ""
@@ -357,7 +362,7 @@ Partial Public Class SchemeLog
         If qr1.Count <= 8 Then
 
             For Each rc1 In qr1
-                Dim Race = Mid(rc1.RaceName, 1, 6)
+                Dim Race = Replace(Mid(rc1.RaceName, 1, 6), "'", "''")
                 Y1 = Y1 + 1
 
                 Select Case Y1
@@ -395,7 +400,7 @@ Partial Public Class SchemeLog
             'to get the Organisation Name
             Dim qorg = From aa In DataSet1.Clubs Where aa.ClubName = OrganisationComboBox.Text
             'RESULT is an object of type {DataSet1.ClubsRow}
-            PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & qorg.First.ClubFullName & "'"
+            PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(qorg.First.ClubFullName, "'", "''") & "'"
             Dim RaceName As String = ""
             If AllBirdsRadioButton.Checked = True Then
                 RaceName = "ALL RACES"
@@ -406,7 +411,7 @@ Partial Public Class SchemeLog
             End If
             PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & "TRUCK - SHORT DISTANCE LOG" & "'"
             If LeagueRadioButton.Checked = True Then
-                PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text & " - TRUCK - SHORT DISTANCE LOG'"
+                PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Replace(SchemeComboBox.Text, "'", "''") & " - TRUCK - SHORT DISTANCE LOG'"
             End If
 
             Dim Based As String = ""
