@@ -95,7 +95,7 @@ Partial Public Class SchemeLog
                     ' Under single-bird rules, only the member's best bird scores and later birds
                     ' score 0. The bird still keeps its place, so the members behind it get fewer
                     ' points.
-                    If SchemeCurs.First.SingleBird = True Then
+                    If SchemeCurs.First.SingleBird = True And Not SchemeCurs.First.FirstBirdCounts Then
                         If LibList.Contains(h11.MemberNo) Then
                             Rsltrec2.Points = 0
                         End If
@@ -117,8 +117,7 @@ Partial Public Class SchemeLog
                 ScAmount = 0
                 For Each h22 In RCurs2
 
-                    ' The loft name comes from Members, not from the result row. If the member is
-                    ' missing there, First throws and the catch path is taken.
+                    ' The loft name comes from Members, else from the result row.
                     Dim MembCursY1 = From MB In DataSet1.Members
                     Where
                                   MB.MemberNo = h22.MemNo
@@ -129,7 +128,7 @@ Partial Public Class SchemeLog
                     ' this race's figure into it.
                     Try
                         X = h22.MemNo
-                        Loft = MembCursY1.First.LoftName
+                        Loft = If(MembCursY1.Any, MembCursY1.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = h22.MemNo).First.MemName)
                         ScAmount = h22.Sum
                         Dim Rsltrec As DataSet1.SchemeLogRow
                         Rsltrec = DataSet1.SchemeLog.NewSchemeLogRow
@@ -242,13 +241,13 @@ Partial Public Class SchemeLog
         If RaceHCurs.Count > 8 Then
             For Each HR In RaceHCurs
                 ' Column headings show only the first 6 characters of the race name.
-                HeadName = Mid(HR.RaceName, 1, 6)
+                HeadName = Replace(Mid(HR.RaceName, 1, 6), "'", "''")
                 Rcnt = Rcnt + 1
                 Select Case Rcnt
 
                     Case 1
-                        ' Values are wrapped in single quotes to form a Crystal string literal, so
-                        ' the text must not contain a single quote itself.
+                        ' Values are wrapped in single quotes to form a Crystal string literal, with
+                        ' the race name's single quotes doubled.
                         SchemesRprt.DataDefinition.FormulaFields("Race1").Text = "'" + HeadName + "'"
                     Case 2
                         SchemesRprt.DataDefinition.FormulaFields("Race2").Text = "'" + HeadName + "'"
@@ -293,7 +292,7 @@ Partial Public Class SchemeLog
                                Where Mb.ClubName = OrganisationComboBox.Text
                                Select Mb
             ' A Clubs row named like the organisation must exist, or First throws.
-            SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & ClubsCurs.First.ClubFullName & "'"
+            SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(ClubsCurs.First.ClubFullName, "'", "''") & "'"
             Dim RadVal As String = ""
             If AllBirdsRadioButton.Checked Then
                 RadVal = "ALL RACES"
@@ -305,7 +304,7 @@ Partial Public Class SchemeLog
             End If
             SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'TRUCK - MIDDLE DISTANCE LOG'"
             If LeagueRadioButton.Checked Then
-                SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text & " - TRUCK - MIDDLE DISTANCE LOG'"
+                SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Replace(SchemeComboBox.Text, "'", "''") & " - TRUCK - MIDDLE DISTANCE LOG'"
 
             End If
 
@@ -336,7 +335,7 @@ Partial Public Class SchemeLog
 
         If RaceHCurs.Count <= 8 Then
             For Each HR In RaceHCurs
-                HeadName = Mid(HR.RaceName, 1, 6)
+                HeadName = Replace(Mid(HR.RaceName, 1, 6), "'", "''")
                 Rcnt = Rcnt + 1
                 Select Case Rcnt
 
@@ -368,10 +367,10 @@ Partial Public Class SchemeLog
             Dim ClubsCurs = From Mb In DataSet1.Clubs
                                Where Mb.ClubName = OrganisationComboBox.Text
                                Select Mb
-            PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & ClubsCurs.First.ClubFullName & "'"
+            PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(ClubsCurs.First.ClubFullName, "'", "''") & "'"
             PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'TRUCK - MIDDLE DISTANCE LOG'"
             If LeagueRadioButton.Checked Then
-                PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text & " - TRUCK - MIDDLE DISTANCE LOG'"
+                PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Replace(SchemeComboBox.Text, "'", "''") & " - TRUCK - MIDDLE DISTANCE LOG'"
 
             End If
 
