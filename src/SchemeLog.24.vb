@@ -73,7 +73,7 @@ Partial Public Class SchemeLog
                     ' Single-bird rule: a member's later birds score 0. Example with MaxPoints 5
                     ' and one member 1st and 3rd: 5 + 1 = 6 under first bird, 5 + 0 = 5 under
                     ' single bird.
-                    If sch.First.SingleBird Then
+                    If sch.First.SingleBird AndAlso Not sch.First.FirstBirdCounts Then
                         If Did.Contains(rs.MemberNo) = True Then rw.Points = 0
                         Did.Add(rs.MemberNo)
                     End If
@@ -90,13 +90,13 @@ Partial Public Class SchemeLog
                 Dim namex As String = ""
                 Dim totx As Integer = 0
                 For Each m In Merged
-                    ' The log name comes from Members, not the race result; a member missing from
-                    ' Members makes First throw.
+                    ' The log name comes from Members; a member missing from Members takes the
+                    ' name from the race result.
                     Dim p1 = From mem In DataSet1.Members Where mem.MemberNo = m.MemNo Select mem
                     Try
                         ' No is set first so the catch below can find this member's rows.
                         No = m.MemNo
-                        namex = p1.First.LoftName
+                        namex = If(p1.Any, p1.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = m.MemNo Select g.MemName).First)
                         totx = m.Sum
                         Dim lrw = DataSet1.SchemeLog.NewSchemeLogRow
                         lrw.MemNo = No
@@ -160,7 +160,7 @@ Partial Public Class SchemeLog
             For Each tr In trp
                 ' Headings show only the first 6 characters of the race name, quoted as a report
                 ' formula string.
-                Dim rn = Mid(tr.RaceName, 1, 6)
+                Dim rn = Mid(tr.RaceName, 1, 6).Replace("'", "''")
                 x2 = x2 + 1
                 Select Case x2
                     Case 1 : SchemesRprt.DataDefinition.FormulaFields("Race1").Text = "'" & rn & "'"
@@ -186,7 +186,7 @@ Partial Public Class SchemeLog
             ' Checked after the headings are set, so an empty log shows no report.
             If DataSet1.SchemeLog.Count = 0 Then MsgBox("No Log for This Scheme !", MsgBoxStyle.Information) : Exit Sub
             Dim Clb = From c In DataSet1.Clubs Where c.ClubName = OrganisationComboBox.Text Select c
-            SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Clb.First.ClubFullName & "'"
+            SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Clb.First.ClubFullName.Replace("'", "''") & "'"
             Dim rstatus As String = ""
             If AllBirdsRadioButton.Checked Then
                 rstatus = "ALL RACES"
@@ -197,7 +197,7 @@ Partial Public Class SchemeLog
             End If
             SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & "TRUCK - LONG DISTANCE LOG" & "'"
             ' A league log puts the chosen scheme's name in front of the title.
-            If Me.LeagueRadioButton.Checked Then SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Me.SchemeComboBox.Text & " - TRUCK - LONG DISTANCE LOG" & "'"
+            If Me.LeagueRadioButton.Checked Then SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Me.SchemeComboBox.Text.Replace("'", "''") & " - TRUCK - LONG DISTANCE LOG" & "'"
             Dim rtype As String = ""
             ' First bird is tested first, so the label says first bird when both flags are set.
             If sch.First.FirstBirdCounts Then
@@ -217,7 +217,7 @@ Partial Public Class SchemeLog
         'portrait
         If trp.Count <= 8 Then
             For Each tr In trp
-                Dim rn = Mid(tr.RaceName, 1, 6)
+                Dim rn = Mid(tr.RaceName, 1, 6).Replace("'", "''")
                 x2 = x2 + 1
                 Select Case x2
                     Case 1 : PortraitSchemesRprt.DataDefinition.FormulaFields("Race1").Text = "'" & rn & "'"
@@ -234,7 +234,7 @@ Partial Public Class SchemeLog
 
             If DataSet1.SchemeLog.Count = 0 Then MsgBox("No Log for This Scheme !", MsgBoxStyle.Information) : Exit Sub
             Dim Clb = From c In DataSet1.Clubs Where c.ClubName = OrganisationComboBox.Text Select c
-            PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Clb.First.ClubFullName & "'"
+            PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Clb.First.ClubFullName.Replace("'", "''") & "'"
             Dim rstatus As String = ""
             If AllBirdsRadioButton.Checked Then
                 rstatus = "ALL RACES"
@@ -244,7 +244,7 @@ Partial Public Class SchemeLog
                 rstatus = "OPEN RACES"
             End If
             PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & "TRUCK - LONG DISTANCE LOG" & "'"
-            If Me.LeagueRadioButton.Checked Then PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Me.SchemeComboBox.Text & " - TRUCK - LONG DISTANCE LOG" & "'"
+            If Me.LeagueRadioButton.Checked Then PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Me.SchemeComboBox.Text.Replace("'", "''") & " - TRUCK - LONG DISTANCE LOG" & "'"
             Dim rtype As String = ""
             If sch.First.FirstBirdCounts Then
                 rtype = "FIRST BIRD SYSTEM"
