@@ -72,7 +72,7 @@ Partial Public Class SchemeLog
                         ' Single-bird rule: a member's later birds in the same race score 0, but
                         ' their places still use up points. With MaxPts 5 and birds A, A, B the
                         ' scores are 5, 0, 3.
-                        If UnitsQy(0).SingleBird = True Then
+                        If UnitsQy(0).SingleBird = True And UnitsQy(0).FirstBirdCounts = False Then
                             If FastList.Contains(SN.MemberNo) Then
                                 SrRow.Points = 0
                             End If
@@ -99,7 +99,7 @@ Partial Public Class SchemeLog
                     ' catch still knows which member it was handling.
                     Try
                         GetMem = RR.MemNo
-                        NameGet = Mem1Qy(0).LoftName
+                        NameGet = If(Mem1Qy.Any(), Mem1Qy(0).LoftName, (From LG In DataSet1.GetSchemeLog Where LG.MemNo = MemGet Select LG.MemName).First())
                         NumbGet = RR.Sum
                         Dim SrRow As DataSet1.GetOverallLogRow = DataSet1.GetOverallLog.NewGetOverallLogRow
                         SrRow.MemNo = GetMem
@@ -157,7 +157,7 @@ Partial Public Class SchemeLog
                             End If
                             FastList.Add(SN.MemberNo)
                         End If
-                        If UnitsQy(0).SingleBird = True Then
+                        If UnitsQy(0).SingleBird = True And UnitsQy(0).FirstBirdCounts = False Then
                             If FastList.Contains(SN.MemberNo) Then
                                 SrRow.Points = 0
                             End If
@@ -178,7 +178,7 @@ Partial Public Class SchemeLog
                                  Select MQ
                     Try
                         GetMem = RR.MemNo
-                        NameGet = Mem1Qy(0).LoftName
+                        NameGet = If(Mem1Qy.Any(), Mem1Qy(0).LoftName, (From LG In DataSet1.GetSchemeLog Where LG.MemNo = MemGet Select LG.MemName).First())
                         NumbGet = RR.Sum
                         Dim SrRow As DataSet1.GetOverallLogRow = DataSet1.GetOverallLog.NewGetOverallLogRow
                         SrRow.MemNo = GetMem
@@ -235,7 +235,7 @@ Partial Public Class SchemeLog
                             End If
                             FastList.Add(SN.MemberNo)
                         End If
-                        If UnitsQy(0).SingleBird = True Then
+                        If UnitsQy(0).SingleBird = True And UnitsQy(0).FirstBirdCounts = False Then
                             If FastList.Contains(SN.MemberNo) Then
                                 SrRow.Points = 0
                             End If
@@ -256,7 +256,7 @@ Partial Public Class SchemeLog
                                  Select MQ
                     Try
                         GetMem = RR.MemNo
-                        NameGet = Mem1Qy(0).LoftName
+                        NameGet = If(Mem1Qy.Any(), Mem1Qy(0).LoftName, (From LG In DataSet1.GetSchemeLog Where LG.MemNo = MemGet Select LG.MemName).First())
                         NumbGet = RR.Sum
                         Dim SrRow As DataSet1.GetOverallLogRow = DataSet1.GetOverallLog.NewGetOverallLogRow
                         SrRow.MemNo = GetMem
@@ -288,12 +288,12 @@ Partial Public Class SchemeLog
                               Select ORG
                 ' Crystal formula text must be wrapped in single quotes to be read as a string
                 ' literal.
-                OverallSchemeRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Clubs1x(0).ClubFullName & "'"
+                OverallSchemeRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Clubs1x(0).ClubFullName.Replace("'", "''") & "'"
                 OverallSchemeRprt.DataDefinition.FormulaFields("SchemeName").Text = "'TRUCK - OVERALL LOG'"
                 ' The league option replaces the default title with one prefixed by the selected
                 ' scheme.
                 If LeagueRadioButton.Checked = True Then
-                    OverallSchemeRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text & " - TRUCK - OVERALL LOG" & "'"
+                    OverallSchemeRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text.Replace("'", "''") & " - TRUCK - OVERALL LOG" & "'"
                 End If
 
                 Dim BsdVal As String = ""
