@@ -97,7 +97,7 @@ Partial Public Class SchemeLog
                     End If
 
                     ' Single-bird rule: a member's later birds in the race score 0.
-                    If (Schemes.First().SingleBird = True) Then
+                    If (Schemes.First().SingleBird = True AndAlso Schemes.First().FirstBirdCounts = False) Then
 
                         If (MemberList.Contains(xcefR1.MemberNo)) Then
                             GSLog.Points = 0
@@ -134,7 +134,7 @@ Partial Public Class SchemeLog
                         ' member was being processed.
                         MemNoSaved = LogRef.MemNo
 
-                        MemNameSaved = Name.First().LoftName
+                        MemNameSaved = If(Name.Any(), Name.First().LoftName, (From g In Me.DataSet1.GetSchemeLog Where g.MemNo = LogRef.MemNo).First().MemName)
                         MemPointsSaved = LogRef.Sum
 
                         Dim SLog = Me.DataSet1.SchemeLog.NewSchemeLogRow()
@@ -222,7 +222,7 @@ Partial Public Class SchemeLog
 
                 ' Titles are cut to their first 6 characters to fit a column and wrapped in single
                 ' quotes as Crystal string formulas.
-                Dim RaceTitle = Mid(xcef.RaceName, 1, 6)
+                Dim RaceTitle = Replace(Mid(xcef.RaceName, 1, 6), "'", "''")
                 RaceCounterHdr = RaceCounterHdr + 1
                 Select Case RaceCounterHdr
                     Case 1 : SchemesRprt.DataDefinition.FormulaFields("Race1").Text = "'" & RaceTitle & "'"
@@ -250,7 +250,7 @@ Partial Public Class SchemeLog
                 Exit Sub
             End If
 
-            SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & "'"
+            SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & "'"
             Dim RRunTo = ""
             If AllBirdsRadioButton.Checked = True Then
                 RRunTo = "ALL RACES"
@@ -261,7 +261,7 @@ Partial Public Class SchemeLog
             End If
 
             SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'TRUCK - LONG DISTANCE LOG'"
-            If LeagueRadioButton.Checked = True Then SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text & " - TRUCK - LONG DISTANCE LOG'"
+            If LeagueRadioButton.Checked = True Then SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Replace(SchemeComboBox.Text, "'", "''") & " - TRUCK - LONG DISTANCE LOG'"
 
             Dim BasedOn As String = ""
 
@@ -288,7 +288,7 @@ Partial Public Class SchemeLog
         If raceHeaders.Count <= 8 Then
             For Each xcef In raceHeaders
 
-                Dim RaceTitle1 = Mid(xcef.RaceName, 1, 6)
+                Dim RaceTitle1 = Replace(Mid(xcef.RaceName, 1, 6), "'", "''")
                 ' The landscape and portrait branches are exclusive, so this counter still starts
                 ' at 0.
                 RaceCounterHdr = RaceCounterHdr + 1
@@ -310,7 +310,7 @@ Partial Public Class SchemeLog
                 Exit Sub
             End If
 
-            PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & "'"
+            PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & "'"
             Dim RunToP = ""
             If AllBirdsRadioButton.Checked = True Then
                 RunToP = "ALL RACES"
@@ -320,7 +320,7 @@ Partial Public Class SchemeLog
                 RunToP = "OPEN RACES"
             End If
             PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'TRUCK - LONG DISTANCE LOG'"
-            If LeagueRadioButton.Checked = True Then PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text & " - TRUCK - LONG DISTANCE LOG'"
+            If LeagueRadioButton.Checked = True Then PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Replace(SchemeComboBox.Text, "'", "''") & " - TRUCK - LONG DISTANCE LOG'"
 
             Dim BasedOnP As String = ""
             If Schemes.First().FirstBirdCounts = True Then
