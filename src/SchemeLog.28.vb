@@ -122,8 +122,8 @@ Partial Public Class SchemeLog
 
                             ' Under the single-bird rule, later birds of a member already seen in
                             ' this race score 0. The list of members seen is shared with the
-                            ' first-bird block above.
-                            If Founddata.First.SingleBird = True Then
+                            ' first-bird block above. If both flags are set, the first-bird rule applies.
+                            If Founddata.First.SingleBird = True AndAlso Founddata.First.FirstBirdCounts = False Then
                                 If foundbirds.Contains(rowRace.MemberNo) = True Then
                                     GetSchemeLogRow.Points = 0
                                 End If
@@ -155,12 +155,12 @@ Partial Public Class SchemeLog
                         Dim FoundMem = From data In DataSet1.Members
                                   Where data.MemberNo = RowMemNo
                                   Select data
-                        ' If the member number is not in Members, First throws. Any failed add
-                        ' also lands in the catch, which writes the total onto the rows already
-                        ' held for this member number instead of adding a new one.
+                        ' If the member number is not in Members, the loft name from its results
+                        ' is used. Any failed add lands in the catch, which writes the total onto
+                        ' the rows already held for this member number instead of adding a new one.
                         Try
                             MemNoStr = i.MemNo
-                            namestr = FoundMem.First.LoftName
+                            namestr = If(FoundMem.Any, FoundMem.First.LoftName, (From data In DataSet1.GetSchemeLog Where data.MemNo = RowMemNo Select data.MemName).First)
                             sumPts = i.Sum
 
                             Dim GetOverallLogRow As DataSet1.GetOverallLogRow = .GetOverallLog.NewGetOverallLogRow
@@ -258,7 +258,7 @@ Partial Public Class SchemeLog
                                 foundbirds.Add(rowRace.MemberNo)
                             End If
 
-                            If Founddata.First.SingleBird = True Then
+                            If Founddata.First.SingleBird = True AndAlso Founddata.First.FirstBirdCounts = False Then
                                 If foundbirds.Contains(rowRace.MemberNo) = True Then
                                     GetSchemeLogRow.Points = 0
                                 End If
@@ -290,7 +290,7 @@ Partial Public Class SchemeLog
                                   Select data
                         Try
                             MemNoStr = i.MemNo
-                            namestr = FoundMem.First.LoftName
+                            namestr = If(FoundMem.Any, FoundMem.First.LoftName, (From data In DataSet1.GetSchemeLog Where data.MemNo = RowMemNo Select data.MemName).First)
                             sumPts = i.Sum
 
                             Dim GetOverallLogRow As DataSet1.GetOverallLogRow = .GetOverallLog.NewGetOverallLogRow
@@ -381,7 +381,7 @@ Partial Public Class SchemeLog
                                 foundbirds.Add(rowRace.MemberNo)
                             End If
 
-                            If Founddata.First.SingleBird = True Then
+                            If Founddata.First.SingleBird = True AndAlso Founddata.First.FirstBirdCounts = False Then
                                 If foundbirds.Contains(rowRace.MemberNo) = True Then
                                     GetSchemeLogRow.Points = 0
                                 End If
@@ -415,7 +415,7 @@ Partial Public Class SchemeLog
                                  Select data
                         Try
                             MemNoStr = i.MemNo
-                            namestr = FoundMem.First.LoftName
+                            namestr = If(FoundMem.Any, FoundMem.First.LoftName, (From data In DataSet1.GetSchemeLog Where data.MemNo = RowMemNo Select data.MemName).First)
                             sumPts = i.Sum
 
                             Dim GetOverallLogRow As DataSet1.GetOverallLogRow = .GetOverallLog.NewGetOverallLogRow
@@ -456,7 +456,7 @@ Partial Public Class SchemeLog
             OverallSchemeRprt.SetDataSource(DataSet1)
             ' The formula text is used as a Crystal string literal, which is why the name is
             ' wrapped in single quotes.
-            OverallSchemeRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & "'"
+            OverallSchemeRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text.Replace("'", "''") & "'"
 
 
 
@@ -472,7 +472,7 @@ Partial Public Class SchemeLog
 
             OverallSchemeRprt.DataDefinition.FormulaFields("SchemeName").Text = "'TRUCK - OVERALL LOG'"
             ' In league mode, the league name is put in front of the title.
-            If LeagueRadioButton.Checked = True Then OverallSchemeRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text & " - TRUCK - OVERALL LOG'"
+            If LeagueRadioButton.Checked = True Then OverallSchemeRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text.Replace("'", "''") & " - TRUCK - OVERALL LOG'"
 
             Dim BasedOnstr As String = ""
 
