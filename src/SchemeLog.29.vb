@@ -84,9 +84,8 @@ Partial Public Class SchemeLog
                         End If
 
                         ' Single-bird rule: only a member's first bird in this race scores, and
-                        ' later birds score 0. If both flags are set, this check runs second, so 0
-                        ' wins.
-                        If SchemeQ.First.SingleBird = True Then
+                        ' later birds score 0. If both flags are set, the first-bird rule applies.
+                        If SchemeQ.First.SingleBird = True AndAlso SchemeQ.First.FirstBirdCounts = False Then
                             If PointsList.Contains(N.MemberNo) = True Then Zz.Points = 0
                             PointsList.Add(N.MemberNo)
                         End If
@@ -114,15 +113,14 @@ Partial Public Class SchemeLog
                         Dim MemberNo As String = M.MemNo
                         Dim Mem = From X In Me.DataSet1.Members Where X.MemberNo = MemberNo Select X
 
-                        ' A member who cannot be added as a new row, or who has no Members entry
-                        ' (First throws), falls to the Catch, which writes this race's sum into
+                        ' A member who cannot be added as a new row falls to the Catch, which writes this race's sum into
                         ' any SchemeLog row already held for that member number. Later races thus
                         ' fill further columns of the row made by an earlier race.
                         Try
                             ' PigeonNo is set before the Members lookup, so the Catch can still
                             ' find this member's existing row if the lookup throws.
                             PigeonNo = M.MemNo
-                            Pigeon = Mem.First.LoftName
+                            Pigeon = If(Mem.Any, Mem.First.LoftName, (From g In Me.DataSet1.GetSchemeLog Where g.MemNo = M.MemNo).First.MemName)
                             Speed = M.Sum
 
                             Dim Yy As DataSet1.SchemeLogRow = Me.DataSet1.SchemeLog.NewSchemeLogRow
@@ -237,7 +235,7 @@ Partial Public Class SchemeLog
                 For Each N In QueryTrkRace1
                     ' Column titles are the first six characters of the race name, and shorter
                     ' names are used whole.
-                    Dim Race As String = Mid(N.RaceName, 1, 6)
+                    Dim Race As String = Replace(Mid(N.RaceName, 1, 6), "'", "''")
                     Numb = Numb + 1
 
                     Select Case Numb
@@ -285,7 +283,7 @@ Partial Public Class SchemeLog
                 ' scored.
                 If Me.DataSet1.SchemeLog.Count = 0 Then MsgBox("No Log for This Scheme !", MsgBoxStyle.Information) : Exit Sub
 
-                SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & "'"
+                SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & "'"
 
                 Dim RaceType As String = ""
                 If AllBirdsRadioButton.Checked = True Then
@@ -299,12 +297,12 @@ Partial Public Class SchemeLog
                 ' The league form puts the chosen scheme name in front of the fixed title.
                 SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'Truck - SHORT DISTANCE LOG - '"
                 If LeagueRadioButton.Checked = True Then
-                    SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text & " - Truck - SHORT DISTANCE LOG - '"
+                    SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Replace(SchemeComboBox.Text, "'", "''") & " - Truck - SHORT DISTANCE LOG - '"
                 End If
 
                 Dim SchemeType As String = ""
-                ' When both flags are set, the label reads first bird system, although the points
-                ' loop applied the single-bird zero last.
+                ' When both flags are set, the label reads first bird system, as the points loop
+                ' scores it.
                 If SchemeQ.First.FirstBirdCounts = True Then
                     SchemeType = "FIRST BIRD SYSTEM"
                 ElseIf SchemeQ.First.SingleBird = True Then
@@ -333,7 +331,7 @@ Partial Public Class SchemeLog
                 ' Numb is still 0 here, because the landscape branch only runs when there are more
                 ' than 8 races.
                 For Each N In QueryTrkRace1
-                    Dim Race As String = Mid(N.RaceName, 1, 6)
+                    Dim Race As String = Replace(Mid(N.RaceName, 1, 6), "'", "''")
                     Numb = Numb + 1
 
                     Select Case Numb
@@ -360,7 +358,7 @@ Partial Public Class SchemeLog
 
                 If Me.DataSet1.SchemeLog.Count = 0 Then MsgBox("No Log for This Scheme !", MsgBoxStyle.Information) : Exit Sub
 
-                PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & "'"
+                PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & "'"
 
                 Dim RaceType As String = ""
                 If AllBirdsRadioButton.Checked = True Then
@@ -373,7 +371,7 @@ Partial Public Class SchemeLog
 
                 PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'TRUCK - SHORT DISTANCE LOG'"
                 If LeagueRadioButton.Checked = True Then
-                    PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text & " - TRUCK - SHORT DISTANCE LOG'"
+                    PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Replace(SchemeComboBox.Text, "'", "''") & " - TRUCK - SHORT DISTANCE LOG'"
                 End If
 
 
