@@ -83,9 +83,8 @@ Partial Public Class SchemeLog
                         mlist.Add(item.MemberNo)
                     End If
                     ' Single-bird rule: only a member's first bird scores, so the same member
-                    ' would get 5 + 0 = 5. This check runs after the first-bird one, so when both
-                    ' flags are set a later bird ends with 0.
-                    If s.First.SingleBird Then
+                    ' would get 5 + 0 = 5. When both flags are set, the first-bird rule applies.
+                    If s.First.SingleBird AndAlso Not s.First.FirstBirdCounts Then
                         If mlist.Contains(item.MemberNo) Then
                             NewRw.Points = 0
                         End If
@@ -111,8 +110,8 @@ Partial Public Class SchemeLog
                     ' which writes the sum into rows already held for this member.
                     Try
                         lMemNo = mbr.MemNo
-                        lMemName = m.First.LoftName
                         lSum = mbr.Sum
+                        lMemName = If(m.Any(), m.First.LoftName, Me.DataSet1.GetSchemeLog.First(Function(p) p.MemNo = mNo).MemName)
                         Dim NewRw = Me.DataSet1.SchemeLog.NewSchemeLogRow
                         NewRw.MemNo = lMemNo
                         NewRw.MemName = lMemName
@@ -216,7 +215,7 @@ Partial Public Class SchemeLog
             For Each rc In cbyr
                 ' Race names are cut to their first 6 characters to fit the column headers.
                 ' Shorter names are kept whole.
-                Dim rName = Mid(rc.RaceName, 1, 6)
+                Dim rName = Replace(Mid(rc.RaceName, 1, 6), "'", "''")
                 Cnt = Cnt + 1
                 Select Case Cnt
                     Case 1
@@ -274,7 +273,7 @@ Partial Public Class SchemeLog
                 GoTo 100
             End If
 
-            SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & "'"
+            SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & "'"
             Dim rb = ""
             If AllBirdsRadioButton.Checked Then
                 rb = "ALL RACES"
@@ -287,7 +286,7 @@ Partial Public Class SchemeLog
             SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & "TRUCK - MIDDLE DISTANCE LOG" & "'"
             ' League logs put the scheme name in front of the title.
             If LeagueRadioButton.Checked Then _
-            SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text & " - TRUCK - MIDDLE DISTANCE LOG" & "'"
+            SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Replace(SchemeComboBox.Text, "'", "''") & " - TRUCK - MIDDLE DISTANCE LOG" & "'"
 
 
             Dim bs = ""
@@ -309,7 +308,7 @@ Partial Public Class SchemeLog
         ' Cnt is still 0 here because only one of the two layout branches runs.
         If cbyr.Count <= 8 Then
             For Each rc In cbyr
-                Dim rName = Mid(rc.RaceName, 1, 6)
+                Dim rName = Replace(Mid(rc.RaceName, 1, 6), "'", "''")
                 Cnt = Cnt + 1
                 Select Case Cnt
                     Case 1
@@ -341,7 +340,7 @@ Partial Public Class SchemeLog
                 GoTo 100
             End If
 
-            PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & "'"
+            PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & "'"
             Dim rb = ""
             If AllBirdsRadioButton.Checked Then
                 rb = "ALL RACES"
@@ -353,7 +352,7 @@ Partial Public Class SchemeLog
 
             PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & "Truck - MIDDLE DISTANCE LOG" & "'"
             If LeagueRadioButton.Checked Then _
-            PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text & " - Truck - MIDDLE DISTANCE LOG" & "'"
+            PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Replace(SchemeComboBox.Text, "'", "''") & " - Truck - MIDDLE DISTANCE LOG" & "'"
 
 
             Dim bs = ""
