@@ -61,7 +61,7 @@ Partial Public Class SchemeLog
                     End If
                     ' Single-bird: later birds of a member already listed score 0. If neither flag
                     ' is set, every bird keeps its position points (all-bird).
-                    If Schm.First.SingleBird = True Then
+                    If Schm.First.SingleBird = True AndAlso Schm.First.FirstBirdCounts <> True Then
                         If MeNoDup.Contains(R.MemberNo) Then
                             NewRow.Points = 0
                         End If
@@ -81,8 +81,8 @@ Partial Public Class SchemeLog
                         ' MemNumber and Sm are held outside the Try so that the Catch can write
                         ' them to a row that already exists.
                         MemNumber = TR.MemNo
-                        MemName = LoftNme.First.LoftName
                         Sm = TR.Sum
+                        MemName = If(LoftNme.Any(), LoftNme.First.LoftName, (From in1 In DataSet1.GetSchemeLog Where in1.MemNo = TR.MemNo).First().MemName)
                         Dim NewRow As DataSet1.SchemeLogRow = DataSet1.SchemeLog.NewSchemeLogRow
                         NewRow.MemNo = MemNumber
                         NewRow.MemName = MemName
@@ -180,7 +180,7 @@ Partial Public Class SchemeLog
         If RecCnt1.Count > 8 Then
             For Each TruckRaces In RecCnt1
                 ' Column headers show at most the first 6 characters of the race name.
-                Dim RaceName As String = Mid(TruckRaces.RaceName, 1, 6)
+                Dim RaceName As String = Replace(Mid(TruckRaces.RaceName, 1, 6), "'", "''")
                 Rp1 = Rp1 + 1
 
                 Select Case Rp1
@@ -223,7 +223,7 @@ Partial Public Class SchemeLog
             Next
             ' With an empty log, the message shows and the report is neither bound nor shown.
             If DataSet1.SchemeLog.Count = 0 Then MsgBox("No Log for This Scheme !", MsgBoxStyle.Information) : Exit Sub
-            SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & "'"
+            SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & "'"
             SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'TRUCK - SHORT DISTANCE LOG'"
             Dim Bsd As String = ""
             ' If both flags are set, the label reads First Bird.
@@ -243,7 +243,7 @@ Partial Public Class SchemeLog
         ' Only one of the two branches can run, so Rp1 is still 0 here.
         If RecCnt1.Count <= 8 Then
             For Each TruckRaces In RecCnt1
-                Dim RaceName As String = Mid(TruckRaces.RaceName, 1, 6)
+                Dim RaceName As String = Replace(Mid(TruckRaces.RaceName, 1, 6), "'", "''")
                 Rp1 = Rp1 + 1
 
                 Select Case Rp1
@@ -266,7 +266,7 @@ Partial Public Class SchemeLog
                 End Select
             Next
             If DataSet1.SchemeLog.Count = 0 Then MsgBox("No Log for This Scheme !", MsgBoxStyle.Information) : Exit Sub
-            PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & "'"
+            PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & "'"
             PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'TRUCK - SHORT DISTANCE LOG'"
             Dim Bsd As String = ""
             If Schm.First.FirstBirdCounts = True Then
