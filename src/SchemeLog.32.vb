@@ -81,7 +81,7 @@ Partial Public Class SchemeLog
                     ' Under the single-bird rule only a member's fastest bird scores, and later
                     ' birds get 0. This block runs after the first-bird block and uses the same
                     ' findMore list.
-                    If SelectedScheme.First.SingleBird = True Then
+                    If SelectedScheme.First.SingleBird = True And SelectedScheme.First.FirstBirdCounts = False Then
                         If findMore.Contains(r.MemberNo) Then
                             Add.Points = 0
                         End If
@@ -102,20 +102,18 @@ Partial Public Class SchemeLog
                 Dim MemName = ""
                 Dim Tot As Integer = 0
 
-                ' Any exception in this block goes to the catch, including a failed Rows.Add or a
-                ' member missing from Members (Temp.First). The catch then writes this race's
-                ' total into rows already holding MemNo. This is how one row per member collects
-                ' points across races.
+                ' Any exception in this block goes to the catch, such as a failed Rows.Add. The
+                ' catch then writes this race's total into rows already holding MemNo. This is how
+                ' one row per member collects points across races.
                 For Each r In Logs
                     Dim Temp = From q In DataSet1.Members
                                Where q.MemberNo = r.LogMemNo
                                Select q
                     Try
-                        ' MemNo is set before the lookup so the catch can still find this member's
-                        ' rows if Temp.First throws.
+                        ' MemNo is set first so the catch can still find this member's rows.
                         MemNo = r.LogMemNo
-                        Dim Found As DataSet1.MembersRow = Temp.First
-                        MemName = Found.LoftName
+                        Dim Found As DataSet1.MembersRow = Temp.FirstOrDefault
+                        MemName = If(Found IsNot Nothing, Found.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = r.LogMemNo).First.MemName)
                         Tot = r.Sum
 
                         Dim NewLogSeq As DataSet1.SchemeLogRow = DataSet1.SchemeLog.NewSchemeLogRow
@@ -220,7 +218,7 @@ Partial Public Class SchemeLog
                 For Each Race In AllRace
                     ' Headers show at most the first 6 characters of the race name. Mid returns
                     ' shorter names whole.
-                    Dim rName = Mid(Race.RaceName, 1, 6)
+                    Dim rName = Mid(Race.RaceName, 1, 6).Replace("'", "''")
                     ctr1 += 1
                     Select Case ctr1
                         Case 1
@@ -267,7 +265,7 @@ Partial Public Class SchemeLog
                     Exit Sub
                 End If
 
-                SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Me.OrganisationComboBox.Text & "'"
+                SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Me.OrganisationComboBox.Text.Replace("'", "''") & "'"
                 SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'TRUCK - LONG DISTANCE LOG'"
 
                 Dim BasedOn As String = ""
@@ -291,7 +289,7 @@ Partial Public Class SchemeLog
             ' are dropped.
             If AllRace.Count <= 8 Then
                 For Each Race In AllRace
-                    Dim rName = Mid(Race.RaceName, 1, 6)
+                    Dim rName = Mid(Race.RaceName, 1, 6).Replace("'", "''")
                     ctr1 += 1
                     Select Case ctr1
                         Case 1
@@ -318,7 +316,7 @@ Partial Public Class SchemeLog
                     Exit Sub
                 End If
 
-                PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Me.OrganisationComboBox.Text & "'"
+                PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Me.OrganisationComboBox.Text.Replace("'", "''") & "'"
                 PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'TRUCK - LONG DISTANCE LOG'"
 
                 Dim BasedOn As String = ""
