@@ -143,8 +143,8 @@ Partial Public Class SchemeLog
                     End If
 
                     ' With SingleBird, a member's later birds score 0, giving 5 + 0 in the same
-                    ' example. If both flags are set this check runs second, so its 0 wins.
-                    If Schms.First.SingleBird = True Then
+                    ' example. If both flags are set, the first-bird rule applies.
+                    If Schms.First.SingleBird = True AndAlso Schms.First.FirstBirdCounts = False Then
                         If hold.Contains(rows.MemberNo) Then
                             GetRow.Points = 0
                         End If
@@ -173,7 +173,7 @@ Partial Public Class SchemeLog
                                    Select Members_row)
                     Try
                         Members_mem_row = line.MemNo
-                        Members_Memname = Members.First.LoftName
+                        Members_Memname = If(Members.Any(), Members.First.LoftName, DataSet1.GetSchemeLog.First(Function(g) g.MemNo = LineMemNo).MemName)
                         num = line.Sum
                         Dim NewRow As DataSet1.SchemeLogRow = DataSet1.SchemeLog.NewSchemeLogRow
                         NewRow.MemNo = Members_mem_row
@@ -298,7 +298,7 @@ Partial Public Class SchemeLog
             For Each row As DataSet1.RaceProgramRow In SchRows
                 ' The text is a Crystal formula. Name and type are single-quoted literals, and
                 ' Chr(13) puts the type under the first six characters of the race name.
-                Dim RaceName As String = Mid(row.RaceName, 1, 6)
+                Dim RaceName As String = Replace(Mid(row.RaceName, 1, 6), "'", "''")
                 Dim RaceType As String = row.RaceType
                 If RaceType = "YEARLINGS" Then
                     RaceType = "YO"
@@ -356,10 +356,10 @@ Partial Public Class SchemeLog
                 Exit Sub
             End If
 
-            SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & "'"
+            SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & "'"
 
             If ComboBox1.Text <> "" Then
-                SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & " - " & ComboBox1.Text & "'"
+                SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & " - " & Replace(ComboBox1.Text, "'", "''") & "'"
             End If
 
             Dim GrpDesc As String = ""
@@ -375,7 +375,7 @@ Partial Public Class SchemeLog
             SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'LONG DISTANCE LOG - " & GrpDesc & "'"
             ' In league mode the scheme name leads the title.
             If LeagueRadioButton.Checked = True Then
-                SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text & " - LONG DISTANCE LOG - " & GrpDesc & "'"
+                SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Replace(SchemeComboBox.Text, "'", "''") & " - LONG DISTANCE LOG - " & GrpDesc & "'"
             End If
             Dim bas As String = ""
 
@@ -395,7 +395,7 @@ Partial Public Class SchemeLog
         End If
         If SchRows.Count <= 8 Then
             For Each row As DataSet1.RaceProgramRow In SchRows
-                Dim RaceName As String = Mid(row.RaceName, 1, 6)
+                Dim RaceName As String = Replace(Mid(row.RaceName, 1, 6), "'", "''")
                 Dim RaceType As String = row.RaceType
                 If RaceType = "YEARLINGS" Then
                     RaceType = "YO"
@@ -426,10 +426,10 @@ Partial Public Class SchemeLog
                 Exit Sub
             End If
 
-            PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & "'"
+            PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & "'"
 
             If ComboBox1.Text <> "" Then
-                PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & " - " & ComboBox1.Text & "'"
+                PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & " - " & Replace(ComboBox1.Text, "'", "''") & "'"
             End If
 
             Dim GrpDesc As String = ""
@@ -444,7 +444,7 @@ Partial Public Class SchemeLog
             End If
             PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'LONG DISTANCE LOG - " & GrpDesc & "'"
             If LeagueRadioButton.Checked = True Then
-                PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text & " - LONG DISTANCE LOG - " & GrpDesc & "'"
+                PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Replace(SchemeComboBox.Text, "'", "''") & " - LONG DISTANCE LOG - " & GrpDesc & "'"
             End If
             Dim bas As String = ""
 
