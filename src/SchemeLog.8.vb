@@ -73,7 +73,7 @@ Partial Public Class SchemeLog
                                      Or all.RaceName = row.RaceName And all.Sex = "Pair GP" _
                                      Or all.RaceName = row.RaceName And all.Sex = "JUN BP" _
                                      Or all.RaceName = row.RaceName And all.Sex = "JUN GC" _
-                                     Or all.RaceName = row.RaceName And all.Sex = "JUNGP" _
+                                     Or all.RaceName = row.RaceName And all.Sex = "JUN GP" _
                                      Or all.RaceName = row.RaceName And all.Sex = "JUN COCK" _
                                      Or all.RaceName = row.RaceName And all.Sex = "JUN HEN" _
                                      Or all.RaceName = row.RaceName And all.Sex = "COCK" _
@@ -115,7 +115,7 @@ Partial Public Class SchemeLog
                     End If
                     ' This runs after the first-bird check. If both flags are set, a repeat bird
                     ' ends on 0, while the printed BasedOn label still says FIRST BIRD SYSTEM.
-                    If Schemes.First.SingleBird = True Then
+                    If Schemes.First.SingleBird = True AndAlso Schemes.First.FirstBirdCounts = False Then
                         If MemNoList.Contains(item.MemberNo) Then GetScheme.Points = 0
                         MemNoList.Add(item.MemberNo)
                     End If
@@ -144,7 +144,7 @@ Partial Public Class SchemeLog
                     ' total is not recorded.
                     Try
                         MemberNo = row2.MemNo
-                        MemberLoft = Member.First.LoftName
+                        MemberLoft = If(Member.Any, Member.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = row2.MemNo).First.MemName)
                         LogSum = row2.Sum
 
                         Dim LogRow As DataSet1.SchemeLogRow = DataSet1.SchemeLog.NewSchemeLogRow
@@ -265,7 +265,7 @@ Partial Public Class SchemeLog
             For Each row In RaceList
                 ' Each header is a Crystal formula string: up to the first 6 characters of the
                 ' race name, a carriage return, then the race type.
-                SchName = Mid(row.RaceName, 1, 6)
+                SchName = Replace(Mid(row.RaceName, 1, 6), "'", "''")
                 Dim R As String = row.RaceType
                 ' Shortened so the yearling type fits under the name.
                 If R = "YEARLINGS" Then R = "YO"
@@ -319,10 +319,10 @@ Partial Public Class SchemeLog
             ' Checked after the headers are set. With no log rows the report is not shown.
             If DataSet1.SchemeLog.Count = 0 Then MsgBox("No Log for This Scheme !", vbInformation) : Exit Sub
 
-            SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & "'"
+            SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & "'"
             ' Text from ComboBox1 is added after a dash when it is not empty.
             If ComboBox1.Text <> "" Then
-                SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & " - " & ComboBox1.Text & "'"
+                SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text & " - " & ComboBox1.Text, "'", "''") & "'"
             End If
 
             Dim RaceHead As String = ""
@@ -338,7 +338,7 @@ Partial Public Class SchemeLog
             SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'MIDDLE DISTANCE LOG - " & RaceHead & "'"
             ' League logs put the scheme name at the start of the title.
             If LeagueRadioButton.Checked = True Then
-                SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text & " - MIDDLE DISTANCE LOG - " & RaceHead & "'"
+                SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Replace(SchemeComboBox.Text, "'", "''") & " - MIDDLE DISTANCE LOG - " & RaceHead & "'"
             End If
             Dim BasedOn As String = ""
             ' First bird is checked before single bird. A scheme with neither flag set is labelled
@@ -364,7 +364,7 @@ Partial Public Class SchemeLog
         ' still 0 here.
         If RaceList.Count <= 8 Then
             For Each row In RaceList
-                SchName = Mid(row.RaceName, 1, 6)
+                SchName = Replace(Mid(row.RaceName, 1, 6), "'", "''")
                 Dim R As String = row.RaceType
                 If R = "YEARLINGS" Then R = "YO"
                 RaceCount2 += 1
@@ -390,9 +390,9 @@ Partial Public Class SchemeLog
 
             If DataSet1.SchemeLog.Count = 0 Then MsgBox("No Log for This Scheme !", vbInformation) : Exit Sub
 
-            PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & "'"
+            PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & "'"
             If ComboBox1.Text <> "" Then
-                PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & " - " & ComboBox1.Text & "'"
+                PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text & " - " & ComboBox1.Text, "'", "''") & "'"
             End If
 
             Dim RaceHead As String = ""
@@ -407,7 +407,7 @@ Partial Public Class SchemeLog
             End If
             PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'MIDDLE DISTANCE LOG - " & RaceHead & "'"
             If LeagueRadioButton.Checked = True Then
-                PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text & " - MIDDLE DISTANCE LOG - " & RaceHead & "'"
+                PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Replace(SchemeComboBox.Text, "'", "''") & " - MIDDLE DISTANCE LOG - " & RaceHead & "'"
             End If
             Dim BasedOn As String = ""
             If Schemes.First.FirstBirdCounts = True Then
