@@ -74,7 +74,7 @@ Partial Public Class SchemeLog
                     gSchRow.Points = Mypoints
                     ' Under the first bird rule, a member's first bird keeps its full points and
                     ' each later bird scores 1.
-                    If mSchemes.First.FirstBirdCounts = True Then
+                    If mSchemes.First.FirstBirdCounts = True AndAlso mSchemes.First.SingleBird = False Then
                         If Bird1.Contains(brd.MemberNo) Then gSchRow.Points = 1
                         Bird1.Add(brd.MemberNo)
                     End If
@@ -99,13 +99,12 @@ Partial Public Class SchemeLog
                     Dim Pth = From row In Me.DataSet1.Members
                     Where row.MemberNo = c.MemNo
                     Select row
-                    ' Adding a new row is tried first, and any exception here (including a member
-                    ' number missing from Members at Pth.First) falls back to the Catch, which
+                    ' Adding a new row is tried first, and any exception here falls back to the Catch, which
                     ' writes p1Points into rows already in SchemeLog with MemNo p1Mem.
                     Try
                         Dim SchRow As DataSet1.SchemeLogRow = Me.DataSet1.SchemeLog.NewSchemeLogRow
                         p1Mem = c.MemNo
-                        p2Mem = Pth.First.LoftName
+                        p2Mem = If(Pth.Any, Pth.First.LoftName, (From g In Me.DataSet1.GetSchemeLog Where g.MemNo = c.MemNo).First.MemName)
                         p1Points = c.Sum
                         SchRow.MemNo = p1Mem
                         SchRow.MemName = p2Mem
@@ -180,7 +179,7 @@ Partial Public Class SchemeLog
                 For Each Row As DataSet1.RaceProgramRow In sRace 'Fill races column in report
                     ' Headings take only the first 6 characters of the race name to fit the
                     ' column. Shorter names are kept whole.
-                    Dim sRac As String = Mid(Row.RaceName, 1, 6)
+                    Dim sRac As String = Mid(Row.RaceName, 1, 6).Replace("'", "''")
                     Dim ty As String = Row.RaceType
                     If ty = "YEARLINGS" Then ty = "YO"
                     x = x + 1
@@ -213,10 +212,10 @@ Partial Public Class SchemeLog
                 ' This check runs after the headings are set, so an empty log exits without
                 ' showing the report.
                 If Me.DataSet1.SchemeLog.Count = 0 Then MsgBox("No Log for This Scheme !", MsgBoxStyle.Information) : Exit Sub
-                SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & "'"
+                SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text.Replace("'", "''") & "'"
                 ' When a section is chosen in ComboBox1, its text is appended to the organisation
                 ' name.
-                If ComboBox1.Text <> "" Then SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & " - " & ComboBox1.Text & "'"
+                If ComboBox1.Text <> "" Then SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text.Replace("'", "''") & " - " & ComboBox1.Text.Replace("'", "''") & "'"
                 Dim RaceTp As String = ""
                 If AllBirdsRadioButton.Checked = True Then RaceTp = "ALL RACES"
                 If YearlingRadioButton.Checked = True Then RaceTp = "YEARLING RACES"
@@ -241,7 +240,7 @@ Partial Public Class SchemeLog
             ' races.
             If sRace.Count <= 8 Then
                 For Each Row As DataSet1.RaceProgramRow In sRace 'Fill races column in report
-                    Dim sRac As String = Mid(Row.RaceName, 1, 6)
+                    Dim sRac As String = Mid(Row.RaceName, 1, 6).Replace("'", "''")
                     Dim ty As String = Row.RaceType
                     If ty = "YEARLINGS" Then ty = "YO"
                     x = x + 1
@@ -258,8 +257,8 @@ Partial Public Class SchemeLog
 
                 Next
                 If Me.DataSet1.SchemeLog.Count = 0 Then MsgBox("No Log for This Scheme !", MsgBoxStyle.Information) : Exit Sub
-                PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & "'"
-                If ComboBox1.Text <> "" Then PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & " - " & ComboBox1.Text & "'"
+                PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text.Replace("'", "''") & "'"
+                If ComboBox1.Text <> "" Then PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text.Replace("'", "''") & " - " & ComboBox1.Text.Replace("'", "''") & "'"
                 Dim RaceTp As String = ""
                 If AllBirdsRadioButton.Checked = True Then RaceTp = "ALL RACES"
                 If YearlingRadioButton.Checked = True Then RaceTp = "YEARLING RACES"
