@@ -96,8 +96,8 @@ Public Class Schemes
             Exit Sub
 
         End If
+        Dim newRow As DataSet1.SchemesRow = DataSet1.Schemes.NewSchemesRow
         Try
-            Dim newRow As DataSet1.SchemesRow = DataSet1.Schemes.NewSchemesRow
             newRow.Organisation = OrganisationComboBox.Text
             ' Val reads only the leading number, so "12abc" gives 12 and "abc" gives 0. A value
             ' too large for an Integer throws and is reported by the Catch below.
@@ -127,6 +127,9 @@ Public Class Schemes
             SchemesTableAdapter.Update(Me.DataSet1.Schemes)
         Catch ex As Exception
             MsgBox(ex.Message)
+            If newRow.RowState = System.Data.DataRowState.Added Then
+                DataSet1.Schemes.Rows.Remove(newRow)
+            End If
             SchemesBindingSource.CancelEdit()
         End Try
 
