@@ -33,6 +33,7 @@ Public Class SetUnionName
                 Me.Cursor = Cursors.Default
                 MsgBox(ex.Message)
             End If
+            Button1.Enabled = True
             Exit Sub
         End Try
 
@@ -56,8 +57,11 @@ Public Class SetUnionName
         Catch ex As Exception
             Me.Cursor = Cursors.Default
             MsgBox("Could Not load Union Names.. The File is empty !")
+        Finally
+            reader.Close()
         End Try
         Me.Cursor = Cursors.Default
+        Button1.Enabled = True
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
