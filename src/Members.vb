@@ -275,7 +275,7 @@ Public Class Members
         End If
         ' The register reads TempMembers, which holds only the chosen club's members.
         MemberRegisterRprt.SetDataSource(DataSet1)
-        MemberRegisterRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & DataSet1.Clubs.FindByClubName(ClubFilter).ClubFullName & "'"
+        MemberRegisterRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & DataSet1.Clubs.FindByClubName(ClubFilter).ClubFullName.Replace("'", "''") & "'"
         Reports.CrystalReportViewer1.ReportSource = MemberRegisterRprt
         Reports.Show()
     End Sub
@@ -283,7 +283,7 @@ Public Class Members
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         ' The union register reads Members: every member of the union.
         MemberRegisterAllRprt.SetDataSource(DataSet1)
-        MemberRegisterAllRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & DataSet1.UnionInfo.First().UnionName & "'"
+        MemberRegisterAllRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & DataSet1.UnionInfo.First().UnionName.Replace("'", "''") & "'"
         Reports.CrystalReportViewer1.ReportSource = MemberRegisterAllRprt
         Reports.Show()
     End Sub
@@ -297,7 +297,7 @@ Public Class Members
             DataSet1.TempMembers.Rows.Add(m.ItemArray)
         Next
         MembersWithoutCoordinatesRprt.SetDataSource(DataSet1)
-        MembersWithoutCoordinatesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & DataSet1.UnionInfo.First().UnionName & "'"
+        MembersWithoutCoordinatesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & DataSet1.UnionInfo.First().UnionName.Replace("'", "''") & "'"
         Reports.CrystalReportViewer1.ReportSource = MembersWithoutCoordinatesRprt
         Reports.Show()
         ShowMembers(If(Member Is Nothing, "", Member.MemberNo))
@@ -312,7 +312,7 @@ Public Class Members
             Next
         Next
         DistancesRprt.SetDataSource(DataSet1)
-        DistancesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & DataSet1.UnionInfo.First().UnionName & "'"
+        DistancesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & DataSet1.UnionInfo.First().UnionName.Replace("'", "''") & "'"
         Reports.CrystalReportViewer1.ReportSource = DistancesRprt
         Reports.Show()
     End Sub
