@@ -908,14 +908,14 @@ Partial Public Class RaceResults
                                Select row
                     ' First throws if OrganisationComboBox holds a name with no matching Clubs
                     ' row.
-                    ClubRaceResultRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & Club.First.ClubFullName & " - " & SchemeComboBox.Text & "'"
+                    ClubRaceResultRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & Club.First.ClubFullName.Replace("'", "''") & " - " & SchemeComboBox.Text.Replace("'", "''") & "'"
                 Else
-                    ClubRaceResultRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & OrganisationComboBox.Text.ToUpper & "'"
+                    ClubRaceResultRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & OrganisationComboBox.Text.ToUpper.Replace("'", "''") & "'"
                 End If
 
                 ' Each value is wrapped in single quotes so the formula is a Crystal string
                 ' literal.
-                ClubRaceResultRprt.DataDefinition.FormulaFields.Item("RaceName").Text = "'" & HiddenTruckRaceNameTextBox.Text & "'"
+                ClubRaceResultRprt.DataDefinition.FormulaFields.Item("RaceName").Text = "'" & HiddenTruckRaceNameTextBox.Text.Replace("'", "''") & "'"
                 ' Velocity is turned into text with the current culture's decimal separator.
                 ClubRaceResultRprt.DataDefinition.FormulaFields.Item("BestVelocity").Text = "'" & Velocity & "'"
                 ClubRaceResultRprt.DataDefinition.FormulaFields.Item("ClockMayVar").Text = "'" & ClockMayVar & "'"
@@ -930,12 +930,12 @@ Partial Public Class RaceResults
                     Dim Club = From row In DataSet1.Clubs
                                Where row.ClubName = OrganisationComboBox.Text
                                Select row
-                    ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & Club.First.ClubFullName & "'"
+                    ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & Club.First.ClubFullName.Replace("'", "''") & "'"
                 Else
-                    ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & OrganisationComboBox.Text.ToUpper & "'"
+                    ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & OrganisationComboBox.Text.ToUpper.Replace("'", "''") & "'"
                 End If
 
-                ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields.Item("RaceName").Text = "'" & HiddenTruckRaceNameTextBox.Text & "'"
+                ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields.Item("RaceName").Text = "'" & HiddenTruckRaceNameTextBox.Text.Replace("'", "''") & "'"
                 ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields.Item("BestVelocity").Text = "'" & Velocity & "'"
                 ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields.Item("ClockMayVar").Text = "'" & ClockMayVar & "'"
 
@@ -953,9 +953,9 @@ Partial Public Class RaceResults
              ' When the special name is shown it leads the heading, with the organisation in
              ' brackets after it.
              If SpNameTextBox.Visible = True Then
-                OrgName1 = SpNameTextBox.Text.ToUpper & " (" & OrganisationComboBox.Text & ")"
+                OrgName1 = SpNameTextBox.Text.ToUpper.Replace("'", "''") & " (" & OrganisationComboBox.Text.Replace("'", "''") & ")"
             Else
-                OrgName1 = OrganisationComboBox.Text.ToUpper
+                OrgName1 = OrganisationComboBox.Text.ToUpper.Replace("'", "''")
             End If
 
 
@@ -976,10 +976,10 @@ Partial Public Class RaceResults
                 RaceResultsRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & OrgName1 & "'"
                 If LeagueRadioButton.Checked = True Then
                     ' League runs replace the heading with one that carries the scheme name.
-                    RaceResultsRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & OrgName1 & " - " & SchemeComboBox.Text & "'"
+                    RaceResultsRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & OrgName1 & " - " & SchemeComboBox.Text.Replace("'", "''") & "'"
                 End If
-                RaceResultsRprt.DataDefinition.FormulaFields.Item("RaceName").Text = "'" & HiddenTruckRaceNameTextBox.Text & "'"
-                RaceResultsRprt.DataDefinition.FormulaFields.Item("ExclClubs").Text = "'" & OutstdCClubs & "'"
+                RaceResultsRprt.DataDefinition.FormulaFields.Item("RaceName").Text = "'" & HiddenTruckRaceNameTextBox.Text.Replace("'", "''") & "'"
+                RaceResultsRprt.DataDefinition.FormulaFields.Item("ExclClubs").Text = "'" & OutstdCClubs.Replace("'", "''") & "'"
                 RaceResultsRprt.DataDefinition.FormulaFields.Item("BestVelocity").Text = "'" & Velocity & "'"
                 RaceResultsRprt.DataDefinition.FormulaFields.Item("ClockMayVar").Text = "'" & ClockMayVar & "'"
                 RaceResultsRprt.DataDefinition.FormulaFields.Item("Members").Text = Members
@@ -998,8 +998,8 @@ Partial Public Class RaceResults
 
 
                 RaceResultsRprtLandscape.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & OrgName1 & "'"
-                RaceResultsRprtLandscape.DataDefinition.FormulaFields.Item("RaceName").Text = "'" & HiddenTruckRaceNameTextBox.Text & "'"
-                RaceResultsRprtLandscape.DataDefinition.FormulaFields.Item("ExclClubs").Text = "'" & OutstdCClubs & "'"
+                RaceResultsRprtLandscape.DataDefinition.FormulaFields.Item("RaceName").Text = "'" & HiddenTruckRaceNameTextBox.Text.Replace("'", "''") & "'"
+                RaceResultsRprtLandscape.DataDefinition.FormulaFields.Item("ExclClubs").Text = "'" & OutstdCClubs.Replace("'", "''") & "'"
                 RaceResultsRprtLandscape.DataDefinition.FormulaFields.Item("BestVelocity").Text = "'" & Velocity & "'"
                 RaceResultsRprtLandscape.DataDefinition.FormulaFields.Item("ClockMayVar").Text = "'" & ClockMayVar & "'"
                 RaceResultsRprtLandscape.DataDefinition.FormulaFields.Item("Members").Text = Members
@@ -1077,8 +1077,8 @@ Partial Public Class RaceResults
                 SetOverNightDetail(DateValue(d.First))
 
                 ChecklistRprt.SetDataSource(DataSet1)
-                ChecklistRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & OrganisationComboBox.Text.ToUpper & " - CHECKLIST" & "'"
-                ChecklistRprt.DataDefinition.FormulaFields.Item("RaceName").Text = "'" & HiddenRaceNameTextBox.Text & "'"
+                ChecklistRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & OrganisationComboBox.Text.ToUpper.Replace("'", "''") & " - CHECKLIST" & "'"
+                ChecklistRprt.DataDefinition.FormulaFields.Item("RaceName").Text = "'" & HiddenRaceNameTextBox.Text.Replace("'", "''") & "'"
 
                 ' The Day fields are read after SetOverNightDetail has run for that date.
                 ChecklistRprt.DataDefinition.FormulaFields.Item("Day1CloseTime").Text = "'" & Day1CloseTime & "'"
@@ -1120,12 +1120,12 @@ Partial Public Class RaceResults
                     Dim Club = From row In DataSet1.Clubs
                                Where row.ClubName = OrganisationComboBox.Text
                                Select row
-                    ClubRaceResultRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & Club.First.ClubFullName & "'"
+                    ClubRaceResultRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & Club.First.ClubFullName.Replace("'", "''") & "'"
                 Else
-                    ClubRaceResultRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & OrganisationComboBox.Text.ToUpper & "'"
+                    ClubRaceResultRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & OrganisationComboBox.Text.ToUpper.Replace("'", "''") & "'"
                 End If
 
-                ClubRaceResultRprt.DataDefinition.FormulaFields.Item("RaceName").Text = "'" & HiddenTruckRaceNameTextBox.Text & "'"
+                ClubRaceResultRprt.DataDefinition.FormulaFields.Item("RaceName").Text = "'" & HiddenTruckRaceNameTextBox.Text.Replace("'", "''") & "'"
                 ClubRaceResultRprt.DataDefinition.FormulaFields.Item("BestVelocity").Text = "'" & Velocity & "'"
                 ClubRaceResultRprt.DataDefinition.FormulaFields.Item("ClockMayVar").Text = "'" & ClockMayVar & "'"
                 ClubRaceResultRprt.DataDefinition.FormulaFields.Item("Members").Text = Members
@@ -1142,12 +1142,12 @@ Partial Public Class RaceResults
                     Dim Club = From row In DataSet1.Clubs
                                Where row.ClubName = OrganisationComboBox.Text
                                Select row
-                    ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & Club.First.ClubFullName & "'"
+                    ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & Club.First.ClubFullName.Replace("'", "''") & "'"
                 Else
-                    ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & OrganisationComboBox.Text.ToUpper & "'"
+                    ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & OrganisationComboBox.Text.ToUpper.Replace("'", "''") & "'"
                 End If
 
-                ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields.Item("RaceName").Text = "'" & HiddenTruckRaceNameTextBox.Text & "'"
+                ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields.Item("RaceName").Text = "'" & HiddenTruckRaceNameTextBox.Text.Replace("'", "''") & "'"
                 ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields.Item("BestVelocity").Text = "'" & Velocity & "'"
                 ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields.Item("ClockMayVar").Text = "'" & ClockMayVar & "'"
                 ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields.Item("Members").Text = Members
