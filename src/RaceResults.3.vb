@@ -77,10 +77,10 @@ Partial Public Class RaceResults
             MsgBox("No Results !")
             Exit Sub
         Else
-            Sp1Name = RacePrograms.First.S1
-            Sp2Name = RacePrograms.First.S2
-            Sp3Name = RacePrograms.First.S3
-            Sp4Name = RacePrograms.First.S4
+            Sp1Name = Replace(RacePrograms.First.S1, "'", "''")
+            Sp2Name = Replace(RacePrograms.First.S2, "'", "''")
+            Sp3Name = Replace(RacePrograms.First.S3, "'", "''")
+            Sp4Name = Replace(RacePrograms.First.S4, "'", "''")
         End If
 
 
@@ -1514,11 +1514,11 @@ Partial Public Class RaceResults
                     My.Application.Info.Version.Build & "'"
 
                 ' Each value is wrapped in single quotes so Crystal treats the formula as a string
-                ' literal. The text put inside must not itself contain a single quote.
-                RaceResultsRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & RprtHead & "'"
-                RaceResultsRprt.DataDefinition.FormulaFields("RaceName").Text = "'" & RaceNameListBox.Text & "'"
+                ' literal. Single quotes inside the text are doubled.
+                RaceResultsRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & RprtHead.Replace("'", "''") & "'"
+                RaceResultsRprt.DataDefinition.FormulaFields("RaceName").Text = "'" & RaceNameListBox.Text.Replace("'", "''") & "'"
                 ' This is empty unless a union block built the outstanding-clubs list.
-                RaceResultsRprt.DataDefinition.FormulaFields("ExclClubs").Text = "'" & ClubsOutstanding & "'"
+                RaceResultsRprt.DataDefinition.FormulaFields("ExclClubs").Text = "'" & ClubsOutstanding.Replace("'", "''") & "'"
                 ' A Decimal joined into a string uses the current culture's decimal separator, so
                 ' the report gets the text exactly as the machine formats it.
                 RaceResultsRprt.DataDefinition.FormulaFields("BestVelocity").Text = "'" & BestVelocity & "'"
@@ -1543,9 +1543,9 @@ Partial Public Class RaceResults
                 RaceResultsRprtLandscape.DataDefinition.FormulaFields("SP2").Text = "'" & Sp2Name & "'"
                 RaceResultsRprtLandscape.DataDefinition.FormulaFields("SP3").Text = "'" & Sp3Name & "'"
                 RaceResultsRprtLandscape.DataDefinition.FormulaFields("SP4").Text = "'" & Sp4Name & "'"
-                RaceResultsRprtLandscape.DataDefinition.FormulaFields("OrgName").Text = "'" & RprtHead & "'"
-                RaceResultsRprtLandscape.DataDefinition.FormulaFields("RaceName").Text = "'" & RaceNameListBox.Text & "'"
-                RaceResultsRprtLandscape.DataDefinition.FormulaFields("ExclClubs").Text = "'" & ClubsOutstanding & "'"
+                RaceResultsRprtLandscape.DataDefinition.FormulaFields("OrgName").Text = "'" & RprtHead.Replace("'", "''") & "'"
+                RaceResultsRprtLandscape.DataDefinition.FormulaFields("RaceName").Text = "'" & RaceNameListBox.Text.Replace("'", "''") & "'"
+                RaceResultsRprtLandscape.DataDefinition.FormulaFields("ExclClubs").Text = "'" & ClubsOutstanding.Replace("'", "''") & "'"
                 RaceResultsRprtLandscape.DataDefinition.FormulaFields("BestVelocity").Text = "'" & BestVelocity & "'"
                 RaceResultsRprtLandscape.DataDefinition.FormulaFields("ClockMayVar").Text = "'" & ClockMayVar & "'"
                 RaceResultsRprtLandscape.DataDefinition.FormulaFields("Members").Text = ParticipatingMembersHead
@@ -1617,8 +1617,8 @@ Partial Public Class RaceResults
                 SetOverNightDetail(DateValue(closeDedaultTime.First))
 
                 ChecklistRprt.SetDataSource(DataSet1)
-                ChecklistRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text.ToUpper & " - CHECKLIST" & "'"
-                ChecklistRprt.DataDefinition.FormulaFields("RaceName").Text = "'" & RaceNameListBox.Text & "'"
+                ChecklistRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text.ToUpper.Replace("'", "''") & " - CHECKLIST" & "'"
+                ChecklistRprt.DataDefinition.FormulaFields("RaceName").Text = "'" & RaceNameListBox.Text.Replace("'", "''") & "'"
                 ChecklistRprt.DataDefinition.FormulaFields("Day1CloseTime").Text = "'" & Day1CloseTime & "'"
                 ChecklistRprt.DataDefinition.FormulaFields("Day2DarkHours").Text = "'" & Day2DarkHours & "'"
                 ChecklistRprt.DataDefinition.FormulaFields("Day2OpenTime").Text = "'" & Day2OpenTime & "'"
@@ -1651,9 +1651,9 @@ Partial Public Class RaceResults
                     Dim Clubrecord = From Clubs In DataSet1.Clubs
                                      Where Clubs.ClubName = OrganisationComboBox.Text
                                      Select Clubs
-                    ClubRaceResultRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Clubrecord.First.ClubFullName & "'"
+                    ClubRaceResultRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Clubrecord.First.ClubFullName.Replace("'", "''") & "'"
                 Else
-                    ClubRaceResultRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text.ToUpper & "'"
+                    ClubRaceResultRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text.ToUpper.Replace("'", "''") & "'"
                 End If
 
                 ClubRaceResultRprt.DataDefinition.FormulaFields("Version").Text = "'Version " &
@@ -1661,7 +1661,7 @@ Partial Public Class RaceResults
                    My.Application.Info.Version.Minor & "." &
                    My.Application.Info.Version.Build & "'"
 
-                ClubRaceResultRprt.DataDefinition.FormulaFields("RaceName").Text = "'" & RaceNameListBox.Text & "'"
+                ClubRaceResultRprt.DataDefinition.FormulaFields("RaceName").Text = "'" & RaceNameListBox.Text.Replace("'", "''") & "'"
                 ClubRaceResultRprt.DataDefinition.FormulaFields("BestVelocity").Text = "'" & BestVelocity & "'"
                 ClubRaceResultRprt.DataDefinition.FormulaFields("ClockMayVar").Text = "'" & ClockMayVar & "'"
 
@@ -1675,9 +1675,9 @@ Partial Public Class RaceResults
                     Dim Clubrecord = From Clubs In DataSet1.Clubs
                                      Where Clubs.ClubName = OrganisationComboBox.Text
                                      Select Clubs
-                    ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields("OrgName").Text = "'" & Clubrecord.First.ClubFullName & "'"
+                    ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields("OrgName").Text = "'" & Clubrecord.First.ClubFullName.Replace("'", "''") & "'"
                 Else
-                    ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text.ToUpper & "'"
+                    ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text.ToUpper.Replace("'", "''") & "'"
                 End If
 
 
@@ -1685,7 +1685,7 @@ Partial Public Class RaceResults
                 ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields("SP2").Text = "'" & Sp2Name & "'"
                 ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields("SP3").Text = "'" & Sp3Name & "'"
                 ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields("SP4").Text = "'" & Sp4Name & "'"
-                ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields("RaceName").Text = "'" & RaceNameListBox.Text & "'"
+                ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields("RaceName").Text = "'" & RaceNameListBox.Text.Replace("'", "''") & "'"
                 ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields("BestVelocity").Text = "'" & BestVelocity & "'"
                 ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields("ClockMayVar").Text = "'" & ClockMayVar & "'"
                 ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields("Members").Text = ParticipatingMembersHead
@@ -1739,8 +1739,8 @@ Partial Public Class RaceResults
                 SetOverNightDetail(DateValue(closeDedaultTime.First))
 
                 ChecklistRprt.SetDataSource(DataSet1)
-                ChecklistRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text.ToUpper & " - CHECKLIST" & "'"
-                ChecklistRprt.DataDefinition.FormulaFields("RaceName").Text = "'" & RaceNameListBox.Text & "'"
+                ChecklistRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text.ToUpper.Replace("'", "''") & " - CHECKLIST" & "'"
+                ChecklistRprt.DataDefinition.FormulaFields("RaceName").Text = "'" & RaceNameListBox.Text.Replace("'", "''") & "'"
                 ChecklistRprt.DataDefinition.FormulaFields("Day1CloseTime").Text = "'" & Day1CloseTime & "'"
                 ChecklistRprt.DataDefinition.FormulaFields("Day2DarkHours").Text = "'" & Day2DarkHours & "'"
                 ChecklistRprt.DataDefinition.FormulaFields("Day2OpenTime").Text = "'" & Day2OpenTime & "'"
@@ -1770,12 +1770,12 @@ Partial Public Class RaceResults
                                      Select Clubs
                     ' The portrait league heading adds the scheme text after the club's full name;
                     ' the landscape heading below does not.
-                    ClubRaceResultRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Clubrecord.First.ClubFullName & " - " & SchemeComboBox.Text & "'"
+                    ClubRaceResultRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Clubrecord.First.ClubFullName.Replace("'", "''") & " - " & SchemeComboBox.Text.Replace("'", "''") & "'"
                 Else
-                    ClubRaceResultRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text.ToUpper & "'"
+                    ClubRaceResultRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text.ToUpper.Replace("'", "''") & "'"
                 End If
 
-                ClubRaceResultRprt.DataDefinition.FormulaFields("RaceName").Text = "'" & RaceNameListBox.Text & "'"
+                ClubRaceResultRprt.DataDefinition.FormulaFields("RaceName").Text = "'" & RaceNameListBox.Text.Replace("'", "''") & "'"
                 ClubRaceResultRprt.DataDefinition.FormulaFields("BestVelocity").Text = "'" & BestVelocity & "'"
                 ClubRaceResultRprt.DataDefinition.FormulaFields("ClockMayVar").Text = "'" & ClockMayVar & "'"
                 ClubRaceResultRprt.DataDefinition.FormulaFields("Members").Text = ParticipatingMembersHead
@@ -1788,9 +1788,9 @@ Partial Public Class RaceResults
                     Dim Clubrecord = From Clubs In DataSet1.Clubs
                                      Where Clubs.ClubName = OrganisationComboBox.Text
                                      Select Clubs
-                    ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields("OrgName").Text = "'" & Clubrecord.First.ClubFullName & "'"
+                    ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields("OrgName").Text = "'" & Clubrecord.First.ClubFullName.Replace("'", "''") & "'"
                 Else
-                    ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text.ToUpper & "'"
+                    ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text.ToUpper.Replace("'", "''") & "'"
                 End If
 
 
@@ -1798,7 +1798,7 @@ Partial Public Class RaceResults
                 ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields("SP2").Text = "'" & Sp2Name & "'"
                 ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields("SP3").Text = "'" & Sp3Name & "'"
                 ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields("SP4").Text = "'" & Sp4Name & "'"
-                ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields("RaceName").Text = "'" & RaceNameListBox.Text & "'"
+                ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields("RaceName").Text = "'" & RaceNameListBox.Text.Replace("'", "''") & "'"
                 ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields("BestVelocity").Text = "'" & BestVelocity & "'"
                 ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields("ClockMayVar").Text = "'" & ClockMayVar & "'"
                 ClubRaceResultsRprtLandscape.DataDefinition.FormulaFields("Members").Text = ParticipatingMembersHead
