@@ -107,7 +107,7 @@ Partial Public Class SchemeLog
                     If Bird < 0 Then Bird = 0
                     RLogRow.Points = Bird
                     'Check if This is first Bird System Then If member is already logged then set Points =1
-                    If SchemeQuery.First.FirstBirdCounts = True Then
+                    If SchemeQuery.First.FirstBirdCounts = True AndAlso SchemeQuery.First.SingleBird = False Then
                         ' First bird system: a member's later birds in the race score 1 point
                         ' each.
                         If MemberNumber.Contains(rROw.MemberNo) Then RLogRow.Points = 1
@@ -147,10 +147,10 @@ Partial Public Class SchemeLog
                     Dim SumMbr = From MembersQuery In DataSet1.Members Where MembersQuery.MemberNo = Sumch.MemNo Select MembersQuery
                     Try
 
-                        ' RaceNumber is set before SumMbr.First, which throws when the member is
-                        ' not in Members, so the Catch always has the member number to look up.
+                        ' RaceNumber is set first, so the Catch always has the member number to
+                        ' look up.
                         RaceNumber = Sumch.MemNo
-                        CurrentRace = SumMbr.First.LoftName
+                        CurrentRace = If(SumMbr.Any, SumMbr.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = Sumch.MemNo).First.MemName)
                         SumValue = Sumch.Sum
                         'Get the Scores for the Member Numbers
                         Dim F As DataSet1.SchemeLogRow = DataSet1.SchemeLog.NewSchemeLogRow
@@ -233,7 +233,7 @@ Partial Public Class SchemeLog
                 For Each CheckQuery As DataSet1.RaceProgramRow In Check
                     ' Headings take the first six characters of the race name, and Mid returns
                     ' shorter names whole.
-                    RName = Mid(CheckQuery.RaceName, 1, 6)
+                    RName = Replace(Mid(CheckQuery.RaceName, 1, 6), "'", "''")
                     Dim RType1 As String = CheckQuery.RaceType
                     If RType1 = "YEARLINGS" Then RType1 = "YO"
                     CCount += 1
@@ -266,10 +266,10 @@ Partial Public Class SchemeLog
                 ' This is checked after the headings are set, so an empty log shows a message and
                 ' no report.
                 If DataSet1.SchemeLog.Count = 0 Then MsgBox("No Log for This Scheme !", MsgBoxStyle.Information) : Exit Sub
-                SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & "'"
+                SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & "'"
 
                 ' A ComboBox1 entry is appended to the organisation name.
-                If ComboBox1.Text <> "" Then SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & " - " & ComboBox1.Text & "'"
+                If ComboBox1.Text <> "" Then SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & " - " & Replace(ComboBox1.Text, "'", "''") & "'"
                 Dim RType2 As String = ""
                 If AllBirdsRadioButton.Checked = True Then RType2 = "ALL RACES"
                 If YearlingRadioButton.Checked = True Then RType2 = "YEARLING RACES"
@@ -277,10 +277,10 @@ Partial Public Class SchemeLog
                 If TrainingRadioButton.Checked = True Then RType2 = "TRAINING RACES"
                 SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'MIDDLE DISTANCE LOG - " & RType2 & "'"
                 ' League logs put the SchemeComboBox text in front of the title.
-                If LeagueRadioButton.Checked = True Then SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text & " - MIDDLE DISTANCE LOG - " & RType2 & "'"
+                If LeagueRadioButton.Checked = True Then SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Replace(SchemeComboBox.Text, "'", "''") & " - MIDDLE DISTANCE LOG - " & RType2 & "'"
                 Dim SchemeText As String = ""
                 ' If both flags are set, the label reads SINGLE BIRD SYSTEM because that line
-                ' comes after this one.
+                ' comes after this one, as the points above score it.
                 If SchemeQuery.First.FirstBirdCounts = True Then SchemeText = "FIRST BIRD SYSTEM"
                 If SchemeQuery.First.SingleBird = True Then SchemeText = "SINGLE BIRD SYSTEM"
                 If SchemeQuery.First.FirstBirdCounts = False And SchemeQuery.First.SingleBird = False Then SchemeText = "ALL BIRD SYSTEM"
@@ -295,7 +295,7 @@ Partial Public Class SchemeLog
             ' shown.
             If Check.Count <= 8 Then
                 For Each CheckQuery As DataSet1.RaceProgramRow In Check
-                    RName = Mid(CheckQuery.RaceName, 1, 6)
+                    RName = Replace(Mid(CheckQuery.RaceName, 1, 6), "'", "''")
                     Dim RType1 As String = CheckQuery.RaceType
                     If RType1 = "YEARLINGS" Then RType1 = "YO"
                     CCount += 1
@@ -312,16 +312,16 @@ Partial Public Class SchemeLog
                 Next
 
                 If DataSet1.SchemeLog.Count = 0 Then MsgBox("No Log for This Scheme !", MsgBoxStyle.Information) : Exit Sub
-                PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & "'"
+                PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & "'"
 
-                If ComboBox1.Text <> "" Then PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & " - " & ComboBox1.Text & "'"
+                If ComboBox1.Text <> "" Then PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & " - " & Replace(ComboBox1.Text, "'", "''") & "'"
                 Dim RType2 As String = ""
                 If AllBirdsRadioButton.Checked = True Then RType2 = "ALL RACES"
                 If YearlingRadioButton.Checked = True Then RType2 = "YEARLING RACES"
                 If OtherBirdsRadioButton.Checked = True Then RType2 = "OPEN RACES"
                 If TrainingRadioButton.Checked = True Then RType2 = "TRAINING RACES"
                 PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'MIDDLE DISTANCE LOG - " & RType2 & "'"
-                If LeagueRadioButton.Checked = True Then PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text & " - MIDDLE DISTANCE LOG - " & RType2 & "'"
+                If LeagueRadioButton.Checked = True Then PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Replace(SchemeComboBox.Text, "'", "''") & " - MIDDLE DISTANCE LOG - " & RType2 & "'"
                 Dim SchemeText As String = ""
                 If SchemeQuery.First.FirstBirdCounts = True Then SchemeText = "FIRST BIRD SYSTEM"
                 If SchemeQuery.First.SingleBird = True Then SchemeText = "SINGLE BIRD SYSTEM"
