@@ -108,7 +108,7 @@ Partial Public Class SchemeLog
 
                     ' Under the single-bird rule, only a member's first bird in the race scores
                     ' and later birds score 0.
-                    If SchemeDtls.First.SingleBird = True Then
+                    If SchemeDtls.First.SingleBird = True AndAlso SchemeDtls.First.FirstBirdCounts = False Then
                         If MemList.Contains(Result.MemberNo) Then
                             Lrw.Points = 0
                         End If
@@ -136,12 +136,12 @@ Partial Public Class SchemeLog
                       Select MemberDetails
 
                     ' The first race a member appears in adds a new SchemeLog row. If adding the
-                    ' row or the member lookup throws, the Catch writes the total into the
+                    ' row throws, the Catch writes the total into the
                     ' member's existing rows instead.
                     Try
                         MemNo = Result.mm
 
-                        MemName = MembersListing.First.LoftName
+                        MemName = If(MembersListing.Any, MembersListing.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = Result.mm).First.MemName)
                         Sum = Result.total
 
                         Dim Lrw As DataSet1.SchemeLogRow
@@ -232,7 +232,7 @@ Partial Public Class SchemeLog
             For Each R In ProgSt
                 ' Headings keep the first six characters of the race name, and shorter names stay
                 ' whole.
-                Dim RaceName As String = Mid(R.RaceName, 1, 6)
+                Dim RaceName As String = Replace(Mid(R.RaceName, 1, 6), "'", "''")
                 Dim RaceType As String = R.RaceType
                 ' YEARLINGS is shortened to fit under the race name in the heading.
                 If RaceType = "YEARLINGS" Then
@@ -273,10 +273,10 @@ Partial Public Class SchemeLog
                 Exit Sub
             End If
 
-            SchemesRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & OrganisationComboBox.Text & "'"
+            SchemesRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & "'"
             ' A non-empty ComboBox1 is appended to the organisation name after " - ".
             If ComboBox1.Text <> "" Then
-                SchemesRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & OrganisationComboBox.Text & " - " & ComboBox1.Text & "'"
+                SchemesRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & " - " & Replace(ComboBox1.Text, "'", "''") & "'"
             End If
 
             Dim ReportBirds As String = ""
@@ -293,7 +293,7 @@ Partial Public Class SchemeLog
             SchemesRprt.DataDefinition.FormulaFields.Item("SchemeName").Text = "'LONG DISTANCE LOG - " & ReportBirds & "'"
             ' League runs put the scheme name in front of the title.
             If LeagueRadioButton.Checked = True Then
-                SchemesRprt.DataDefinition.FormulaFields.Item("SchemeName").Text = "'" & SchemeComboBox.Text & " - LONG DISTANCE LOG - " & ReportBirds & "'"
+                SchemesRprt.DataDefinition.FormulaFields.Item("SchemeName").Text = "'" & Replace(SchemeComboBox.Text, "'", "''") & " - LONG DISTANCE LOG - " & ReportBirds & "'"
             End If
 
 
@@ -320,7 +320,7 @@ Partial Public Class SchemeLog
         ' The portrait layout has only Race1 to Race8, which this branch's race count always fits.
         If ProgSt.Count <= 8 Then
             For Each R In ProgSt
-                Dim RaceName As String = Mid(R.RaceName, 1, 6)
+                Dim RaceName As String = Replace(Mid(R.RaceName, 1, 6), "'", "''")
                 Dim RaceType As String = R.RaceType
                 If RaceType = "YEARLINGS" Then
                     RaceType = "YO"
@@ -344,9 +344,9 @@ Partial Public Class SchemeLog
                 Exit Sub
             End If
 
-            PortraitSchemesRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & OrganisationComboBox.Text & "'"
+            PortraitSchemesRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & "'"
             If ComboBox1.Text <> "" Then
-                PortraitSchemesRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & OrganisationComboBox.Text & " - " & ComboBox1.Text & "'"
+                PortraitSchemesRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & " - " & Replace(ComboBox1.Text, "'", "''") & "'"
             End If
             Dim ReportBirds As String = ""
             If AllBirdsRadioButton.Checked = True Then
@@ -361,7 +361,7 @@ Partial Public Class SchemeLog
 
             PortraitSchemesRprt.DataDefinition.FormulaFields.Item("SchemeName").Text = "'LONG DISTANCE LOG - " & ReportBirds & "'"
             If LeagueRadioButton.Checked = True Then
-                PortraitSchemesRprt.DataDefinition.FormulaFields.Item("SchemeName").Text = "'" & SchemeComboBox.Text & " - LONG DISTANCE LOG - " & ReportBirds & "'"
+                PortraitSchemesRprt.DataDefinition.FormulaFields.Item("SchemeName").Text = "'" & Replace(SchemeComboBox.Text, "'", "''") & " - LONG DISTANCE LOG - " & ReportBirds & "'"
             End If
 
             Dim ReportBasedOn As String = ""
