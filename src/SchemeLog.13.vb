@@ -127,7 +127,7 @@ Partial Public Class SchemeLog
 
                     ' Under the single-bird rule, only a member's first bird scores. Later birds
                     ' score 0 but still use up a place.
-                    If qrymaxpoints.First.SingleBird = True Then
+                    If qrymaxpoints.First.SingleBird = True AndAlso qrymaxpoints.First.FirstBirdCounts = False Then
                         Dim mem As String = rows2.MemberNo
                         If memlist.Contains(mem) Then
                             rowscore.Points = 0
@@ -157,7 +157,7 @@ Partial Public Class SchemeLog
 
                     Try
                         memno = rowf.GroupMemNo
-                        memname = qrymem.First.LoftName
+                        memname = If(qrymem.Any, qrymem.First.LoftName, (From g In Me.DataSet1.GetSchemeLog Where g.MemNo = rowmemno).First.MemName)
 
                         newsum = rowf.Sum
 
@@ -219,8 +219,7 @@ Partial Public Class SchemeLog
                     Catch ex As Exception
                         Me.SchemeLogBindingSource.CancelEdit()
 
-                        ' Any exception in the block above lands here, including a failed
-                        ' member-name lookup. This race's total is then written into whichever
+                        ' Any exception in the block above lands here. This race's total is then written into whichever
                         ' SchemeLog rows already carry memno. If none do, the member gets nothing
                         ' for this race.
                         Dim qrylog = From p In Me.DataSet1.SchemeLog
@@ -298,7 +297,7 @@ Partial Public Class SchemeLog
 
                 ' Headings show at most the first six characters of the race name, with the race
                 ' type on a second line through Chr(13). YEARLINGS is shortened to YO.
-                Dim raceno As String = Mid(rowz.RaceName, 1, 6)
+                Dim raceno As String = Replace(Mid(rowz.RaceName, 1, 6), "'", "''")
                 Dim rowtype As String = rowz.RaceType
 
                 If rowtype = "YEARLINGS" Then
@@ -310,8 +309,7 @@ Partial Public Class SchemeLog
                 Select Case racecounts2
                     Case 1
                         ' The text becomes a Crystal formula, so both values are wrapped in single
-                        ' quotes as string literals. They must not contain a single quote
-                        ' themselves.
+                        ' quotes as string literals, with the name's single quotes doubled.
                         DirectCast(SchemesRprt.DataDefinition.FormulaFields.Item("Race1"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'" & raceno & "' & Chr(13) & '" & rowtype & "'"
                     Case 2
                         DirectCast(SchemesRprt.DataDefinition.FormulaFields.Item("Race2"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'" & raceno & "' & Chr(13) & '" & rowtype & "'"
@@ -365,7 +363,7 @@ Partial Public Class SchemeLog
                 Exit Sub
             End If
 
-            DirectCast(SchemesRprt.DataDefinition.FormulaFields.Item("OrgName"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'" & OrganisationComboBox.Text & "'"
+            DirectCast(SchemesRprt.DataDefinition.FormulaFields.Item("OrgName"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & "'"
 
             Dim schemetype As String = ""
 
@@ -410,7 +408,7 @@ Partial Public Class SchemeLog
             For Each rowz As DataSet1.RaceProgramRow In qrychecklow
 
 
-                Dim raceno As String = Mid(rowz.RaceName, 1, 6)
+                Dim raceno As String = Replace(Mid(rowz.RaceName, 1, 6), "'", "''")
                 Dim rowtype As String = rowz.RaceType
 
                 If rowtype = "YEARLINGS" Then
@@ -447,7 +445,7 @@ Partial Public Class SchemeLog
                 Exit Sub
             End If
 
-            DirectCast(PortraitSchemesRprt.DataDefinition.FormulaFields.Item("OrgName"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'" & OrganisationComboBox.Text & "'"
+            DirectCast(PortraitSchemesRprt.DataDefinition.FormulaFields.Item("OrgName"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & "'"
 
             Dim schemetype As String = ""
 
