@@ -108,7 +108,7 @@ Partial Public Class SchemeLog
                     End If
 
                     ' Single bird system: a member's later birds in the same race score 0.
-                    If schemes.First.SingleBird Then
+                    If schemes.First.SingleBird AndAlso Not schemes.First.FirstBirdCounts Then
                         If Bld.Contains(T.MemberNo) Then
                             newLogRow.Points = 0
                         End If
@@ -138,7 +138,7 @@ Partial Public Class SchemeLog
                     Try
                         ' Set before the Add so the Catch can still use them.
                         CurrentLog = L.MemNo
-                        AddToLog = MemberMe.First.LoftName
+                        AddToLog = If(MemberMe.Any, MemberMe.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = L.MemNo).First.MemName)
                         AddPoints = L.Sum
 
 
@@ -267,7 +267,7 @@ Partial Public Class SchemeLog
 
 
                 ' The header shows at most the first six characters of the race name.
-                Dim r2 As String = Mid(R.RaceName, 1, 6)
+                Dim r2 As String = Replace(Mid(R.RaceName, 1, 6), "'", "''")
                 Dim d2 As String = R.RaceType
                 ' YEARLINGS is shortened to YO in the header.
                 If d2 = "YEARLINGS" Then d2 = "YO"
@@ -327,7 +327,7 @@ Partial Public Class SchemeLog
 
 
 
-            SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & "'"
+            SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & "'"
 
             Dim l2 As String = ""
             If AllBirdsRadioButton.Checked = True Then
@@ -373,7 +373,7 @@ Partial Public Class SchemeLog
                 rCount2 = rCount2 + 1
 
 
-                Dim r2 As String = Mid(R.RaceName, 1, 6)
+                Dim r2 As String = Replace(Mid(R.RaceName, 1, 6), "'", "''")
                 Dim d2 As String = R.RaceType
                 If d2 = "YEARLINGS" Then d2 = "YO"
                 Select Case rCount2
@@ -405,7 +405,7 @@ Partial Public Class SchemeLog
 
 
 
-            PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & "'"
+            PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & "'"
 
             Dim l2 As String = ""
             If AllBirdsRadioButton.Checked = True Then
