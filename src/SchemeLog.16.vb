@@ -178,15 +178,15 @@ Partial Public Class SchemeLog
                 For Each mem In racesultsduck
 
                     Try
-                        MemberNo = mem.MemberNo
-                        Loftname = mem.LoftName
+                        MemberNo = ReadText(Function() mem.MemberNo)
+                        Loftname = ReadText(Function() mem.LoftName)
                         '   for race table, no membername,
-                        ringno = mem.RingNo
-                        letters = mem.Letters
-                        year = mem.Year
+                        ringno = ReadText(Function() mem.RingNo)
+                        letters = ReadText(Function() mem.Letters)
+                        year = ReadText(Function() mem.Year)
 
-                        colour = mem.Colour
-                        sex = mem.Sex
+                        colour = ReadText(Function() mem.Colour)
+                        sex = ReadText(Function() mem.Sex)
                         Dim bil = DataSet1.BirdsLog.NewBirdsLogRow
                         bil.MemNo = MemberNo
                         bil.MemName = Loftname
@@ -316,7 +316,7 @@ Partial Public Class SchemeLog
                 For Each racers In rdreport
                     Dim Racename1 As String
                     Dim Racetype1 As String
-                    Racename1 = Mid(racers.RaceName, 1, 10)
+                    Racename1 = Replace(Mid(racers.RaceName, 1, 10), "'", "''")
                     Racetype1 = racers.RaceType
 
                     rdreportcount = rdreportcount + 1
@@ -372,19 +372,19 @@ Partial Public Class SchemeLog
                         ' Takes the selected club. When ComboBox1 has
                         ' text, the line below replaces this with the full name followed by " - "
                         ' and that text.
-                        BirdsLogRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & clubq.First.ClubFullName & "'"
+                        BirdsLogRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & Replace(clubq.First.ClubFullName, "'", "''") & "'"
                         If Not ComboBox1.Text = "" Then
 
-                            BirdsLogRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & clubq.First.ClubFullName & " - " & ComboBox1.Text & "'"
+                            BirdsLogRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & Replace(clubq.First.ClubFullName, "'", "''") & " - " & Replace(ComboBox1.Text, "'", "''") & "'"
                         End If
                     Else
 
                         ' Outside club mode, the organisation name heads the report, with
                         ' ComboBox1's text appended after " - " when it is not empty.
-                        BirdsLogRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & OrganisationComboBox.Text & "'"
+                        BirdsLogRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & "'"
                         If Not ComboBox1.Text = "" Then
 
-                            BirdsLogRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & OrganisationComboBox.Text & " - " & ComboBox1.Text & "'"
+                            BirdsLogRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & " - " & Replace(ComboBox1.Text, "'", "''") & "'"
                         End If
                     End If
                     Dim weeekno As String = ""
@@ -405,7 +405,7 @@ Partial Public Class SchemeLog
                     If LeagueRadioButton.Checked = True Then
                         ' League mode puts the scheme name in front, for example "Spring - BABIES
                         ' LOG".
-                        BirdsLogRprt.DataDefinition.FormulaFields.Item("LogName").Text = "'" & SchemeComboBox.Text & " - BABIES LOG'"
+                        BirdsLogRprt.DataDefinition.FormulaFields.Item("LogName").Text = "'" & Replace(SchemeComboBox.Text, "'", "''") & " - BABIES LOG'"
                     End If
 
                     ' Set after all formula fields, so the report reads the finished BirdsLog rows
@@ -423,7 +423,7 @@ Partial Public Class SchemeLog
                     Dim Racetype1 As String
                     ' Same header format as the landscape branch: ten characters of race name, a
                     ' line break, then the race type.
-                    Racename1 = Mid(racers.RaceName, 1, 10)
+                    Racename1 = Replace(Mid(racers.RaceName, 1, 10), "'", "''")
                     Racetype1 = racers.RaceType
 
                     rdreportcount = rdreportcount + 1
@@ -457,17 +457,17 @@ Partial Public Class SchemeLog
                     If ClubRadioButton.Checked = True Then
                         Dim clubq = From cl In DataSet1.Clubs Where cl.ClubName = OrganisationComboBox.Text Select cl
 
-                        PortraitBirdsLogRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & clubq.First.ClubFullName & "'"
+                        PortraitBirdsLogRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & Replace(clubq.First.ClubFullName, "'", "''") & "'"
                         If Not ComboBox1.Text = "" Then
 
-                            PortraitBirdsLogRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & clubq.First.ClubFullName & " - " & ComboBox1.Text & "'"
+                            PortraitBirdsLogRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & Replace(clubq.First.ClubFullName, "'", "''") & " - " & Replace(ComboBox1.Text, "'", "''") & "'"
                         End If
                     Else
 
-                        PortraitBirdsLogRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & OrganisationComboBox.Text & "'"
+                        PortraitBirdsLogRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & "'"
                         If Not ComboBox1.Text = "" Then
 
-                            PortraitBirdsLogRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & OrganisationComboBox.Text & " - " & ComboBox1.Text & "'"
+                            PortraitBirdsLogRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & " - " & Replace(ComboBox1.Text, "'", "''") & "'"
                         End If
                     End If
                     Dim weeekno As String = ""
