@@ -174,13 +174,13 @@ Partial Public Class SchemeLog
                     ' already has a row, so the Catch adds this race's points to it. Any other
                     ' exception thrown in this block also lands in the Catch.
                     Try
-                        MemNo = Y.MemberNo
-                        MemName = Y.LoftName
-                        RingNo = Y.RingNo
-                        Letters = Y.Letters
-                        Year = Y.Year
-                        Colour = Y.Colour
-                        Sex = Y.Sex
+                        MemNo = ReadText(Function() Y.MemberNo)
+                        MemName = ReadText(Function() Y.LoftName)
+                        RingNo = ReadText(Function() Y.RingNo)
+                        Letters = ReadText(Function() Y.Letters)
+                        Year = ReadText(Function() Y.Year)
+                        Colour = ReadText(Function() Y.Colour)
+                        Sex = ReadText(Function() Y.Sex)
                         Dim R As DataSet1.BirdsOverallLogRow = Me.DataSet1.BirdsOverallLog.NewBirdsOverallLogRow
                         With R
                             .MemNo = MemNo
@@ -334,13 +334,13 @@ Partial Public Class SchemeLog
                 Dim NBirds As Integer = MxPts
                 For Each Y As DataSet1.RaceResultsRow In SelRslts
                     Try
-                        MemNo = Y.MemberNo
-                        MemName = Y.LoftName
-                        RingNo = Y.RingNo
-                        Letters = Y.Letters
-                        Year = Y.Year
-                        Colour = Y.Colour
-                        Sex = Y.Sex
+                        MemNo = ReadText(Function() Y.MemberNo)
+                        MemName = ReadText(Function() Y.LoftName)
+                        RingNo = ReadText(Function() Y.RingNo)
+                        Letters = ReadText(Function() Y.Letters)
+                        Year = ReadText(Function() Y.Year)
+                        Colour = ReadText(Function() Y.Colour)
+                        Sex = ReadText(Function() Y.Sex)
                         Dim R As DataSet1.BirdsOverallLogRow = Me.DataSet1.BirdsOverallLog.NewBirdsOverallLogRow
                         With R
                             .MemNo = MemNo
@@ -484,13 +484,13 @@ Partial Public Class SchemeLog
                 Dim NBirds As Integer = MxPts
                 For Each Y As DataSet1.RaceResultsRow In SelRslts
                     Try
-                        MemNo = Y.MemberNo
-                        MemName = Y.LoftName
-                        RingNo = Y.RingNo
-                        Letters = Y.Letters
-                        Year = Y.Year
-                        Colour = Y.Colour
-                        Sex = Y.Sex
+                        MemNo = ReadText(Function() Y.MemberNo)
+                        MemName = ReadText(Function() Y.LoftName)
+                        RingNo = ReadText(Function() Y.RingNo)
+                        Letters = ReadText(Function() Y.Letters)
+                        Year = ReadText(Function() Y.Year)
+                        Colour = ReadText(Function() Y.Colour)
+                        Sex = ReadText(Function() Y.Sex)
                         Dim R As DataSet1.BirdsOverallLogRow = Me.DataSet1.BirdsOverallLog.NewBirdsOverallLogRow
                         With R
                             .MemNo = MemNo
@@ -541,17 +541,17 @@ Partial Public Class SchemeLog
         ' organisation text as it is.
         If ClubRadioButton.Checked = True Then
             ' Formula texts are wrapped in single quotes to form Crystal string literals, so the
-            ' names and the ComboBox1 text must not contain a single quote.
-            BirdsOverallLogRprt.DataDefinition.FormulaFields("OrgName").Text = "'" + SelClub.First.ClubFullName + "'"
+            ' names and the ComboBox1 text have single quotes doubled.
+            BirdsOverallLogRprt.DataDefinition.FormulaFields("OrgName").Text = "'" + SelClub.First.ClubFullName.Replace("'", "''") + "'"
             ' A non-empty ComboBox1 text is appended after " - " and replaces the title set just
             ' above.
             If ComboBox1.Text <> "" Then
-                BirdsOverallLogRprt.DataDefinition.FormulaFields("OrgName").Text = "'" + SelClub.First.ClubFullName + " - " + ComboBox1.Text + "'"
+                BirdsOverallLogRprt.DataDefinition.FormulaFields("OrgName").Text = "'" + SelClub.First.ClubFullName.Replace("'", "''") + " - " + ComboBox1.Text.Replace("'", "''") + "'"
             End If
         Else
-            BirdsOverallLogRprt.DataDefinition.FormulaFields("OrgName").Text = "'" + OrganisationComboBox.Text + "'"
+            BirdsOverallLogRprt.DataDefinition.FormulaFields("OrgName").Text = "'" + OrganisationComboBox.Text.Replace("'", "''") + "'"
             If ComboBox1.Text <> "" Then
-                BirdsOverallLogRprt.DataDefinition.FormulaFields("OrgName").Text = "'" + OrganisationComboBox.Text + " - " + ComboBox1.Text + "'"
+                BirdsOverallLogRprt.DataDefinition.FormulaFields("OrgName").Text = "'" + OrganisationComboBox.Text.Replace("'", "''") + " - " + ComboBox1.Text.Replace("'", "''") + "'"
             End If
         End If
         ' EventName follows the same buttons as EvntID. When none is checked it stays empty, and
@@ -571,7 +571,7 @@ Partial Public Class SchemeLog
         BirdsOverallLogRprt.DataDefinition.FormulaFields("LogName").Text = "'BABIES LOG'"
         ' League puts the scheme text in front of the log title.
         If LeagueRadioButton.Checked = True Then
-            BirdsOverallLogRprt.DataDefinition.FormulaFields("LogName").Text = "'" + SchemeComboBox.Text + " - BABIES LOG'"
+            BirdsOverallLogRprt.DataDefinition.FormulaFields("LogName").Text = "'" + SchemeComboBox.Text.Replace("'", "''") + " - BABIES LOG'"
         End If
         ' The whole DataSet1 is handed to the report, after the log and the formula fields are
         ' complete.
