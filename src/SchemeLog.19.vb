@@ -141,7 +141,7 @@ Partial Public Class SchemeLog
 
                     ' Under single-bird rules, a member's birds after the first score 0, but they
                     ' still use up a rank, so slower members do not move up.
-                    If SchemeRows.First.SingleBird Then
+                    If SchemeRows.First.SingleBird AndAlso Not SchemeRows.First.FirstBirdCounts Then
                         If FirstList.Contains(Row.MemberNo) Then
                             iMemRow.Points = 0
                         End If
@@ -183,7 +183,7 @@ Partial Public Class SchemeLog
                     ' each member keeps one row across all races.
                     Try
 
-                        MemName = MemberRows.First.LoftName
+                        MemName = If(MemberRows.Any, MemberRows.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = MemNum).First.MemName)
                         ' Set before the row is built so the Catch below can reuse this member's
                         ' total.
                         CurrentTotal = Row.Sum
@@ -311,7 +311,7 @@ Partial Public Class SchemeLog
 
                 ' Headings keep only the first six characters of the race name so they fit the
                 ' column. Mid returns shorter names whole.
-                Dim RaceName As String = Mid(iRow.RaceName, 1, 6)
+                Dim RaceName As String = Replace(Mid(iRow.RaceName, 1, 6), "'", "''")
                 PTC = PTC + 1
 
                 Select Case PTC
@@ -361,14 +361,14 @@ Partial Public Class SchemeLog
                 Exit Sub
             End If
 
-            SchemesRprt.DataDefinition.FormulaFields.Item("OrgName").Text() = "'" & OrganisationComboBox.Text & "'"
+            SchemesRprt.DataDefinition.FormulaFields.Item("OrgName").Text() = "'" & Replace(OrganisationComboBox.Text, "'", "''") & "'"
 
             SchemesRprt.DataDefinition.FormulaFields.Item("SchemeName").Text() = "'TRUCK - SHORT DISTANCE LOG'"
 
             If LeagueRadioButton.Checked Then
 
                 ' League runs replace the default title with one that starts with the scheme name.
-                SchemesRprt.DataDefinition.FormulaFields.Item("SchemeName").Text() = "'" & SchemeComboBox.Text & " - TRUCK - SHORT DISTANCE LOG'"
+                SchemesRprt.DataDefinition.FormulaFields.Item("SchemeName").Text() = "'" & Replace(SchemeComboBox.Text, "'", "''") & " - TRUCK - SHORT DISTANCE LOG'"
 
             End If
 
@@ -404,7 +404,7 @@ Partial Public Class SchemeLog
 
             For Each iRow In TRacePrograms
 
-                Dim RaceName As String = Mid(iRow.RaceName, 1, 6)
+                Dim RaceName As String = Replace(Mid(iRow.RaceName, 1, 6), "'", "''")
                 PTC = PTC + 1
 
                 Select Case PTC
@@ -436,12 +436,12 @@ Partial Public Class SchemeLog
                 Exit Sub
             End If
 
-            PortraitSchemesRprt.DataDefinition.FormulaFields.Item("OrgName").Text() = "'" & OrganisationComboBox.Text & "'"
+            PortraitSchemesRprt.DataDefinition.FormulaFields.Item("OrgName").Text() = "'" & Replace(OrganisationComboBox.Text, "'", "''") & "'"
             Dim Scheme As String = ""
             PortraitSchemesRprt.DataDefinition.FormulaFields.Item("SchemeName").Text() = "'TRUCK - SHORT DISTANCE LOG'"
             If LeagueRadioButton.Checked Then
 
-                PortraitSchemesRprt.DataDefinition.FormulaFields.Item("SchemeName").Text() = "'" & SchemeComboBox.Text & " - TRUCK - SHORT DISTANCE LOG'"
+                PortraitSchemesRprt.DataDefinition.FormulaFields.Item("SchemeName").Text() = "'" & Replace(SchemeComboBox.Text, "'", "''") & " - TRUCK - SHORT DISTANCE LOG'"
 
             End If
 
