@@ -73,7 +73,7 @@ Partial Public Class SchemeLog
                     End If
                     ' Under single-bird counting, a member's later birds get 0, so only their
                     ' best-placed bird scores.
-                    If mySchemes.First.SingleBird = True Then
+                    If mySchemes.First.SingleBird = True AndAlso mySchemes.First.FirstBirdCounts = False Then
                         If myList.Contains(results.MemberNo) = True Then
                             newrow.Points = 0
                         End If
@@ -103,9 +103,9 @@ Partial Public Class SchemeLog
                     ' existing row instead.
                     Try
                         RhinoMemNo = g.MemNo
-                        ' The name comes from Members, not from the race result, so the log shows
+                        ' The name comes from Members (else from the race result), so the log shows
                         ' the member's registered loft name.
-                        RhinoName = QryNames.First.LoftName
+                        RhinoName = If(QryNames.Any, QryNames.First.LoftName, (From s In DataSet1.GetSchemeLog Where s.MemNo = NewPos).First.MemName)
                         Rhinosum = g.Sum
                         Dim myrow = Me.DataSet1.SchemeLog.NewSchemeLogRow
                         myrow.MemNo = RhinoMemNo
@@ -204,7 +204,7 @@ Partial Public Class SchemeLog
             For Each row In QryRac
                 ' Headers show only the first 6 characters of the race name. The value is wrapped
                 ' in single quotes so the formula field reads it as a text literal.
-                Dim fp As String = Mid$(row.RaceName, 1, 6)
+                Dim fp As String = Replace(Mid$(row.RaceName, 1, 6), "'", "''")
                 RaceCnt = RaceCnt + 1
                 Select Case RaceCnt
                     Case 1
@@ -246,7 +246,7 @@ Partial Public Class SchemeLog
                 MsgBox("No Log for This Scheme !", MsgBoxStyle.Information)
                 Exit Sub
             End If
-            SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Me.OrganisationComboBox.Text & "'"
+            SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(Me.OrganisationComboBox.Text, "'", "''") & "'"
             Dim RacingType As String = ""
             If Me.AllBirdsRadioButton.Checked = True Then
                 RacingType = "ALL RACES"
@@ -258,7 +258,7 @@ Partial Public Class SchemeLog
             ' A league log puts the chosen scheme's name before the standard title.
             SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'TRUCK - SHORT DISTANCE LOG'"
             If Me.LeagueRadioButton.Checked = True Then
-                SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Me.SchemeComboBox.Text & " - TRUCK - SHORT DISTANCE LOG'"
+                SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Replace(Me.SchemeComboBox.Text, "'", "''") & " - TRUCK - SHORT DISTANCE LOG'"
             End If
 
             Dim gd1 As String = ""
@@ -282,7 +282,7 @@ Partial Public Class SchemeLog
         ' branch runs.
         If QryRac.Count <= 8 Then
             For Each row In QryRac
-                Dim fp As String = Mid$(row.RaceName, 1, 6)
+                Dim fp As String = Replace(Mid$(row.RaceName, 1, 6), "'", "''")
                 RaceCnt = RaceCnt + 1
                 Select Case RaceCnt
                     Case 1
@@ -307,7 +307,7 @@ Partial Public Class SchemeLog
                 MsgBox("No Log for This Scheme !", MsgBoxStyle.Information)
                 Exit Sub
             End If
-            PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Me.OrganisationComboBox.Text & "'"
+            PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(Me.OrganisationComboBox.Text, "'", "''") & "'"
             Dim RacingType As String = ""
             If Me.AllBirdsRadioButton.Checked = True Then
                 RacingType = "ALL RACES"
@@ -318,7 +318,7 @@ Partial Public Class SchemeLog
             End If
             PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'TRUCK - SHORT DISTANCE LOG'"
             If Me.LeagueRadioButton.Checked = True Then
-                PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Me.SchemeComboBox.Text & " - TRUCK - SHORT DISTANCE LOG'"
+                PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Replace(Me.SchemeComboBox.Text, "'", "''") & " - TRUCK - SHORT DISTANCE LOG'"
             End If
 
             Dim gd1 As String = ""
