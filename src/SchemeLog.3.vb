@@ -113,7 +113,7 @@ Partial Public Class SchemeLog
                     ' Under single-bird rules, only a member's first bird in this race scores. Any
                     ' later bird still takes up a place and lowers the points left for the birds
                     ' behind it.
-                    If SchemeRows.First.SingleBird = True Then
+                    If SchemeRows.First.SingleBird = True AndAlso SchemeRows.First.FirstBirdCounts = False Then
                         If mem.Contains(audrow.MemberNo) Then
                             dataenrow.Points = 0
                         End If
@@ -149,7 +149,7 @@ Partial Public Class SchemeLog
                     Dim cnt = From zy In DataSet1.Members Where zy.MemberNo = memb
                     Try
                         ItemNo = RR.MemNo
-                        Qualify = cnt.First.LoftName
+                        Qualify = If(cnt.Any, cnt.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = memb).First.MemName)
                         theSumme = RR.Sum
                         Dim DataRow As DataSet1.SchemeLogRow
                         DataRow = DataSet1.SchemeLog.NewSchemeLogRow()
@@ -271,7 +271,7 @@ Partial Public Class SchemeLog
 
             For Each re In raceNames
                 ' Names are cut to 9 characters to fit the column. Shorter names are kept whole.
-                Dim Racenn As String = Mid(re.RaceName, 1, 9)
+                Dim Racenn As String = Replace(Mid(re.RaceName, 1, 9), "'", "''")
                 Dim Racetype As String = re.RaceType
                 If Racetype = "YEARLINGS" Then Racetype = "YO"
                 d = d + 1
@@ -327,9 +327,9 @@ Partial Public Class SchemeLog
                 MsgBox("No Log for This Scheme !", vbInformation)
                 Exit Sub
             End If
-            SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & "'"
+            SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & "'"
             ' A non-empty ComboBox1 is added to the organisation title.
-            If ComboBox1.Text <> "" Then SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & " " & ComboBox1.Text & "'"
+            If ComboBox1.Text <> "" Then SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & " " & Replace(ComboBox1.Text, "'", "''") & "'"
 
             Dim passage1 As String = ""
 
@@ -347,7 +347,7 @@ Partial Public Class SchemeLog
 
             If LeagueRadioButton.Checked = True Then
                 ' In league mode the title starts with the scheme name.
-                SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text & " - SHORT DISTANCE LOG - " & passage1 & "'"
+                SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Replace(SchemeComboBox.Text, "'", "''") & " - SHORT DISTANCE LOG - " & passage1 & "'"
             End If
 
             Dim pass As String = ""
@@ -376,7 +376,7 @@ Partial Public Class SchemeLog
 
             For Each re In raceNames
                 ' The narrower portrait columns take only the first 6 characters of each name.
-                Dim Racenn As String = Mid(re.RaceName, 1, 6)
+                Dim Racenn As String = Replace(Mid(re.RaceName, 1, 6), "'", "''")
                 Dim Racetype As String = re.RaceType
                 If Racetype = "YEARLINGS" Then Racetype = "YO"
                 d = d + 1
@@ -405,9 +405,9 @@ Partial Public Class SchemeLog
                 MsgBox("No Log for This Scheme !", vbInformation)
                 Exit Sub
             End If
-            PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & "'"
+            PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & "'"
             ' Unlike the landscape title, the portrait title joins the two parts with " - ".
-            If ComboBox1.Text <> "" Then PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & " - " & ComboBox1.Text & "'"
+            If ComboBox1.Text <> "" Then PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & " - " & Replace(ComboBox1.Text, "'", "''") & "'"
 
             Dim passage1 As String = ""
 
@@ -424,7 +424,7 @@ Partial Public Class SchemeLog
             PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'SHORT DISTANCE LOG - " & passage1 & "'"
 
             If LeagueRadioButton.Checked = True Then
-                PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text & " - SHORT DISTANCE LOG - " & passage1 & "'"
+                PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Replace(SchemeComboBox.Text, "'", "''") & " - SHORT DISTANCE LOG - " & passage1 & "'"
             End If
 
             Dim pass As String = ""
