@@ -116,7 +116,7 @@ Partial Public Class SchemeLog
 
                     ' Single-bird rule: later birds of the same member score 0. With ptx 10, if A
                     ' is 1st and 2nd and B is 3rd, A gets 10 and B gets 8.
-                    If OrgScheme.First.SingleBird = True Then
+                    If OrgScheme.First.SingleBird = True AndAlso OrgScheme.First.FirstBirdCounts = False Then
                         If MembrNum.Contains(rs.MemberNo) = True Then
                             GSR.Points = 0
                         End If
@@ -144,7 +144,7 @@ Partial Public Class SchemeLog
                         ' xJens is set before any step that can throw, so the catch always looks
                         ' up the current member.
                         xJens = t.MemNo
-                        Memb = SchMemb.First.LoftName
+                        Memb = If(SchMemb.Any, SchMemb.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = t.MemNo).First.MemName)
                         MemPt = t.Sum
                         Dim SR As DataSet1.SchemeLogRow = DataSet1.SchemeLog.NewSchemeLogRow
                         SR.MemNo = xJens
@@ -226,7 +226,7 @@ Partial Public Class SchemeLog
                 ' Each header is the first 6 characters of the race name, a line break, then the
                 ' race type, with YEARLINGS shortened to YO. For example, a race named
                 ' "Northfield" of type OPEN gives 'Northf' & Chr(13) & 'OPEN'.
-                Dim rnm As String = Mid(rc.RaceName, 1, 6)
+                Dim rnm As String = Replace(Mid(rc.RaceName, 1, 6), "'", "''")
                 Dim rtp As String = rc.RaceType
                 If rtp = "YEARLINGS" Then rtp = "YO"
                 RCount += 1
@@ -262,9 +262,9 @@ Partial Public Class SchemeLog
                 Exit Sub
             End If
 
-            SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & "'"
+            SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & "'"
             ' When ComboBox1 has text, it is appended to the organisation name in the title.
-            If ComboBox1.Text <> "" Then SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & " - " & ComboBox1.Text & "'"
+            If ComboBox1.Text <> "" Then SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & " - " & Replace(ComboBox1.Text, "'", "''") & "'"
             Dim headtx As String = ""
             If AllBirdsRadioButton.Checked = True Then
                 headtx = "ALL RACES"
@@ -279,7 +279,7 @@ Partial Public Class SchemeLog
             SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'MIDDLE DISTANCE LOG - " & headtx & "'"
             ' For a league, the scheme name is put in front of the title.
             If LeagueRadioButton.Checked = True Then
-                SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text & " - MIDDLE DISTANCE LOG - " & headtx & "'"
+                SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Replace(SchemeComboBox.Text, "'", "''") & " - MIDDLE DISTANCE LOG - " & headtx & "'"
             End If
 
             Dim Schtyp As String = ""
@@ -309,7 +309,7 @@ Partial Public Class SchemeLog
         If RProgram.Count <= 8 Then
 
             For Each rc In RProgram
-                Dim rnm As String = Mid(rc.RaceName, 1, 6)
+                Dim rnm As String = Replace(Mid(rc.RaceName, 1, 6), "'", "''")
                 Dim rtp As String = rc.RaceType
                 If rtp = "YEARLINGS" Then rtp = "YO"
                 RCount += 1
@@ -331,8 +331,8 @@ Partial Public Class SchemeLog
                 Exit Sub
             End If
 
-            PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & "'"
-            If ComboBox1.Text <> "" Then PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & " - " & ComboBox1.Text & "'"
+            PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & "'"
+            If ComboBox1.Text <> "" Then PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & " - " & Replace(ComboBox1.Text, "'", "''") & "'"
             Dim headtx As String = ""
             If AllBirdsRadioButton.Checked = True Then
                 headtx = "ALL RACES"
@@ -346,7 +346,7 @@ Partial Public Class SchemeLog
 
             PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'MIDDLE DISTANCE LOG - " & headtx & "'"
             If LeagueRadioButton.Checked = True Then
-                PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text & " - MIDDLE DISTANCE LOG - " & headtx & "'"
+                PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Replace(SchemeComboBox.Text, "'", "''") & " - MIDDLE DISTANCE LOG - " & headtx & "'"
             End If
 
             Dim Schtyp As String = ""
