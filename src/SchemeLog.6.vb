@@ -125,9 +125,9 @@ Partial Public Class SchemeLog
 
                         End If
 
-                        ' This runs after the first-bird check, so if both flags are set, a repeat
-                        ' bird scores 0.
-                        If qroles1.First.SingleBird = True Then
+                        ' This runs after the first-bird check; if both flags are set, the first-bird
+                        ' rule applies.
+                        If qroles1.First.SingleBird = True AndAlso qroles1.First.FirstBirdCounts = False Then
                             If raceBirds.Contains(col7.MemberNo) Then
                                 newRow7.Points = 0
                             End If
@@ -157,8 +157,8 @@ Partial Public Class SchemeLog
                 For Each Col5 In qMember
 
                     Dim memNo1 As String = Col5.MemNo
-                    ' Looks the member up by MemNo. If no row matches, First throws
-                    ' and the catch branch runs.
+                    ' Looks the member up by MemNo. If no row matches, the name
+                    ' comes from GetSchemeLog.
                     qB5 = From myRow4 In DataSet1.Members _
                             Where myRow4.MemberNo = memNo1 _
                             Select myRow4
@@ -168,7 +168,7 @@ Partial Public Class SchemeLog
                         ' gNo is set before the lookup, so the catch sees the current member's
                         ' number.
                         gNo = Col5.MemNo
-                        gName = qB5.First.LoftName
+                        gName = If(qB5.Any, qB5.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = memNo1).First.MemName)
                         gTotal = Col5.Sum
 
                         Dim newRowGrand = DataSet1.GetOverallLog.NewGetOverallLogRow()
@@ -274,7 +274,7 @@ Partial Public Class SchemeLog
 
                         End If
 
-                        If qroles1.First.SingleBird = True Then
+                        If qroles1.First.SingleBird = True AndAlso qroles1.First.FirstBirdCounts = False Then
                             If raceBirds1.Contains(col71.MemberNo) Then
                                 newRow71.Points = 0
                             End If
@@ -307,7 +307,7 @@ Partial Public Class SchemeLog
 
                     Try
                         gNo = Col8.MemNo
-                        gName = qB8.First.LoftName
+                        gName = If(qB8.Any, qB8.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = memNo2).First.MemName)
                         gTotal = Col8.Sum
 
                         Dim newRowGrand1 = DataSet1.GetOverallLog.NewGetOverallLogRow()
@@ -410,7 +410,7 @@ Partial Public Class SchemeLog
 
                         End If
 
-                        If qroles1.First.SingleBird = True Then
+                        If qroles1.First.SingleBird = True AndAlso qroles1.First.FirstBirdCounts = False Then
                             If raceBirds2.Contains(col72.MemberNo) Then
                                 newRow72.Points = 0
                             End If
@@ -444,7 +444,7 @@ Partial Public Class SchemeLog
 
                     Try
                         gNo = Col11.MemNo
-                        gName = qB11.First.LoftName
+                        gName = If(qB11.Any, qB11.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = memNo3).First.MemName)
                         gTotal = Col11.Sum
 
                         Dim newRowGrand2 = DataSet1.GetOverallLog.NewGetOverallLogRow()
@@ -484,10 +484,10 @@ Partial Public Class SchemeLog
 
             OverallSchemeRprt.SetDataSource(DataSet1)
             ' Formula text is a Crystal string literal, so the value is wrapped in single quotes.
-            OverallSchemeRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & "'"
+            OverallSchemeRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & "'"
             ' The ComboBox1 text is appended to the organisation name only when it is not empty.
             If ComboBox1.Text <> "" Then
-                OverallSchemeRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & " - " & ComboBox1.Text & "'"
+                OverallSchemeRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & " - " & Replace(ComboBox1.Text, "'", "''") & "'"
             End If
 
             Dim schemeName As String = ""
@@ -504,13 +504,12 @@ Partial Public Class SchemeLog
             OverallSchemeRprt.DataDefinition.FormulaFields("SchemeName").Text = "'OVERALL LOG - " & schemeName & "'"
             ' League runs put the scheme number in front of the title.
             If LeagueRadioButton.Checked = True Then
-                OverallSchemeRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text & " - OVERALL LOG - " & schemeName & "'"
+                OverallSchemeRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Replace(SchemeComboBox.Text, "'", "''") & " - OVERALL LOG - " & schemeName & "'"
             End If
 
             Dim schemeType1 As String = ""
 
-            ' If both flags are set, the label says first bird, even though the points above gave
-            ' repeat birds 0.
+            ' If both flags are set, the label says first bird, as the points above do.
             If qroles1.First.FirstBirdCounts = True Then
                 schemeType1 = "FIRST BIRD SYSTEM"
             ElseIf qroles1.First.SingleBird = True Then
