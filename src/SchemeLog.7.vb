@@ -132,7 +132,7 @@ Partial Public Class SchemeLog
 
                     ' A member already listed in FirstBirdMemnos scores 0 for this bird. This
                     ' block runs after the one above and shares its list.
-                    If SchemeRows.First.SingleBird Then
+                    If SchemeRows.First.SingleBird AndAlso Not SchemeRows.First.FirstBirdCounts Then
                         If FirstBirdMemnos.Contains(G.MemberNo) Then
                             Getrows.Points = 0
                         End If
@@ -164,7 +164,7 @@ Partial Public Class SchemeLog
                     ' CurrentMemNo. If there are none, that member gets nothing for this race.
                     Try
                         CurrentMemNo = G1.MemNo
-                        Curname = Member.First.LoftName
+                        Curname = If(Member.Any, Member.First.LoftName, (From gl In DataSet1.GetSchemeLog Where gl.MemNo = G1.MemNo).First.MemName)
                         ' CurrentMemNo and CurPoints are set before Rows.Add so the catch block
                         ' can reuse them.
                         CurPoints = G1.Sum
@@ -292,7 +292,7 @@ Partial Public Class SchemeLog
 
             For Each T In Schemeraces
                 ' Headings keep only the first six characters of the race name.
-                Dim TN As String = Mid(T.RaceName, 1, 6)
+                Dim TN As String = Replace(Mid(T.RaceName, 1, 6), "'", "''")
                 Dim Td As String = T.RaceType
                 ' YEARLINGS is shortened to YO for the heading.
                 If Td = "YEARLINGS" Then
@@ -352,11 +352,11 @@ Partial Public Class SchemeLog
                 Return
             End If
 
-            SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & "'"
+            SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & "'"
 
             ' The ComboBox1 text is appended to the organisation name when it is not empty.
             If ComboBox1.Text <> "" Then
-                SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & " - " & ComboBox1.Text & "'"
+                SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & " - " & Replace(ComboBox1.Text, "'", "''") & "'"
             End If
 
             Dim RCat As String = ""
@@ -375,7 +375,7 @@ Partial Public Class SchemeLog
 
             ' League reports put the scheme name in front of the title.
             If LeagueRadioButton.Checked = True Then
-                SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text & " - " & "SHORT DISTANCE LOG - " & RCat & "'"
+                SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Replace(SchemeComboBox.Text, "'", "''") & " - " & "SHORT DISTANCE LOG - " & RCat & "'"
             End If
 
             Dim Based As String = ""
@@ -399,7 +399,7 @@ Partial Public Class SchemeLog
         If Schemeraces.Count <= 8 Then
 
             For Each T1 In Schemeraces
-                Dim TN As String = Mid(T1.RaceName, 1, 6)
+                Dim TN As String = Replace(Mid(T1.RaceName, 1, 6), "'", "''")
                 Dim Td As String = T1.RaceType
                 If Td = "YEARLINGS" Then
                     Td = "YO"
@@ -432,10 +432,10 @@ Partial Public Class SchemeLog
                 Return
             End If
 
-            PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & "'"
+            PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & "'"
 
             If ComboBox1.Text <> "" Then
-                PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & " - " & ComboBox1.Text & "'"
+                PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & " - " & Replace(ComboBox1.Text, "'", "''") & "'"
             End If
 
             Dim RCat As String = ""
@@ -453,7 +453,7 @@ Partial Public Class SchemeLog
             PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & "SHORT DISTANCE LOG - " & RCat & "'"
 
             If LeagueRadioButton.Checked = True Then
-                PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text & " - " & "SHORT DISTANCE LOG - " & RCat & "'"
+                PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Replace(SchemeComboBox.Text, "'", "''") & " - " & "SHORT DISTANCE LOG - " & RCat & "'"
             End If
 
             Dim Based As String = ""
