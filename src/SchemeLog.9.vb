@@ -106,9 +106,8 @@ Partial Public Class SchemeLog
                         votes.Add(row1.MemberNo)
                     End If
                     ' Single-bird system: only a member's first bird scores, and later birds score
-                    ' 0. This check runs after the first-bird check, so if both flags are set,
-                    ' later birds end with 0.
-                    If scheme.First.SingleBird Then
+                    ' 0. If both flags are set, this check is skipped and first bird wins.
+                    If scheme.First.SingleBird AndAlso Not scheme.First.FirstBirdCounts Then
                         If votes.Contains(row1.MemberNo) Then scheme_log.Points = 0
                         votes.Add(row1.MemberNo)
 
@@ -133,7 +132,7 @@ Partial Public Class SchemeLog
                     ' member's existing SchemeLog rows instead.
                     Try
                         memno = row1.MemNumber
-                        memname = fldrec.First.LoftName
+                        memname = If(fldrec.Any, fldrec.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = row1.MemNumber).First.MemName)
                         total = row1.Sum
                         Dim scheme_log = Me.DataSet1.SchemeLog.NewSchemeLogRow
                         scheme_log.MemNo = memno
@@ -255,7 +254,7 @@ Partial Public Class SchemeLog
             For Each row In raceArray
                 ' The header holds the first six characters of the race name. Chr(13) puts the
                 ' race type on a second line, and YEARLINGS is shortened to YO to fit.
-                Dim vname As String = Mid(row.RaceName, 1, 6)
+                Dim vname As String = Replace(Mid(row.RaceName, 1, 6), "'", "''")
                 Dim vtype As String = row.RaceType
                 If vtype = "YEARLINGS" Then vtype = "YO"
                 racecount += 1
@@ -311,11 +310,11 @@ Partial Public Class SchemeLog
                 MsgBox("No Log for This Scheme !", MsgBoxStyle.Information)
                 Exit Sub
             End If
-            SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & "'"
+            SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & "'"
             ' ============================
             If ComboBox1.Text <> "" Then
                 ' The ComboBox1 text, when given, is added after the organisation name.
-                SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & " - " & ComboBox1.Text & "'"
+                SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & " - " & Replace(ComboBox1.Text, "'", "''") & "'"
             End If
 
             Dim vtype1 As String = ""
@@ -335,7 +334,7 @@ Partial Public Class SchemeLog
 
             ' Format title for community comp
             If LeagueRadioButton.Checked = True Then
-                SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text & " - LONG DISTANCE LOG - " & vtype1 & "'"
+                SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Replace(SchemeComboBox.Text, "'", "''") & " - LONG DISTANCE LOG - " & vtype1 & "'"
             End If
             ' Add Scheme Comments
             Dim comments As String = ""
@@ -369,7 +368,7 @@ Partial Public Class SchemeLog
         If raceArray1.Count <= 8 Then
             For Each row In raceArray1
                 ' Same header format as the landscape report.
-                Dim vname As String = Mid(row.RaceName, 1, 6)
+                Dim vname As String = Replace(Mid(row.RaceName, 1, 6), "'", "''")
                 Dim vtype As String = row.RaceType
                 If vtype = "YEARLINGS" Then vtype = "YO"
                 racecount1 += 1
@@ -400,11 +399,11 @@ Partial Public Class SchemeLog
                 MsgBox("No Log for This Scheme !", MsgBoxStyle.Information)
                 Exit Sub
             End If
-            PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & "'"
+            PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & "'"
             ' ============================
             If ComboBox1.Text <> "" Then
                 ' The ComboBox1 text, when given, is added after the organisation name.
-                PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & " - " & ComboBox1.Text & "'"
+                PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & " - " & Replace(ComboBox1.Text, "'", "''") & "'"
             End If
 
             Dim vtype1 As String = ""
@@ -424,7 +423,7 @@ Partial Public Class SchemeLog
             ' Format title for community comp
             If LeagueRadioButton.Checked = True Then
                 ' A league log puts the scheme name before this title.
-                PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text & " - LONG DISTANCE LOG - " & vtype1 & "'"
+                PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Replace(SchemeComboBox.Text, "'", "''") & " - LONG DISTANCE LOG - " & vtype1 & "'"
             End If
             ' Add Scheme Comments
             Dim comments As String = ""
