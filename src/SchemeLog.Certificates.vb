@@ -75,7 +75,7 @@ Partial Public Class SchemeLog
             Next
         End If
 
-        WedvlugPrestasiesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text & "'"
+        WedvlugPrestasiesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrganisationComboBox.Text.Replace("'", "''") & "'"
         WedvlugPrestasiesRprt.SetDataSource(DataSet1)
         Reports.CrystalReportViewer1.ReportSource = WedvlugPrestasiesRprt
         Reports.Show()
