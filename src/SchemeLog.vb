@@ -105,7 +105,7 @@ Partial Public Class SchemeLog
                     End If
                     ' With SingleBird, only a member's first bird in this race scores; later birds
                     ' score 0.
-                    If SchemesQuery.First.SingleBird Then
+                    If SchemesQuery.First.SingleBird AndAlso Not SchemesQuery.First.FirstBirdCounts Then
                         If LstMem.Contains(y.MemberNo) Then
                             LogRow.Points = 0
                         End If
@@ -137,7 +137,7 @@ Partial Public Class SchemeLog
 
                     Try
                         MemNo = z.GrpMemNo
-                        MemName = SelQuery.First.LoftName
+                        MemName = If(SelQuery.Any, SelQuery.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = z.GrpMemNo).First.MemName)
                         PointsSum = z.Sum
 
                         Dim LogRow As DataSet1.SchemeLogRow = DataSet1.SchemeLog.NewSchemeLogRow
@@ -261,7 +261,7 @@ Partial Public Class SchemeLog
                 ' Each header is a Crystal formula of quoted string literals: the first six
                 ' characters of the race name, a line break, then the race type with YEARLINGS
                 ' shortened to YO.
-                Dim RNam As String = Mid(n.RaceName, 1, 6)
+                Dim RNam As String = Replace(Mid(n.RaceName, 1, 6), "'", "''")
                 Dim RType As String = n.RaceType
                 If RType = "YEARLINGS" Then RType = "YO"
                 RaceCount = RaceCount + 1
@@ -318,10 +318,10 @@ Partial Public Class SchemeLog
 
             Dim OrgQuery = From mOrg In DataSet1.Clubs Where mOrg.ClubName = OrganisationComboBox.Text Select mOrg
 
-            SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrgQuery.First.ClubFullName & "'"
+            SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrgQuery.First.ClubFullName, "'", "''") & "'"
 
             ' When ComboBox1 holds text, it is appended to the club name in the heading.
-            If ComboBox1.Text <> "" Then SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrgQuery.First.ClubFullName & " - " & ComboBox1.Text & "'"
+            If ComboBox1.Text <> "" Then SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrgQuery.First.ClubFullName, "'", "''") & " - " & Replace(ComboBox1.Text, "'", "''") & "'"
 
             Dim RTyp As String = ""
             If AllBirdsRadioButton.Checked Then
@@ -335,7 +335,7 @@ Partial Public Class SchemeLog
             End If
             SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'MIDDLE DISTANCE LOG - " & RTyp & "'"
             ' In league mode the scheme name is put in front of the title.
-            If LeagueRadioButton.Checked Then SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text & " - MIDDLE DISTANCE LOG - " & RTyp & "'"
+            If LeagueRadioButton.Checked Then SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Replace(SchemeComboBox.Text, "'", "''") & " - MIDDLE DISTANCE LOG - " & RTyp & "'"
 
             Dim BasedOn As String = ""
             ' The label checks FirstBirdCounts before SingleBird.
@@ -357,7 +357,7 @@ Partial Public Class SchemeLog
         If RaceProgQuery.Count <= 8 Then
 
             For Each n In RaceProgQuery
-                Dim RNam As String = Mid(n.RaceName, 1, 6)
+                Dim RNam As String = Replace(Mid(n.RaceName, 1, 6), "'", "''")
                 Dim RType As String = n.RaceType
                 If RType = "YEARLINGS" Then RType = "YO"
                 RaceCount = RaceCount + 1
@@ -389,9 +389,9 @@ Partial Public Class SchemeLog
 
             Dim OrgQuery = From mOrg In DataSet1.Clubs Where mOrg.ClubName = OrganisationComboBox.Text Select mOrg
 
-            PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrgQuery.First.ClubFullName & "'"
+            PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrgQuery.First.ClubFullName, "'", "''") & "'"
 
-            If ComboBox1.Text <> "" Then PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & OrgQuery.First.ClubFullName & " = " & ComboBox1.Text & "'"
+            If ComboBox1.Text <> "" Then PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrgQuery.First.ClubFullName, "'", "''") & " = " & Replace(ComboBox1.Text, "'", "''") & "'"
 
 
             Dim RTyp As String = ""
@@ -405,7 +405,7 @@ Partial Public Class SchemeLog
                 RTyp = "TRAINING RACES"
             End If
             PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'MIDDLE DISTANCE LOG - " & RTyp & "'"
-            If LeagueRadioButton.Checked Then PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text & " - MIDDLE DISTANCE LOG - " & RTyp & "'"
+            If LeagueRadioButton.Checked Then PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Replace(SchemeComboBox.Text, "'", "''") & " - MIDDLE DISTANCE LOG - " & RTyp & "'"
 
 
             Dim BasedOn As String = ""
