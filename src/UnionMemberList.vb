@@ -8,7 +8,7 @@ Public Class UnionMemberList
         Me.UnionInfoTableAdapter.Fill(Me.DataSet1.UnionInfo)
         Me.MembersTableAdapter.Fill(Me.DataSet1.Members)
         UnionMemberListRprt.SetDataSource(DataSet1)
-        UnionMemberListRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & DataSet1.UnionInfo.First().UnionName & "'"
+        UnionMemberListRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & DataSet1.UnionInfo.First().UnionName.Replace("'", "''") & "'"
         Reports.CrystalReportViewer1.ReportSource = UnionMemberListRprt
         ' This dialog closes first: while it is open, the report window could not be used.
         Me.Close()
