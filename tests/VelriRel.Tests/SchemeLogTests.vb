@@ -73,6 +73,19 @@ Public Class SchemeLogTests
     End Sub
 
     <Fact>
+    Public Sub ClubLogScoresBothFlagsAsItsLabelAndMembersNoLongerListed()
+        SeedClub("SingleBird")
+        Exec("UPDATE Schemes SET FirstBirdCounts = 1")
+        Exec("DELETE FROM Members WHERE MemberNo = '2'")
+        Dim Form = Open()
+        Dim Report = Print(Form.MembersLogRadioButton, Form.ClubRadioButton, "AC", Form.MidRadioButton)
+        Assert.Equal({"1 7", "2 3"}, Rows(Report, "SchemeLog", "MemNo", "R1"))
+        Assert.Equal({"1 LOFT A", "2 LOFT B"}, Rows(Report, "SchemeLog", "MemNo", "MemName"))
+        Assert.Equal("'FIRST BIRD SYSTEM'", Report.DataDefinition.FormulaFields("BasedOn").Text)
+        Form.Close()
+    End Sub
+
+    <Fact>
     Public Sub PrintLogCallsTheSubOfTheChoices()
         SeedClub("AllBird")
         Dim Form = Open()

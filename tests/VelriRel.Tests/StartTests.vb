@@ -16,6 +16,22 @@ Public Class StartTests
             Main.Show()
             Assert.Contains(Main.MdiChildren, Function(Child) Child.Name = "Menu")
         End Using
+        ' A PC set to another number format gets the message and no Menu.
+        Dim Culture = Threading.Thread.CurrentThread.CurrentCulture
+        Dim Other = CType(Culture.Clone(), Globalization.CultureInfo)
+        Other.NumberFormat.NumberDecimalSeparator = ","
+        Threading.Thread.CurrentThread.CurrentCulture = Other
+        Try
+            Using Main As New Form1
+                Main.Show()
+                Assert.Empty(Main.MdiChildren)
+            End Using
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = Culture
+            ' Takes the quit message that Application.Exit leaves for the next dialog.
+            Application.DoEvents()
+        End Try
+        Assert.Single(Messages, Function(Text) Text.StartsWith("Your PC is not set to the correct Number Format"))
     End Sub
 
     <Fact>
