@@ -137,7 +137,7 @@ Partial Public Class RaceResults
         End If
     End Sub
 
-    ' The club whose lofts lead the no-board sheet (RaceResults.3.vb). Nothing sets it, so every
+    ' The club whose lofts lead the no-board sheet (RaceResults.PrintReport.vb). Nothing sets it, so every
     ' loft is listed under the "LOFTS NOT MAKING THE BOARD" heading.
     Private TempClub As String
 

@@ -14,7 +14,7 @@ Partial Public Class SchemeLog
             Exit Sub
         End If
 
-        ' The filters of SchemeLog.34.vb read the organisation and the scheme from the form.
+        ' The filters of SchemeLog.CertificateFilters.vb read the organisation and the scheme from the form.
         Dim Choices As New fz With {.dfq = Me}
 
         ' The clubs of the division or section, whose Participants rows give the entry totals.
