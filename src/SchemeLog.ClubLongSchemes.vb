@@ -346,10 +346,10 @@ Partial Public Class SchemeLog
                 Dim _ClubData = From Clubs In DataSet1.Clubs
                                           Where Clubs.ClubName = OrganisationComboBox.Text
                                           Select Clubs
-                SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & _ClubData.First.ClubFullName & "'"
+                SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(_ClubData.First.ClubFullName, "'", "''") & "'"
                 ' A non-empty ComboBox1 entry is appended to the organisation name.
                 If ComboBox1.Text <> "" Then
-                    SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & _ClubData.First.ClubFullName & " - " & ComboBox1.Text & "'"
+                    SchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(_ClubData.First.ClubFullName, "'", "''") & " - " & Replace(ComboBox1.Text, "'", "''") & "'"
                 End If
 
                 Dim _CategoryList = ""
@@ -427,9 +427,9 @@ Partial Public Class SchemeLog
                 Dim _ClubData = From Clubs In DataSet1.Clubs
                                 Where Clubs.ClubName = OrganisationComboBox.Text
                                 Select Clubs
-                PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & _ClubData.First.ClubFullName & "'"
+                PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(_ClubData.First.ClubFullName, "'", "''") & "'"
                 If ComboBox1.Text <> "" Then
-                    PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & _ClubData.First.ClubFullName & " - " & ComboBox1.Text & "'"
+                    PortraitSchemesRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(_ClubData.First.ClubFullName, "'", "''") & " - " & Replace(ComboBox1.Text, "'", "''") & "'"
                 End If
 
                 Dim _CategoryList = ""

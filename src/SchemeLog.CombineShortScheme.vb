@@ -223,7 +223,7 @@ Partial Public Class SchemeLog
                 If TrainingRadioButton.Checked = True Then RaceTp = "TRAINING RACES"
                 SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & "SHORT DISTANCE LOG - " & RaceTp & "'"
                 ' For league logs, the scheme name is put in front of the title.
-                If LeagueRadioButton.Checked = True Then SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text & " - SHORT DISTANCE LOG - " & RaceTp & "'"
+                If LeagueRadioButton.Checked = True Then SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text.Replace("'", "''") & " - SHORT DISTANCE LOG - " & RaceTp & "'"
                 Dim BT As String = ""
                 If mSchemes.First.FirstBirdCounts = True Then BT = "FIRST BIRD SYSTEM"
                 ' This runs after the first bird check, so if both flags are set the label reads
@@ -265,7 +265,7 @@ Partial Public Class SchemeLog
                 If OtherBirdsRadioButton.Checked = True Then RaceTp = "OPEN RACES"
                 If TrainingRadioButton.Checked = True Then RaceTp = "TRAINING RACES"
                 PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & "SHORT DISTANCE LOG - " & RaceTp & "'"
-                If LeagueRadioButton.Checked = True Then PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text & " - SHORT DISTANCE LOG - " & RaceTp & "'"
+                If LeagueRadioButton.Checked = True Then PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & SchemeComboBox.Text.Replace("'", "''") & " - SHORT DISTANCE LOG - " & RaceTp & "'"
                 Dim BT As String = ""
                 If mSchemes.First.FirstBirdCounts = True Then BT = "FIRST BIRD SYSTEM"
                 If mSchemes.First.SingleBird = True Then BT = "SINGLE BIRD SYSTEM"

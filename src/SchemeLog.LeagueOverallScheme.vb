@@ -353,7 +353,7 @@ Partial Public Class SchemeLog
             OverallSchemeRprt.SetDataSource(DataSet1)
             ' Formula field text is a Crystal formula, so the value is wrapped in single quotes to
             ' make it a string literal.
-            OverallSchemeRprt.DataDefinition.FormulaFields("OrgName").Text = "'" + OrganisationComboBox.Text + "'"
+            OverallSchemeRprt.DataDefinition.FormulaFields("OrgName").Text = "'" + OrganisationComboBox.Text.Replace("'", "''") + "'"
             Dim OrgLeg As String = ""
             If AllBirdsRadioButton.Checked = True Then
                 OrgLeg = "ALL RACES"
