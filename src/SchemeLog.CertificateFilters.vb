@@ -1,442 +1,442 @@
 Partial Public Class SchemeLog
     Inherits Form
 
-    Partial Friend Class fz
-        Public dfq As SchemeLog
+    Partial Friend Class FormChoices
+        Public Form As SchemeLog
 
-        Partial Friend Class gb
+        Partial Friend Class OrganisationRaceKeys
             ''' <summary>
-            ''' These fields are the keys the filters below read. dgs must be set before any
+            ''' These fields are the keys the filters below read. Choices must be set before any
             ''' RaceResults filter runs. The combo box text is read on every call, so the selection
             ''' at filtering time decides the result.
             ''' </summary>
-            Public dgn As String
-            Public dgo As String
-            Public dgp As String
-            Public dgq As String
-            Public dgr As String
-            Public dgs As fz
+            Public Letters As String
+            Public RingNo As String
+            Public Year As String
+            Public RaceName As String
+            Public MemberNo As String
+            Public Choices As FormChoices
 
-            Public Function dgy(ByVal gp As DataSet1.RaceResultsRow) As Boolean
-                Return gp.RaceName = dgq AndAlso
-                    gp.Club = dgs.dfq.OrganisationComboBox.Text AndAlso
-                    gp.League = dgs.dfq.SchemeComboBox.Text
+            Public Function ClubLeagueResults(ByVal result As DataSet1.RaceResultsRow) As Boolean
+                Return result.RaceName = RaceName AndAlso
+                    result.Club = Choices.Form.OrganisationComboBox.Text AndAlso
+                    result.League = Choices.Form.SchemeComboBox.Text
             End Function
 
-            Public Function dgz(ByVal gp As DataSet1.RaceResultsRow) As Boolean
+            Public Function FedResultsWithoutJuniors(ByVal result As DataSet1.RaceResultsRow) As Boolean
                 ' "JUNIORS" is compared with =, so it follows the Option Compare setting. Under
                 ' Binary, the language default, a league spelled "Juniors" is not excluded.
-                Return gp.RaceName = dgq AndAlso
-                    gp.Fed = dgs.dfq.OrganisationComboBox.Text AndAlso
-                       gp.League <> "JUNIORS"
+                Return result.RaceName = RaceName AndAlso
+                    result.Fed = Choices.Form.OrganisationComboBox.Text AndAlso
+                       result.League <> "JUNIORS"
             End Function
 
-            Public Function dha(ByVal gp As DataSet1.RaceResultsRow) As Boolean
-                Return gp.RaceName = dgq AndAlso
-                gp.Fed = dgs.dfq.OrganisationComboBox.Text
+            Public Function FedResultsWithJuniors(ByVal result As DataSet1.RaceResultsRow) As Boolean
+                Return result.RaceName = RaceName AndAlso
+                result.Fed = Choices.Form.OrganisationComboBox.Text
             End Function
 
-            Public Function dhb(ByVal gp As DataSet1.RaceResultsRow) As Boolean
-                Return gp.RaceName = dgq AndAlso
-                gp.Fed = dgs.dfq.OrganisationComboBox.Text AndAlso
-                    gp.League = dgs.dfq.SchemeComboBox.Text
+            Public Function FedLeagueResults(ByVal result As DataSet1.RaceResultsRow) As Boolean
+                Return result.RaceName = RaceName AndAlso
+                result.Fed = Choices.Form.OrganisationComboBox.Text AndAlso
+                    result.League = Choices.Form.SchemeComboBox.Text
             End Function
 
-            Public Function dhc(ByVal gp As DataSet1.RaceResultsRow) As Boolean
+            Public Function CombineResultsWithoutJuniors(ByVal result As DataSet1.RaceResultsRow) As Boolean
                 ' AndAlso binds tighter than Or, so this reads (race, Combine1, not juniors) Or
                 ' (race, Combine2, not juniors). A row matching both combines is still returned
                 ' once as True. Or does not short-circuit, so the Combine2 group is always
                 ' evaluated.
-                Return gp.RaceName = dgq AndAlso
-                    gp.Combine1 = dgs.dfq.OrganisationComboBox.Text AndAlso gp.League <> "JUNIORS" Or
-                       gp.RaceName = dgq AndAlso
-                       gp.Combine2 = dgs.dfq.OrganisationComboBox.Text AndAlso gp.League <> "JUNIORS"
+                Return result.RaceName = RaceName AndAlso
+                    result.Combine1 = Choices.Form.OrganisationComboBox.Text AndAlso result.League <> "JUNIORS" Or
+                       result.RaceName = RaceName AndAlso
+                       result.Combine2 = Choices.Form.OrganisationComboBox.Text AndAlso result.League <> "JUNIORS"
             End Function
 
-            Public Function dhd(ByVal gp As DataSet1.RaceResultsRow) As Boolean
-                ' Same grouping as dhc without the junior test: (race and Combine1) Or (race and
+            Public Function CombineResultsWithJuniors(ByVal result As DataSet1.RaceResultsRow) As Boolean
+                ' Same grouping as CombineResultsWithoutJuniors without the junior test: (race and Combine1) Or (race and
                 ' Combine2).
-                Return gp.RaceName = dgq AndAlso
-                    gp.Combine1 = dgs.dfq.OrganisationComboBox.Text Or
-                    gp.RaceName = dgq AndAlso
-                    gp.Combine2 = dgs.dfq.OrganisationComboBox.Text
+                Return result.RaceName = RaceName AndAlso
+                    result.Combine1 = Choices.Form.OrganisationComboBox.Text Or
+                    result.RaceName = RaceName AndAlso
+                    result.Combine2 = Choices.Form.OrganisationComboBox.Text
             End Function
 
-            Public Function dhe(ByVal gp As DataSet1.RaceResultsRow) As Boolean
-                ' Same grouping as dhc, with the league held to the selected scheme in each group.
-                Return gp.RaceName = dgq AndAlso
-                    gp.Combine1 = dgs.dfq.OrganisationComboBox.Text AndAlso
-                    gp.League = dgs.dfq.SchemeComboBox.Text Or
-                    gp.RaceName = dgq AndAlso
-                    gp.Combine2 = dgs.dfq.OrganisationComboBox.Text AndAlso
-                    gp.League = dgs.dfq.SchemeComboBox.Text
+            Public Function CombineLeagueResults(ByVal result As DataSet1.RaceResultsRow) As Boolean
+                ' Same grouping as CombineResultsWithoutJuniors, with the league held to the selected scheme in each group.
+                Return result.RaceName = RaceName AndAlso
+                    result.Combine1 = Choices.Form.OrganisationComboBox.Text AndAlso
+                    result.League = Choices.Form.SchemeComboBox.Text Or
+                    result.RaceName = RaceName AndAlso
+                    result.Combine2 = Choices.Form.OrganisationComboBox.Text AndAlso
+                    result.League = Choices.Form.SchemeComboBox.Text
             End Function
 
             ''' <summary>
             ''' All four keys must match, so a bird with the same ring but other letters or another
             ''' year is a different row.
             ''' </summary>
-            Public Function dhf(ByVal n As DataSet1.BirdsOverallLogRow) As Boolean
-                Return n.MemNo = dgr AndAlso
-                    n.RingNo = dgo AndAlso
-                    n.Letters = dgn AndAlso
-                    n.Year = dgp
+            Public Function SameBird(ByVal bird As DataSet1.BirdsOverallLogRow) As Boolean
+                Return bird.MemNo = MemberNo AndAlso
+                    bird.RingNo = RingNo AndAlso
+                    bird.Letters = Letters AndAlso
+                    bird.Year = Year
             End Function
         End Class
 
-        Friend Class gc
-            Public dhg As String
-            Public dhh As String
-            Public dhi As String
-            Public dhj As String
-            Public dhk As String
-            Public dhl As fz
+        Friend Class RaceKeys
+            Public Letters As String
+            Public RingNo As String
+            Public Year As String
+            Public RaceName As String
+            Public MemberNo As String
+            Public Choices As FormChoices
 
             ''' <summary>
-            ''' The copy takes the four bird keys and the race name but not dhl. Set dhl before
-            ''' calling dho or dhp to dhx, or they throw once a race name matches. Passing Nothing
+            ''' The copy takes the four bird keys and the race name but not Choices. Set Choices before
+            ''' calling RaceLeagueResults or the Club, Fed and Combine filters, or they throw once a race name matches. Passing Nothing
             ''' leaves every field Nothing.
             ''' </summary>
-            Public Sub New(ByVal other As gc)
+            Public Sub New(ByVal other As RaceKeys)
                 If other IsNot Nothing Then
-                    dhk = other.dhk
-                    dhh = other.dhh
-                    dhi = other.dhi
-                    dhj = other.dhj
-                    dhg = other.dhg
+                    MemberNo = other.MemberNo
+                    RingNo = other.RingNo
+                    Year = other.Year
+                    RaceName = other.RaceName
+                    Letters = other.Letters
                 End If
             End Sub
 
-            Public Function dhm(ByVal gp As DataSet1.RaceResultsRow) As Boolean
-                ' This filter drops JUNIORS and dji keeps only JUNIORS, so together they split one
-                ' race's rows in two. dhn returns both.
-                Return gp.RaceName = dhj AndAlso gp.League <> "JUNIORS"
+            Public Function RaceResultsWithoutJuniors(ByVal result As DataSet1.RaceResultsRow) As Boolean
+                ' This filter drops JUNIORS and JuniorResults keeps only JUNIORS, so together they split one
+                ' race's rows in two. RaceResultsWithJuniors returns both.
+                Return result.RaceName = RaceName AndAlso result.League <> "JUNIORS"
             End Function
 
-            Public Function dhn(ByVal gp As DataSet1.RaceResultsRow) As Boolean
-                Return gp.RaceName = dhj
+            Public Function RaceResultsWithJuniors(ByVal result As DataSet1.RaceResultsRow) As Boolean
+                Return result.RaceName = RaceName
             End Function
 
-            Public Function dho(ByVal gp As DataSet1.RaceResultsRow) As Boolean
-                Return gp.RaceName = dhj AndAlso gp.League = dhl.dfq.SchemeComboBox.Text
+            Public Function RaceLeagueResults(ByVal result As DataSet1.RaceResultsRow) As Boolean
+                Return result.RaceName = RaceName AndAlso result.League = Choices.Form.SchemeComboBox.Text
             End Function
 
-            Public Function dhp(ByVal gp As DataSet1.RaceResultsRow) As Boolean
-                Return gp.RaceName = dhj AndAlso gp.Club = dhl.dfq.OrganisationComboBox.Text AndAlso gp.League <> "JUNIORS"
+            Public Function ClubResultsWithoutJuniors(ByVal result As DataSet1.RaceResultsRow) As Boolean
+                Return result.RaceName = RaceName AndAlso result.Club = Choices.Form.OrganisationComboBox.Text AndAlso result.League <> "JUNIORS"
             End Function
 
-            Public Function dhq(ByVal gp As DataSet1.RaceResultsRow) As Boolean
-                Return gp.RaceName = dhj AndAlso gp.Club = dhl.dfq.OrganisationComboBox.Text
+            Public Function ClubResultsWithJuniors(ByVal result As DataSet1.RaceResultsRow) As Boolean
+                Return result.RaceName = RaceName AndAlso result.Club = Choices.Form.OrganisationComboBox.Text
             End Function
 
-            Public Function dhr(ByVal gp As DataSet1.RaceResultsRow) As Boolean
-                Return gp.RaceName = dhj AndAlso gp.Club = dhl.dfq.OrganisationComboBox.Text AndAlso gp.League = dhl.dfq.SchemeComboBox.Text
+            Public Function ClubLeagueResults(ByVal result As DataSet1.RaceResultsRow) As Boolean
+                Return result.RaceName = RaceName AndAlso result.Club = Choices.Form.OrganisationComboBox.Text AndAlso result.League = Choices.Form.SchemeComboBox.Text
             End Function
 
-            Public Function dhs(ByVal gp As DataSet1.RaceResultsRow) As Boolean
-                Return gp.RaceName = dhj AndAlso gp.Fed = dhl.dfq.OrganisationComboBox.Text AndAlso gp.League <> "JUNIORS"
+            Public Function FedResultsWithoutJuniors(ByVal result As DataSet1.RaceResultsRow) As Boolean
+                Return result.RaceName = RaceName AndAlso result.Fed = Choices.Form.OrganisationComboBox.Text AndAlso result.League <> "JUNIORS"
             End Function
 
-            Public Function dht(ByVal gp As DataSet1.RaceResultsRow) As Boolean
-                Return gp.RaceName = dhj AndAlso gp.Fed = dhl.dfq.OrganisationComboBox.Text
+            Public Function FedResultsWithJuniors(ByVal result As DataSet1.RaceResultsRow) As Boolean
+                Return result.RaceName = RaceName AndAlso result.Fed = Choices.Form.OrganisationComboBox.Text
             End Function
 
-            Public Function dhu(ByVal gp As DataSet1.RaceResultsRow) As Boolean
-                Return gp.RaceName = dhj AndAlso gp.Fed = dhl.dfq.OrganisationComboBox.Text AndAlso gp.League = dhl.dfq.SchemeComboBox.Text
+            Public Function FedLeagueResults(ByVal result As DataSet1.RaceResultsRow) As Boolean
+                Return result.RaceName = RaceName AndAlso result.Fed = Choices.Form.OrganisationComboBox.Text AndAlso result.League = Choices.Form.SchemeComboBox.Text
             End Function
-            Public Function dhv(ByVal gp As DataSet1.RaceResultsRow) As Boolean
+            Public Function CombineResultsWithoutJuniors(ByVal result As DataSet1.RaceResultsRow) As Boolean
                 ' Grouped as (race, Combine1, not juniors) Or (race, Combine2, not juniors),
                 ' because AndAlso binds tighter than Or.
-                Return gp.RaceName = dhj AndAlso gp.Combine1 = dhl.dfq.OrganisationComboBox.Text AndAlso gp.League <> "JUNIORS" Or
-                    gp.RaceName = dhj AndAlso gp.Combine2 = dhl.dfq.OrganisationComboBox.Text AndAlso gp.League <> "JUNIORS"
+                Return result.RaceName = RaceName AndAlso result.Combine1 = Choices.Form.OrganisationComboBox.Text AndAlso result.League <> "JUNIORS" Or
+                    result.RaceName = RaceName AndAlso result.Combine2 = Choices.Form.OrganisationComboBox.Text AndAlso result.League <> "JUNIORS"
             End Function
 
-            Public Function dhw(ByVal gp As DataSet1.RaceResultsRow) As Boolean
-                Return gp.RaceName = dhj AndAlso gp.Combine1 = dhl.dfq.OrganisationComboBox.Text Or
-                    gp.RaceName = dhj AndAlso gp.Combine2 = dhl.dfq.OrganisationComboBox.Text
+            Public Function CombineResultsWithJuniors(ByVal result As DataSet1.RaceResultsRow) As Boolean
+                Return result.RaceName = RaceName AndAlso result.Combine1 = Choices.Form.OrganisationComboBox.Text Or
+                    result.RaceName = RaceName AndAlso result.Combine2 = Choices.Form.OrganisationComboBox.Text
             End Function
 
-            Public Function dhx(ByVal gp As DataSet1.RaceResultsRow) As Boolean
-                Return gp.RaceName = dhj AndAlso gp.Combine1 = dhl.dfq.OrganisationComboBox.Text AndAlso gp.League = dhl.dfq.SchemeComboBox.Text Or
-                    gp.RaceName = dhj AndAlso gp.Combine2 = dhl.dfq.OrganisationComboBox.Text AndAlso gp.League = dhl.dfq.SchemeComboBox.Text
+            Public Function CombineLeagueResults(ByVal result As DataSet1.RaceResultsRow) As Boolean
+                Return result.RaceName = RaceName AndAlso result.Combine1 = Choices.Form.OrganisationComboBox.Text AndAlso result.League = Choices.Form.SchemeComboBox.Text Or
+                    result.RaceName = RaceName AndAlso result.Combine2 = Choices.Form.OrganisationComboBox.Text AndAlso result.League = Choices.Form.SchemeComboBox.Text
             End Function
-            Public Function dhy(ByVal n As DataSet1.BirdsOverallLogRow) As Boolean
-                Return n.MemNo = dhk AndAlso
-                    n.RingNo = dhh AndAlso
-                    n.Letters = dhg AndAlso
-                    n.Year = dhi
+            Public Function SameBird(ByVal bird As DataSet1.BirdsOverallLogRow) As Boolean
+                Return bird.MemNo = MemberNo AndAlso
+                    bird.RingNo = RingNo AndAlso
+                    bird.Letters = Letters AndAlso
+                    bird.Year = Year
             End Function
         End Class
 
     End Class
 
 
-    Friend Class gd
-        Public dhz As String
-        Public dia As SchemeLog
+    Friend Class ClubRaceKeys
+        Public RaceName As String
+        Public Form As SchemeLog
 
-        Public Sub New(ByVal other As gd)
+        Public Sub New(ByVal other As ClubRaceKeys)
             If other IsNot Nothing Then
-                dhz = other.dhz
-                dia = other.dia
+                RaceName = other.RaceName
+                Form = other.Form
             End If
         End Sub
 
         ''' <summary>
-        ''' Club is tested first, so dia is read for every row, including rows of other races. dia
+        ''' Club is tested first, so Form is read for every row, including rows of other races. Form
         ''' must be set before filtering.
         ''' </summary>
-        Public Function dib(ByVal n As DataSet1.RaceResultsRow) As Boolean
-            Return n.Club = dia.OrganisationComboBox.Text AndAlso
-                   n.RaceName = dhz AndAlso
-                   n.League <> "JUNIORS"
+        Public Function ClubResultsWithoutJuniors(ByVal result As DataSet1.RaceResultsRow) As Boolean
+            Return result.Club = Form.OrganisationComboBox.Text AndAlso
+                   result.RaceName = RaceName AndAlso
+                   result.League <> "JUNIORS"
         End Function
     End Class
 
 
-    Friend Class ge
-        Public dic As String
-        Public did As String
+    Friend Class ClubEntryKeys
+        Public ClubName As String
+        Public RaceName As String
 
-        Public Sub New(ByVal other As ge)
+        Public Sub New(ByVal other As ClubEntryKeys)
             If other IsNot Nothing Then
-                dic = other.dic
-                did = other.did
+                ClubName = other.ClubName
+                RaceName = other.RaceName
             End If
         End Sub
 
-        Public Function die(ByVal n As DataSet1.ParticipantsRow) As Boolean
-            Return n.Club = dic AndAlso
-                   n.RaceName = did
+        Public Function ClubEntries(ByVal entry As DataSet1.ParticipantsRow) As Boolean
+            Return entry.Club = ClubName AndAlso
+                   entry.RaceName = RaceName
         End Function
 
         ''' <summary>
-        ''' Only the race name is tested here; dic does not narrow TempRaceResults rows.
+        ''' Only the race name is tested here; ClubName does not narrow TempRaceResults rows.
         ''' </summary>
-        Public Function dif(ByVal n As DataSet1.TempRaceResultsRow) As Boolean
-            Return n.RaceName = did
+        Public Function RaceCertificates(ByVal certificate As DataSet1.TempRaceResultsRow) As Boolean
+            Return certificate.RaceName = RaceName
         End Function
 
     End Class
 
 
-    Friend Class gf
-        Public dig As String
+    Friend Class RaceResultsKey
+        Public RaceName As String
 
-        Public Sub New(ByVal other As gf)
+        Public Sub New(ByVal other As RaceResultsKey)
             If other IsNot Nothing Then
-                dig = other.dig
+                RaceName = other.RaceName
             End If
         End Sub
 
-        Public Function dih(ByVal n As DataSet1.RaceResultsRow) As Boolean
-            Return n.RaceName = dig AndAlso
-                   n.League <> "JUNIORS"
+        Public Function RaceResultsWithoutJuniors(ByVal result As DataSet1.RaceResultsRow) As Boolean
+            Return result.RaceName = RaceName AndAlso
+                   result.League <> "JUNIORS"
         End Function
     End Class
 
 
-    Friend Class gg
-        Public dii As String
+    Friend Class UnionRaceKey
+        Public RaceName As String
 
-        Public Sub New(ByVal other As gg)
+        Public Sub New(ByVal other As UnionRaceKey)
             If other IsNot Nothing Then
-                dii = other.dii
+                RaceName = other.RaceName
             End If
         End Sub
 
-        Public Function dij(ByVal prt As DataSet1.ParticipantsRow) As Boolean
-            Return prt.RaceName = dii
+        Public Function RaceEntries(ByVal entry As DataSet1.ParticipantsRow) As Boolean
+            Return entry.RaceName = RaceName
         End Function
 
-        Public Function dik(ByVal prt As DataSet1.ParticipantsRow) As Boolean
-            Return prt.RaceName = dii
+        Public Function RaceEntriesForLog(ByVal entry As DataSet1.ParticipantsRow) As Boolean
+            Return entry.RaceName = RaceName
         End Function
 
-        Public Function dil(ByVal n As DataSet1.TempRaceResultsRow) As Boolean
-            Return n.RaceName = dii
+        Public Function RaceCertificates(ByVal certificate As DataSet1.TempRaceResultsRow) As Boolean
+            Return certificate.RaceName = RaceName
         End Function
     End Class
 
-    Friend Class gh
-        Public [dim] As List(Of String)
-        Public din As SchemeLog
+    Friend Class FedSelection
+        Public ClubNames As List(Of String)
+        Public Form As SchemeLog
 
-        Friend Class gi
-            Public dio As String
-            Public dip As gh
+        Friend Class FedResultKeys
+            Public RaceName As String
+            Public Selection As FedSelection
 
 
             ''' <summary>
-            ''' dip is not copied; it must be set before diq runs.
+            ''' Selection is not copied; it must be set before FedResultsWithoutJuniors runs.
             ''' </summary>
-            Public Sub New(ByVal other As gi)
+            Public Sub New(ByVal other As FedResultKeys)
                 If other IsNot Nothing Then
-                    dio = other.dio
+                    RaceName = other.RaceName
                 End If
             End Sub
 
-            Public Function diq(ByVal n As DataSet1.RaceResultsRow) As Boolean
-                Return n.RaceName = dio AndAlso
-                    n.Fed = dip.din.OrganisationComboBox.Text AndAlso
-                       n.League <> "JUNIORS"
+            Public Function FedResultsWithoutJuniors(ByVal result As DataSet1.RaceResultsRow) As Boolean
+                Return result.RaceName = RaceName AndAlso
+                    result.Fed = Selection.Form.OrganisationComboBox.Text AndAlso
+                       result.League <> "JUNIORS"
             End Function
         End Class
 
-        Friend Class gj
-            Public dir As String
-            Public dis As gh
+        Friend Class FedEntryKeys
+            Public RaceName As String
+            Public Selection As FedSelection
 
             ''' <summary>
-            ''' dis is not copied; it must be set before dit or diu runs.
+            ''' Selection is not copied; it must be set before ListedClubEntries or ListedClubEntriesForLog runs.
             ''' </summary>
-            Public Sub New(ByVal other As gj)
+            Public Sub New(ByVal other As FedEntryKeys)
                 If other IsNot Nothing Then
-                    dir = other.dir
+                    RaceName = other.RaceName
                 End If
             End Sub
 
-            Public Function dit(ByVal prt As DataSet1.ParticipantsRow) As Boolean
+            Public Function ListedClubEntries(ByVal entry As DataSet1.ParticipantsRow) As Boolean
                 ' List.Contains uses ordinal, case-sensitive equality, unlike the = tests, so a
                 ' club differing only in case is left out. The list is read only after the race
                 ' name matches.
-                Return prt.RaceName = dir AndAlso dis.[dim].Contains(prt.Club)
+                Return entry.RaceName = RaceName AndAlso Selection.ClubNames.Contains(entry.Club)
             End Function
 
-            Public Function diu(ByVal prt As DataSet1.ParticipantsRow) As Boolean
-                Return prt.RaceName = dir AndAlso dis.[dim].Contains(prt.Club)
+            Public Function ListedClubEntriesForLog(ByVal entry As DataSet1.ParticipantsRow) As Boolean
+                Return entry.RaceName = RaceName AndAlso Selection.ClubNames.Contains(entry.Club)
             End Function
 
-            Public Function div(ByVal n As DataSet1.TempRaceResultsRow) As Boolean
-                Return n.RaceName = dir
-            End Function
-        End Class
-    End Class
-
-    Friend Class gk
-        Public diw As List(Of String)
-        Public dix As SchemeLog
-
-        Friend Class gl
-            Public diy As String
-            Public diz As gk
-
-
-            ''' <summary>
-            ''' diz is not copied; it must be set before dja runs.
-            ''' </summary>
-            Public Sub New(ByVal other As gl)
-                If other IsNot Nothing Then
-                    diy = other.diy
-                End If
-            End Sub
-
-            Public Function dja(ByVal n As DataSet1.RaceResultsRow) As Boolean
-                Return n.RaceName = diy AndAlso
-                    n.Combine1 = diz.dix.OrganisationComboBox.Text AndAlso
-                       n.League <> "JUNIORS"
-            End Function
-        End Class
-
-        Friend Class gm
-            Public djb As String
-            Public djc As gk
-
-
-            ''' <summary>
-            ''' djc is not copied; it must be set before djd or dje runs.
-            ''' </summary>
-            Public Sub New(ByVal other As gm)
-                If other IsNot Nothing Then
-                    djb = other.djb
-                End If
-            End Sub
-
-            Public Function djd(ByVal prt As DataSet1.ParticipantsRow) As Boolean
-                Return prt.RaceName = djb AndAlso djc.diw.Contains(prt.Club)
-            End Function
-
-            Public Function dje(ByVal prt As DataSet1.ParticipantsRow) As Boolean
-                Return prt.RaceName = djb AndAlso djc.diw.Contains(prt.Club)
-            End Function
-
-            Public Function djf(ByVal n As DataSet1.TempRaceResultsRow) As Boolean
-                Return n.RaceName = djb
+            Public Function RaceCertificates(ByVal certificate As DataSet1.TempRaceResultsRow) As Boolean
+                Return certificate.RaceName = RaceName
             End Function
         End Class
     End Class
 
-    Friend Class gn
-        Public djg As List(Of String)
+    Friend Class CombineSelection
+        Public ClubNames As List(Of String)
+        Public Form As SchemeLog
+
+        Friend Class CombineResultKeys
+            Public RaceName As String
+            Public Selection As CombineSelection
 
 
-        Friend Class go
-            Public djh As String
-
-            Public Sub New(ByVal other As go)
+            ''' <summary>
+            ''' Selection is not copied; it must be set before Combine1ResultsWithoutJuniors runs.
+            ''' </summary>
+            Public Sub New(ByVal other As CombineResultKeys)
                 If other IsNot Nothing Then
-                    djh = other.djh
+                    RaceName = other.RaceName
+                End If
+            End Sub
+
+            Public Function Combine1ResultsWithoutJuniors(ByVal result As DataSet1.RaceResultsRow) As Boolean
+                Return result.RaceName = RaceName AndAlso
+                    result.Combine1 = Selection.Form.OrganisationComboBox.Text AndAlso
+                       result.League <> "JUNIORS"
+            End Function
+        End Class
+
+        Friend Class CombineEntryKeys
+            Public RaceName As String
+            Public Selection As CombineSelection
+
+
+            ''' <summary>
+            ''' Selection is not copied; it must be set before ListedClubEntries or ListedClubEntriesForLog runs.
+            ''' </summary>
+            Public Sub New(ByVal other As CombineEntryKeys)
+                If other IsNot Nothing Then
+                    RaceName = other.RaceName
+                End If
+            End Sub
+
+            Public Function ListedClubEntries(ByVal entry As DataSet1.ParticipantsRow) As Boolean
+                Return entry.RaceName = RaceName AndAlso Selection.ClubNames.Contains(entry.Club)
+            End Function
+
+            Public Function ListedClubEntriesForLog(ByVal entry As DataSet1.ParticipantsRow) As Boolean
+                Return entry.RaceName = RaceName AndAlso Selection.ClubNames.Contains(entry.Club)
+            End Function
+
+            Public Function RaceCertificates(ByVal certificate As DataSet1.TempRaceResultsRow) As Boolean
+                Return certificate.RaceName = RaceName
+            End Function
+        End Class
+    End Class
+
+    Friend Class ClubSelection
+        Public ClubNames As List(Of String)
+
+
+        Friend Class JuniorRaceKey
+            Public RaceName As String
+
+            Public Sub New(ByVal other As JuniorRaceKey)
+                If other IsNot Nothing Then
+                    RaceName = other.RaceName
                 End If
             End Sub
 
             ''' <summary>
             ''' This filter is the complement of the junior exclusions above, returning only the
-            ''' JUNIORS league of race djh.
+            ''' JUNIORS league of race RaceName.
             ''' </summary>
-            Public Function dji(ByVal n As DataSet1.RaceResultsRow) As Boolean
-                Return n.RaceName = djh AndAlso
-                       n.League = "JUNIORS"
+            Public Function JuniorResults(ByVal result As DataSet1.RaceResultsRow) As Boolean
+                Return result.RaceName = RaceName AndAlso
+                       result.League = "JUNIORS"
             End Function
         End Class
 
-        Friend Class gq
-            Public djj As String
-            Public djk As gn
+        Friend Class ListedClubEntryKeys
+            Public RaceName As String
+            Public Selection As ClubSelection
 
             ''' <summary>
-            ''' djk is not copied; it must be set before djl or djm runs.
+            ''' Selection is not copied; it must be set before ListedClubEntries or ListedClubEntriesForLog runs.
             ''' </summary>
-            Public Sub New(ByVal other As gq)
+            Public Sub New(ByVal other As ListedClubEntryKeys)
                 If other IsNot Nothing Then
-                    djj = other.djj
+                    RaceName = other.RaceName
                 End If
             End Sub
 
-            Public Function djl(ByVal prt As DataSet1.ParticipantsRow) As Boolean
-                Return prt.RaceName = djj AndAlso djk.djg.Contains(prt.Club)
+            Public Function ListedClubEntries(ByVal entry As DataSet1.ParticipantsRow) As Boolean
+                Return entry.RaceName = RaceName AndAlso Selection.ClubNames.Contains(entry.Club)
             End Function
 
-            Public Function djm(ByVal prt As DataSet1.ParticipantsRow) As Boolean
-                Return prt.RaceName = djj AndAlso djk.djg.Contains(prt.Club)
+            Public Function ListedClubEntriesForLog(ByVal entry As DataSet1.ParticipantsRow) As Boolean
+                Return entry.RaceName = RaceName AndAlso Selection.ClubNames.Contains(entry.Club)
             End Function
 
-            Public Function djn(ByVal n As DataSet1.TempRaceResultsRow) As Boolean
-                Return n.RaceName = djj
+            Public Function RaceCertificates(ByVal certificate As DataSet1.TempRaceResultsRow) As Boolean
+                Return certificate.RaceName = RaceName
             End Function
         End Class
     End Class
 
-    Partial Friend Class gr
-        Public djo As String
-        Public djp As String
-        Public djq As String
-        Public djr As SchemeLog
+    Partial Friend Class TruckUnionKeys
+        Public Race1 As String
+        Public Race2 As String
+        Public TruckRaceName As String
+        Public Form As SchemeLog
 
-        Public Sub New(ByVal other As gr)
+        Public Sub New(ByVal other As TruckUnionKeys)
             If other IsNot Nothing Then
-                djp = other.djp
-                djo = other.djo
-                djr = other.djr
-                djq = other.djq
+                Race2 = other.Race2
+                Race1 = other.Race1
+                Form = other.Form
+                TruckRaceName = other.TruckRaceName
             End If
         End Sub
 
-        Public Function djs(ByVal gp As DataSet1.RaceResultsRow) As Boolean
-            ' This filter accepts rows of either race name, djo or djp, within the selected union,
-            ' leaving out juniors. It is grouped as (djo group) Or (djp group). Both groups are
-            ' always evaluated, so djr is read whenever either race name matches.
-            Return gp.RaceName = djo AndAlso gp.Union = djr.OrganisationComboBox.Text AndAlso gp.League <> "JUNIORS" Or
-                       gp.RaceName = djp AndAlso gp.Union = djr.OrganisationComboBox.Text AndAlso gp.League <> "JUNIORS"
+        Public Function UnionResultsWithoutJuniors(ByVal result As DataSet1.RaceResultsRow) As Boolean
+            ' This filter accepts rows of either race name, Race1 or Race2, within the selected union,
+            ' leaving out juniors. It is grouped as (Race1 group) Or (Race2 group). Both groups are
+            ' always evaluated, so Form is read whenever either race name matches.
+            Return result.RaceName = Race1 AndAlso result.Union = Form.OrganisationComboBox.Text AndAlso result.League <> "JUNIORS" Or
+                       result.RaceName = Race2 AndAlso result.Union = Form.OrganisationComboBox.Text AndAlso result.League <> "JUNIORS"
         End Function
 
     End Class

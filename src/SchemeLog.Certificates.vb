@@ -15,7 +15,7 @@ Partial Public Class SchemeLog
         End If
 
         ' The filters of SchemeLog.CertificateFilters.vb read the organisation and the scheme from the form.
-        Dim Choices As New fz With {.dfq = Me}
+        Dim Choices As New FormChoices With {.Form = Me}
 
         ' The clubs of the division or section, whose Participants rows give the entry totals.
         Dim Clubs As New List(Of String)
@@ -42,7 +42,7 @@ Partial Public Class SchemeLog
             Dim Members As Integer = 0
             Dim Birds As Integer = 0
             For Each RaceName In Race
-                Dim Keys As New fz.gc(Nothing) With {.dhj = RaceName, .dhl = Choices}
+                Dim Keys As New FormChoices.RaceKeys(Nothing) With {.RaceName = RaceName, .Choices = Choices}
                 Results.AddRange(DataSet1.RaceResults.Where(CertificateResults(Keys)))
                 For Each Entry In DataSet1.Participants.Where(CertificateEntries(RaceName, Clubs))
                     Members += Entry.Members
@@ -86,23 +86,23 @@ Partial Public Class SchemeLog
     ''' The results filter of the organisation level, as the logs choose it: one league ("Use
     ''' Schemes"), or juniors included, or juniors left out.
     ''' </summary>
-    Private Function CertificateResults(ByVal Keys As fz.gc) As Func(Of DataSet1.RaceResultsRow, Boolean)
+    Private Function CertificateResults(ByVal Keys As FormChoices.RaceKeys) As Func(Of DataSet1.RaceResultsRow, Boolean)
         If LeagueRadioButton.Checked Then
-            If ClubRadioButton.Checked Then Return AddressOf Keys.dhr
-            If FedRadioButton.Checked Then Return AddressOf Keys.dhu
-            If CombineRadioButton.Checked Then Return AddressOf Keys.dhx
-            Return AddressOf Keys.dho
+            If ClubRadioButton.Checked Then Return AddressOf Keys.ClubLeagueResults
+            If FedRadioButton.Checked Then Return AddressOf Keys.FedLeagueResults
+            If CombineRadioButton.Checked Then Return AddressOf Keys.CombineLeagueResults
+            Return AddressOf Keys.RaceLeagueResults
         End If
         If Settings1.Default.IncludeJuniors Then
-            If ClubRadioButton.Checked Then Return AddressOf Keys.dhq
-            If FedRadioButton.Checked Then Return AddressOf Keys.dht
-            If CombineRadioButton.Checked Then Return AddressOf Keys.dhw
-            Return AddressOf Keys.dhn
+            If ClubRadioButton.Checked Then Return AddressOf Keys.ClubResultsWithJuniors
+            If FedRadioButton.Checked Then Return AddressOf Keys.FedResultsWithJuniors
+            If CombineRadioButton.Checked Then Return AddressOf Keys.CombineResultsWithJuniors
+            Return AddressOf Keys.RaceResultsWithJuniors
         End If
-        If ClubRadioButton.Checked Then Return AddressOf Keys.dhp
-        If FedRadioButton.Checked Then Return AddressOf Keys.dhs
-        If CombineRadioButton.Checked Then Return AddressOf Keys.dhv
-        Return AddressOf Keys.dhm
+        If ClubRadioButton.Checked Then Return AddressOf Keys.ClubResultsWithoutJuniors
+        If FedRadioButton.Checked Then Return AddressOf Keys.FedResultsWithoutJuniors
+        If CombineRadioButton.Checked Then Return AddressOf Keys.CombineResultsWithoutJuniors
+        Return AddressOf Keys.RaceResultsWithoutJuniors
     End Function
 
     ''' <summary>
@@ -111,19 +111,19 @@ Partial Public Class SchemeLog
     ''' </summary>
     Private Function CertificateEntries(ByVal RaceName As String, ByVal Clubs As List(Of String)) As Func(Of DataSet1.ParticipantsRow, Boolean)
         If ClubRadioButton.Checked Then
-            Dim ClubEntries As New ge(Nothing) With {.dic = OrganisationComboBox.Text, .did = RaceName}
-            Return AddressOf ClubEntries.die
+            Dim ClubKeys As New ClubEntryKeys(Nothing) With {.ClubName = OrganisationComboBox.Text, .RaceName = RaceName}
+            Return AddressOf ClubKeys.ClubEntries
         End If
         If FedRadioButton.Checked Then
-            Dim FedEntries As New gh.gj(Nothing) With {.dir = RaceName, .dis = New gh With {.[dim] = Clubs}}
-            Return AddressOf FedEntries.dit
+            Dim FedKeys As New FedSelection.FedEntryKeys(Nothing) With {.RaceName = RaceName, .Selection = New FedSelection With {.ClubNames = Clubs}}
+            Return AddressOf FedKeys.ListedClubEntries
         End If
         If CombineRadioButton.Checked Then
-            Dim CombineEntries As New gk.gm(Nothing) With {.djb = RaceName, .djc = New gk With {.diw = Clubs}}
-            Return AddressOf CombineEntries.djd
+            Dim CombineKeys As New CombineSelection.CombineEntryKeys(Nothing) With {.RaceName = RaceName, .Selection = New CombineSelection With {.ClubNames = Clubs}}
+            Return AddressOf CombineKeys.ListedClubEntries
         End If
-        Dim UnionEntries As New gg(Nothing) With {.dii = RaceName}
-        Return AddressOf UnionEntries.dij
+        Dim UnionKeys As New UnionRaceKey(Nothing) With {.RaceName = RaceName}
+        Return AddressOf UnionKeys.RaceEntries
     End Function
 
 End Class
