@@ -68,27 +68,27 @@ Partial Public Class SchemeLog
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
                         ' Results are ranked by Velocity, fastest first, and only the top
                         ' MaxPoints birds are kept.
-                        _RaceResults = (From SchemeRecord In DataSet1.RaceResults
-                                Where SchemeRecord.Club = OrganisationComboBox.Text _
-                        And SchemeRecord.RaceName = _RaceName
-                        Select SchemeRecord Order By SchemeRecord.Velocity Descending).Take(_MaxPoints)
+                        _RaceResults = (From RaceResult In DataSet1.RaceResults
+                                Where RaceResult.Club = OrganisationComboBox.Text _
+                        And RaceResult.RaceName = _RaceName
+                        Select RaceResult Order By RaceResult.Velocity Descending).Take(_MaxPoints)
                     End If
 
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
-                        _RaceResults = (From SchemeRecord In DataSet1.RaceResults
-                                                        Where SchemeRecord.Club = OrganisationComboBox.Text _
-                                And SchemeRecord.RaceName = _RaceName
-                                        Select SchemeRecord Order By SchemeRecord.Velocity Descending).Take(_MaxPoints)
+                        _RaceResults = (From RaceResult In DataSet1.RaceResults
+                                                        Where RaceResult.Club = OrganisationComboBox.Text _
+                                And RaceResult.RaceName = _RaceName
+                                        Select RaceResult Order By RaceResult.Velocity Descending).Take(_MaxPoints)
 
                     End If
                     ' In league mode only the club's results of the scheme chosen in
                     ' SchemeComboBox count.
                     If LeagueRadioButton.Checked = True Then
-                        _RaceResults = (From SchemeRecord In DataSet1.RaceResults
-                                Where SchemeRecord.Club = OrganisationComboBox.Text _
-                        And SchemeRecord.League = SchemeComboBox.Text _
-                        And SchemeRecord.RaceName = _RaceName
-                        Select SchemeRecord Order By SchemeRecord.Velocity Descending).Take(_MaxPoints)
+                        _RaceResults = (From RaceResult In DataSet1.RaceResults
+                                Where RaceResult.Club = OrganisationComboBox.Text _
+                        And RaceResult.League = SchemeComboBox.Text _
+                        And RaceResult.RaceName = _RaceName
+                        Select RaceResult Order By RaceResult.Velocity Descending).Take(_MaxPoints)
                     End If
 
                     ' GetSchemeLog is cleared for every race, so the grouped totals below cover
@@ -140,7 +140,7 @@ Partial Public Class SchemeLog
                     Dim _TotalPoints As Integer = 0
 
                     For Each _TotalsRow In _Totals
-                        Dim _MembersRow = From Members In DataSet1.Members
+                        Dim _MemberRows = From Members In DataSet1.Members
                                       Where Members.MemberNo = _TotalsRow.MemNo
                                       Select Members
 
@@ -152,7 +152,7 @@ Partial Public Class SchemeLog
                             ' MemNo is assigned before anything that can throw, because the catch
                             ' finds the member's row by it.
                             _MemberNo = _TotalsRow.MemNo
-                            _LoftName = If(_MembersRow.Any, _MembersRow.First.LoftName, (From _Row In DataSet1.GetSchemeLog Where _Row.MemNo = _TotalsRow.MemNo).First.MemName)
+                            _LoftName = If(_MemberRows.Any, _MemberRows.First.LoftName, (From _Row In DataSet1.GetSchemeLog Where _Row.MemNo = _TotalsRow.MemNo).First.MemName)
                             _TotalPoints = _TotalsRow.Sum
 
                             Dim _SchemeLogRow As DataSet1.SchemeLogRow = DataSet1.SchemeLog.NewSchemeLogRow

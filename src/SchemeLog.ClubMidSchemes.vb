@@ -16,17 +16,17 @@ Partial Public Class SchemeLog
     ''' </summary>
     Sub ClubMidSchemes()
 
-        Dim ClubNo As String = ""
+        Dim RaceType As String = ""
         ' The chosen category filters the races by RaceType; "E" (All Races) takes every
         ' type.
         If AllBirdsRadioButton.Checked Then
-            ClubNo = "E"
+            RaceType = "E"
         ElseIf OtherBirdsRadioButton.Checked Then
-            ClubNo = "OPEN"
+            RaceType = "OPEN"
         ElseIf YearlingRadioButton.Checked Then
-            ClubNo = "YEARLINGS"
+            RaceType = "YEARLINGS"
         ElseIf TrainingRadioButton.Checked Then
-            ClubNo = "TRAINING"
+            RaceType = "TRAINING"
         End If
 
         ' Both log tables are emptied first so a repeat run does not add to the previous log.
@@ -47,7 +47,7 @@ Partial Public Class SchemeLog
         If SchemesQuery.Count > 0 Then
 
             ' Only the middle-distance races of the category are scored.
-            Dim RaceQuery = From mRace In DataSet1.RaceProgram Where (mRace.RaceType = ClubNo Or ClubNo = "E") And mRace.Category = "MIDDLE DISTANCE" Select mRace
+            Dim RaceQuery = From mRace In DataSet1.RaceProgram Where (mRace.RaceType = RaceType Or RaceType = "E") And mRace.Category = "MIDDLE DISTANCE" Select mRace
 
             ' The log holds only columns R1 to R20, one per race. This check also keeps RaceNo
             ' within the Select Case below.
@@ -247,7 +247,7 @@ Partial Public Class SchemeLog
         End If
 
         ' Print Logsheet
-        Dim RaceProgQuery = From mProg In DataSet1.RaceProgram Where (mProg.RaceType = ClubNo Or ClubNo = "E") And mProg.Category = "MIDDLE DISTANCE" Select mProg
+        Dim RaceProgQuery = From mProg In DataSet1.RaceProgram Where (mProg.RaceType = RaceType Or RaceType = "E") And mProg.Category = "MIDDLE DISTANCE" Select mProg
         ' RaceCount starts at zero in whichever branch runs, because the two branches exclude each
         ' other.
         Dim RaceCount As Integer = 0

@@ -10,11 +10,11 @@ Partial Public Class SchemeLog
     ''' then fills the race headings and shows the landscape or portrait report.
     ''' </summary>
     Sub CombineShortScheme()
-        Dim Raceless As String = ""
-        If AllBirdsRadioButton.Checked = True Then Raceless = "E"
-        If OtherBirdsRadioButton.Checked = True Then Raceless = "OPEN"
-        If YearlingRadioButton.Checked = True Then Raceless = "YEARLINGS"
-        If TrainingRadioButton.Checked = True Then Raceless = "TRAINING"
+        Dim RaceType As String = ""
+        If AllBirdsRadioButton.Checked = True Then RaceType = "E"
+        If OtherBirdsRadioButton.Checked = True Then RaceType = "OPEN"
+        If YearlingRadioButton.Checked = True Then RaceType = "YEARLINGS"
+        If TrainingRadioButton.Checked = True Then RaceType = "TRAINING"
         ' Both log tables are emptied before scoring so a rerun does not add to the previous log.
         DataSet1.GetSchemeLog.Clear()
         DataSet1.SchemeLog.Clear()
@@ -28,7 +28,7 @@ Partial Public Class SchemeLog
         Dim mPoints As Integer = mSchemes.First.MaxPoints
         If mSchemes.Count > 0 Then
             Dim sRace = From rd In Me.DataSet1.RaceProgram 'Select Races for short scheme
-                        Where (rd.RaceType = Raceless Or Raceless = "E") And rd.Category = "SHORT DISTANCE"
+                        Where (rd.RaceType = RaceType Or RaceType = "E") And rd.Category = "SHORT DISTANCE"
                         Select rd
             ' Only 20 race columns (R1 to R20) and 20 heading fields exist, so a longer programme
             ' stops the whole log rather than dropping races.
@@ -62,7 +62,7 @@ Partial Public Class SchemeLog
                 ' GetSchemeLog is cleared for every race, so the sums grouped below cover this
                 ' race only.
                 Me.DataSet1.GetSchemeLog.Clear()
-                Dim Bird1 As New List(Of String)
+                Dim PlacedMembers As New List(Of String)
                 ' Points fall by one per result down the velocity order. With MaxPoints 5, the
                 ' five best velocities get 5, 4, 3, 2 and 1.
                 Dim Mypoints As Integer = mPoints
@@ -75,39 +75,39 @@ Partial Public Class SchemeLog
                     ' Under the first bird rule, a member's first bird keeps its full points and
                     ' each later bird scores 1.
                     If mSchemes.First.FirstBirdCounts = True AndAlso mSchemes.First.SingleBird = False Then
-                        If Bird1.Contains(brd.MemberNo) Then gSchRow.Points = 1
-                        Bird1.Add(brd.MemberNo)
+                        If PlacedMembers.Contains(brd.MemberNo) Then gSchRow.Points = 1
+                        PlacedMembers.Add(brd.MemberNo)
                     End If
                     ' Under the single bird rule, a member's later birds score 0, so only the
                     ' first bird counts.
                     If mSchemes.First.SingleBird = True Then
-                        If Bird1.Contains(brd.MemberNo) Then gSchRow.Points = 0
-                        Bird1.Add(brd.MemberNo)
+                        If PlacedMembers.Contains(brd.MemberNo) Then gSchRow.Points = 0
+                        PlacedMembers.Add(brd.MemberNo)
                     End If
                     Me.DataSet1.GetSchemeLog.Rows.Add(gSchRow)
                     Mypoints = Mypoints - 1
                 Next
                 ' Sums each member's points for this race, highest first. A member with several
                 ' birds gets one total.
-                Dim mem = From row In Me.DataSet1.GetSchemeLog
+                Dim memTotals = From row In Me.DataSet1.GetSchemeLog
                Group By row.MemNo Into Sum(row.Points)
                        Order By Sum Descending
-                Dim p1Mem As String = ""
-                Dim p2Mem As String = ""
+                Dim MemberNo As String = ""
+                Dim LoftName As String = ""
                 Dim p1Points As Integer = 0
-                For Each c In mem
-                    Dim Pth = From row In Me.DataSet1.Members
+                For Each c In memTotals
+                    Dim MemberRows = From row In Me.DataSet1.Members
                     Where row.MemberNo = c.MemNo
                     Select row
                     ' Adding a new row is tried first, and any exception here falls back to the Catch, which
-                    ' writes p1Points into rows already in SchemeLog with MemNo p1Mem.
+                    ' writes p1Points into rows already in SchemeLog for MemberNo.
                     Try
                         Dim SchRow As DataSet1.SchemeLogRow = Me.DataSet1.SchemeLog.NewSchemeLogRow
-                        p1Mem = c.MemNo
-                        p2Mem = If(Pth.Any, Pth.First.LoftName, (From g In Me.DataSet1.GetSchemeLog Where g.MemNo = c.MemNo).First.MemName)
+                        MemberNo = c.MemNo
+                        LoftName = If(MemberRows.Any, MemberRows.First.LoftName, (From g In Me.DataSet1.GetSchemeLog Where g.MemNo = c.MemNo).First.MemName)
                         p1Points = c.Sum
-                        SchRow.MemNo = p1Mem
-                        SchRow.MemName = p2Mem
+                        SchRow.MemNo = MemberNo
+                        SchRow.MemName = LoftName
                         Select Case x
                             Case 1 : SchRow.R1 = c.Sum
                             Case 2 : SchRow.R2 = c.Sum
@@ -137,7 +137,7 @@ Partial Public Class SchemeLog
                         ' This update path is what fills a member's column for a second or later
                         ' race once a row for that member already exists.
                         Dim rts = From row In Me.DataSet1.SchemeLog
-                         Where row.MemNo = p1Mem
+                         Where row.MemNo = MemberNo
                         For Each rt As DataSet1.SchemeLogRow In rts
                             Select Case x
                                 Case 1 : rt.R1 = p1Points
@@ -170,7 +170,7 @@ Partial Public Class SchemeLog
         End If
         If mSchemes.Count > 0 Then
             Dim sRace = From rd In Me.DataSet1.RaceProgram
-                        Where (rd.RaceType = Raceless Or Raceless = "E") And rd.Category = "SHORT DISTANCE"
+                        Where (rd.RaceType = RaceType Or RaceType = "E") And rd.Category = "SHORT DISTANCE"
                         Select rd
             Dim x As Integer = 0
             ' More than 8 races use the landscape report with 20 heading fields. Up to 8 use the

@@ -88,7 +88,7 @@ Partial Public Class SchemeLog
                 ' GetSchemeLog is cleared for each race, so the totals below sum only the current
                 ' race.
                 Me.DataSet1.GetSchemeLog.Clear()
-                Dim votes As New List(Of String)
+                Dim placedMembers As New List(Of String)
                 ' Points count down from MaxPoints. For example, with MaxPoints 10 the fastest
                 ' bird gets 10, the next gets 9, and the tenth gets 1. Take(maxpoints) stops the
                 ' list before the count passes 1.
@@ -102,14 +102,14 @@ Partial Public Class SchemeLog
                     ' First-bird system: a member's first bird scores its place points, and every
                     ' later bird of that member scores 1.
                     If scheme.First.FirstBirdCounts Then
-                        If votes.Contains(row1.MemberNo) Then scheme_log.Points = 1
-                        votes.Add(row1.MemberNo)
+                        If placedMembers.Contains(row1.MemberNo) Then scheme_log.Points = 1
+                        placedMembers.Add(row1.MemberNo)
                     End If
                     ' Single-bird system: only a member's first bird scores, and later birds score
                     ' 0. If both flags are set, this check is skipped and first bird wins.
                     If scheme.First.SingleBird AndAlso Not scheme.First.FirstBirdCounts Then
-                        If votes.Contains(row1.MemberNo) Then scheme_log.Points = 0
-                        votes.Add(row1.MemberNo)
+                        If placedMembers.Contains(row1.MemberNo) Then scheme_log.Points = 0
+                        placedMembers.Add(row1.MemberNo)
 
                     End If
                     ' Each bird keeps its own row here. Summing per member happens in the query
@@ -127,12 +127,12 @@ Partial Public Class SchemeLog
                 ' column of SchemeLog.
                 For Each row1 In memberTotals
                     ' The loft name is taken from Members, not from the race result row.
-                    Dim fldrec = From row2 In DataSet1.Members Where row2.MemberNo = row1.MemNumber Select row2
+                    Dim memberRows = From row2 In DataSet1.Members Where row2.MemberNo = row1.MemNumber Select row2
                     ' If adding the new row throws, the Catch writes this race's total into the
                     ' member's existing SchemeLog rows instead.
                     Try
                         memno = row1.MemNumber
-                        memname = If(fldrec.Any, fldrec.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = row1.MemNumber).First.MemName)
+                        memname = If(memberRows.Any, memberRows.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = row1.MemNumber).First.MemName)
                         total = row1.Sum
                         Dim scheme_log = Me.DataSet1.SchemeLog.NewSchemeLogRow
                         scheme_log.MemNo = memno
@@ -337,16 +337,16 @@ Partial Public Class SchemeLog
                 SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Replace(SchemeComboBox.Text, "'", "''") & " - LONG DISTANCE LOG - " & vtype1 & "'"
             End If
             ' Add Scheme Comments
-            Dim comments As String = ""
+            Dim basedOn As String = ""
             ' The label checks FirstBirdCounts before SingleBird.
             If scheme.First.FirstBirdCounts = True Then
-                comments = "FIRST BIRD SYSTEM"
+                basedOn = "FIRST BIRD SYSTEM"
             ElseIf scheme.First.SingleBird = True Then
-                comments = "SINGLE BIRD SYSTEM"
+                basedOn = "SINGLE BIRD SYSTEM"
             Else
-                comments = "ALL BIRD SYSTEM"
+                basedOn = "ALL BIRD SYSTEM"
             End If
-            SchemesRprt.DataDefinition.FormulaFields("BasedOn").Text = "'" & comments & "'"
+            SchemesRprt.DataDefinition.FormulaFields("BasedOn").Text = "'" & basedOn & "'"
             ' The data source is set after every formula field, so the report opens with the final
             ' headers and titles.
             SchemesRprt.SetDataSource(DataSet1)
@@ -426,16 +426,16 @@ Partial Public Class SchemeLog
                 PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Replace(SchemeComboBox.Text, "'", "''") & " - LONG DISTANCE LOG - " & vtype1 & "'"
             End If
             ' Add Scheme Comments
-            Dim comments As String = ""
+            Dim basedOn As String = ""
             ' The label checks FirstBirdCounts before SingleBird.
             If scheme.First.FirstBirdCounts = True Then
-                comments = "FIRST BIRD SYSTEM"
+                basedOn = "FIRST BIRD SYSTEM"
             ElseIf scheme.First.SingleBird = True Then
-                comments = "SINGLE BIRD SYSTEM"
+                basedOn = "SINGLE BIRD SYSTEM"
             Else
-                comments = "ALL BIRD SYSTEM"
+                basedOn = "ALL BIRD SYSTEM"
             End If
-            PortraitSchemesRprt.DataDefinition.FormulaFields("BasedOn").Text = "'" & comments & "'"
+            PortraitSchemesRprt.DataDefinition.FormulaFields("BasedOn").Text = "'" & basedOn & "'"
             ' The data source is set after every formula field, so the report opens with the final
             ' headers and titles.
             PortraitSchemesRprt.SetDataSource(DataSet1)

@@ -9,17 +9,17 @@ Partial Public Class SchemeLog
     ''' category, then prints it. Landscape is used above 8 races and portrait at 8 or fewer.
     ''' </summary>
     Public Sub FedMidSchemes()
-        ' If no category button is checked, Zone stays empty, no RaceType matches and no race is
+        ' If no category button is checked, RaceType stays empty, no RaceType matches and no race is
         ' logged.
-        Dim Zone As String = ""
+        Dim RaceType As String = ""
         If AllBirdsRadioButton.Checked = True Then
-            Zone = "E"
+            RaceType = "E"
         ElseIf OtherBirdsRadioButton.Checked = True Then
-            Zone = "OPEN"
+            RaceType = "OPEN"
         ElseIf YearlingRadioButton.Checked = True Then
-            Zone = "YEARLINGS"
+            RaceType = "YEARLINGS"
         ElseIf TrainingRadioButton.Checked = True Then
-            Zone = "TRAINING"
+            RaceType = "TRAINING"
         End If
 
         ' Both tables are cleared so that a rerun does not add to the previous log.
@@ -38,7 +38,7 @@ Partial Public Class SchemeLog
         ' Always true here, because an empty scheme list has already exited.
         If Schemes.Count > 0 Then
             Races = From all In DataSet1.RaceProgram _
-                    Where (all.RaceType = Zone Or Zone = "E") And all.Category = "MIDDLE DISTANCE" _
+                    Where (all.RaceType = RaceType Or RaceType = "E") And all.Category = "MIDDLE DISTANCE" _
                     Select all
             ' Only columns R1 to R20 exist. Both tables are already cleared by this point, so
             ' exiting here leaves no log.
@@ -253,65 +253,65 @@ Partial Public Class SchemeLog
 
         ' //////////////// PRINT SCHEMES LOG /////////////////
         RaceList = From all In DataSet1.RaceProgram _
-            Where (all.RaceType = Zone Or Zone = "E") And all.Category = "MIDDLE DISTANCE" _
+            Where (all.RaceType = RaceType Or RaceType = "E") And all.Category = "MIDDLE DISTANCE" _
                 Select all
         ' RaceList repeats the Races filter, so the headers are numbered in the same order the
         ' races were logged and RaceN heads column RN.
         Dim RaceCount2 As Integer = 0
-        Dim SchName As String
+        Dim RaceName As String
         ' More than 8 races uses the landscape report with formula fields Race1 to Race20. 8 or
         ' fewer uses the portrait report with Race1 to Race8.
         If RaceList.Count > 8 Then
             For Each row In RaceList
                 ' Each header is a Crystal formula string: up to the first 6 characters of the
                 ' race name, a carriage return, then the race type.
-                SchName = Replace(Mid(row.RaceName, 1, 6), "'", "''")
+                RaceName = Replace(Mid(row.RaceName, 1, 6), "'", "''")
                 Dim R As String = row.RaceType
                 ' Shortened so the yearling type fits under the name.
                 If R = "YEARLINGS" Then R = "YO"
                 RaceCount2 += 1
                 Select Case RaceCount2
                     Case 1
-                        SchemesRprt.DataDefinition.FormulaFields("Race1").Text = "'" & SchName & "' & Chr(13) & '" & R & "'"
+                        SchemesRprt.DataDefinition.FormulaFields("Race1").Text = "'" & RaceName & "' & Chr(13) & '" & R & "'"
                     Case 2
-                        SchemesRprt.DataDefinition.FormulaFields("Race2").Text = "'" & SchName & "' & Chr(13) & '" & R & "'"
+                        SchemesRprt.DataDefinition.FormulaFields("Race2").Text = "'" & RaceName & "' & Chr(13) & '" & R & "'"
                     Case 3
-                        SchemesRprt.DataDefinition.FormulaFields("Race3").Text = "'" & SchName & "' & Chr(13) & '" & R & "'"
+                        SchemesRprt.DataDefinition.FormulaFields("Race3").Text = "'" & RaceName & "' & Chr(13) & '" & R & "'"
                     Case 4
-                        SchemesRprt.DataDefinition.FormulaFields("Race4").Text = "'" & SchName & "' & Chr(13) & '" & R & "'"
+                        SchemesRprt.DataDefinition.FormulaFields("Race4").Text = "'" & RaceName & "' & Chr(13) & '" & R & "'"
                     Case 5
-                        SchemesRprt.DataDefinition.FormulaFields("Race5").Text = "'" & SchName & "' & Chr(13) & '" & R & "'"
+                        SchemesRprt.DataDefinition.FormulaFields("Race5").Text = "'" & RaceName & "' & Chr(13) & '" & R & "'"
                     Case 6
-                        SchemesRprt.DataDefinition.FormulaFields("Race6").Text = "'" & SchName & "' & Chr(13) & '" & R & "'"
+                        SchemesRprt.DataDefinition.FormulaFields("Race6").Text = "'" & RaceName & "' & Chr(13) & '" & R & "'"
                     Case 7
-                        SchemesRprt.DataDefinition.FormulaFields("Race7").Text = "'" & SchName & "' & Chr(13) & '" & R & "'"
+                        SchemesRprt.DataDefinition.FormulaFields("Race7").Text = "'" & RaceName & "' & Chr(13) & '" & R & "'"
                     Case 8
-                        SchemesRprt.DataDefinition.FormulaFields("Race8").Text = "'" & SchName & "' & Chr(13) & '" & R & "'"
+                        SchemesRprt.DataDefinition.FormulaFields("Race8").Text = "'" & RaceName & "' & Chr(13) & '" & R & "'"
                     Case 9
-                        SchemesRprt.DataDefinition.FormulaFields("Race9").Text = "'" & SchName & "' & Chr(13) & '" & R & "'"
+                        SchemesRprt.DataDefinition.FormulaFields("Race9").Text = "'" & RaceName & "' & Chr(13) & '" & R & "'"
                     Case 10
-                        SchemesRprt.DataDefinition.FormulaFields("Race10").Text = "'" & SchName & "' & Chr(13) & '" & R & "'"
+                        SchemesRprt.DataDefinition.FormulaFields("Race10").Text = "'" & RaceName & "' & Chr(13) & '" & R & "'"
                     Case 11
-                        SchemesRprt.DataDefinition.FormulaFields("Race11").Text = "'" & SchName & "' & Chr(13) & '" & R & "'"
+                        SchemesRprt.DataDefinition.FormulaFields("Race11").Text = "'" & RaceName & "' & Chr(13) & '" & R & "'"
                     Case 12
-                        SchemesRprt.DataDefinition.FormulaFields("Race12").Text = "'" & SchName & "' & Chr(13) & '" & R & "'"
+                        SchemesRprt.DataDefinition.FormulaFields("Race12").Text = "'" & RaceName & "' & Chr(13) & '" & R & "'"
                     Case 13
-                        SchemesRprt.DataDefinition.FormulaFields("Race13").Text = "'" & SchName & "' & Chr(13) & '" & R & "'"
+                        SchemesRprt.DataDefinition.FormulaFields("Race13").Text = "'" & RaceName & "' & Chr(13) & '" & R & "'"
                     Case 14
-                        SchemesRprt.DataDefinition.FormulaFields("Race14").Text = "'" & SchName & "' & Chr(13) & '" & R & "'"
+                        SchemesRprt.DataDefinition.FormulaFields("Race14").Text = "'" & RaceName & "' & Chr(13) & '" & R & "'"
                     Case 15
-                        SchemesRprt.DataDefinition.FormulaFields("Race15").Text = "'" & SchName & "' & Chr(13) & '" & R & "'"
+                        SchemesRprt.DataDefinition.FormulaFields("Race15").Text = "'" & RaceName & "' & Chr(13) & '" & R & "'"
 
                     Case 16
-                        SchemesRprt.DataDefinition.FormulaFields("Race16").Text = "'" & SchName & "' & Chr(13) & '" & R & "'"
+                        SchemesRprt.DataDefinition.FormulaFields("Race16").Text = "'" & RaceName & "' & Chr(13) & '" & R & "'"
                     Case 17
-                        SchemesRprt.DataDefinition.FormulaFields("Race17").Text = "'" & SchName & "' & Chr(13) & '" & R & "'"
+                        SchemesRprt.DataDefinition.FormulaFields("Race17").Text = "'" & RaceName & "' & Chr(13) & '" & R & "'"
                     Case 18
-                        SchemesRprt.DataDefinition.FormulaFields("Race18").Text = "'" & SchName & "' & Chr(13) & '" & R & "'"
+                        SchemesRprt.DataDefinition.FormulaFields("Race18").Text = "'" & RaceName & "' & Chr(13) & '" & R & "'"
                     Case 19
-                        SchemesRprt.DataDefinition.FormulaFields("Race19").Text = "'" & SchName & "' & Chr(13) & '" & R & "'"
+                        SchemesRprt.DataDefinition.FormulaFields("Race19").Text = "'" & RaceName & "' & Chr(13) & '" & R & "'"
                     Case 20
-                        SchemesRprt.DataDefinition.FormulaFields("Race20").Text = "'" & SchName & "' & Chr(13) & '" & R & "'"
+                        SchemesRprt.DataDefinition.FormulaFields("Race20").Text = "'" & RaceName & "' & Chr(13) & '" & R & "'"
                 End Select
 
 
@@ -364,27 +364,27 @@ Partial Public Class SchemeLog
         ' still 0 here.
         If RaceList.Count <= 8 Then
             For Each row In RaceList
-                SchName = Replace(Mid(row.RaceName, 1, 6), "'", "''")
+                RaceName = Replace(Mid(row.RaceName, 1, 6), "'", "''")
                 Dim R As String = row.RaceType
                 If R = "YEARLINGS" Then R = "YO"
                 RaceCount2 += 1
                 Select Case RaceCount2
                     Case 1
-                        PortraitSchemesRprt.DataDefinition.FormulaFields("Race1").Text = "'" & SchName & "' & Chr(13) & '" & R & "'"
+                        PortraitSchemesRprt.DataDefinition.FormulaFields("Race1").Text = "'" & RaceName & "' & Chr(13) & '" & R & "'"
                     Case 2
-                        PortraitSchemesRprt.DataDefinition.FormulaFields("Race2").Text = "'" & SchName & "' & Chr(13) & '" & R & "'"
+                        PortraitSchemesRprt.DataDefinition.FormulaFields("Race2").Text = "'" & RaceName & "' & Chr(13) & '" & R & "'"
                     Case 3
-                        PortraitSchemesRprt.DataDefinition.FormulaFields("Race3").Text = "'" & SchName & "' & Chr(13) & '" & R & "'"
+                        PortraitSchemesRprt.DataDefinition.FormulaFields("Race3").Text = "'" & RaceName & "' & Chr(13) & '" & R & "'"
                     Case 4
-                        PortraitSchemesRprt.DataDefinition.FormulaFields("Race4").Text = "'" & SchName & "' & Chr(13) & '" & R & "'"
+                        PortraitSchemesRprt.DataDefinition.FormulaFields("Race4").Text = "'" & RaceName & "' & Chr(13) & '" & R & "'"
                     Case 5
-                        PortraitSchemesRprt.DataDefinition.FormulaFields("Race5").Text = "'" & SchName & "' & Chr(13) & '" & R & "'"
+                        PortraitSchemesRprt.DataDefinition.FormulaFields("Race5").Text = "'" & RaceName & "' & Chr(13) & '" & R & "'"
                     Case 6
-                        PortraitSchemesRprt.DataDefinition.FormulaFields("Race6").Text = "'" & SchName & "' & Chr(13) & '" & R & "'"
+                        PortraitSchemesRprt.DataDefinition.FormulaFields("Race6").Text = "'" & RaceName & "' & Chr(13) & '" & R & "'"
                     Case 7
-                        PortraitSchemesRprt.DataDefinition.FormulaFields("Race7").Text = "'" & SchName & "' & Chr(13) & '" & R & "'"
+                        PortraitSchemesRprt.DataDefinition.FormulaFields("Race7").Text = "'" & RaceName & "' & Chr(13) & '" & R & "'"
                     Case 8
-                        PortraitSchemesRprt.DataDefinition.FormulaFields("Race8").Text = "'" & SchName & "' & Chr(13) & '" & R & "'"
+                        PortraitSchemesRprt.DataDefinition.FormulaFields("Race8").Text = "'" & RaceName & "' & Chr(13) & '" & R & "'"
                 End Select
             Next
 

@@ -70,7 +70,7 @@ Partial Public Class SchemeLog
 
                 ' This list is reset for each race, so the first-bird and single-bird rules only
                 ' look at earlier birds in the same race.
-                Dim FirstBirdCounts As New List(Of String)
+                Dim PlacedMembers As New List(Of String)
                 Dim points = NoBirds
                 For Each idv As DataSet1.RaceResultsRow In RaceResults1
 
@@ -89,17 +89,17 @@ Partial Public Class SchemeLog
                     'FOR FIRST BIRD OR SINGLE BIRD OR NOT
                     If Scheme.First.FirstBirdCounts = True Then
                         ' First-bird rule: a member's later birds in this race score a flat 1.
-                        If FirstBirdCounts.Contains(idv.MemberNo) Then
+                        If PlacedMembers.Contains(idv.MemberNo) Then
                             TotRow.Points = 1
                         End If
-                        FirstBirdCounts.Add(idv.MemberNo)
+                        PlacedMembers.Add(idv.MemberNo)
                     End If
                     If Scheme.First.SingleBird = True AndAlso Scheme.First.FirstBirdCounts = False Then
                         ' Single-bird rule: a member's later birds in this race score nothing.
-                        If FirstBirdCounts.Contains(idv.MemberNo) Then
+                        If PlacedMembers.Contains(idv.MemberNo) Then
                             TotRow.Points = 0
                         End If
-                        FirstBirdCounts.Add(idv.MemberNo)
+                        PlacedMembers.Add(idv.MemberNo)
                     End If
 
                     Me.DataSet1.GetSchemeLog.Rows.Add(TotRow)
@@ -119,16 +119,16 @@ Partial Public Class SchemeLog
                                          Order By Sum Descending
 
 
-            Dim schemename = "" : Dim OrgName = ""
+            Dim MemberNo = "" : Dim LoftName = ""
             Dim TotalPoints As Integer = 0
             For Each x In GetTotals
-                Dim MemberNos = (From Row In DataSet1.Members Where Row.MemberNo = x.MemNo Select Row)
+                Dim MemberRows = (From Row In DataSet1.Members Where Row.MemberNo = x.MemNo Select Row)
                 Try
-                    schemename = x.MemNo : OrgName = If(MemberNos.Any, MemberNos.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = x.MemNo).First.MemName)
+                    MemberNo = x.MemNo : LoftName = If(MemberRows.Any, MemberRows.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = x.MemNo).First.MemName)
                     TotalPoints = x.Sum
                     Dim row2 As DataSet1.GetOverallLogRow = Me.DataSet1.GetOverallLog.NewGetOverallLogRow
-                    row2.MemNo = schemename
-                    row2.MemName = OrgName
+                    row2.MemNo = MemberNo
+                    row2.MemName = LoftName
                     row2.Kort = TotalPoints
                     Me.DataSet1.GetOverallLog.Rows.Add(row2)
                     Me.GetOverallLogBindingSource.EndEdit()
@@ -137,9 +137,9 @@ Partial Public Class SchemeLog
                     ' member already has in the overall log. With no such row, nothing is recorded
                     ' for this pass.
                     Me.GetOverallLogBindingSource.CancelEdit()
-                    Dim ratename = From Row In Me.DataSet1.GetOverallLog Where Row.MemNo = x.MemNo Select Row
-                    For Each maxrec1 In ratename
-                        maxrec1.Kort = TotalPoints
+                    Dim OverallRows = From Row In Me.DataSet1.GetOverallLog Where Row.MemNo = x.MemNo Select Row
+                    For Each OverallRow In OverallRows
+                        OverallRow.Kort = TotalPoints
                         Me.GetOverallLogBindingSource.EndEdit()
                     Next
                 End Try
@@ -177,7 +177,7 @@ Partial Public Class SchemeLog
                 End If
                 Dim NoBirds = NoRecs
 
-                Dim FirstBirdCounts As New List(Of String)
+                Dim PlacedMembers As New List(Of String)
                 Dim points = NoBirds
                 For Each idv As DataSet1.RaceResultsRow In RaceResults1
 
@@ -192,16 +192,16 @@ Partial Public Class SchemeLog
                     TotRow.Points = points
                     'FOR FIRST BIRD OR SINGLE BIRD OR NOT
                     If Scheme.First.FirstBirdCounts = True Then
-                        If FirstBirdCounts.Contains(idv.MemberNo) Then
+                        If PlacedMembers.Contains(idv.MemberNo) Then
                             TotRow.Points = 1
                         End If
-                        FirstBirdCounts.Add(idv.MemberNo)
+                        PlacedMembers.Add(idv.MemberNo)
                     End If
                     If Scheme.First.SingleBird = True AndAlso Scheme.First.FirstBirdCounts = False Then
-                        If FirstBirdCounts.Contains(idv.MemberNo) Then
+                        If PlacedMembers.Contains(idv.MemberNo) Then
                             TotRow.Points = 0
                         End If
-                        FirstBirdCounts.Add(idv.MemberNo)
+                        PlacedMembers.Add(idv.MemberNo)
                     End If
 
                     Me.DataSet1.GetSchemeLog.Rows.Add(TotRow)
@@ -213,16 +213,16 @@ Partial Public Class SchemeLog
             Next
 
             Dim GetTotals = From x In Me.DataSet1.GetSchemeLog Group By MemNo = x.MemNo Into y = Group Select MemNo, Sum = y.Sum(Function(x) Integer.Parse(x.Points)) Order By Sum Descending
-            Dim schemename = "" : Dim OrgName = ""
+            Dim MemberNo = "" : Dim LoftName = ""
             Dim TotalPoints As Integer = 0
             For Each x In GetTotals
-                Dim MemberNos = (From Row In DataSet1.Members Where Row.MemberNo = x.MemNo Select Row)
+                Dim MemberRows = (From Row In DataSet1.Members Where Row.MemberNo = x.MemNo Select Row)
                 Try
-                    schemename = x.MemNo : OrgName = If(MemberNos.Any, MemberNos.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = x.MemNo).First.MemName)
+                    MemberNo = x.MemNo : LoftName = If(MemberRows.Any, MemberRows.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = x.MemNo).First.MemName)
                     TotalPoints = x.Sum
                     Dim row2 As DataSet1.GetOverallLogRow = Me.DataSet1.GetOverallLog.NewGetOverallLogRow
-                    row2.MemNo = schemename
-                    row2.MemName = OrgName
+                    row2.MemNo = MemberNo
+                    row2.MemName = LoftName
                     ' Average-speed totals go into Middle. Kort keeps the by-result totals on the
                     ' same member rows.
                     row2.Middle = TotalPoints
@@ -230,9 +230,9 @@ Partial Public Class SchemeLog
                     Me.GetOverallLogBindingSource.EndEdit()
                 Catch myerror As Exception
                     Me.GetOverallLogBindingSource.CancelEdit()
-                    Dim ratename = From Row In Me.DataSet1.GetOverallLog Where Row.MemNo = x.MemNo Select Row
-                    For Each maxrec1 In ratename
-                        maxrec1.Middle = TotalPoints
+                    Dim OverallRows = From Row In Me.DataSet1.GetOverallLog Where Row.MemNo = x.MemNo Select Row
+                    For Each OverallRow In OverallRows
+                        OverallRow.Middle = TotalPoints
                         Me.GetOverallLogBindingSource.EndEdit()
                     Next
                 End Try
@@ -268,7 +268,7 @@ Partial Public Class SchemeLog
                 End If
                 Dim NoBirds = NoRecs
 
-                Dim FirstBirdCounts As New List(Of String)
+                Dim PlacedMembers As New List(Of String)
                 Dim points = NoBirds
                 For Each idv As DataSet1.RaceResultsRow In RaceResults1
 
@@ -283,16 +283,16 @@ Partial Public Class SchemeLog
                     TotRow.Points = points
                     'FOR FIRST BIRD OR SINGLE BIRD OR NOT
                     If Scheme.First.FirstBirdCounts = True Then
-                        If FirstBirdCounts.Contains(idv.MemberNo) Then
+                        If PlacedMembers.Contains(idv.MemberNo) Then
                             TotRow.Points = 1
                         End If
-                        FirstBirdCounts.Add(idv.MemberNo)
+                        PlacedMembers.Add(idv.MemberNo)
                     End If
                     If Scheme.First.SingleBird = True AndAlso Scheme.First.FirstBirdCounts = False Then
-                        If FirstBirdCounts.Contains(idv.MemberNo) Then
+                        If PlacedMembers.Contains(idv.MemberNo) Then
                             TotRow.Points = 0
                         End If
-                        FirstBirdCounts.Add(idv.MemberNo)
+                        PlacedMembers.Add(idv.MemberNo)
                     End If
 
                     Me.DataSet1.GetSchemeLog.Rows.Add(TotRow)
@@ -304,16 +304,16 @@ Partial Public Class SchemeLog
             Next
 
             Dim GetTotals = From x In Me.DataSet1.GetSchemeLog Group By MemNo = x.MemNo Into y = Group Select MemNo, Sum = y.Sum(Function(x) Integer.Parse(x.Points)) Order By Sum Descending
-            Dim schemename = "" : Dim OrgName = ""
+            Dim MemberNo = "" : Dim LoftName = ""
             Dim TotalPoints As Integer = 0
             For Each x In GetTotals
-                Dim MemberNos = (From Row In DataSet1.Members Where Row.MemberNo = x.MemNo Select Row)
+                Dim MemberRows = (From Row In DataSet1.Members Where Row.MemberNo = x.MemNo Select Row)
                 Try
-                    schemename = x.MemNo : OrgName = If(MemberNos.Any, MemberNos.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = x.MemNo).First.MemName)
+                    MemberNo = x.MemNo : LoftName = If(MemberRows.Any, MemberRows.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = x.MemNo).First.MemName)
                     TotalPoints = x.Sum
                     Dim row2 As DataSet1.GetOverallLogRow = Me.DataSet1.GetOverallLog.NewGetOverallLogRow
-                    row2.MemNo = schemename
-                    row2.MemName = OrgName
+                    row2.MemNo = MemberNo
+                    row2.MemName = LoftName
                     ' Overall-speed totals go into Lank. A member who first scores in a speed pass
                     ' gets a new row with the earlier columns left unset.
                     row2.Lank = TotalPoints
@@ -321,9 +321,9 @@ Partial Public Class SchemeLog
                     Me.GetOverallLogBindingSource.EndEdit()
                 Catch myerror As Exception
                     Me.GetOverallLogBindingSource.CancelEdit()
-                    Dim ratename = From Row In Me.DataSet1.GetOverallLog Where Row.MemNo = x.MemNo Select Row
-                    For Each maxrec1 In ratename
-                        maxrec1.Lank = TotalPoints
+                    Dim OverallRows = From Row In Me.DataSet1.GetOverallLog Where Row.MemNo = x.MemNo Select Row
+                    For Each OverallRow In OverallRows
+                        OverallRow.Lank = TotalPoints
                         Me.GetOverallLogBindingSource.EndEdit()
                     Next
                 End Try

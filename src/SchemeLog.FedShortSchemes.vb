@@ -63,7 +63,7 @@ Partial Public Class SchemeLog
             Dim R As Integer = 0
 
             For Each TheRace In Schemeprogram
-                Dim sPts As String = TheRace.RaceName
+                Dim RaceName As String = TheRace.RaceName
                 '----------------------------ADD NEW ROW TO RACE
                 R = R + 1
 
@@ -78,14 +78,14 @@ Partial Public Class SchemeLog
                     RaceMemberResults = (From res In DataSet1.RaceResults
                                          Where res.Fed = OrganisationComboBox.Text And
                                           res.League <> "JUNIORS" And
-                                          res.RaceName = sPts
+                                          res.RaceName = RaceName
                                          Order By res.Velocity Descending).Take(PointsToCount)
                 End If
 
                 If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                     RaceMemberResults = (From res In DataSet1.RaceResults
                                          Where res.Fed = OrganisationComboBox.Text And
-                                          res.RaceName = sPts
+                                          res.RaceName = RaceName
                                          Order By res.Velocity Descending).Take(PointsToCount)
                 End If
 
@@ -95,7 +95,7 @@ Partial Public Class SchemeLog
                     RaceMemberResults = (From res In DataSet1.RaceResults
                     Where res.Fed = OrganisationComboBox.Text And
                                              res.League = SchemeComboBox.Text And
-                                             res.RaceName = sPts
+                                             res.RaceName = RaceName
                                          Order By res.Velocity Descending).Take(PointsToCount)
                 End If
 
@@ -107,7 +107,7 @@ Partial Public Class SchemeLog
                 ' Points start at MaxPoints and fall by one per bird, so MaxPoints 10 gives 10, 9,
                 ' ..., 1. Take(PointsToCount) caps the birds at the same number, so the last
                 ' counted bird scores 1.
-                Dim SinglePointsDeducter = PointsToCount
+                Dim PlacePoints = PointsToCount
 
                 For Each G In RaceMemberResults
                     Dim Getrows = DataSet1.GetSchemeLog.NewGetSchemeLogRow
@@ -115,8 +115,8 @@ Partial Public Class SchemeLog
                     Getrows.MemName = (G.LoftName)
 
                     ' Points never go below zero.
-                    If SinglePointsDeducter < 0 Then SinglePointsDeducter = 0
-                    Getrows.Points = SinglePointsDeducter
+                    If PlacePoints < 0 Then PlacePoints = 0
+                    Getrows.Points = PlacePoints
 
                     ' In the first bird system a member's first bird scores its position points
                     ' and each later bird scores 1. Example with MaxPoints 5 and finishing order
@@ -140,7 +140,7 @@ Partial Public Class SchemeLog
                     End If
 
                     Me.DataSet1.GetSchemeLog.Rows.Add(Getrows)
-                    SinglePointsDeducter = SinglePointsDeducter - 1
+                    PlacePoints = PlacePoints - 1
                 Next
 
                 ' One total per member for this race, highest first, which is also the order rows

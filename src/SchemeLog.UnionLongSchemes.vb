@@ -60,7 +60,7 @@ Partial Public Class SchemeLog
             ' stays within 20 because of the check above.
             Dim i As Integer = 0
             For Each row As DataSet1.RaceProgramRow In RaceProg
-                Dim RaceID As String = row.RaceName
+                Dim RaceName As String = row.RaceName
                 i = i + 1
 
                 Dim SchResult As IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
@@ -75,7 +75,7 @@ Partial Public Class SchemeLog
                     ' values keep table order.
                     SchResult = (From rc_rslt In DataSet1.RaceResults
                     Where (rc_rslt.LoftName <> "") And _
-                    (rc_rslt.RaceName = RaceID) And _
+                    (rc_rslt.RaceName = RaceName) And _
                     (rc_rslt.League <> "JUNIORS") And _
                     (rc_rslt.MemberNo <> "X~X") And _
                     (rc_rslt.MemberNo <> "X~X N") And _
@@ -90,7 +90,7 @@ Partial Public Class SchemeLog
                 If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                     SchResult = (From rc_rslt In DataSet1.RaceResults
                   Where (rc_rslt.LoftName <> "") And _
-                  (rc_rslt.RaceName = RaceID) And _
+                  (rc_rslt.RaceName = RaceName) And _
                   (rc_rslt.MemberNo <> "X~X") And _
                   (rc_rslt.MemberNo <> "X~X N") And _
                   (rc_rslt.RingNo <> "XXXXXXXX") And _
@@ -104,7 +104,7 @@ Partial Public Class SchemeLog
                 If LeagueRadioButton.Checked = True Then
                     SchResult = (From rc_rslt In DataSet1.RaceResults
                  Where (rc_rslt.LoftName <> "") And _
-                 (rc_rslt.RaceName = RaceID) And _
+                 (rc_rslt.RaceName = RaceName) And _
                  (rc_rslt.League <> "JUNIORS") And _
                  (rc_rslt.MemberNo <> "X~X") And _
                  (rc_rslt.MemberNo <> "X~X N") And _
@@ -117,7 +117,7 @@ Partial Public Class SchemeLog
                 End If
                 ' Cleared for each race so the grouping below sums only this race's birds.
                 DataSet1.GetSchemeLog.Clear()
-                Dim hold As New List(Of String)
+                Dim PlacedMembers As New List(Of String)
                 ' SchPoints drops by one per placing whether or not the bird's points are
                 ' overridden, so a repeat bird still uses up its place. MaxPoints 5 gives 5, 4, 3,
                 ' 2, 1.
@@ -136,19 +136,19 @@ Partial Public Class SchemeLog
                     ' placed 1st and 3rd, that member gets 5 + 1 = 6, against 5 + 3 = 8 with
                     ' neither flag.
                     If Schms.First.FirstBirdCounts = True Then
-                        If hold.Contains(rows.MemberNo) Then
+                        If PlacedMembers.Contains(rows.MemberNo) Then
                             GetRow.Points = 1
                         End If
-                        hold.Add(rows.MemberNo)
+                        PlacedMembers.Add(rows.MemberNo)
                     End If
 
                     ' With SingleBird, a member's later birds score 0, giving 5 + 0 in the same
                     ' example. If both flags are set, the first-bird rule applies.
                     If Schms.First.SingleBird = True AndAlso Schms.First.FirstBirdCounts = False Then
-                        If hold.Contains(rows.MemberNo) Then
+                        If PlacedMembers.Contains(rows.MemberNo) Then
                             GetRow.Points = 0
                         End If
-                        hold.Add(rows.MemberNo)
+                        PlacedMembers.Add(rows.MemberNo)
                     End If
 
 
@@ -162,8 +162,8 @@ Partial Public Class SchemeLog
                                Order By Sum Descending
                 ' Declared outside the Try so the Catch can still see the member number and sum of
                 ' the line being added.
-                Dim Members_mem_row = ""
-                Dim Members_Memname = ""
+                Dim MemberNo = ""
+                Dim LoftName = ""
                 Dim num As Integer = 0
 
                 For Each line In TotalPts
@@ -172,12 +172,12 @@ Partial Public Class SchemeLog
                                    Where Members_row.MemberNo = LineMemNo
                                    Select Members_row)
                     Try
-                        Members_mem_row = line.MemNo
-                        Members_Memname = If(Members.Any(), Members.First.LoftName, DataSet1.GetSchemeLog.First(Function(g) g.MemNo = LineMemNo).MemName)
+                        MemberNo = line.MemNo
+                        LoftName = If(Members.Any(), Members.First.LoftName, DataSet1.GetSchemeLog.First(Function(g) g.MemNo = LineMemNo).MemName)
                         num = line.Sum
                         Dim NewRow As DataSet1.SchemeLogRow = DataSet1.SchemeLog.NewSchemeLogRow
-                        NewRow.MemNo = Members_mem_row
-                        NewRow.MemName = Members_Memname
+                        NewRow.MemNo = MemberNo
+                        NewRow.MemName = LoftName
                         Select Case i
                             Case 1
                                 NewRow.R1 = line.Sum
@@ -231,10 +231,10 @@ Partial Public Class SchemeLog
                         Me.SchemeLogBindingSource.CancelEdit()
                         ' Every SchemeLog row for the member gets column R<i> set to num, the sum
                         ' captured before the Add.
-                        Dim newsum = From gb_row In DataSet1.SchemeLog
-                                        Where gb_row.MemNo = Members_mem_row
+                        Dim LogRows = From gb_row In DataSet1.SchemeLog
+                                        Where gb_row.MemNo = MemberNo
                                         Select gb_row
-                        For Each line2 In newsum
+                        For Each line2 In LogRows
                             Select Case i
                                 Case 1
                                     line2.R1 = num

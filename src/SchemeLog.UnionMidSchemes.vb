@@ -14,15 +14,15 @@ Partial Public Class SchemeLog
     ''' </summary>
     Sub UnionMidSchemes()
 
-        Dim rprt As String = ""
+        Dim RaceType As String = ""
         If AllBirdsRadioButton.Checked = True Then
-            rprt = "E"
+            RaceType = "E"
         ElseIf OtherBirdsRadioButton.Checked = True Then
-            rprt = "OPEN"
+            RaceType = "OPEN"
         ElseIf YearlingRadioButton.Checked = True Then
-            rprt = "YEARLINGS"
+            RaceType = "YEARLINGS"
         ElseIf TrainingRadioButton.Checked = True Then
-            rprt = "TRAINING"
+            RaceType = "TRAINING"
         End If
 
         ' Both tables are cleared so a rerun for another organisation or category does not mix in
@@ -48,7 +48,7 @@ Partial Public Class SchemeLog
         Dim TRProgram As IEnumerable(Of DataSet1.RaceProgramRow)
 
         If OrgScheme.Count > 0 Then
-            TRProgram = From c In DataSet1.RaceProgram.Where(Function(r) (r.RaceType = rprt Or rprt = "E") And r.Category = "MIDDLE DISTANCE") _
+            TRProgram = From c In DataSet1.RaceProgram.Where(Function(r) (r.RaceType = RaceType Or RaceType = "E") And r.Category = "MIDDLE DISTANCE") _
                             Select c
 
             ' The log and the landscape report only have columns R1 to R20, so a programme with
@@ -64,31 +64,31 @@ Partial Public Class SchemeLog
                 ' column receives this race's points.
                 intr += 1
 
-                ' AllSc leaves out the JUNIORS league, while JrScheme and TRScheme take every
+                ' NoJuniorResults leaves out the JUNIORS league, while WithJuniorResults and LeagueResults take every
                 ' bird of the race.
-                Dim AllSc = From sc In DataSet1.RaceResults.Where(Function(r) r.RaceName = tr.RaceName _
+                Dim NoJuniorResults = From sc In DataSet1.RaceResults.Where(Function(r) r.RaceName = tr.RaceName _
                         And r.League <> "JUNIORS") _
                         Select sc
 
-                Dim JrScheme = From sc In DataSet1.RaceResults.Where(Function(r) r.RaceName = tr.RaceName) _
+                Dim WithJuniorResults = From sc In DataSet1.RaceResults.Where(Function(r) r.RaceName = tr.RaceName) _
                         Select sc
 
-                Dim TRScheme = From sc In DataSet1.RaceResults.Where(Function(r) r.RaceName = tr.RaceName) _
+                Dim LeagueResults = From sc In DataSet1.RaceResults.Where(Function(r) r.RaceName = tr.RaceName) _
                         Select sc
 
-                Dim RsScheme As IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
+                Dim RankedResults As IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
                 If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
                     ' Results are ranked by Velocity, highest first, and only the top ptx rows are
                     ' scored.
-                    RsScheme = (From r In AllSc Order By r.Velocity Descending Select r).Take(ptx)
+                    RankedResults = (From r In NoJuniorResults Order By r.Velocity Descending Select r).Take(ptx)
                 End If
 
                 If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
-                    RsScheme = (From r In JrScheme Order By r.Velocity Descending Select r).Take(ptx)
+                    RankedResults = (From r In WithJuniorResults Order By r.Velocity Descending Select r).Take(ptx)
                 End If
 
                 If LeagueRadioButton.Checked = True Then
-                    RsScheme = (From r In TRScheme Order By r.Velocity Descending Select r).Take(ptx)
+                    RankedResults = (From r In LeagueResults Order By r.Velocity Descending Select r).Take(ptx)
                 End If
 
                 ' GetSchemeLog is emptied for each race so the grouping below totals this race
@@ -96,7 +96,7 @@ Partial Public Class SchemeLog
                 DataSet1.GetSchemeLog.Clear()
                 Dim MembrNum As New List(Of String)
                 Dim xPt As Integer = ptx
-                For Each rs In RsScheme
+                For Each rs In RankedResults
                     Dim GSR As DataSet1.GetSchemeLogRow = DataSet1.GetSchemeLog.NewGetSchemeLogRow
 
                     GSR.MemNo = rs.MemberNo
@@ -130,25 +130,25 @@ Partial Public Class SchemeLog
                 Next
 
                 ' This gives one total per member for the current race, highest total first.
-                Dim LogQry = From needupd In DataSet1.GetSchemeLog _
-                Group By needupd.MemNo Into Sum(needupd.Points) _
+                Dim LogQry = From row In DataSet1.GetSchemeLog _
+                Group By row.MemNo Into Sum(row.Points) _
                 Order By Sum Descending
 
-                Dim xJens As String = "", Memb As String = "", MemPt As Integer = 0
+                Dim MemberNo As String = "", LoftName As String = "", MemPt As Integer = 0
                 For Each t In LogQry
                     Dim SchMemb = From m In DataSet1.Members.Where(Function(ss) ss.MemberNo = t.MemNo)
                     ' A member who already has a log row from an earlier race makes this insert
                     ' fail. The catch then writes this race's total into that row instead. If the
                     ' member has no existing row, nothing is written for this race.
                     Try
-                        ' xJens is set before any step that can throw, so the catch always looks
+                        ' MemberNo is set before any step that can throw, so the catch always looks
                         ' up the current member.
-                        xJens = t.MemNo
-                        Memb = If(SchMemb.Any, SchMemb.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = t.MemNo).First.MemName)
+                        MemberNo = t.MemNo
+                        LoftName = If(SchMemb.Any, SchMemb.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = t.MemNo).First.MemName)
                         MemPt = t.Sum
                         Dim SR As DataSet1.SchemeLogRow = DataSet1.SchemeLog.NewSchemeLogRow
-                        SR.MemNo = xJens
-                        SR.MemName = Memb
+                        SR.MemNo = MemberNo
+                        SR.MemName = LoftName
 
                         Select Case intr
                             Case 1 : SR.R1 = t.Sum
@@ -179,7 +179,7 @@ Partial Public Class SchemeLog
                     Catch ex As Exception
                         Me.SchemeLogBindingSource.CancelEdit()
 
-                        Dim updlog = From xp In DataSet1.SchemeLog.Where(Function(k) k.MemNo = xJens)
+                        Dim updlog = From xp In DataSet1.SchemeLog.Where(Function(k) k.MemNo = MemberNo)
                         For Each up In updlog
                             Select Case intr
                                 Case 1 : up.R1 = MemPt
@@ -215,7 +215,7 @@ Partial Public Class SchemeLog
 
         Dim RProgram As IEnumerable(Of DataSet1.RaceProgramRow)
 
-        RProgram = From c In DataSet1.RaceProgram.Where(Function(r) (r.RaceType = rprt Or rprt = "E") And r.Category = "MIDDLE DISTANCE") _
+        RProgram = From c In DataSet1.RaceProgram.Where(Function(r) (r.RaceType = RaceType Or RaceType = "E") And r.Category = "MIDDLE DISTANCE") _
                        Select c
 
         Dim RCount As Integer = 0

@@ -9,18 +9,18 @@ Partial Public Class SchemeLog
     ''' member, then merges into GetOverallLog.
     ''' </summary>
     Public Sub UnionOverallSchemes()
-        Dim SchemeType As String = ""
+        Dim RaceType As String = ""
 
         ' "E" makes the race filters below match every RaceType. If no radio button is checked,
-        ' SchemeType stays empty and only races whose RaceType equals the empty string match.
+        ' RaceType stays empty and only races whose RaceType equals the empty string match.
         If AllBirdsRadioButton.Checked = True Then
-            SchemeType = "E"
+            RaceType = "E"
         ElseIf OtherBirdsRadioButton.Checked = True Then
-            SchemeType = "OPEN"
+            RaceType = "OPEN"
         ElseIf YearlingRadioButton.Checked = True Then
-            SchemeType = "YEARLINGS"
+            RaceType = "YEARLINGS"
         ElseIf TrainingRadioButton.Checked = True Then
-            SchemeType = "TRAINING"
+            RaceType = "TRAINING"
         End If
 
         ' Both tables are cleared so running this again rebuilds the log instead of adding to the
@@ -50,7 +50,7 @@ Partial Public Class SchemeLog
                 ' Races are limited to the chosen category.
                 Dim qroles2 As IEnumerable(Of DataSet1.RaceProgramRow) = _
                         From myRow In DataSet1.RaceProgram _
-                            Where (myRow.RaceType = SchemeType Or SchemeType = "E") _
+                            Where (myRow.RaceType = RaceType Or RaceType = "E") _
                                  Select myRow
 
                 Dim SNo1 As Integer = 0
@@ -149,7 +149,7 @@ Partial Public Class SchemeLog
                     Group row By row.MemNo Into Sum(row.Points) Order By Sum Descending
 
 
-                Dim qB5 As IEnumerable(Of DataSet1.MembersRow)
+                Dim memberRows1 As IEnumerable(Of DataSet1.MembersRow)
                 Dim gNo As String = ""
                 Dim gName As String = ""
                 Dim gTotal As Integer = 0
@@ -159,7 +159,7 @@ Partial Public Class SchemeLog
                     Dim memNo1 As String = Col5.MemNo
                     ' Looks the member up by MemNo. If no row matches, the name
                     ' comes from GetSchemeLog.
-                    qB5 = From myRow4 In DataSet1.Members _
+                    memberRows1 = From myRow4 In DataSet1.Members _
                             Where myRow4.MemberNo = memNo1 _
                             Select myRow4
 
@@ -168,7 +168,7 @@ Partial Public Class SchemeLog
                         ' gNo is set before the lookup, so the catch sees the current member's
                         ' number.
                         gNo = Col5.MemNo
-                        gName = If(qB5.Any, qB5.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = memNo1).First.MemName)
+                        gName = If(memberRows1.Any, memberRows1.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = memNo1).First.MemName)
                         gTotal = Col5.Sum
 
                         Dim newRowGrand = DataSet1.GetOverallLog.NewGetOverallLogRow()
@@ -185,11 +185,11 @@ Partial Public Class SchemeLog
                         ' of adding one. This is how a later pass writes its column into a row an
                         ' earlier pass created. If no row exists yet, this member's total from
                         ' this pass is dropped.
-                        Dim qB6 = From myRow11 In DataSet1.GetOverallLog _
+                        Dim overallRows = From myRow11 In DataSet1.GetOverallLog _
                                       Where myRow11.MemNo = gNo _
                                             Select myRow11
 
-                        For Each Col6 In qB6
+                        For Each Col6 In overallRows
                             Col6.Kort = gTotal
                             Me.GetOverallLogBindingSource.EndEdit()
                         Next
@@ -204,7 +204,7 @@ Partial Public Class SchemeLog
 
                 Dim qroles11 As IEnumerable(Of DataSet1.RaceProgramRow) = _
                         From myRow11 In DataSet1.RaceProgram _
-                            Where (myRow11.RaceType = SchemeType Or SchemeType = "E") _
+                            Where (myRow11.RaceType = RaceType Or RaceType = "E") _
                                 Select myRow11
 
                 Dim SNo5 As Integer = 0
@@ -292,7 +292,7 @@ Partial Public Class SchemeLog
                 Dim qMember2 = From row In DataSet1.GetSchemeLog _
                            Group row By row.MemNo Into Sum(row.Points) Order By Sum Descending
 
-                Dim qB8 As IEnumerable(Of DataSet1.MembersRow)
+                Dim memberRows2 As IEnumerable(Of DataSet1.MembersRow)
                 gNo = ""
                 gName = ""
                 gTotal = 0
@@ -300,14 +300,14 @@ Partial Public Class SchemeLog
                 For Each Col8 In qMember2
 
                     Dim memNo2 As String = Col8.MemNo
-                    qB8 = From myRow9 In DataSet1.Members _
+                    memberRows2 = From myRow9 In DataSet1.Members _
                             Where myRow9.MemberNo = memNo2 _
                             Select myRow9
 
 
                     Try
                         gNo = Col8.MemNo
-                        gName = If(qB8.Any, qB8.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = memNo2).First.MemName)
+                        gName = If(memberRows2.Any, memberRows2.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = memNo2).First.MemName)
                         gTotal = Col8.Sum
 
                         Dim newRowGrand1 = DataSet1.GetOverallLog.NewGetOverallLogRow()
@@ -322,11 +322,11 @@ Partial Public Class SchemeLog
 
                         ' Writes Middle into the member's existing overall row when the add above
                         ' fails.
-                        Dim qB10 = From myRow11 In DataSet1.GetOverallLog _
+                        Dim overallRows = From myRow11 In DataSet1.GetOverallLog _
                                           Where myRow11.MemNo = gNo _
                                                 Select myRow11
 
-                        For Each Col10 In qB10
+                        For Each Col10 In overallRows
                             Col10.Middle = gTotal
                             Me.GetOverallLogBindingSource.EndEdit()
                         Next
@@ -341,7 +341,7 @@ Partial Public Class SchemeLog
 
                 Dim qroles21 As IEnumerable(Of DataSet1.RaceProgramRow) = _
                        From myRow21 In DataSet1.RaceProgram _
-                           Where (myRow21.RaceType = SchemeType Or SchemeType = "E") _
+                           Where (myRow21.RaceType = RaceType Or RaceType = "E") _
                                Select myRow21
 
                 Dim SNo11 As Integer = 0
@@ -429,7 +429,7 @@ Partial Public Class SchemeLog
                            Group row By row.MemNo Into Sum(row.Points) Order By Sum Descending
 
 
-                Dim qB11 As IEnumerable(Of DataSet1.MembersRow)
+                Dim memberRows3 As IEnumerable(Of DataSet1.MembersRow)
                 gNo = ""
                 gName = ""
                 gTotal = 0
@@ -437,14 +437,14 @@ Partial Public Class SchemeLog
                 For Each Col11 In qMember3
 
                     Dim memNo3 As String = Col11.MemNo
-                    qB11 = From myRow12 In DataSet1.Members _
+                    memberRows3 = From myRow12 In DataSet1.Members _
                             Where myRow12.MemberNo = memNo3 _
                             Select myRow12
 
 
                     Try
                         gNo = Col11.MemNo
-                        gName = If(qB11.Any, qB11.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = memNo3).First.MemName)
+                        gName = If(memberRows3.Any, memberRows3.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = memNo3).First.MemName)
                         gTotal = Col11.Sum
 
                         Dim newRowGrand2 = DataSet1.GetOverallLog.NewGetOverallLogRow()
@@ -459,11 +459,11 @@ Partial Public Class SchemeLog
 
                         ' Writes Lank into the member's existing overall row when the add above
                         ' fails.
-                        Dim qB13 = From myRow11 In DataSet1.GetOverallLog _
+                        Dim overallRows = From myRow11 In DataSet1.GetOverallLog _
                                           Where myRow11.MemNo = gNo _
                                                 Select myRow11
 
-                        For Each Col13 In qB13
+                        For Each Col13 In overallRows
                             Col13.Lank = gTotal
                             Me.GetOverallLogBindingSource.EndEdit()
                         Next
@@ -490,21 +490,21 @@ Partial Public Class SchemeLog
                 OverallSchemeRprt.DataDefinition.FormulaFields("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & " - " & Replace(ComboBox1.Text, "'", "''") & "'"
             End If
 
-            Dim schemeName As String = ""
+            Dim raceCategory As String = ""
             If AllBirdsRadioButton.Checked = True Then
-                schemeName = "ALL RACES"
+                raceCategory = "ALL RACES"
             ElseIf YearlingRadioButton.Checked = True Then
-                schemeName = "YEARLING RACES"
+                raceCategory = "YEARLING RACES"
             ElseIf OtherBirdsRadioButton.Checked = True Then
-                schemeName = "OPEN RACES"
+                raceCategory = "OPEN RACES"
             ElseIf TrainingRadioButton.Checked = True Then
-                schemeName = "TRAINING RACES"
+                raceCategory = "TRAINING RACES"
             End If
 
-            OverallSchemeRprt.DataDefinition.FormulaFields("SchemeName").Text = "'OVERALL LOG - " & schemeName & "'"
+            OverallSchemeRprt.DataDefinition.FormulaFields("SchemeName").Text = "'OVERALL LOG - " & raceCategory & "'"
             ' League runs put the scheme number in front of the title.
             If LeagueRadioButton.Checked = True Then
-                OverallSchemeRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Replace(SchemeComboBox.Text, "'", "''") & " - OVERALL LOG - " & schemeName & "'"
+                OverallSchemeRprt.DataDefinition.FormulaFields("SchemeName").Text = "'" & Replace(SchemeComboBox.Text, "'", "''") & " - OVERALL LOG - " & raceCategory & "'"
             End If
 
             Dim schemeType1 As String = ""

@@ -10,16 +10,16 @@ Partial Public Class SchemeLog
 
     Public Sub UnionShortSchemes()
 
-        Dim passage As String = ""
+        Dim RaceCategory As String = ""
 
         If AllBirdsRadioButton.Checked = True Then
-            passage = "E"
+            RaceCategory = "E"
         ElseIf OtherBirdsRadioButton.Checked = True Then
-            passage = "OPEN"
+            RaceCategory = "OPEN"
         ElseIf YearlingRadioButton.Checked = True Then
-            passage = "YEARLINGS"
+            RaceCategory = "YEARLINGS"
         ElseIf TrainingRadioButton.Checked = True Then
-            passage = "TRAINING"
+            RaceCategory = "TRAINING"
 
         End If
 
@@ -60,22 +60,22 @@ Partial Public Class SchemeLog
             ' totals.
             For Each xRace In RacesList
                 c = c + 1
-                Dim Referto = xRace.RaceName
+                Dim RaceName = xRace.RaceName
                 Dim results As IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
                 ' The three branches cover every combination of the league flag and
                 ' IncludeJuniors, so results is always assigned. Each branch takes the fastest
                 ' maxpoints birds by velocity. Without juniors, the JUNIORS league is
                 ' left out.
                 If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
-                    results = (From bz In DataSet1.RaceResults Where bz.RaceName = Referto And bz.League <> "JUNIORS" Select bz Order By bz.Velocity Descending).Take(maxpoints)
+                    results = (From bz In DataSet1.RaceResults Where bz.RaceName = RaceName And bz.League <> "JUNIORS" Select bz Order By bz.Velocity Descending).Take(maxpoints)
                 End If
                 If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
-                    results = (From bz In DataSet1.RaceResults Where bz.RaceName = Referto Select bz Order By bz.Velocity Descending).Take(maxpoints)
+                    results = (From bz In DataSet1.RaceResults Where bz.RaceName = RaceName Select bz Order By bz.Velocity Descending).Take(maxpoints)
                 End If
                 ' In league mode only the results of the scheme chosen in SchemeComboBox
                 ' count.
                 If LeagueRadioButton.Checked = True Then
-                    results = (From bz In DataSet1.RaceResults Where bz.RaceName = Referto And bz.League = SchemeComboBox.Text Select bz Order By bz.Velocity Descending).Take(maxpoints)
+                    results = (From bz In DataSet1.RaceResults Where bz.RaceName = RaceName And bz.League = SchemeComboBox.Text Select bz Order By bz.Velocity Descending).Take(maxpoints)
                 End If
 
 
@@ -135,26 +135,26 @@ Partial Public Class SchemeLog
 
                 ' These values are declared outside the Try so the catch can still use the member
                 ' number and sum.
-                Dim ItemNo As String = ""
-                Dim Qualify As String = ""
+                Dim MemberNo As String = ""
+                Dim LoftName As String = ""
                 Dim theSumme As Integer = 0
 
 
                 ' Rows.Add can fail for a member who already has a SchemeLog row from an earlier
                 ' race. The catch then writes this race's sum into that member's existing row(s)
-                ' instead. ItemNo is set before anything that can throw, so the catch always
+                ' instead. MemberNo is set before anything that can throw, so the catch always
                 ' targets the current member.
                 For Each RR In LogList
                     Dim memb As String = RR.MemNo
-                    Dim cnt = From zy In DataSet1.Members Where zy.MemberNo = memb
+                    Dim memberRows = From zy In DataSet1.Members Where zy.MemberNo = memb
                     Try
-                        ItemNo = RR.MemNo
-                        Qualify = If(cnt.Any, cnt.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = memb).First.MemName)
+                        MemberNo = RR.MemNo
+                        LoftName = If(memberRows.Any, memberRows.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = memb).First.MemName)
                         theSumme = RR.Sum
                         Dim DataRow As DataSet1.SchemeLogRow
                         DataRow = DataSet1.SchemeLog.NewSchemeLogRow()
-                        DataRow.MemNo = ItemNo
-                        DataRow.MemName = Qualify
+                        DataRow.MemNo = MemberNo
+                        DataRow.MemName = LoftName
                         ' Only the column for the current race is set. A new row leaves the other
                         ' races' columns unset.
                         Select Case c
@@ -206,7 +206,7 @@ Partial Public Class SchemeLog
 
                     Catch ex As Exception
                         SchemeLogBindingSource.CancelEdit()
-                        For Each rne In (From ms In DataSet1.SchemeLog Where ms.MemNo = ItemNo Select ms)
+                        For Each rne In (From ms In DataSet1.SchemeLog Where ms.MemNo = MemberNo Select ms)
                             Select Case c
                                 Case 1
                                     rne.R1 = theSumme
