@@ -53,20 +53,20 @@ Partial Public Class SchemeLog
         ' send this run's birds into the catch path.
         DataSet1.BirdsLog.Clear()
 
-        Dim racedates = From rd In DataSet1.Schemes Where rd.Organisation = Me.OrganisationComboBox.Text Select rd
+        Dim schemequery = From rd In DataSet1.Schemes Where rd.Organisation = Me.OrganisationComboBox.Text Select rd
 
         ' Count runs the query. An unknown scheme stops here before any log is built.
-        If racedates.Count = 0 Then
+        If schemequery.Count = 0 Then
             MsgBox("No Scheme for This Organisation !", MsgBoxStyle.Information)
             Exit Sub
         Else
             ' MaxPoints sets both how many finishers score per race and the first finisher's
             ' points. With zero, Take returns nothing and no rows are logged.
-            bab = racedates.First.MaxPoints
+            bab = schemequery.First.MaxPoints
 
         End If
 
-        If racedates.Count > 0 Then
+        If schemequery.Count > 0 Then
 
             ' The races of the chosen type and distance.
             Dim rd1 = From rd In DataSet1.RaceProgram Where (rd.RaceType = racetypemain Or racetypemain = "E") And rd.Category.StartsWith(distmain) Select rd
@@ -175,18 +175,18 @@ Partial Public Class SchemeLog
                 ' MaxPoints 10, the finishers score 10, 9, 8 down to 1 for the tenth, and
                 ' Take(bab) stops there.
                 Dim birdscore As Integer = bab
-                For Each mem In racesultsduck
+                For Each result In racesultsduck
 
                     Try
-                        MemberNo = ReadText(Function() mem.MemberNo)
-                        Loftname = ReadText(Function() mem.LoftName)
+                        MemberNo = ReadText(Function() result.MemberNo)
+                        Loftname = ReadText(Function() result.LoftName)
                         '   for race table, no membername,
-                        ringno = ReadText(Function() mem.RingNo)
-                        letters = ReadText(Function() mem.Letters)
-                        year = ReadText(Function() mem.Year)
+                        ringno = ReadText(Function() result.RingNo)
+                        letters = ReadText(Function() result.Letters)
+                        year = ReadText(Function() result.Year)
 
-                        colour = ReadText(Function() mem.Colour)
-                        sex = ReadText(Function() mem.Sex)
+                        colour = ReadText(Function() result.Colour)
+                        sex = ReadText(Function() result.Sex)
                         Dim bil = DataSet1.BirdsLog.NewBirdsLogRow
                         bil.MemNo = MemberNo
                         bil.MemName = Loftname
@@ -387,19 +387,19 @@ Partial Public Class SchemeLog
                             BirdsLogRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & " - " & Replace(ComboBox1.Text, "'", "''") & "'"
                         End If
                     End If
-                    Dim weeekno As String = ""
+                    Dim racetypename As String = ""
                     If AllBirdsRadioButton.Checked = True Then
-                        weeekno = "ALL RACES"
+                        racetypename = "ALL RACES"
                     ElseIf YearlingRadioButton.Checked = True Then
-                        weeekno = "YEARLING RACES"
+                        racetypename = "YEARLING RACES"
                     ElseIf OtherBirdsRadioButton.Checked = True Then
-                        weeekno = "OPEN RACES"
+                        racetypename = "OPEN RACES"
                     ElseIf TrainingRadioButton.Checked = True Then
-                        weeekno = "TRAINING RACES"
+                        racetypename = "TRAINING RACES"
                     End If
                     ' Gives, for example, "SHORT DISTANCE  -  ALL RACES". An empty distance or
                     ' race-type choice leaves that part blank.
-                    BirdsLogRprt.DataDefinition.FormulaFields.Item("SchemeName").Text = "'" & distmain & " DISTANCE  -  " & weeekno & "'"
+                    BirdsLogRprt.DataDefinition.FormulaFields.Item("SchemeName").Text = "'" & distmain & " DISTANCE  -  " & racetypename & "'"
 
                     BirdsLogRprt.DataDefinition.FormulaFields.Item("LogName").Text = "'BABIES LOG'"
                     If LeagueRadioButton.Checked = True Then
@@ -470,17 +470,17 @@ Partial Public Class SchemeLog
                             PortraitBirdsLogRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & " - " & Replace(ComboBox1.Text, "'", "''") & "'"
                         End If
                     End If
-                    Dim weeekno As String = ""
+                    Dim racetypename As String = ""
                     If AllBirdsRadioButton.Checked = True Then
-                        weeekno = "ALL RACES"
+                        racetypename = "ALL RACES"
                     ElseIf YearlingRadioButton.Checked = True Then
-                        weeekno = "YEARLING RACES"
+                        racetypename = "YEARLING RACES"
                     ElseIf OtherBirdsRadioButton.Checked = True Then
-                        weeekno = "OPEN RACES"
+                        racetypename = "OPEN RACES"
                     ElseIf TrainingRadioButton.Checked = True Then
-                        weeekno = "TRAINING RACES"
+                        racetypename = "TRAINING RACES"
                     End If
-                    PortraitBirdsLogRprt.DataDefinition.FormulaFields.Item("SchemeName").Text = "'" & distmain & " DISTANCE  -  " & weeekno & "'"
+                    PortraitBirdsLogRprt.DataDefinition.FormulaFields.Item("SchemeName").Text = "'" & distmain & " DISTANCE  -  " & racetypename & "'"
 
                     PortraitBirdsLogRprt.DataDefinition.FormulaFields.Item("LogName").Text = "'BABIES LOG'"
                     If LeagueRadioButton.Checked = True Then

@@ -11,17 +11,17 @@ Partial Public Class SchemeLog
     ''' through the Crystal report.
     ''' </summary>
     Sub BabiesOverallLog()
-        ' If no category button is checked, EvntID stays empty, and only races whose RaceType
+        ' If no category button is checked, RaceType stays empty, and only races whose RaceType
         ' is empty are matched.
-        Dim EvntID As String = ""
+        Dim RaceType As String = ""
         If AllBirdsRadioButton.Checked = True Then
-            EvntID = "E"
+            RaceType = "E"
         ElseIf OtherBirdsRadioButton.Checked = True Then
-            EvntID = "OPEN"
+            RaceType = "OPEN"
         ElseIf YearlingRadioButton.Checked = True Then
-            EvntID = "YEARLINGS"
+            RaceType = "YEARLINGS"
         ElseIf TrainingRadioButton.Checked = True Then
-            EvntID = "TRAINING"
+            RaceType = "TRAINING"
         End If
         ' Cleared first because accumulation treats any row already in the log as an earlier
         ' placing, so rows left from a previous run would be added to.
@@ -42,7 +42,7 @@ Partial Public Class SchemeLog
         End If
         If SelSchemes.Count > 0 Then
             Dim SelProgram = From A In DataSet1.RaceProgram
-                 Where (A.RaceType = EvntID Or EvntID = "E") And A.Category = "SHORT DISTANCE"
+                 Where (A.RaceType = RaceType Or RaceType = "E") And A.Category = "SHORT DISTANCE"
                  Select A
             ' Pass 1: the short-distance races; place points go into Kort.
             For Each X As DataSet1.RaceProgramRow In SelProgram
@@ -201,17 +201,17 @@ Partial Public Class SchemeLog
                         ' A bird is identified by MemNo, RingNo, Letters and Year only. MemName,
                         ' Colour and Sex keep the values from the race in which its row was
                         ' created. Every matching row receives the points.
-                        Dim UpdBA = From A In DataSet1.BirdsOverallLog
+                        Dim BirdRows = From A In DataSet1.BirdsOverallLog
                                 Where A.MemNo = MemNo _
                                 And A.RingNo = RingNo _
                                 And A.Letters = Letters _
                                 And A.Year = Year
                                 Select A
-                        For Each Z As DataSet1.BirdsOverallLogRow In UpdBA
-                            Dim CorrectPlace As Integer = Z.Kort
+                        For Each Z As DataSet1.BirdsOverallLogRow In BirdRows
+                            Dim OldPoints As Integer = Z.Kort
                             ' Example with MxPts = 10: a bird placed 2nd in one race and 1st in
                             ' the next ends with Kort = 9 + 10 = 19.
-                            Z.Kort = CorrectPlace + NBirds
+                            Z.Kort = OldPoints + NBirds
                             BirdsOverallLogBindingSource.EndEdit()
                         Next
                     End Try
@@ -224,7 +224,7 @@ Partial Public Class SchemeLog
             ' writing to Middle. A change to any scope query must be made in all three passes to
             ' keep Kort, Middle and Lank in step.
             Dim SelProgram1 = From A In DataSet1.RaceProgram
-                                    Where (A.RaceType = EvntID Or EvntID = "E") And A.Category = "MIDDLE DISTANCE"
+                                    Where (A.RaceType = RaceType Or RaceType = "E") And A.Category = "MIDDLE DISTANCE"
                                     Select A
             For Each X As DataSet1.RaceProgramRow In SelProgram1
                 Dim RaceName As String = X.RaceName
@@ -356,16 +356,16 @@ Partial Public Class SchemeLog
                         BirdsOverallLogBindingSource.EndEdit()
                     Catch ex As Exception
                         BirdsOverallLogBindingSource.CancelEdit()
-                        Dim UpdBA = From A In DataSet1.BirdsOverallLog
+                        Dim BirdRows = From A In DataSet1.BirdsOverallLog
                                                 Where A.MemNo = MemNo _
                                                 And A.RingNo = RingNo _
                                                 And A.Letters = Letters _
                                                 And A.Year = Year
                                                 Select A
-                        For Each Z As DataSet1.BirdsOverallLogRow In UpdBA
+                        For Each Z As DataSet1.BirdsOverallLogRow In BirdRows
                             ' Same accumulation as pass 1, but into Middle.
-                            Dim CorrectPlace As Integer = Z.Middle
-                            Z.Middle = CorrectPlace + NBirds
+                            Dim OldPoints As Integer = Z.Middle
+                            Z.Middle = OldPoints + NBirds
                             BirdsOverallLogBindingSource.EndEdit()
                         Next
                     End Try
@@ -375,7 +375,7 @@ Partial Public Class SchemeLog
 
             ' Pass 3 takes the long-distance races with the same selection, writing into Lank.
             Dim SelProgram2 = From A In DataSet1.RaceProgram
-                                    Where (A.RaceType = EvntID Or EvntID = "E") And A.Category = "LONG DISTANCE"
+                                    Where (A.RaceType = RaceType Or RaceType = "E") And A.Category = "LONG DISTANCE"
                                     Select A
             For Each X As DataSet1.RaceProgramRow In SelProgram2
                 Dim RaceName As String = X.RaceName
@@ -506,16 +506,16 @@ Partial Public Class SchemeLog
                         BirdsOverallLogBindingSource.EndEdit()
                     Catch ex As Exception
                         BirdsOverallLogBindingSource.CancelEdit()
-                        Dim UpdBA = From A In DataSet1.BirdsOverallLog
+                        Dim BirdRows = From A In DataSet1.BirdsOverallLog
                                                 Where A.MemNo = MemNo _
                                                 And A.RingNo = RingNo _
                                                 And A.Letters = Letters _
                                                 And A.Year = Year
                                                 Select A
-                        For Each Z As DataSet1.BirdsOverallLogRow In UpdBA
+                        For Each Z As DataSet1.BirdsOverallLogRow In BirdRows
                             ' Same accumulation as pass 1, but into Lank.
-                            Dim CorrectPlace As Integer = Z.Lank
-                            Z.Lank = CorrectPlace + NBirds
+                            Dim OldPoints As Integer = Z.Lank
+                            Z.Lank = OldPoints + NBirds
                             BirdsOverallLogBindingSource.EndEdit()
                         Next
                     End Try
@@ -554,7 +554,7 @@ Partial Public Class SchemeLog
                 BirdsOverallLogRprt.DataDefinition.FormulaFields("OrgName").Text = "'" + OrganisationComboBox.Text.Replace("'", "''") + " - " + ComboBox1.Text.Replace("'", "''") + "'"
             End If
         End If
-        ' EventName follows the same buttons as EvntID. When none is checked it stays empty, and
+        ' EventName follows the same buttons as RaceType. When none is checked it stays empty, and
         ' the title reads "OVERALL  -  " with nothing after it.
         Dim EventName As String = ""
         If AllBirdsRadioButton.Checked = True Then

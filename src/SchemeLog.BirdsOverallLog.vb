@@ -7,17 +7,17 @@ Partial Public Class SchemeLog
     Inherits System.Windows.Forms.Form
 
     Sub BirdsOverallLog()
-        Dim strSection As String = ""
+        Dim strRaceType As String = ""
         ' The category chosen here filters the race programme by RaceType. The report title set
         ' further down uses the same four buttons.
         If AllBirdsRadioButton.Checked = True Then
-            strSection = "E"
+            strRaceType = "E"
         ElseIf OtherBirdsRadioButton.Checked = True Then
-            strSection = "OPEN"
+            strRaceType = "OPEN"
         ElseIf YearlingRadioButton.Checked = True Then
-            strSection = "YEARLINGS"
+            strRaceType = "YEARLINGS"
         ElseIf TrainingRadioButton.Checked = True Then
-            strSection = "TRAINING"
+            strRaceType = "TRAINING"
         End If
         ' Merged birds have points added to existing rows. Without this clear, running the log
         ' again would add onto the previous run's totals.
@@ -40,7 +40,7 @@ Partial Public Class SchemeLog
         If qSchemes.Count > 0 Then
             'Overall Log: short distance races
             Dim qRaceProgram = (From row In DataSet1.RaceProgram
-            Where (row.RaceType = strSection Or strSection = "E") And row.Category = "SHORT DISTANCE"
+            Where (row.RaceType = strRaceType Or strRaceType = "E") And row.Category = "SHORT DISTANCE"
             Select row)
 
             ' This is the first pass. It fills the Kort column, ranking each race's results by
@@ -205,8 +205,8 @@ Partial Public Class SchemeLog
                         ' must be copied before Rows.Add runs.
                         For Each xrow In (From r In DataSet1.BirdsOverallLog
                                 Where r.MemNo = MemberNo And r.RingNo = RingNo And r.Letters = Letters And r.Year = Year)
-                            Dim ichange As Integer = xrow.Kort
-                            xrow.Kort = ichange + iKort
+                            Dim iOldPoints As Integer = xrow.Kort
+                            xrow.Kort = iOldPoints + iKort
                             Me.BirdsOverallLogBindingSource.EndEdit()
                         Next
                     End Try
@@ -218,7 +218,7 @@ Partial Public Class SchemeLog
 
             'Overall Log: middle distance races
             qRaceProgram = (From row In DataSet1.RaceProgram
-                            Where (row.RaceType = strSection Or strSection = "E") And row.Category = "MIDDLE DISTANCE"
+                            Where (row.RaceType = strRaceType Or strRaceType = "E") And row.Category = "MIDDLE DISTANCE"
                             Select row)
 
             ' This is the second pass. It fills Middle from the middle-distance races, with the same
@@ -359,8 +359,8 @@ Partial Public Class SchemeLog
                         ' already in the log are added to its existing row.
                         For Each xrow In (From r In DataSet1.BirdsOverallLog
                                 Where r.MemNo = MemberNo And r.RingNo = RingNo And r.Letters = Letters And r.Year = Year)
-                            Dim ichange As Integer = xrow.Middle
-                            xrow.Middle = ichange + iMiddle
+                            Dim iOldPoints As Integer = xrow.Middle
+                            xrow.Middle = iOldPoints + iMiddle
                             Me.BirdsOverallLogBindingSource.EndEdit()
                         Next
                     End Try
@@ -370,7 +370,7 @@ Partial Public Class SchemeLog
 
             'Overall Log: long distance races
             qRaceProgram = (From row In DataSet1.RaceProgram
-                            Where (row.RaceType = strSection Or strSection = "E") And row.Category = "LONG DISTANCE"
+                            Where (row.RaceType = strRaceType Or strRaceType = "E") And row.Category = "LONG DISTANCE"
                             Select row)
 
             ' This is the third pass. It fills Lank from the long-distance races, with the same
@@ -509,8 +509,8 @@ Partial Public Class SchemeLog
                         ' the bird's existing row.
                         For Each xrow In (From r In DataSet1.BirdsOverallLog
                                 Where r.MemNo = MemberNo And r.RingNo = RingNo And r.Letters = Letters And r.Year = Year)
-                            Dim ichange As Integer = xrow.Lank
-                            xrow.Lank = ichange + iLank
+                            Dim iOldPoints As Integer = xrow.Lank
+                            xrow.Lank = iOldPoints + iLank
                             Me.BirdsOverallLogBindingSource.EndEdit()
                         Next
                     End Try

@@ -81,7 +81,7 @@ Partial Public Class SchemeLog
                 DataSet1.GetSchemeLog.Clear()
                 Dim MemList As New List(Of String)
                 ' Rank points restart at MaxBirds for every race.
-                Dim Imax As Integer = MaxBirds
+                Dim Points As Integer = MaxBirds
 
                 For Each Result In Results1
 
@@ -90,8 +90,8 @@ Partial Public Class SchemeLog
                     Lrw.MemNo = Result.MemberNo
                     Lrw.MemName = Result.LoftName
 
-                    If Imax < 0 Then Imax = 0
-                    Lrw.Points = Imax
+                    If Points < 0 Then Points = 0
+                    Lrw.Points = Points
 
 
                     ' Under the first-bird rule, a member's later birds score 1 instead of their
@@ -116,13 +116,13 @@ Partial Public Class SchemeLog
                     End If
 
                     DataSet1.GetSchemeLog.Rows.Add(Lrw)
-                    ' Imax drops for every bird, including ones reduced to 1 or 0, so rank points
+                    ' Points drop for every bird, including ones reduced to 1 or 0, so rank points
                     ' follow the bird's placing in the race.
-                    Imax = Imax - 1
+                    Points = Points - 1
                 Next
                 ' This gives one total per member for the current race, highest first.
                 Dim ResultsForEachMember = From a In DataSet1.GetSchemeLog
-                                           Group a By mm = a.MemNo Into total = Sum(a.Points)
+                                           Group a By MemberNo = a.MemNo Into total = Sum(a.Points)
                                            Order By total Descending
 
                 Dim MemNo As String = ""
@@ -132,16 +132,16 @@ Partial Public Class SchemeLog
                 For Each Result In ResultsForEachMember
 
                     Dim MembersListing = From MemberDetails In DataSet1.Members _
-                      Where MemberDetails.MemberNo = Result.mm _
+                      Where MemberDetails.MemberNo = Result.MemberNo _
                       Select MemberDetails
 
                     ' The first race a member appears in adds a new SchemeLog row. If adding the
                     ' row throws, the Catch writes the total into the
                     ' member's existing rows instead.
                     Try
-                        MemNo = Result.mm
+                        MemNo = Result.MemberNo
 
-                        MemName = If(MembersListing.Any, MembersListing.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = Result.mm).First.MemName)
+                        MemName = If(MembersListing.Any, MembersListing.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = Result.MemberNo).First.MemName)
                         Sum = Result.total
 
                         Dim Lrw As DataSet1.SchemeLogRow
@@ -179,11 +179,11 @@ Partial Public Class SchemeLog
                         SchemeLogBindingSource.CancelEdit()
                         ' Every SchemeLog row already held for MemNo gets this race's column, so
                         ' earlier races' columns on that row stay as they were.
-                        Dim MemList1 = From SL In DataSet1.SchemeLog _
+                        Dim MemberRows = From SL In DataSet1.SchemeLog _
                           Where SL.MemNo = MemNo _
                           Select SL
 
-                        For Each SL In MemList1
+                        For Each SL In MemberRows
 
                             Select Case RaceNo
                                 Case 1 : SL.R1 = Sum

@@ -93,10 +93,10 @@ Partial Public Class SchemeLog
                 DataSet1.GetSchemeLog.Clear()
                 ' This holds the members already scored in this race. It is new for each race, so
                 ' a member's first bird in every race scores in full.
-                Dim MemberNumber As New List(Of String)
+                Dim PlacedMembers As New List(Of String)
                 ' The fastest bird scores MaxPoints and each next bird one less. With MaxPoints
                 ' 10, the 1st scores 10, the 2nd 9 and the 10th 1.
-                Dim Bird As Int32 = Maxbirds
+                Dim Points As Int32 = Maxbirds
                 For Each rROw As DataSet1.RaceResultsRow In qryResults
                     Dim RLogRow As DataSet1.GetSchemeLogRow = DataSet1.GetSchemeLog.NewGetSchemeLogRow
                     'Check if the Member Number Is included multitple times for one bird
@@ -104,32 +104,32 @@ Partial Public Class SchemeLog
                     'Insert to Logrow
                     RLogRow.MemName = rROw.LoftName
                     ' Points never go below zero.
-                    If Bird < 0 Then Bird = 0
-                    RLogRow.Points = Bird
+                    If Points < 0 Then Points = 0
+                    RLogRow.Points = Points
                     'Check if This is first Bird System Then If member is already logged then set Points =1
                     If SchemeQuery.First.FirstBirdCounts = True AndAlso SchemeQuery.First.SingleBird = False Then
                         ' First bird system: a member's later birds in the race score 1 point
                         ' each.
-                        If MemberNumber.Contains(rROw.MemberNo) Then RLogRow.Points = 1
+                        If PlacedMembers.Contains(rROw.MemberNo) Then RLogRow.Points = 1
                         'Add the MemberNo to the Member List
-                        MemberNumber.Add(rROw.MemberNo)
+                        PlacedMembers.Add(rROw.MemberNo)
                     End If
 
                     'Check if This is Single Bird System Then If member is already logged then the points Do not count
                     If SchemeQuery.First.SingleBird = True Then
                         ' Single bird system: a member's later birds in the race score nothing.
-                        If MemberNumber.Contains(rROw.MemberNo) Then RLogRow.Points = 0
+                        If PlacedMembers.Contains(rROw.MemberNo) Then RLogRow.Points = 0
                         'Add the MemberNo to the Member List
-                        MemberNumber.Add(rROw.MemberNo)
+                        PlacedMembers.Add(rROw.MemberNo)
                     End If
                     ' A member can have several rows here, one per bird, and the grouping below
                     ' adds them up.
                     DataSet1.GetSchemeLog.Rows.Add(RLogRow)
-                    ' Bird drops on every row, even one scored 1 or 0 above, so later birds keep
+                    ' Points drop on every row, even one scored 1 or 0 above, so later birds keep
                     ' their place value. For example, with MaxPoints 5 under the single bird
                     ' system, if member A is 1st and 2nd and member B is 3rd, A scores 5 + 0 and B
                     ' scores 3.
-                    Bird -= 1
+                    Points -= 1
                 Next
 
                 'Group the Outcome //Get the Sum of Club Points
@@ -139,23 +139,23 @@ Partial Public Class SchemeLog
                                    Select MemNo, Sum = Group.Sum(Function(p) p.Points)
                                    Order By Sum Descending
                 'Insert into GetScheme Datatable
-                Dim RaceNumber As String = ""
-                Dim CurrentRace As String = ""
+                Dim MemberNo As String = ""
+                Dim LoftName As String = ""
                 Dim SumValue As Int32 = 0
                 For Each Sumch In SumSchedule
                     ' The Members lookup supplies the loft name written to the log.
                     Dim SumMbr = From MembersQuery In DataSet1.Members Where MembersQuery.MemberNo = Sumch.MemNo Select MembersQuery
                     Try
 
-                        ' RaceNumber is set first, so the Catch always has the member number to
+                        ' MemberNo is set first, so the Catch always has the member number to
                         ' look up.
-                        RaceNumber = Sumch.MemNo
-                        CurrentRace = If(SumMbr.Any, SumMbr.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = Sumch.MemNo).First.MemName)
+                        MemberNo = Sumch.MemNo
+                        LoftName = If(SumMbr.Any, SumMbr.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = Sumch.MemNo).First.MemName)
                         SumValue = Sumch.Sum
                         'Get the Scores for the Member Numbers
                         Dim F As DataSet1.SchemeLogRow = DataSet1.SchemeLog.NewSchemeLogRow
-                        F.MemNo = RaceNumber
-                        F.MemName = CurrentRace
+                        F.MemNo = MemberNo
+                        F.MemName = LoftName
                         ' RCount is the race's position in qry, so the nth race's total goes into
                         ' column Rn.
                         Select Case RCount
@@ -188,7 +188,7 @@ Partial Public Class SchemeLog
                         ' When adding a new row throws, the race total goes into the member's
                         ' existing SchemeLog rows instead. This way one member's races build up
                         ' across the columns R1 to R20.
-                        Dim SCheck = From SRow In DataSet1.SchemeLog Where SRow.MemNo = RaceNumber Select SRow
+                        Dim SCheck = From SRow In DataSet1.SchemeLog Where SRow.MemNo = MemberNo Select SRow
                         For Each SRow In SCheck
                             Select Case RCount
                                 Case 1 : SRow.R1 = SumValue

@@ -18,15 +18,15 @@ Partial Public Class SchemeLog
 
         ' If no radio button is checked this stays empty, so only races with an empty RaceType are
         ' picked up.
-        Dim ClubDivision As String = ""
+        Dim RaceType As String = ""
         If AllBirdsRadioButton.Checked = True Then
-            ClubDivision = "E"
+            RaceType = "E"
         ElseIf OtherBirdsRadioButton.Checked = True Then
-            ClubDivision = "OPEN"
+            RaceType = "OPEN"
         ElseIf YearlingRadioButton.Checked = True Then
-            ClubDivision = "YEARLINGS"
+            RaceType = "YEARLINGS"
         ElseIf TrainingRadioButton.Checked = True Then
-            ClubDivision = "TRAINING"
+            RaceType = "TRAINING"
         End If
 
         ' Both tables are cleared so rows from an earlier run never mix into this log.
@@ -59,7 +59,7 @@ Partial Public Class SchemeLog
         If schemes.Count > 0 Then
 
             ' Like with * matches LS1 or LS2 anywhere in the race name.
-            query = From c In DataSet1.RaceProgram Where (c.RaceType = ClubDivision Or ClubDivision = "E") And (c.RaceName Like "*LS1*" Or c.RaceName Like "*LS2*") Select c
+            query = From c In DataSet1.RaceProgram Where (c.RaceType = RaceType Or RaceType = "E") And (c.RaceName Like "*LS1*" Or c.RaceName Like "*LS2*") Select c
 
             ' The log row holds only columns R1 to R20, so more than 20 races cannot be placed.
             If query.Count > 20 Then
@@ -75,13 +75,13 @@ Partial Public Class SchemeLog
             For Each R In query
 
                 ' Fastest velocity first, limited to the top MaxPoints birds.
-                Dim Races = From RR In DataSet1.RaceResults Where RR.RaceName = R.RaceName Order By RR.Velocity Descending Take MxPoints
+                Dim Results = From RR In DataSet1.RaceResults Where RR.RaceName = R.RaceName Order By RR.Velocity Descending Take MxPoints
                 ' Cleared per race so the sums below total only this race.
                 DataSet1.GetSchemeLog.Clear()
 
                 ' Members already seen are tracked per race, so the bird rules apply within one
                 ' race only.
-                Dim Bld As New List(Of String)
+                Dim PlacedMembers As New List(Of String)
 
 
                 ' Points fall by one per bird in speed order, e.g. MaxPoints 10 gives 10, 9, 8 and
@@ -89,7 +89,7 @@ Partial Public Class SchemeLog
                 Dim pnt As Integer = MxPoints
                 rCount = rCount + 1
 
-                For Each T In Races
+                For Each T In Results
 
                     Dim newLogRow As DataSet1.GetSchemeLogRow
                     newLogRow = Me.DataSet1.GetSchemeLog.NewGetSchemeLogRow
@@ -101,18 +101,18 @@ Partial Public Class SchemeLog
                     ' First bird system: a member's later birds in the same race score 1 instead
                     ' of their position points.
                     If schemes.First.FirstBirdCounts Then
-                        If Bld.Contains(T.MemberNo) Then
+                        If PlacedMembers.Contains(T.MemberNo) Then
                             newLogRow.Points = 1
                         End If
-                        Bld.Add(T.MemberNo)
+                        PlacedMembers.Add(T.MemberNo)
                     End If
 
                     ' Single bird system: a member's later birds in the same race score 0.
                     If schemes.First.SingleBird AndAlso Not schemes.First.FirstBirdCounts Then
-                        If Bld.Contains(T.MemberNo) Then
+                        If PlacedMembers.Contains(T.MemberNo) Then
                             newLogRow.Points = 0
                         End If
-                        Bld.Add(T.MemberNo)
+                        PlacedMembers.Add(T.MemberNo)
                     End If
 
                     Me.DataSet1.GetSchemeLog.Rows.Add(newLogRow)
@@ -126,8 +126,8 @@ Partial Public Class SchemeLog
                 ' One total per member for this race, highest first.
                 Dim subSums = From y In DataSet1.GetSchemeLog Group y By MemNo = y.MemNo Into Sum = Sum(y.Points) Order By Sum Descending
 
-                Dim CurrentLog As String = ""
-                Dim AddToLog As String = ""
+                Dim MemberNo As String = ""
+                Dim LoftName As String = ""
                 Dim AddPoints As Integer = 0
 
                 For Each L In subSums
@@ -137,15 +137,15 @@ Partial Public Class SchemeLog
 
                     Try
                         ' Set before the Add so the Catch can still use them.
-                        CurrentLog = L.MemNo
-                        AddToLog = If(MemberMe.Any, MemberMe.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = L.MemNo).First.MemName)
+                        MemberNo = L.MemNo
+                        LoftName = If(MemberMe.Any, MemberMe.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = L.MemNo).First.MemName)
                         AddPoints = L.Sum
 
 
                         Dim newSchLog As DataSet1.SchemeLogRow
                         newSchLog = Me.DataSet1.SchemeLog.NewSchemeLogRow
-                        newSchLog.MemNo = CurrentLog
-                        newSchLog.MemName = AddToLog
+                        newSchLog.MemNo = MemberNo
+                        newSchLog.MemName = LoftName
                         ' rCount is at most 20 here because of the check above.
                         Select Case rCount
                             Case 1
@@ -197,7 +197,7 @@ Partial Public Class SchemeLog
                         ' When adding fails, the member's existing SchemeLog rows get this race's
                         ' points instead of a new row.
                         SchemeLogBindingSource.CancelEdit()
-                        Dim Rws = From DR In DataSet1.SchemeLog Where DR.MemNo = CurrentLog Select DR
+                        Dim Rws = From DR In DataSet1.SchemeLog Where DR.MemNo = MemberNo Select DR
                         For Each rb In Rws
                             Select Case rCount
                                 Case 1
@@ -255,7 +255,7 @@ Partial Public Class SchemeLog
 
         ' This pattern also matches names containing LS1 or LS2, so header numbering follows this
         ' set, not the points loop.
-        Dim query2 = From c In DataSet1.RaceProgram Where (c.RaceType = ClubDivision Or ClubDivision = "E") And (c.RaceName Like "*S1*" Or c.RaceName Like "*S2*") Select c
+        Dim query2 = From c In DataSet1.RaceProgram Where (c.RaceType = RaceType Or RaceType = "E") And (c.RaceName Like "*S1*" Or c.RaceName Like "*S2*") Select c
         Dim rCount2 As Integer = 0
         ' More than 8 races use the landscape report, which has headers up to Race20; races past
         ' 20 get no header.
@@ -342,18 +342,18 @@ Partial Public Class SchemeLog
 
             SchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'LONG DISTANCE LOG - " & l2 & "'"
 
-            Dim BsS As String = ""
+            Dim BasedOn As String = ""
 
             ' When both flags are set the label names the first bird system.
             If schemes.First.FirstBirdCounts Then
-                BsS = "FIRST BIRD SYSTEM"
+                BasedOn = "FIRST BIRD SYSTEM"
             ElseIf schemes.First.SingleBird Then
-                BsS = "SINGLE BIRD SYSTEM"
+                BasedOn = "SINGLE BIRD SYSTEM"
             Else
-                BsS = "ALL BIRD SYSTEM"
+                BasedOn = "ALL BIRD SYSTEM"
             End If
 
-            SchemesRprt.DataDefinition.FormulaFields("BasedOn").Text = "'" & BsS & "'"
+            SchemesRprt.DataDefinition.FormulaFields("BasedOn").Text = "'" & BasedOn & "'"
 
 
             ' The report reads the whole DataSet, including the SchemeLog rows just built.
@@ -420,17 +420,17 @@ Partial Public Class SchemeLog
 
             PortraitSchemesRprt.DataDefinition.FormulaFields("SchemeName").Text = "'LONG DISTANCE LOG - " & l2 & "'"
 
-            Dim BsS As String = ""
+            Dim BasedOn As String = ""
 
             If schemes.First.FirstBirdCounts Then
-                BsS = "FIRST BIRD SYSTEM"
+                BasedOn = "FIRST BIRD SYSTEM"
             ElseIf schemes.First.SingleBird Then
-                BsS = "SINGLE BIRD SYSTEM"
+                BasedOn = "SINGLE BIRD SYSTEM"
             Else
-                BsS = "ALL BIRD SYSTEM"
+                BasedOn = "ALL BIRD SYSTEM"
             End If
 
-            PortraitSchemesRprt.DataDefinition.FormulaFields("BasedOn").Text = "'" & BsS & "'"
+            PortraitSchemesRprt.DataDefinition.FormulaFields("BasedOn").Text = "'" & BasedOn & "'"
 
 
             PortraitSchemesRprt.SetDataSource(DataSet1)

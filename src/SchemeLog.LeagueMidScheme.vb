@@ -38,17 +38,17 @@ Partial Public Class SchemeLog
 
         ' Deferred query, so every Count and First below re-runs it against Schemes. Only the
         ' first matching scheme's settings are used.
-        Dim qrymaxpoints = From p In Me.DataSet1.Schemes
+        Dim qryschemes = From p In Me.DataSet1.Schemes
                          Where p.Organisation = OrganisationComboBox.Text
                          Select p
 
-        If qrymaxpoints.Count = 0 Then
+        If qryschemes.Count = 0 Then
             MsgBox("No Scheme for This Organisation !", MsgBoxStyle.Information)
             Exit Sub
         End If
 
         ' maxpoints caps how many birds per race score. At zero or less, no bird scores.
-        Dim maxpoints As Integer = qrymaxpoints.First.MaxPoints
+        Dim maxpoints As Integer = qryschemes.First.MaxPoints
 
         ' Only these three names are shortened to a single-letter League. Any other organisation
         ' name is matched against the results' League exactly as typed.
@@ -62,7 +62,7 @@ Partial Public Class SchemeLog
                 LeagueValue = "C"
         End Select
 
-        If qrymaxpoints.Count > 0 Then
+        If qryschemes.Count > 0 Then
             Dim qrycheck = From t In Me.DataSet1.RaceProgram
                            Where t.Category = "MIDDLE DISTANCE"
                            Select t
@@ -78,7 +78,7 @@ Partial Public Class SchemeLog
 
             For Each rows As DataSet1.RaceProgramRow In qrycheck
 
-                Dim raceno As String = rows.RaceName
+                Dim racename As String = rows.RaceName
 
                 racecounts = racecounts + 1
 
@@ -88,7 +88,7 @@ Partial Public Class SchemeLog
                 ' value that will not convert throws while the loop below enumerates, outside any
                 ' Try. Results are matched on RaceName and League.
                 raceresults = (From p In Me.DataSet1.RaceResults
-                              Where p.RaceName = raceno And p.League = LeagueValue
+                              Where p.RaceName = racename And p.League = LeagueValue
                               Select p
                               Order By CDec(p.Velocity) Descending).Take(maxpoints)
 
@@ -97,7 +97,7 @@ Partial Public Class SchemeLog
                 DataSet1.GetSchemeLog.Clear()
                 Dim memlist As New List(Of String)
 
-                Dim maxupto As Integer = maxpoints
+                Dim points As Integer = maxpoints
 
                 For Each rows2 As DataSet1.RaceResultsRow In raceresults
 
@@ -105,19 +105,19 @@ Partial Public Class SchemeLog
                     rowscore.MemNo = rows2.MemberNo
                     rowscore.MemName = rows2.LoftName
 
-                    If maxupto < 0 Then
-                        maxupto = 0
+                    If points < 0 Then
+                        points = 0
                     End If
 
                     ' Points count down from maxpoints by finishing place. With MaxPoints 5, the
                     ' five fastest birds get 5, 4, 3, 2 and 1, and birds beyond the fifth are not
                     ' taken at all.
-                    rowscore.Points = maxupto
+                    rowscore.Points = points
 
                     ' Under the first-bird rule, a member's first bird keeps its place points and
                     ' each later bird of the same member scores 1. The place counter still drops
                     ' for those birds, so they take up places.
-                    If qrymaxpoints.First.FirstBirdCounts = True Then
+                    If qryschemes.First.FirstBirdCounts = True Then
                         Dim mem As String = rows2.MemberNo
                         If memlist.Contains(mem) Then
                             rowscore.Points = 1
@@ -127,7 +127,7 @@ Partial Public Class SchemeLog
 
                     ' Under the single-bird rule, only a member's first bird scores. Later birds
                     ' score 0 but still use up a place.
-                    If qrymaxpoints.First.SingleBird = True AndAlso qrymaxpoints.First.FirstBirdCounts = False Then
+                    If qryschemes.First.SingleBird = True AndAlso qryschemes.First.FirstBirdCounts = False Then
                         Dim mem As String = rows2.MemberNo
                         If memlist.Contains(mem) Then
                             rowscore.Points = 0
@@ -136,7 +136,7 @@ Partial Public Class SchemeLog
                     End If
 
                     DataSet1.GetSchemeLog.Rows.Add(rowscore)
-                    maxupto = maxupto - 1
+                    points = points - 1
 
                 Next
 
@@ -148,7 +148,7 @@ Partial Public Class SchemeLog
                 Dim memno As String = ""
                 Dim memname As String = ""
                 Dim newsum As Integer = 0
-                For Each rowf In qrygroup.OrderByDescending(Function(zz) zz.Sum)
+                For Each rowf In qrygroup.OrderByDescending(Function(grp) grp.Sum)
 
                     Dim rowmemno As String = rowf.GroupMemNo
                     Dim qrymem = From z In Me.DataSet1.Members
@@ -297,7 +297,7 @@ Partial Public Class SchemeLog
 
                 ' Headings show at most the first six characters of the race name, with the race
                 ' type on a second line through Chr(13). YEARLINGS is shortened to YO.
-                Dim raceno As String = Replace(Mid(rowz.RaceName, 1, 6), "'", "''")
+                Dim racename As String = Replace(Mid(rowz.RaceName, 1, 6), "'", "''")
                 Dim rowtype As String = rowz.RaceType
 
                 If rowtype = "YEARLINGS" Then
@@ -310,45 +310,45 @@ Partial Public Class SchemeLog
                     Case 1
                         ' The text becomes a Crystal formula, so both values are wrapped in single
                         ' quotes as string literals, with the name's single quotes doubled.
-                        DirectCast(SchemesRprt.DataDefinition.FormulaFields.Item("Race1"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'" & raceno & "' & Chr(13) & '" & rowtype & "'"
+                        SchemesRprt.DataDefinition.FormulaFields.Item("Race1").Text = "'" & racename & "' & Chr(13) & '" & rowtype & "'"
                     Case 2
-                        DirectCast(SchemesRprt.DataDefinition.FormulaFields.Item("Race2"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'" & raceno & "' & Chr(13) & '" & rowtype & "'"
+                        SchemesRprt.DataDefinition.FormulaFields.Item("Race2").Text = "'" & racename & "' & Chr(13) & '" & rowtype & "'"
                     Case 3
-                        DirectCast(SchemesRprt.DataDefinition.FormulaFields.Item("Race3"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'" & raceno & "' & Chr(13) & '" & rowtype & "'"
+                        SchemesRprt.DataDefinition.FormulaFields.Item("Race3").Text = "'" & racename & "' & Chr(13) & '" & rowtype & "'"
                     Case 4
-                        DirectCast(SchemesRprt.DataDefinition.FormulaFields.Item("Race4"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'" & raceno & "' & Chr(13) & '" & rowtype & "'"
+                        SchemesRprt.DataDefinition.FormulaFields.Item("Race4").Text = "'" & racename & "' & Chr(13) & '" & rowtype & "'"
                     Case 5
-                        DirectCast(SchemesRprt.DataDefinition.FormulaFields.Item("Race5"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'" & raceno & "' & Chr(13) & '" & rowtype & "'"
+                        SchemesRprt.DataDefinition.FormulaFields.Item("Race5").Text = "'" & racename & "' & Chr(13) & '" & rowtype & "'"
                     Case 6
-                        DirectCast(SchemesRprt.DataDefinition.FormulaFields.Item("Race6"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'" & raceno & "' & Chr(13) & '" & rowtype & "'"
+                        SchemesRprt.DataDefinition.FormulaFields.Item("Race6").Text = "'" & racename & "' & Chr(13) & '" & rowtype & "'"
                     Case 7
-                        DirectCast(SchemesRprt.DataDefinition.FormulaFields.Item("Race7"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'" & raceno & "' & Chr(13) & '" & rowtype & "'"
+                        SchemesRprt.DataDefinition.FormulaFields.Item("Race7").Text = "'" & racename & "' & Chr(13) & '" & rowtype & "'"
                     Case 8
-                        DirectCast(SchemesRprt.DataDefinition.FormulaFields.Item("Race8"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'" & raceno & "' & Chr(13) & '" & rowtype & "'"
+                        SchemesRprt.DataDefinition.FormulaFields.Item("Race8").Text = "'" & racename & "' & Chr(13) & '" & rowtype & "'"
                     Case 9
-                        DirectCast(SchemesRprt.DataDefinition.FormulaFields.Item("Race9"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'" & raceno & "' & Chr(13) & '" & rowtype & "'"
+                        SchemesRprt.DataDefinition.FormulaFields.Item("Race9").Text = "'" & racename & "' & Chr(13) & '" & rowtype & "'"
                     Case 10
-                        DirectCast(SchemesRprt.DataDefinition.FormulaFields.Item("Race10"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'" & raceno & "' & Chr(13) & '" & rowtype & "'"
+                        SchemesRprt.DataDefinition.FormulaFields.Item("Race10").Text = "'" & racename & "' & Chr(13) & '" & rowtype & "'"
                     Case 11
-                        DirectCast(SchemesRprt.DataDefinition.FormulaFields.Item("Race11"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'" & raceno & "' & Chr(13) & '" & rowtype & "'"
+                        SchemesRprt.DataDefinition.FormulaFields.Item("Race11").Text = "'" & racename & "' & Chr(13) & '" & rowtype & "'"
                     Case 12
-                        DirectCast(SchemesRprt.DataDefinition.FormulaFields.Item("Race12"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'" & raceno & "' & Chr(13) & '" & rowtype & "'"
+                        SchemesRprt.DataDefinition.FormulaFields.Item("Race12").Text = "'" & racename & "' & Chr(13) & '" & rowtype & "'"
                     Case 13
-                        DirectCast(SchemesRprt.DataDefinition.FormulaFields.Item("Race13"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'" & raceno & "' & Chr(13) & '" & rowtype & "'"
+                        SchemesRprt.DataDefinition.FormulaFields.Item("Race13").Text = "'" & racename & "' & Chr(13) & '" & rowtype & "'"
                     Case 14
-                        DirectCast(SchemesRprt.DataDefinition.FormulaFields.Item("Race14"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'" & raceno & "' & Chr(13) & '" & rowtype & "'"
+                        SchemesRprt.DataDefinition.FormulaFields.Item("Race14").Text = "'" & racename & "' & Chr(13) & '" & rowtype & "'"
                     Case 15
-                        DirectCast(SchemesRprt.DataDefinition.FormulaFields.Item("Race15"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'" & raceno & "' & Chr(13) & '" & rowtype & "'"
+                        SchemesRprt.DataDefinition.FormulaFields.Item("Race15").Text = "'" & racename & "' & Chr(13) & '" & rowtype & "'"
                     Case 16
-                        DirectCast(SchemesRprt.DataDefinition.FormulaFields.Item("Race16"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'" & raceno & "' & Chr(13) & '" & rowtype & "'"
+                        SchemesRprt.DataDefinition.FormulaFields.Item("Race16").Text = "'" & racename & "' & Chr(13) & '" & rowtype & "'"
                     Case 17
-                        DirectCast(SchemesRprt.DataDefinition.FormulaFields.Item("Race17"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'" & raceno & "' & Chr(13) & '" & rowtype & "'"
+                        SchemesRprt.DataDefinition.FormulaFields.Item("Race17").Text = "'" & racename & "' & Chr(13) & '" & rowtype & "'"
                     Case 18
-                        DirectCast(SchemesRprt.DataDefinition.FormulaFields.Item("Race18"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'" & raceno & "' & Chr(13) & '" & rowtype & "'"
+                        SchemesRprt.DataDefinition.FormulaFields.Item("Race18").Text = "'" & racename & "' & Chr(13) & '" & rowtype & "'"
                     Case 19
-                        DirectCast(SchemesRprt.DataDefinition.FormulaFields.Item("Race19"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'" & raceno & "' & Chr(13) & '" & rowtype & "'"
+                        SchemesRprt.DataDefinition.FormulaFields.Item("Race19").Text = "'" & racename & "' & Chr(13) & '" & rowtype & "'"
                     Case 20
-                        DirectCast(SchemesRprt.DataDefinition.FormulaFields.Item("Race20"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'" & raceno & "' & Chr(13) & '" & rowtype & "'"
+                        SchemesRprt.DataDefinition.FormulaFields.Item("Race20").Text = "'" & racename & "' & Chr(13) & '" & rowtype & "'"
 
 
                 End Select
@@ -363,7 +363,7 @@ Partial Public Class SchemeLog
                 Exit Sub
             End If
 
-            DirectCast(SchemesRprt.DataDefinition.FormulaFields.Item("OrgName"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & "'"
+            SchemesRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & "'"
 
             Dim schemetype As String = ""
 
@@ -379,21 +379,21 @@ Partial Public Class SchemeLog
                 schemetype = "TRAINING RACES"
             End If
 
-            DirectCast(SchemesRprt.DataDefinition.FormulaFields.Item("SchemeName"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'MIDDLE DISTANCE LOG - " & schemetype & "'"
+            SchemesRprt.DataDefinition.FormulaFields.Item("SchemeName").Text = "'MIDDLE DISTANCE LOG - " & schemetype & "'"
 
             Dim basedon As String = ""
 
             ' FirstBirdCounts is tested first, so a scheme with both flags set is labelled FIRST
             ' BIRD SYSTEM. With neither set, every bird keeps its place points.
-            If qrymaxpoints.First.FirstBirdCounts = True Then
+            If qryschemes.First.FirstBirdCounts = True Then
                 basedon = "FIRST BIRD SYSTEM"
-            ElseIf qrymaxpoints.First.SingleBird = True Then
+            ElseIf qryschemes.First.SingleBird = True Then
                 basedon = "SINGLE BIRD SYSTEM"
             Else
                 basedon = "ALL BIRD SYSTEM"
             End If
 
-            DirectCast(SchemesRprt.DataDefinition.FormulaFields.Item("BasedOn"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'" & basedon & "'"
+            SchemesRprt.DataDefinition.FormulaFields.Item("BasedOn").Text = "'" & basedon & "'"
 
             SchemesRprt.SetDataSource(DataSet1)
             Reports.CrystalReportViewer1.ReportSource = SchemesRprt
@@ -408,7 +408,7 @@ Partial Public Class SchemeLog
             For Each rowz As DataSet1.RaceProgramRow In qrychecklow
 
 
-                Dim raceno As String = Replace(Mid(rowz.RaceName, 1, 6), "'", "''")
+                Dim racename As String = Replace(Mid(rowz.RaceName, 1, 6), "'", "''")
                 Dim rowtype As String = rowz.RaceType
 
                 If rowtype = "YEARLINGS" Then
@@ -419,21 +419,21 @@ Partial Public Class SchemeLog
 
                 Select Case racecounts2
                     Case 1
-                        DirectCast(PortraitSchemesRprt.DataDefinition.FormulaFields.Item("Race1"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'" & raceno & "' & Chr(13) & '" & rowtype & "'"
+                        PortraitSchemesRprt.DataDefinition.FormulaFields.Item("Race1").Text = "'" & racename & "' & Chr(13) & '" & rowtype & "'"
                     Case 2
-                        DirectCast(PortraitSchemesRprt.DataDefinition.FormulaFields.Item("Race2"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'" & raceno & "' & Chr(13) & '" & rowtype & "'"
+                        PortraitSchemesRprt.DataDefinition.FormulaFields.Item("Race2").Text = "'" & racename & "' & Chr(13) & '" & rowtype & "'"
                     Case 3
-                        DirectCast(PortraitSchemesRprt.DataDefinition.FormulaFields.Item("Race3"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'" & raceno & "' & Chr(13) & '" & rowtype & "'"
+                        PortraitSchemesRprt.DataDefinition.FormulaFields.Item("Race3").Text = "'" & racename & "' & Chr(13) & '" & rowtype & "'"
                     Case 4
-                        DirectCast(PortraitSchemesRprt.DataDefinition.FormulaFields.Item("Race4"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'" & raceno & "' & Chr(13) & '" & rowtype & "'"
+                        PortraitSchemesRprt.DataDefinition.FormulaFields.Item("Race4").Text = "'" & racename & "' & Chr(13) & '" & rowtype & "'"
                     Case 5
-                        DirectCast(PortraitSchemesRprt.DataDefinition.FormulaFields.Item("Race5"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'" & raceno & "' & Chr(13) & '" & rowtype & "'"
+                        PortraitSchemesRprt.DataDefinition.FormulaFields.Item("Race5").Text = "'" & racename & "' & Chr(13) & '" & rowtype & "'"
                     Case 6
-                        DirectCast(PortraitSchemesRprt.DataDefinition.FormulaFields.Item("Race6"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'" & raceno & "' & Chr(13) & '" & rowtype & "'"
+                        PortraitSchemesRprt.DataDefinition.FormulaFields.Item("Race6").Text = "'" & racename & "' & Chr(13) & '" & rowtype & "'"
                     Case 7
-                        DirectCast(PortraitSchemesRprt.DataDefinition.FormulaFields.Item("Race7"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'" & raceno & "' & Chr(13) & '" & rowtype & "'"
+                        PortraitSchemesRprt.DataDefinition.FormulaFields.Item("Race7").Text = "'" & racename & "' & Chr(13) & '" & rowtype & "'"
                     Case 8
-                        DirectCast(PortraitSchemesRprt.DataDefinition.FormulaFields.Item("Race8"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'" & raceno & "' & Chr(13) & '" & rowtype & "'"
+                        PortraitSchemesRprt.DataDefinition.FormulaFields.Item("Race8").Text = "'" & racename & "' & Chr(13) & '" & rowtype & "'"
 
                 End Select
 
@@ -445,7 +445,7 @@ Partial Public Class SchemeLog
                 Exit Sub
             End If
 
-            DirectCast(PortraitSchemesRprt.DataDefinition.FormulaFields.Item("OrgName"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & "'"
+            PortraitSchemesRprt.DataDefinition.FormulaFields.Item("OrgName").Text = "'" & Replace(OrganisationComboBox.Text, "'", "''") & "'"
 
             Dim schemetype As String = ""
 
@@ -459,19 +459,19 @@ Partial Public Class SchemeLog
                 schemetype = "TRAINING RACES"
             End If
 
-            DirectCast(PortraitSchemesRprt.DataDefinition.FormulaFields.Item("SchemeName"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'MIDDLE DISTANCE LOG - " & schemetype & "'"
+            PortraitSchemesRprt.DataDefinition.FormulaFields.Item("SchemeName").Text = "'MIDDLE DISTANCE LOG - " & schemetype & "'"
 
             Dim basedon As String = ""
 
-            If qrymaxpoints.First.FirstBirdCounts = True Then
+            If qryschemes.First.FirstBirdCounts = True Then
                 basedon = "FIRST BIRD SYSTEM"
-            ElseIf qrymaxpoints.First.SingleBird = True Then
+            ElseIf qryschemes.First.SingleBird = True Then
                 basedon = "SINGLE BIRD SYSTEM"
             Else
                 basedon = "ALL BIRD SYSTEM"
             End If
 
-            DirectCast(PortraitSchemesRprt.DataDefinition.FormulaFields.Item("BasedOn"), CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition).Text = "'" & basedon & "'"
+            PortraitSchemesRprt.DataDefinition.FormulaFields.Item("BasedOn").Text = "'" & basedon & "'"
 
             PortraitSchemesRprt.SetDataSource(DataSet1)
             Reports.CrystalReportViewer1.ReportSource = PortraitSchemesRprt

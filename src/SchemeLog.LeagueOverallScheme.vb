@@ -21,18 +21,18 @@ Partial Public Class SchemeLog
     Sub LeagueOverallScheme()
 
         'it will base on the Orgnated shown in the combo box
-        Dim Scheme As String = ""
+        Dim RaceType As String = ""
 
-        ' If no radio button is checked Scheme stays empty and only races with an empty RaceType
+        ' If no radio button is checked RaceType stays empty and only races with an empty RaceType
         ' are scored.
         If AllBirdsRadioButton.Checked = True Then
-            Scheme = "E"
+            RaceType = "E"
         ElseIf OtherBirdsRadioButton.Checked = True Then
-            Scheme = "OPEN"
+            RaceType = "OPEN"
         ElseIf YearlingRadioButton.Checked = True Then
-            Scheme = "YEARLINGS"
+            RaceType = "YEARLINGS"
         ElseIf TrainingRadioButton.Checked = True Then
-            Scheme = "TRAINING"
+            RaceType = "TRAINING"
         End If
         ' Both tables are cleared so a rerun doesn't add onto totals from the last run.
         DataSet1.GetSchemeLog.Clear()
@@ -66,7 +66,7 @@ Partial Public Class SchemeLog
             End If
             If SchemeCond.Count > 0 Then
                 Dim OverallRaceRslt As EnumerableRowCollection(Of DataSet1.RaceProgramRow) = From myquery In DataSet1.RaceProgram
-                                              Where (myquery.RaceType = Scheme Or Scheme = "E")
+                                              Where (myquery.RaceType = RaceType Or RaceType = "E")
                                               Select myquery
 
                 Dim NoOfRaces As Integer = 0
@@ -80,9 +80,9 @@ Partial Public Class SchemeLog
                                            Select myquery
                                            Order By myquery.Velocity Descending
                                            Take NoOfBirds
-                    ' bkno holds the members already placed in this race only, so it starts empty
+                    ' PlacedMembers holds the members already placed in this race only, so it starts empty
                     ' for each race.
-                    Dim bkno As New List(Of String)
+                    Dim PlacedMembers As New List(Of String)
                     Dim NoPoints As Integer = NoOfBirds
                     For Each RacePointsRslt In DRacePoints
 
@@ -97,21 +97,21 @@ Partial Public Class SchemeLog
                         ' First bird system, a member's second and later birds in the same race
                         ' score 1 point each, not their place points.
                         If SchemeCond.First().FirstBirdCounts = True Then
-                            If bkno.Contains(RacePointsRslt.MemberNo) = True Then
+                            If PlacedMembers.Contains(RacePointsRslt.MemberNo) = True Then
                                 DRacePointsCmp.Points = 1
                             End If
 
-                            bkno.Add(RacePointsRslt.MemberNo)
+                            PlacedMembers.Add(RacePointsRslt.MemberNo)
 
                         End If
 
                         ' Single bird system, only a member's first bird in a race scores and any
                         ' later bird of theirs scores 0.
                         If SchemeCond.First().SingleBird = True AndAlso SchemeCond.First().FirstBirdCounts = False Then
-                            If bkno.Contains(RacePointsRslt.MemberNo) = True Then
+                            If PlacedMembers.Contains(RacePointsRslt.MemberNo) = True Then
                                 DRacePointsCmp.Points = 0
                             End If
-                            bkno.Add(RacePointsRslt.MemberNo)
+                            PlacedMembers.Add(RacePointsRslt.MemberNo)
                         End If
 
 
@@ -128,22 +128,22 @@ Partial Public Class SchemeLog
                                Group By myquery.MemNo
                                     Into Sum(myquery.Points)
                                Order By Sum Descending
-                Dim DrPnts As String = "", sName As String = "", DNoOfPoints As Integer = 0
+                Dim MemberNo As String = "", sName As String = "", DNoOfPoints As Integer = 0
                 For Each Ln In DRacePointsRslt
                     Dim DMemNo As String = Ln.MemNo
                     Dim LoftnmQry As EnumerableRowCollection(Of DataSet1.MembersRow) = From myquery In DataSet1.Members
                                                   Where myquery.MemberNo = DMemNo
                                                   Select myquery
 
-                    ' DrPnts has to be set before anything that can throw, because the catch uses
+                    ' MemberNo has to be set before anything that can throw, because the catch uses
                     ' it to find the member's row.
                     Try
-                        DrPnts = Ln.MemNo
+                        MemberNo = Ln.MemNo
                         sName = If(LoftnmQry.Any(), LoftnmQry.First().LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = DMemNo).First().MemName)
                         DNoOfPoints = Ln.Sum
 
                         Dim SchOverallCmp = DataSet1.GetOverallLog.NewGetOverallLogRow
-                        SchOverallCmp.MemNo = DrPnts
+                        SchOverallCmp.MemNo = MemberNo
                         SchOverallCmp.MemName = sName
                         SchOverallCmp.Kort = DNoOfPoints
                         DataSet1.GetOverallLog.Rows.Add(SchOverallCmp)
@@ -152,7 +152,7 @@ Partial Public Class SchemeLog
 
                         GetOverallLogBindingSource.CancelEdit()
                         Dim OverallLogUpdt As EnumerableRowCollection(Of DataSet1.GetOverallLogRow) = From myquery In DataSet1.GetOverallLog
-                                                         Where myquery.MemNo = DrPnts
+                                                         Where myquery.MemNo = MemberNo
                                                          Select myquery
                         For Each OverLogUpdt In OverallLogUpdt
                             OverLogUpdt.Kort = DNoOfPoints
@@ -170,7 +170,7 @@ Partial Public Class SchemeLog
                 ' Second pass, same races and scheme as the first, totals go into the Middle
                 ' column.
                 Dim OverallRaceRsltM As EnumerableRowCollection(Of DataSet1.RaceProgramRow) = From myquery In DataSet1.RaceProgram
-                                              Where (myquery.RaceType = Scheme Or Scheme = "E")
+                                              Where (myquery.RaceType = RaceType Or RaceType = "E")
                                               Select myquery
 
                 NoOfRaces = 0
@@ -182,7 +182,7 @@ Partial Public Class SchemeLog
                                            Select myquery
                                            Order By myquery.Velocity Descending
                                            Take NoOfBirds
-                    Dim bkno As New List(Of String)
+                    Dim PlacedMembers As New List(Of String)
                     Dim NoPoints As Integer = NoOfBirds
                     For Each RacePointsRslt In DRacePoints
 
@@ -195,19 +195,19 @@ Partial Public Class SchemeLog
                         DRacePointsCmp.Points = NoPoints
 
                         If SchemeCond.First().FirstBirdCounts = True Then
-                            If bkno.Contains(RacePointsRslt.MemberNo) = True Then
+                            If PlacedMembers.Contains(RacePointsRslt.MemberNo) = True Then
                                 DRacePointsCmp.Points = 1
                             End If
 
-                            bkno.Add(RacePointsRslt.MemberNo)
+                            PlacedMembers.Add(RacePointsRslt.MemberNo)
 
                         End If
 
                         If SchemeCond.First().SingleBird = True AndAlso SchemeCond.First().FirstBirdCounts = False Then
-                            If bkno.Contains(RacePointsRslt.MemberNo) = True Then
+                            If PlacedMembers.Contains(RacePointsRslt.MemberNo) = True Then
                                 DRacePointsCmp.Points = 0
                             End If
-                            bkno.Add(RacePointsRslt.MemberNo)
+                            PlacedMembers.Add(RacePointsRslt.MemberNo)
                         End If
 
 
@@ -220,7 +220,7 @@ Partial Public Class SchemeLog
                                    Into Sum(myquery.Points)
                               Order By Sum Descending
 
-                DrPnts = ""
+                MemberNo = ""
                 sName = ""
                 DNoOfPoints = 0
                 For Each LnM In DRacePointsRsltM
@@ -229,12 +229,12 @@ Partial Public Class SchemeLog
                                                   Where myquery.MemberNo = DMemNo
                                                   Select myquery
                     Try
-                        DrPnts = LnM.MemNo
+                        MemberNo = LnM.MemNo
                         sName = If(LoftnmQry.Any(), LoftnmQry.First().LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = DMemNo).First().MemName)
                         DNoOfPoints = LnM.Sum
 
                         Dim SchOverallCmp = DataSet1.GetOverallLog.NewGetOverallLogRow
-                        SchOverallCmp.MemNo = DrPnts
+                        SchOverallCmp.MemNo = MemberNo
                         SchOverallCmp.MemName = sName
                         SchOverallCmp.Middle = DNoOfPoints
                         DataSet1.GetOverallLog.Rows.Add(SchOverallCmp)
@@ -243,7 +243,7 @@ Partial Public Class SchemeLog
 
                         GetOverallLogBindingSource.CancelEdit()
                         Dim OverallLogUpdt As EnumerableRowCollection(Of DataSet1.GetOverallLogRow) = From myquery In DataSet1.GetOverallLog
-                                                         Where myquery.MemNo = DrPnts
+                                                         Where myquery.MemNo = MemberNo
                                                          Select myquery
                         For Each OverLogUpdt In OverallLogUpdt
                             OverLogUpdt.Middle = DNoOfPoints
@@ -257,7 +257,7 @@ Partial Public Class SchemeLog
 
                 ' Third pass, same races and scheme, totals go into the Lank column.
                 Dim OverallRaceRsltL As EnumerableRowCollection(Of DataSet1.RaceProgramRow) = From myquery In DataSet1.RaceProgram
-                                              Where (myquery.RaceType = Scheme Or Scheme = "E")
+                                              Where (myquery.RaceType = RaceType Or RaceType = "E")
                                               Select myquery
 
                 NoOfRaces = 0
@@ -269,7 +269,7 @@ Partial Public Class SchemeLog
                                            Select myquery
                                            Order By myquery.Velocity Descending
                                            Take NoOfBirds
-                    Dim bkno As New List(Of String)
+                    Dim PlacedMembers As New List(Of String)
                     Dim NoPoints As Integer = NoOfBirds
                     For Each RacePointsRslt In DRacePoints
 
@@ -282,19 +282,19 @@ Partial Public Class SchemeLog
                         DRacePointsCmp.Points = NoPoints
 
                         If SchemeCond.First().FirstBirdCounts = True Then
-                            If bkno.Contains(RacePointsRslt.MemberNo) = True Then
+                            If PlacedMembers.Contains(RacePointsRslt.MemberNo) = True Then
                                 DRacePointsCmp.Points = 1
                             End If
 
-                            bkno.Add(RacePointsRslt.MemberNo)
+                            PlacedMembers.Add(RacePointsRslt.MemberNo)
 
                         End If
 
                         If SchemeCond.First().SingleBird = True AndAlso SchemeCond.First().FirstBirdCounts = False Then
-                            If bkno.Contains(RacePointsRslt.MemberNo) = True Then
+                            If PlacedMembers.Contains(RacePointsRslt.MemberNo) = True Then
                                 DRacePointsCmp.Points = 0
                             End If
-                            bkno.Add(RacePointsRslt.MemberNo)
+                            PlacedMembers.Add(RacePointsRslt.MemberNo)
                         End If
 
 
@@ -307,7 +307,7 @@ Partial Public Class SchemeLog
                                    Into Sum(myquery.Points)
                               Order By Sum Descending
 
-                DrPnts = ""
+                MemberNo = ""
                 sName = ""
                 DNoOfPoints = 0
                 For Each LnL In DRacePointsRsltL
@@ -316,12 +316,12 @@ Partial Public Class SchemeLog
                                                   Where myquery.MemberNo = DMemNo
                                                   Select myquery
                     Try
-                        DrPnts = LnL.MemNo
+                        MemberNo = LnL.MemNo
                         sName = If(LoftnmQry.Any(), LoftnmQry.First().LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = DMemNo).First().MemName)
                         DNoOfPoints = LnL.Sum
 
                         Dim SchOverallCmp = DataSet1.GetOverallLog.NewGetOverallLogRow
-                        SchOverallCmp.MemNo = DrPnts
+                        SchOverallCmp.MemNo = MemberNo
                         SchOverallCmp.MemName = sName
                         SchOverallCmp.Lank = DNoOfPoints
                         DataSet1.GetOverallLog.Rows.Add(SchOverallCmp)
@@ -330,7 +330,7 @@ Partial Public Class SchemeLog
 
                         GetOverallLogBindingSource.CancelEdit()
                         Dim OverallLogUpdt As EnumerableRowCollection(Of DataSet1.GetOverallLogRow) = From myquery In DataSet1.GetOverallLog
-                                                         Where myquery.MemNo = DrPnts
+                                                         Where myquery.MemNo = MemberNo
                                                          Select myquery
                         For Each OverLogUpdt In OverallLogUpdt
                             OverLogUpdt.Lank = DNoOfPoints

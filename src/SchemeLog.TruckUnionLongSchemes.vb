@@ -25,8 +25,8 @@ Partial Public Class SchemeLog
         Dim RaceCount As Integer = 0
         If Schemes.Count > 0 Then
             ' Each row is one race, matched to results by its Race1 and Race2 pair.
-            Dim DistinctYears = (From row In Me.DataSet1.TruckRaceProgram Where row.Category = "LONG DISTANCE" Select row)
-            For Each row In DistinctYears
+            Dim LongRaces = (From row In Me.DataSet1.TruckRaceProgram Where row.Category = "LONG DISTANCE" Select row)
+            For Each row In LongRaces
                 Dim Race1 = row.Race1
                 Dim Race2 = row.Race2
                 ' RaceCount picks the R column for this race. It follows the same row order as the
@@ -57,7 +57,7 @@ Partial Public Class SchemeLog
                 DataSet1.GetSchemeLog.Clear()
                 ' GetSchemeLog holds one race at a time and is emptied for each race. SchemeLog is
                 ' cleared only at the start, so it gathers every race's column.
-                Dim tempList As New List(Of String)()
+                Dim PlacedMembers As New List(Of String)()
                 Dim tempPoints As Integer = MaxPoints
                 ' Points go by finishing position. With MaxPoints 5, the five fastest birds get 5,
                 ' 4, 3, 2 and 1.
@@ -69,19 +69,19 @@ Partial Public Class SchemeLog
                     gsl.Points = tempPoints
                     ' With MaxPoints 5 and birds A, A, B in that order, first bird system gives A
                     ' 5 then 1 and B 3, so A totals 6. Under single bird A's second bird scores 0
-                    ' and A totals 5. Both rules share tempList; if both flags are set, repeat
+                    ' and A totals 5. Both rules share PlacedMembers; if both flags are set, repeat
                     ' birds score as first bird.
                     If Schemes.First.FirstBirdCounts = True Then
-                        If tempList.Contains(r.MemberNo) Then
+                        If PlacedMembers.Contains(r.MemberNo) Then
                             gsl.Points = 1
                         End If
-                        tempList.Add(r.MemberNo)
+                        PlacedMembers.Add(r.MemberNo)
                     End If
                     If Schemes.First.SingleBird = True AndAlso Schemes.First.FirstBirdCounts = False Then
-                        If tempList.Contains(r.MemberNo) Then
+                        If PlacedMembers.Contains(r.MemberNo) Then
                             gsl.Points = 0
                         End If
-                        tempList.Add(r.MemberNo)
+                        PlacedMembers.Add(r.MemberNo)
                     End If
                     DataSet1.GetSchemeLog.Rows.Add(gsl)
 
@@ -102,7 +102,7 @@ Partial Public Class SchemeLog
                 '---------------------------------------------------
                 For Each mem In GroupedResults
                     ' Keeps this race's member number for matching existing log rows in the catch.
-                    Dim womem = mem.MemNo
+                    Dim MemberNo = mem.MemNo
                     ' This query runs only when Mems.First is called below, after CurrentMemNo has
                     ' been set to this member. If CurrentMemNo were assigned after that call, the
                     ' lookup would fetch the previous member's loft name.
@@ -156,7 +156,7 @@ Partial Public Class SchemeLog
                         ' race. MemPoints must be assigned before the row is added for this to
                         ' carry the right number.
                         SchemeLogBindingSource.CancelEdit()
-                        Dim drs = (From logRow In Me.DataSet1.SchemeLog Where logRow.MemNo = womem Select logRow)
+                        Dim drs = (From logRow In Me.DataSet1.SchemeLog Where logRow.MemNo = MemberNo Select logRow)
 
                         For Each Dr In drs
                             Select Case RaceCount

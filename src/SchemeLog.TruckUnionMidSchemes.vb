@@ -80,7 +80,7 @@ Partial Public Class SchemeLog
 
                 ' This records members who have already scored in this race. Both the first-bird
                 ' and single-bird rules read it.
-                Dim List As New List(Of String)
+                Dim PlacedMembers As New List(Of String)
 
                 Dim nPoints As Integer = NumPoints
 
@@ -98,19 +98,19 @@ Partial Public Class SchemeLog
                     ' First-bird rule: a member's later birds score 1 instead of their position's
                     ' points. If member A places 1st and 3rd with MaxPoints 5, A gets 5 + 1.
                     If qr.First.FirstBirdCounts = True Then
-                        If List.Contains(s.MemberNo) Then
+                        If PlacedMembers.Contains(s.MemberNo) Then
                             r.Points = 1
                         End If
-                        List.Add(s.MemberNo)
+                        PlacedMembers.Add(s.MemberNo)
                     End If
 
                     ' Single-bird rule: a member's later birds score 0 but still use up their
                     ' position, so the next member's bird gets that position's points.
                     If qr.First.SingleBird = True And qr.First.FirstBirdCounts = False Then
-                        If List.Contains(s.MemberNo) Then
+                        If PlacedMembers.Contains(s.MemberNo) Then
                             r.Points = 0
                         End If
-                        List.Add(s.MemberNo)
+                        PlacedMembers.Add(s.MemberNo)
                     End If
 
                     Me.DataSet1.GetSchemeLog.Rows.Add(r)
@@ -125,7 +125,7 @@ Partial Public Class SchemeLog
                            Order By Sum Descending
 
                 Dim MemNo As String = ""
-                Dim Mem As String = ""
+                Dim LoftName As String = ""
                 Dim MemSum As Integer = 0
                 For Each s In qSum
                     Dim CurMemNo As String = s.MNo
@@ -140,12 +140,12 @@ Partial Public Class SchemeLog
                         ' MemNo is set before the lookups that can throw, so the Catch searches
                         ' for this member.
                         MemNo = s.MNo
-                        Mem = If(qMem.Any, qMem.First.LoftName, (From g In Me.DataSet1.GetSchemeLog Where g.MemNo = s.MNo).First.MemName)
+                        LoftName = If(qMem.Any, qMem.First.LoftName, (From g In Me.DataSet1.GetSchemeLog Where g.MemNo = s.MNo).First.MemName)
                         MemSum = s.Sum
                         Dim r As DataSet1.SchemeLogRow = Me.DataSet1.SchemeLog.NewSchemeLogRow
 
                         r.MemNo = MemNo
-                        r.MemName = Mem
+                        r.MemName = LoftName
 
                         ' Programme positions above 16 set no column.
                         Select Case ctr

@@ -47,8 +47,8 @@ Partial Public Class SchemeLog
         End If
 
         ' MaxPoints is both how many finishers are taken per race and the points for the fastest.
-        ' Take(MaxRaces) keeps the award from MaxPoints down to 1.
-        Dim MaxRaces = SchemeRows.First.MaxPoints
+        ' Take(MaxPoints) keeps the award from MaxPoints down to 1.
+        Dim MaxPoints = SchemeRows.First.MaxPoints
 
 
         Dim ResultsRows As System.Collections.Generic.IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
@@ -80,7 +80,7 @@ Partial Public Class SchemeLog
                     ResultsRows = (From RR In DataSet1.RaceResults
                                       Where (RR.RaceName = Race1 Or RR.RaceName = Race2) And RR.League <> "JUNIORS"
                                       Order By RR.Velocity Descending
-                                      ).Take(MaxRaces)
+                                      ).Take(MaxPoints)
 
                 End If
 
@@ -91,7 +91,7 @@ Partial Public Class SchemeLog
                     ResultsRows = (From RR In DataSet1.RaceResults
                                       Where (RR.RaceName = Race1 Or RR.RaceName = Race2)
                                       Order By RR.Velocity Descending
-                                      ).Take(MaxRaces)
+                                      ).Take(MaxPoints)
 
                 End If
 
@@ -100,7 +100,7 @@ Partial Public Class SchemeLog
                     ResultsRows = (From RR In DataSet1.RaceResults
                                       Where (RR.RaceName = Race1 Or RR.RaceName = Race2) And RR.League = SchemeComboBox.Text
                                       Order By RR.Velocity Descending
-                                      ).Take(MaxRaces)
+                                      ).Take(MaxPoints)
 
                 End If
 
@@ -110,9 +110,9 @@ Partial Public Class SchemeLog
 
                 ' Members seen so far in this race only, so the repeat-bird rules reset for each
                 ' race.
-                Dim FirstList As List(Of String) = New List(Of String)
+                Dim PlacedMembers As List(Of String) = New List(Of String)
 
-                Dim Point As Integer = MaxRaces
+                Dim Point As Integer = MaxPoints
 
                 ' Rows arrive fastest first, so a member's first row in a race is their fastest
                 ' bird. Points drop by one for every row, repeats included. With MaxPoints 5 and
@@ -133,19 +133,19 @@ Partial Public Class SchemeLog
                     ' Under first-bird rules, a member's second and later birds in the same race
                     ' score 1 each, not their rank points.
                     If SchemeRows.First.FirstBirdCounts Then
-                        If FirstList.Contains(Row.MemberNo) Then
+                        If PlacedMembers.Contains(Row.MemberNo) Then
                             iMemRow.Points = 1
                         End If
-                        FirstList.Add(Row.MemberNo)
+                        PlacedMembers.Add(Row.MemberNo)
                     End If
 
                     ' Under single-bird rules, a member's birds after the first score 0, but they
                     ' still use up a rank, so slower members do not move up.
                     If SchemeRows.First.SingleBird AndAlso Not SchemeRows.First.FirstBirdCounts Then
-                        If FirstList.Contains(Row.MemberNo) Then
+                        If PlacedMembers.Contains(Row.MemberNo) Then
                             iMemRow.Points = 0
                         End If
-                        FirstList.Add(Row.MemberNo)
+                        PlacedMembers.Add(Row.MemberNo)
                     End If
 
                     DataSet1.GetSchemeLog.Rows.Add(iMemRow)
@@ -299,10 +299,10 @@ Partial Public Class SchemeLog
         Dim TRacePrograms = From TRR In DataSet1.TruckRaceProgram Where TRR.Category = "SHORT DISTANCE"
                      Select TRR
 
-        Dim PTC As Integer = 0
+        Dim HeadingCount As Integer = 0
 
         ' More than 8 races needs the landscape sheet with 16 heading fields. The portrait sheet
-        ' has only 8. The two conditions exclude each other, so PTC starts at 0 in whichever
+        ' has only 8. The two conditions exclude each other, so HeadingCount starts at 0 in whichever
         ' branch runs.
         If TRacePrograms.Count > 8 Then 'Use Landscape Sheme Sheet
 
@@ -312,9 +312,9 @@ Partial Public Class SchemeLog
                 ' Headings keep only the first six characters of the race name so they fit the
                 ' column. Mid returns shorter names whole.
                 Dim RaceName As String = Replace(Mid(iRow.RaceName, 1, 6), "'", "''")
-                PTC = PTC + 1
+                HeadingCount = HeadingCount + 1
 
-                Select Case PTC
+                Select Case HeadingCount
 
                     Case Is = 1
                         ' The value is wrapped in single quotes so the formula field holds a
@@ -405,9 +405,9 @@ Partial Public Class SchemeLog
             For Each iRow In TRacePrograms
 
                 Dim RaceName As String = Replace(Mid(iRow.RaceName, 1, 6), "'", "''")
-                PTC = PTC + 1
+                HeadingCount = HeadingCount + 1
 
-                Select Case PTC
+                Select Case HeadingCount
 
                     Case Is = 1
                         PortraitSchemesRprt.DataDefinition.FormulaFields.Item("Race1").Text() = "'" & RaceName & "'"
