@@ -56,7 +56,7 @@ Partial Public Class SchemeLog
 
                 ' Cleared per race so the grouping below totals only this race.
                 DataSet1.GetSchemeLog.Clear()
-                Dim Did As New List(Of String)
+                Dim PlacedMembers As New List(Of String)
                 Dim Points As Integer = Pts
                 For Each rs In RRs
                     Dim rw = DataSet1.GetSchemeLog.NewGetSchemeLogRow
@@ -67,15 +67,15 @@ Partial Public Class SchemeLog
                     ' First-bird rule: a member's second and later birds score 1 each. Points
                     ' still drops for them, so the places they take are used up.
                     If sch.First.FirstBirdCounts Then
-                        If Did.Contains(rs.MemberNo) = True Then rw.Points = 1
-                        Did.Add(rs.MemberNo)
+                        If PlacedMembers.Contains(rs.MemberNo) = True Then rw.Points = 1
+                        PlacedMembers.Add(rs.MemberNo)
                     End If
                     ' Single-bird rule: a member's later birds score 0. Example with MaxPoints 5
                     ' and one member 1st and 3rd: 5 + 1 = 6 under first bird, 5 + 0 = 5 under
                     ' single bird.
                     If sch.First.SingleBird AndAlso Not sch.First.FirstBirdCounts Then
-                        If Did.Contains(rs.MemberNo) = True Then rw.Points = 0
-                        Did.Add(rs.MemberNo)
+                        If PlacedMembers.Contains(rs.MemberNo) = True Then rw.Points = 0
+                        PlacedMembers.Add(rs.MemberNo)
                     End If
                     DataSet1.GetSchemeLog.Rows.Add(rw)
                     Points = Points - 1
@@ -86,21 +86,21 @@ Partial Public Class SchemeLog
                            Group By log.MemNo Into Sum(log.Points)).OrderByDescending(Function(t) t.Sum)
 
 
-                Dim No As String = ""
-                Dim namex As String = ""
+                Dim MemberNo As String = ""
+                Dim LoftName As String = ""
                 Dim totx As Integer = 0
                 For Each m In Merged
                     ' The log name comes from Members; a member missing from Members takes the
                     ' name from the race result.
                     Dim p1 = From mem In DataSet1.Members Where mem.MemberNo = m.MemNo Select mem
                     Try
-                        ' No is set first so the catch below can find this member's rows.
-                        No = m.MemNo
-                        namex = If(p1.Any, p1.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = m.MemNo Select g.MemName).First)
+                        ' MemberNo is set first so the catch below can find this member's rows.
+                        MemberNo = m.MemNo
+                        LoftName = If(p1.Any, p1.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = m.MemNo Select g.MemName).First)
                         totx = m.Sum
                         Dim lrw = DataSet1.SchemeLog.NewSchemeLogRow
-                        lrw.MemNo = No
-                        lrw.MemName = namex
+                        lrw.MemNo = MemberNo
+                        lrw.MemName = LoftName
                         ' An x above 16 matches no case, so the row is added with names only.
                         Select Case x
                             Case 1 : lrw.R1 = m.Sum
@@ -124,7 +124,7 @@ Partial Public Class SchemeLog
                         SchemeLogBindingSource.EndEdit()
                     Catch ex As Exception
                         SchemeLogBindingSource.CancelEdit()
-                        Dim c = From tot In DataSet1.SchemeLog Where tot.MemNo = No Select tot
+                        Dim c = From tot In DataSet1.SchemeLog Where tot.MemNo = MemberNo Select tot
                         For Each t In c
                             Select Case x
                                 Case 1 : t.R1 = totx

@@ -24,8 +24,8 @@ Partial Public Class SchemeLog
 
         ' Only the first matching scheme is used, both for points and for the
         ' first-bird or single-bird rules.
-        Dim Qualify As Integer = (SchemeCurs.First.MaxPoints)
-        Dim X, Loft As String
+        Dim MaxPoints As Integer = (SchemeCurs.First.MaxPoints)
+        Dim MemberNo, Loft As String
         Dim Reccount As Integer
         Dim ScAmount As Integer
         If SchemeCurs.Count > 0 Then
@@ -43,13 +43,13 @@ Partial Public Class SchemeLog
                     ' Birds with no speed are left out, so they take no place and score nothing.
                     Resultscurs = (From RC In DataSet1.RaceResults
                     Where (RC.RaceName = K.Race1 Or RC.RaceName = K.Race2) And RC.Club = OrganisationComboBox.Text And RC.Velocity > 0
-                    Select RC Order By RC.Velocity Descending).Take(Qualify)
+                    Select RC Order By RC.Velocity Descending).Take(MaxPoints)
                 End If
 
                 If Not LeagueRadioButton.Checked And Settings1.Default.IncludeJuniors Then
                     Resultscurs = (From RC In DataSet1.RaceResults
                     Where (RC.RaceName = K.Race1 Or RC.RaceName = K.Race2) And RC.Club = OrganisationComboBox.Text And RC.Velocity > 0
-                    Select RC Order By RC.Velocity Descending).Take(Qualify)
+                    Select RC Order By RC.Velocity Descending).Take(MaxPoints)
 
                 End If
 
@@ -58,19 +58,19 @@ Partial Public Class SchemeLog
                     ' SchemeComboBox.
                     Resultscurs = (From RC In DataSet1.RaceResults
                                    Where (RC.RaceName = K.Race1 Or RC.RaceName = K.Race2) And RC.League = SchemeComboBox.Text And RC.Club = OrganisationComboBox.Text And RC.Velocity > 0
-                                    Select RC Order By RC.Velocity Descending).Take(Qualify)
+                                    Select RC Order By RC.Velocity Descending).Take(MaxPoints)
 
                 End If
 
 
                 ' Cleared for each race so the grouping below sums only this race's birds.
                 DataSet1.GetSchemeLog.Clear()
-                ' Points fall by one per place, from Qualify down to 1, because Take(Qualify)
-                ' returns at most Qualify birds. With Qualify = 5 and order A, B, A, C, A,
+                ' Points fall by one per place, from MaxPoints down to 1, because Take(MaxPoints)
+                ' returns at most MaxPoints birds. With MaxPoints = 5 and order A, B, A, C, A,
                 ' all-bird gives A 5+3+1 = 9, B 4, C 2. First-bird gives A 5+1+1 = 7. Single-bird
                 ' gives A 5.
-                Dim PntsRec As Integer = Qualify
-                Dim LibList As New List(Of String) 'variable declaration
+                Dim PntsRec As Integer = MaxPoints
+                Dim PlacedMembers As New List(Of String) 'variable declaration
 
                 For Each h11 In Resultscurs
                     Dim Rsltrec2 As DataSet1.GetSchemeLogRow
@@ -86,20 +86,20 @@ Partial Public Class SchemeLog
                     ' Under first-bird rules, a member's best bird keeps its place points and each
                     ' later bird of that member scores 1.
                     If SchemeCurs.First.FirstBirdCounts = True Then  'SCHEMES TYPE BASED FIRST BIRD
-                        If LibList.Contains(h11.MemberNo) Then 'FIRST BIRD
+                        If PlacedMembers.Contains(h11.MemberNo) Then 'FIRST BIRD
                             Rsltrec2.Points = 1
                         End If
-                        LibList.Add(h11.MemberNo)
+                        PlacedMembers.Add(h11.MemberNo)
                     End If
 
                     ' Under single-bird rules, only the member's best bird scores and later birds
                     ' score 0. The bird still keeps its place, so the members behind it get fewer
                     ' points.
                     If SchemeCurs.First.SingleBird = True And Not SchemeCurs.First.FirstBirdCounts Then
-                        If LibList.Contains(h11.MemberNo) Then
+                        If PlacedMembers.Contains(h11.MemberNo) Then
                             Rsltrec2.Points = 0
                         End If
-                        LibList.Add(h11.MemberNo)
+                        PlacedMembers.Add(h11.MemberNo)
                     End If
 
                     DataSet1.GetSchemeLog.Rows.Add(Rsltrec2)
@@ -112,7 +112,7 @@ Partial Public Class SchemeLog
                 ' member's birds.
                 Dim RCurs2 = From Rt6 In DataSet1.GetSchemeLog Group Rt6 By Key = Rt6.MemNo Into Gr = Group
             Select MemNo = Key, Sum = Gr.Sum(Function(Rt6) Rt6.Points) Order By Sum Descending
-                X = ""
+                MemberNo = ""
                 Loft = ""
                 ScAmount = 0
                 For Each h22 In RCurs2
@@ -123,16 +123,16 @@ Partial Public Class SchemeLog
                                   MB.MemberNo = h22.MemNo
                     Select MB
 
-                    ' X and ScAmount are set before anything else in the row can fail, because the
+                    ' MemberNo and ScAmount are set before anything else in the row can fail, because the
                     ' catch block uses them to find this member's existing SchemeLog row and write
                     ' this race's figure into it.
                     Try
-                        X = h22.MemNo
+                        MemberNo = h22.MemNo
                         Loft = If(MembCursY1.Any, MembCursY1.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = h22.MemNo).First.MemName)
                         ScAmount = h22.Sum
                         Dim Rsltrec As DataSet1.SchemeLogRow
                         Rsltrec = DataSet1.SchemeLog.NewSchemeLogRow
-                        Rsltrec.MemNo = X
+                        Rsltrec.MemNo = MemberNo
                         Rsltrec.MemName = Loft
                         ' Reccount is the 1-based position of the race in TruckRaceProgram and
                         ' picks the R column. Only races 1 to 16 have a column; a 17th race or
@@ -178,7 +178,7 @@ Partial Public Class SchemeLog
                         Me.SchemeLogBindingSource.CancelEdit()
 
                         Dim Rsltrec = From SC In DataSet1.SchemeLog
-                      Where SC.MemNo = X
+                      Where SC.MemNo = MemberNo
                       Select SC
 
                         For Each Ms As DataSet1.SchemeLogRow In Rsltrec
@@ -309,19 +309,19 @@ Partial Public Class SchemeLog
             End If
 
             'BASED ON
-            Dim P As String = ""
+            Dim BasedOn As String = ""
             ' The heading checks first-bird before single-bird, matching the order in which the
             ' points rules above are applied.
             If SchemeCurs.First.FirstBirdCounts = True Then
-                P = "FIRST BIRD SYSTEM"
+                BasedOn = "FIRST BIRD SYSTEM"
             ElseIf SchemeCurs.First.SingleBird = True Then
 
-                P = "SINGLE BIRD SYSTEM"
+                BasedOn = "SINGLE BIRD SYSTEM"
             Else
-                P = "ALL BIRD SYSTEM"
+                BasedOn = "ALL BIRD SYSTEM"
             End If
 
-            SchemesRprt.DataDefinition.FormulaFields("BasedOn").Text = "'" & P & "'"
+            SchemesRprt.DataDefinition.FormulaFields("BasedOn").Text = "'" & BasedOn & "'"
 
 
             ' The whole DataSet is passed, so the report reads the SchemeLog built above.
@@ -375,17 +375,17 @@ Partial Public Class SchemeLog
             End If
 
             'BASED ON
-            Dim P As String = ""
+            Dim BasedOn As String = ""
             If SchemeCurs.First.FirstBirdCounts = True Then
-                P = "FIRST BIRD SYSTEM"
+                BasedOn = "FIRST BIRD SYSTEM"
             ElseIf SchemeCurs.First.SingleBird = True Then
 
-                P = "SINGLE BIRD SYSTEM"
+                BasedOn = "SINGLE BIRD SYSTEM"
             Else
-                P = "ALL BIRD SYSTEM"
+                BasedOn = "ALL BIRD SYSTEM"
             End If
 
-            PortraitSchemesRprt.DataDefinition.FormulaFields("BasedOn").Text = "'" & P & "'"
+            PortraitSchemesRprt.DataDefinition.FormulaFields("BasedOn").Text = "'" & BasedOn & "'"
 
 
             PortraitSchemesRprt.SetDataSource(Me.DataSet1)

@@ -86,33 +86,33 @@ Partial Public Class SchemeLog
                 ' Overall rows are added in that order.
                 Dim AverageQuery = (From LG In DataSet1.GetSchemeLog Group By LG.MemNo _
                                     Into Sum = Sum(LG.Points) Order By Sum Descending)
-                Dim GetMem = ""
-                Dim NameGet As String = ""
-                Dim NumbGet As Integer = 0
+                Dim HandledMemberNo = ""
+                Dim LoftName As String = ""
+                Dim TotalPoints As Integer = 0
                 For Each RR In AverageQuery
-                    Dim MemGet = RR.MemNo
-                    Dim Mem1Qy = From MQ In DataSet1.Members Where MQ.MemberNo = MemGet
+                    Dim QueryMemberNo = RR.MemNo
+                    Dim Mem1Qy = From MQ In DataSet1.Members Where MQ.MemberNo = QueryMemberNo
                                  Select MQ
                     ' If adding the row throws, the catch writes the total onto any row already
                     ' held for this member, so a member met in an earlier pass ends up with one
-                    ' row carrying several columns. GetMem is set before the member lookup so the
+                    ' row carrying several columns. HandledMemberNo is set before the member lookup so the
                     ' catch still knows which member it was handling.
                     Try
-                        GetMem = RR.MemNo
-                        NameGet = If(Mem1Qy.Any(), Mem1Qy(0).LoftName, (From LG In DataSet1.GetSchemeLog Where LG.MemNo = MemGet Select LG.MemName).First())
-                        NumbGet = RR.Sum
+                        HandledMemberNo = RR.MemNo
+                        LoftName = If(Mem1Qy.Any(), Mem1Qy(0).LoftName, (From LG In DataSet1.GetSchemeLog Where LG.MemNo = QueryMemberNo Select LG.MemName).First())
+                        TotalPoints = RR.Sum
                         Dim SrRow As DataSet1.GetOverallLogRow = DataSet1.GetOverallLog.NewGetOverallLogRow
-                        SrRow.MemNo = GetMem
-                        SrRow.MemName = NameGet
-                        SrRow.Kort = NumbGet
+                        SrRow.MemNo = HandledMemberNo
+                        SrRow.MemName = LoftName
+                        SrRow.Kort = TotalPoints
                         DataSet1.GetOverallLog.Rows.Add(SrRow)
                         GetOverallLogBindingSource.EndEdit()
                     Catch ex As Exception
                         GetOverallLogBindingSource.CancelEdit()
-                        Dim ChangeRows = From CR In DataSet1.GetOverallLog Where CR.MemNo = GetMem
+                        Dim ChangeRows = From CR In DataSet1.GetOverallLog Where CR.MemNo = HandledMemberNo
                                         Select CR
                         For Each Chg In ChangeRows
-                            Chg.Kort = NumbGet
+                            Chg.Kort = TotalPoints
                             GetOverallLogBindingSource.EndEdit()
                         Next
                     End Try
@@ -169,29 +169,29 @@ Partial Public Class SchemeLog
                 Next
                 Dim AverageQuery2 = (From LG In DataSet1.GetSchemeLog Group By LG.MemNo _
                                      Into Sum = Sum(LG.Points) Order By Sum Descending)
-                GetMem = ""
-                NameGet = ""
-                NumbGet = 0
+                HandledMemberNo = ""
+                LoftName = ""
+                TotalPoints = 0
                 For Each RR In AverageQuery2
-                    Dim MemGet = RR.MemNo
-                    Dim Mem1Qy = From MQ In DataSet1.Members Where MQ.MemberNo = MemGet
+                    Dim QueryMemberNo = RR.MemNo
+                    Dim Mem1Qy = From MQ In DataSet1.Members Where MQ.MemberNo = QueryMemberNo
                                  Select MQ
                     Try
-                        GetMem = RR.MemNo
-                        NameGet = If(Mem1Qy.Any(), Mem1Qy(0).LoftName, (From LG In DataSet1.GetSchemeLog Where LG.MemNo = MemGet Select LG.MemName).First())
-                        NumbGet = RR.Sum
+                        HandledMemberNo = RR.MemNo
+                        LoftName = If(Mem1Qy.Any(), Mem1Qy(0).LoftName, (From LG In DataSet1.GetSchemeLog Where LG.MemNo = QueryMemberNo Select LG.MemName).First())
+                        TotalPoints = RR.Sum
                         Dim SrRow As DataSet1.GetOverallLogRow = DataSet1.GetOverallLog.NewGetOverallLogRow
-                        SrRow.MemNo = GetMem
-                        SrRow.MemName = NameGet
-                        SrRow.Middle = NumbGet
+                        SrRow.MemNo = HandledMemberNo
+                        SrRow.MemName = LoftName
+                        SrRow.Middle = TotalPoints
                         DataSet1.GetOverallLog.Rows.Add(SrRow)
                         GetOverallLogBindingSource.EndEdit()
                     Catch ex As Exception
                         GetOverallLogBindingSource.CancelEdit()
-                        Dim ChangeRows = From CR In DataSet1.GetOverallLog Where CR.MemNo = GetMem
+                        Dim ChangeRows = From CR In DataSet1.GetOverallLog Where CR.MemNo = HandledMemberNo
                                          Select CR
                         For Each Chg In ChangeRows
-                            Chg.Middle = NumbGet
+                            Chg.Middle = TotalPoints
                             GetOverallLogBindingSource.EndEdit()
                         Next
                     End Try
@@ -247,29 +247,29 @@ Partial Public Class SchemeLog
                 Next
                 Dim AverageQuery3 = (From LG In DataSet1.GetSchemeLog Group By LG.MemNo _
                                      Into Sum = Sum(LG.Points) Order By Sum Descending)
-                GetMem = ""
-                NameGet = ""
-                NumbGet = 0
+                HandledMemberNo = ""
+                LoftName = ""
+                TotalPoints = 0
                 For Each RR In AverageQuery3
-                    Dim MemGet = RR.MemNo
-                    Dim Mem1Qy = From MQ In DataSet1.Members Where MQ.MemberNo = MemGet
+                    Dim QueryMemberNo = RR.MemNo
+                    Dim Mem1Qy = From MQ In DataSet1.Members Where MQ.MemberNo = QueryMemberNo
                                  Select MQ
                     Try
-                        GetMem = RR.MemNo
-                        NameGet = If(Mem1Qy.Any(), Mem1Qy(0).LoftName, (From LG In DataSet1.GetSchemeLog Where LG.MemNo = MemGet Select LG.MemName).First())
-                        NumbGet = RR.Sum
+                        HandledMemberNo = RR.MemNo
+                        LoftName = If(Mem1Qy.Any(), Mem1Qy(0).LoftName, (From LG In DataSet1.GetSchemeLog Where LG.MemNo = QueryMemberNo Select LG.MemName).First())
+                        TotalPoints = RR.Sum
                         Dim SrRow As DataSet1.GetOverallLogRow = DataSet1.GetOverallLog.NewGetOverallLogRow
-                        SrRow.MemNo = GetMem
-                        SrRow.MemName = NameGet
-                        SrRow.Lank = NumbGet
+                        SrRow.MemNo = HandledMemberNo
+                        SrRow.MemName = LoftName
+                        SrRow.Lank = TotalPoints
                         DataSet1.GetOverallLog.Rows.Add(SrRow)
                         GetOverallLogBindingSource.EndEdit()
                     Catch ex As Exception
                         GetOverallLogBindingSource.CancelEdit()
-                        Dim ChangeRows = From CR In DataSet1.GetOverallLog Where CR.MemNo = GetMem
+                        Dim ChangeRows = From CR In DataSet1.GetOverallLog Where CR.MemNo = HandledMemberNo
                                          Select CR
                         For Each Chg In ChangeRows
-                            Chg.Lank = NumbGet
+                            Chg.Lank = TotalPoints
                             GetOverallLogBindingSource.EndEdit()
                         Next
                     End Try

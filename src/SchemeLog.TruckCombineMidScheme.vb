@@ -24,14 +24,14 @@ Partial Public Class SchemeLog
         ' MaxPoints is both how many results are scored per program row and the points for the
         ' fastest bird; each later bird earns one less. For example, with 5 the birds score 5, 4,
         ' 3, 2, 1.
-        Dim Pos = s.First.MaxPoints
+        Dim MaxPts = s.First.MaxPoints
         If s.Count > 0 Then
-            Dim dbyr = From p In Me.DataSet1.TruckRaceProgram Where p.Category = "MIDDLE DISTANCE"
+            Dim MidRaces = From p In Me.DataSet1.TruckRaceProgram Where p.Category = "MIDDLE DISTANCE"
                       Select p
             ' Ct is the position of the program row and picks the column R1 to R16; rows after the
             ' sixteenth get no column.
             Dim Ct = 0
-            For Each r In dbyr
+            For Each r In MidRaces
                 Dim Race1 = r.Race1
                 Dim Race2 = r.Race2
                 Ct = Ct + 1
@@ -43,14 +43,14 @@ Partial Public Class SchemeLog
                          Where (p.Combine1 = OrganisationComboBox.Text Or p.Combine2 = OrganisationComboBox.Text) _
                          And (p.RaceName = Race1 Or p.RaceName = Race2) _
                          And p.League <> "JUNIORS" Select p
-                         Order By p.Velocity Descending).Take(Pos)
+                         Order By p.Velocity Descending).Take(MaxPts)
                 End If
                 If Not LeagueRadioButton.Checked And Settings1.Default.IncludeJuniors Then
                     rslt = (From p In Me.DataSet1.RaceResults
                        Where (p.Combine1 = OrganisationComboBox.Text Or p.Combine2 = OrganisationComboBox.Text) _
                        And (p.RaceName = Race1 Or p.RaceName = Race2) _
                        Select p
-                       Order By p.Velocity Descending).Take(Pos)
+                       Order By p.Velocity Descending).Take(MaxPts)
                 End If
                 ' League mode matches on the League chosen in SchemeComboBox.
                 If LeagueRadioButton.Checked Then
@@ -58,52 +58,52 @@ Partial Public Class SchemeLog
                            Where p.League = SchemeComboBox.Text _
                            And (p.RaceName = Race1 Or p.RaceName = Race2) _
                            Select p
-                           Order By p.Velocity Descending).Take(Pos)
+                           Order By p.Velocity Descending).Take(MaxPts)
                 End If
 
                 ' Cleared for each program row so the sums below cover only this row's two races.
                 Me.DataSet1.GetSchemeLog.Clear()
-                Dim mlist As New List(Of String)
+                Dim PlacedMembers As New List(Of String)
 
-                Dim bpos = Pos
+                Dim Points = MaxPts
                 For Each item In rslt
                     Dim NewRw = Me.DataSet1.GetSchemeLog.NewGetSchemeLogRow
                     NewRw.MemNo = item.MemberNo
                     NewRw.MemName = item.LoftName
-                    If bpos < 0 Then bpos = 0
-                    NewRw.Points = bpos
+                    If Points < 0 Then Points = 0
+                    NewRw.Points = Points
 
                     ' First-bird rule: a member's first bird gets its full points and each later
                     ' bird gets 1. With MaxPoints 5 and one member placed 1st and 3rd, that member
                     ' scores 5 + 1 = 6, against 5 + 3 = 8 under all-bird rules.
                     If s.First.FirstBirdCounts Then
-                        If mlist.Contains(item.MemberNo) Then
+                        If PlacedMembers.Contains(item.MemberNo) Then
                             NewRw.Points = 1
                         End If
-                        mlist.Add(item.MemberNo)
+                        PlacedMembers.Add(item.MemberNo)
                     End If
                     ' Single-bird rule: only a member's first bird scores, so the same member
                     ' would get 5 + 0 = 5. When both flags are set, the first-bird rule applies.
                     If s.First.SingleBird AndAlso Not s.First.FirstBirdCounts Then
-                        If mlist.Contains(item.MemberNo) Then
+                        If PlacedMembers.Contains(item.MemberNo) Then
                             NewRw.Points = 0
                         End If
-                        mlist.Add(item.MemberNo)
+                        PlacedMembers.Add(item.MemberNo)
                     End If
                     Me.DataSet1.GetSchemeLog.Rows.Add(NewRw)
 
                     ' The points step down for every bird, including birds whose points were
                     ' replaced, so placings are never closed up.
-                    bpos = bpos - 1
+                    Points = Points - 1
                 Next
 
                 ' Total points per member for this program row, highest first.
-                Dim sb = From p In Me.DataSet1.GetSchemeLog
+                Dim MemberTotals = From p In Me.DataSet1.GetSchemeLog
                          Group By MemNo = p.MemNo Into Sum = Sum(p.Points)
                          Order By Sum Descending
 
                 Dim lMemNo = "" : Dim lMemName = "" : Dim lSum = 0
-                For Each mbr In sb
+                For Each mbr In MemberTotals
                     Dim mNo = mbr.MemNo
                     Dim m = Me.DataSet1.Members.Where(Function(p) p.MemberNo = mNo).Select(Function(p) p)
                     ' A failure while building or adding the new row is handled by the catch,
@@ -158,11 +158,11 @@ Partial Public Class SchemeLog
                         ' changed.
                         SchemeLogBindingSource.CancelEdit()
 
-                        Dim spts = From p In Me.DataSet1.SchemeLog
+                        Dim MemberRows = From p In Me.DataSet1.SchemeLog
                                    Where p.MemNo = mNo
                                    Select p
                         ' The sum goes into the same R column as the Ct branch above.
-                        For Each w In spts
+                        For Each w In MemberRows
                             Select Case Ct
                                 Case 1
                                     w.R1 = lSum
@@ -207,12 +207,12 @@ Partial Public Class SchemeLog
 
         ' The number of program rows picks the layout: more than 8 uses the landscape report with
         ' 16 race columns, and up to 8 uses the portrait report with 8.
-        Dim cbyr = From p In Me.DataSet1.TruckRaceProgram Where p.Category = "MIDDLE DISTANCE"
+        Dim HeaderRaces = From p In Me.DataSet1.TruckRaceProgram Where p.Category = "MIDDLE DISTANCE"
                    Select p
 
         Dim Cnt = 0
-        If cbyr.Count > 8 Then
-            For Each rc In cbyr
+        If HeaderRaces.Count > 8 Then
+            For Each rc In HeaderRaces
                 ' Race names are cut to their first 6 characters to fit the column headers.
                 ' Shorter names are kept whole.
                 Dim rName = Replace(Mid(rc.RaceName, 1, 6), "'", "''")
@@ -306,8 +306,8 @@ Partial Public Class SchemeLog
             Reports.Show()
         End If
         ' Cnt is still 0 here because only one of the two layout branches runs.
-        If cbyr.Count <= 8 Then
-            For Each rc In cbyr
+        If HeaderRaces.Count <= 8 Then
+            For Each rc In HeaderRaces
                 Dim rName = Replace(Mid(rc.RaceName, 1, 6), "'", "''")
                 Cnt = Cnt + 1
                 Select Case Cnt

@@ -63,34 +63,34 @@ Partial Public Class SchemeLog
 
                     ' Rebuilt for each race, so the first-bird and single-bird rules only look at
                     ' birds within the same race.
-                    Dim PointsList As New List(Of String)
+                    Dim PlacedMembers As New List(Of String)
 
                     Dim Points As Integer = Max
                     ' Points fall by one per finishing place, starting at MaxPoints. With
                     ' MaxPoints 10, the fastest ten birds get 10, 9, ... 1. Take(Max) stops before
                     ' Points can reach zero.
                     For Each N In ResultsQuery
-                        Dim Zz As DataSet1.GetSchemeLogRow = Me.DataSet1.GetSchemeLog.NewGetSchemeLogRow
-                        Zz.MemNo = N.MemberNo
-                        Zz.MemName = N.LoftName
+                        Dim LogRow As DataSet1.GetSchemeLogRow = Me.DataSet1.GetSchemeLog.NewGetSchemeLogRow
+                        LogRow.MemNo = N.MemberNo
+                        LogRow.MemName = N.LoftName
 
                         If Points < 0 Then Points = 0
-                        Zz.Points = Points
+                        LogRow.Points = Points
                         ' First-bird rule: a member's first bird in this race keeps its place
                         ' points, and each later bird of that member scores 1.
                         If SchemeQ.First.FirstBirdCounts = True Then
-                            If PointsList.Contains(N.MemberNo) = True Then Zz.Points = 1
-                            PointsList.Add(N.MemberNo)
+                            If PlacedMembers.Contains(N.MemberNo) = True Then LogRow.Points = 1
+                            PlacedMembers.Add(N.MemberNo)
                         End If
 
                         ' Single-bird rule: only a member's first bird in this race scores, and
                         ' later birds score 0. If both flags are set, the first-bird rule applies.
                         If SchemeQ.First.SingleBird = True AndAlso SchemeQ.First.FirstBirdCounts = False Then
-                            If PointsList.Contains(N.MemberNo) = True Then Zz.Points = 0
-                            PointsList.Add(N.MemberNo)
+                            If PlacedMembers.Contains(N.MemberNo) = True Then LogRow.Points = 0
+                            PlacedMembers.Add(N.MemberNo)
                         End If
 
-                        Me.DataSet1.GetSchemeLog.Rows.Add(Zz)
+                        Me.DataSet1.GetSchemeLog.Rows.Add(LogRow)
 
                         Points = Points - 1
 
@@ -105,9 +105,9 @@ Partial Public Class SchemeLog
 
                     ' Declared outside the Try so the Catch block can read the values of the
                     ' member being processed.
-                    Dim PigeonNo As String = ""
-                    Dim Pigeon As String = ""
-                    Dim Speed As Integer = 0
+                    Dim SavedMemNo As String = ""
+                    Dim LoftName As String = ""
+                    Dim TotalPoints As Integer = 0
 
                     For Each M In LogQuery
                         Dim MemberNo As String = M.MemNo
@@ -117,16 +117,16 @@ Partial Public Class SchemeLog
                         ' any SchemeLog row already held for that member number. Later races thus
                         ' fill further columns of the row made by an earlier race.
                         Try
-                            ' PigeonNo is set before the Members lookup, so the Catch can still
+                            ' SavedMemNo is set before the Members lookup, so the Catch can still
                             ' find this member's existing row if the lookup throws.
-                            PigeonNo = M.MemNo
-                            Pigeon = If(Mem.Any, Mem.First.LoftName, (From g In Me.DataSet1.GetSchemeLog Where g.MemNo = M.MemNo).First.MemName)
-                            Speed = M.Sum
+                            SavedMemNo = M.MemNo
+                            LoftName = If(Mem.Any, Mem.First.LoftName, (From g In Me.DataSet1.GetSchemeLog Where g.MemNo = M.MemNo).First.MemName)
+                            TotalPoints = M.Sum
 
                             Dim Yy As DataSet1.SchemeLogRow = Me.DataSet1.SchemeLog.NewSchemeLogRow
 
-                            Yy.MemNo = PigeonNo
-                            Yy.MemName = Pigeon
+                            Yy.MemNo = SavedMemNo
+                            Yy.MemName = LoftName
                             Select RaceCount
                                 Case 1
                                     Yy.R1 = M.Sum
@@ -171,41 +171,41 @@ Partial Public Class SchemeLog
                             ' Drops any half-made edit before the existing row is updated instead.
                             Me.SchemeLogBindingSource.CancelEdit()
 
-                            Dim DbQuery = From X In Me.DataSet1.SchemeLog Where X.MemNo = PigeonNo Select X
+                            Dim DbQuery = From X In Me.DataSet1.SchemeLog Where X.MemNo = SavedMemNo Select X
                             For Each Ro2 In DbQuery
                                 Select Case RaceCount
                                     Case 1
-                                        Ro2.R1 = Speed
+                                        Ro2.R1 = TotalPoints
                                     Case 2
-                                        Ro2.R2 = Speed
+                                        Ro2.R2 = TotalPoints
                                     Case 3
-                                        Ro2.R3 = Speed
+                                        Ro2.R3 = TotalPoints
                                     Case 4
-                                        Ro2.R4 = Speed
+                                        Ro2.R4 = TotalPoints
                                     Case 5
-                                        Ro2.R5 = Speed
+                                        Ro2.R5 = TotalPoints
                                     Case 6
-                                        Ro2.R6 = Speed
+                                        Ro2.R6 = TotalPoints
                                     Case 7
-                                        Ro2.R7 = Speed
+                                        Ro2.R7 = TotalPoints
                                     Case 8
-                                        Ro2.R8 = Speed
+                                        Ro2.R8 = TotalPoints
                                     Case 9
-                                        Ro2.R9 = Speed
+                                        Ro2.R9 = TotalPoints
                                     Case 10
-                                        Ro2.R10 = Speed
+                                        Ro2.R10 = TotalPoints
                                     Case 11
-                                        Ro2.R11 = Speed
+                                        Ro2.R11 = TotalPoints
                                     Case 12
-                                        Ro2.R12 = Speed
+                                        Ro2.R12 = TotalPoints
                                     Case 13
-                                        Ro2.R13 = Speed
+                                        Ro2.R13 = TotalPoints
                                     Case 14
-                                        Ro2.R14 = Speed
+                                        Ro2.R14 = TotalPoints
                                     Case 15
-                                        Ro2.R15 = Speed
+                                        Ro2.R15 = TotalPoints
                                     Case 16
-                                        Ro2.R16 = Speed
+                                        Ro2.R16 = TotalPoints
                                 End Select
                                 Me.SchemeLogBindingSource.EndEdit()
                             Next

@@ -25,7 +25,7 @@ Partial Public Class SchemeLog
         If Schemes.Count > 0 Then
             ' Races marked "X" are skipped. The order of the remaining program rows decides which
             ' R column each race fills.
-            Dim Schemes1 = (From race In Me.DataSet1.TruckRaceProgram
+            Dim TruckRaces = (From race In Me.DataSet1.TruckRaceProgram
                             Where race.Race1 <> "X" And race.Category = "LONG DISTANCE"
                             Select
                             race)
@@ -33,9 +33,9 @@ Partial Public Class SchemeLog
 
 
 
-            For Each xcef In Schemes1
-                Dim Race1 = xcef.Race1
-                Dim Race2 = xcef.Race2
+            For Each TruckRace In TruckRaces
+                Dim Race1 = TruckRace.Race1
+                Dim Race2 = TruckRace.Race2
                 RaceCounter = RaceCounter + 1
 
                 Dim ResultR1 As IEnumerable(Of DataSet1.RaceResultsRow)
@@ -74,35 +74,35 @@ Partial Public Class SchemeLog
                 Me.DataSet1.GetSchemeLog.Clear()
 
                 Dim MemberList As List(Of String) = New List(Of String)()
-                Dim NumberOfBirdsR1 = NumberOfBirds
+                Dim PlacePoints = NumberOfBirds
 
-                For Each xcefR1 In ResultR1
+                For Each BirdResult In ResultR1
                     Dim GSLog = Me.DataSet1.GetSchemeLog.NewGetSchemeLogRow()
-                    GSLog.MemNo = xcefR1.MemberNo
-                    GSLog.MemName = xcefR1.LoftName
+                    GSLog.MemNo = BirdResult.MemberNo
+                    GSLog.MemName = BirdResult.LoftName
                     ' Keeps a place's points from going below zero.
-                    If NumberOfBirdsR1 < 0 Then
-                        NumberOfBirdsR1 = 0
+                    If PlacePoints < 0 Then
+                        PlacePoints = 0
                     End If
-                    GSLog.Points = NumberOfBirdsR1
+                    GSLog.Points = PlacePoints
 
                     ' First-bird rule: a member's first bird in the race gets full place points
                     ' and each later bird of that member gets 1.
                     If (Schemes.First().FirstBirdCounts = True) Then
-                        If (MemberList.Contains(xcefR1.MemberNo)) Then
+                        If (MemberList.Contains(BirdResult.MemberNo)) Then
                             GSLog.Points = 1
                         End If
-                        MemberList.Add(xcefR1.MemberNo)
+                        MemberList.Add(BirdResult.MemberNo)
 
                     End If
 
                     ' Single-bird rule: a member's later birds in the race score 0.
                     If (Schemes.First().SingleBird = True AndAlso Schemes.First().FirstBirdCounts = False) Then
 
-                        If (MemberList.Contains(xcefR1.MemberNo)) Then
+                        If (MemberList.Contains(BirdResult.MemberNo)) Then
                             GSLog.Points = 0
                         End If
-                        MemberList.Add(xcefR1.MemberNo)
+                        MemberList.Add(BirdResult.MemberNo)
 
                     End If
 
@@ -111,7 +111,7 @@ Partial Public Class SchemeLog
                     ' The counter drops for every bird taken, including repeat birds scored 1 or
                     ' 0, so places are not closed up. With MaxPoints 5 and finishers A, A, B under
                     ' first-bird rules: A gets 5 then 1, B gets 3, and A totals 6.
-                    NumberOfBirdsR1 = NumberOfBirdsR1 - 1
+                    PlacePoints = PlacePoints - 1
                 Next
 
                 ' One total per member for this race, highest first.
@@ -125,7 +125,7 @@ Partial Public Class SchemeLog
                 Dim MemPointsSaved As Integer = 0
 
                 For Each LogRef In SLogR1
-                    Dim Name = (From Members In Me.DataSet1.Members
+                    Dim MemberRows = (From Members In Me.DataSet1.Members
                        Where Members.MemberNo = LogRef.MemNo
                        Select Members)
 
@@ -134,7 +134,7 @@ Partial Public Class SchemeLog
                         ' member was being processed.
                         MemNoSaved = LogRef.MemNo
 
-                        MemNameSaved = If(Name.Any(), Name.First().LoftName, (From g In Me.DataSet1.GetSchemeLog Where g.MemNo = LogRef.MemNo).First().MemName)
+                        MemNameSaved = If(MemberRows.Any(), MemberRows.First().LoftName, (From g In Me.DataSet1.GetSchemeLog Where g.MemNo = LogRef.MemNo).First().MemName)
                         MemPointsSaved = LogRef.Sum
 
                         Dim SLog = Me.DataSet1.SchemeLog.NewSchemeLogRow()
@@ -218,11 +218,11 @@ Partial Public Class SchemeLog
         ' More than 8 races need the 16-column landscape report; 8 or fewer use the portrait one.
         If raceHeaders.Count > 8 Then
 
-            For Each xcef In raceHeaders
+            For Each TruckRace In raceHeaders
 
                 ' Titles are cut to their first 6 characters to fit a column and wrapped in single
                 ' quotes as Crystal string formulas.
-                Dim RaceTitle = Replace(Mid(xcef.RaceName, 1, 6), "'", "''")
+                Dim RaceTitle = Replace(Mid(TruckRace.RaceName, 1, 6), "'", "''")
                 RaceCounterHdr = RaceCounterHdr + 1
                 Select Case RaceCounterHdr
                     Case 1 : SchemesRprt.DataDefinition.FormulaFields("Race1").Text = "'" & RaceTitle & "'"
@@ -286,9 +286,9 @@ Partial Public Class SchemeLog
 
         'PORTRAIT
         If raceHeaders.Count <= 8 Then
-            For Each xcef In raceHeaders
+            For Each TruckRace In raceHeaders
 
-                Dim RaceTitle1 = Replace(Mid(xcef.RaceName, 1, 6), "'", "''")
+                Dim RaceTitle1 = Replace(Mid(TruckRace.RaceName, 1, 6), "'", "''")
                 ' The landscape and portrait branches are exclusive, so this counter still starts
                 ' at 0.
                 RaceCounterHdr = RaceCounterHdr + 1

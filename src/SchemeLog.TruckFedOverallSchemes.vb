@@ -48,8 +48,8 @@ Partial Public Class SchemeLog
 
 
                     For Each row In myRace
-                        Dim race1num As String = row.Race1
-                        Dim race2num As String = row.Race2
+                        Dim race1name As String = row.Race1
+                        Dim race2name As String = row.Race2
 
                         RaceCounter += 1
 
@@ -63,7 +63,7 @@ Partial Public Class SchemeLog
                             ' Ordered fastest first, so the quickest birds take the highest
                             ' points.
                             Foundrace1 = From data In DataSet1.RaceResults
-                               Where (data.RaceName = race1num Or data.RaceName = race2num) And data.Loftname.Contains("JUNIOR") = False And data.Fed = OrganisationComboBox.Text
+                               Where (data.RaceName = race1name Or data.RaceName = race2name) And data.Loftname.Contains("JUNIOR") = False And data.Fed = OrganisationComboBox.Text
                                Select data
                                Order By data.Velocity Descending
                                Take NumberKoreFlights
@@ -74,7 +74,7 @@ Partial Public Class SchemeLog
                         ' member number contains the upper-case text JUNIOR.
                         If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                             Foundrace1 = From data In DataSet1.RaceResults
-                               Where (data.RaceName = race1num Or data.RaceName = race2num) And (data.Loftname.ToUpper.Contains("JUNIOR") = True Or data.MemberNo.Contains("JUNIOR")) And data.Fed = OrganisationComboBox.Text
+                               Where (data.RaceName = race1name Or data.RaceName = race2name) And (data.Loftname.ToUpper.Contains("JUNIOR") = True Or data.MemberNo.Contains("JUNIOR")) And data.Fed = OrganisationComboBox.Text
                                Select data
                                Order By data.Velocity Descending
                                Take NumberKoreFlights
@@ -84,7 +84,7 @@ Partial Public Class SchemeLog
                         ' league chosen in SchemeComboBox.
                         If LeagueRadioButton.Checked = True Then
                             Foundrace1 = From data In DataSet1.RaceResults
-                               Where (data.RaceName = race1num Or data.RaceName = race2num) And (data.League = SchemeComboBox.Text) And data.Fed = OrganisationComboBox.Text
+                               Where (data.RaceName = race1name Or data.RaceName = race2name) And (data.League = SchemeComboBox.Text) And data.Fed = OrganisationComboBox.Text
                                Select data
                                Order By data.Velocity Descending
                                Take NumberKoreFlights
@@ -92,7 +92,7 @@ Partial Public Class SchemeLog
 
                         ' Created fresh for every race, so the first-bird and single-bird rules
                         ' apply within one race, not across the whole programme.
-                        Dim foundbirds As New List(Of String)
+                        Dim placedMembers As New List(Of String)
 
                         Dim CountFlights As Integer = NumberKoreFlights
 
@@ -114,20 +114,20 @@ Partial Public Class SchemeLog
                             ' Under the first-bird rule, a member's fastest bird in the race keeps
                             ' its placing points and each later bird of that member scores 1.
                             If Founddata.First.FirstBirdCounts = True Then
-                                If foundbirds.Contains(rowRace.MemberNo) = True Then
+                                If placedMembers.Contains(rowRace.MemberNo) = True Then
                                     GetSchemeLogRow.Points = 1
                                 End If
-                                foundbirds.Add(rowRace.MemberNo)
+                                placedMembers.Add(rowRace.MemberNo)
                             End If
 
                             ' Under the single-bird rule, later birds of a member already seen in
                             ' this race score 0. The list of members seen is shared with the
                             ' first-bird block above. If both flags are set, the first-bird rule applies.
                             If Founddata.First.SingleBird = True AndAlso Founddata.First.FirstBirdCounts = False Then
-                                If foundbirds.Contains(rowRace.MemberNo) = True Then
+                                If placedMembers.Contains(rowRace.MemberNo) = True Then
                                     GetSchemeLogRow.Points = 0
                                 End If
-                                foundbirds.Add(rowRace.MemberNo)
+                                placedMembers.Add(rowRace.MemberNo)
                             End If
 
                             .GetSchemeLog.Rows.Add(GetSchemeLogRow)
@@ -206,8 +206,8 @@ Partial Public Class SchemeLog
 
 
                     For Each row In myRace
-                        Dim race1num As String = row.Race1
-                        Dim race2num As String = row.Race2
+                        Dim race1name As String = row.Race1
+                        Dim race2name As String = row.Race2
 
                         RaceCounter += 1
 
@@ -215,7 +215,7 @@ Partial Public Class SchemeLog
 
                         If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
                             Foundrace1 = From data In DataSet1.RaceResults
-                               Where (data.RaceName = race1num Or data.RaceName = race2num) And data.Loftname.Contains("JUNIOR") = False And data.Fed = OrganisationComboBox.Text
+                               Where (data.RaceName = race1name Or data.RaceName = race2name) And data.Loftname.Contains("JUNIOR") = False And data.Fed = OrganisationComboBox.Text
                                Select data
                                Order By data.Velocity Descending
                                Take NumberKoreFlights
@@ -223,7 +223,7 @@ Partial Public Class SchemeLog
 
                         If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                             Foundrace1 = From data In DataSet1.RaceResults
-                               Where (data.RaceName = race1num Or data.RaceName = race2num) And (data.Loftname.ToUpper.Contains("JUNIOR") = True Or data.MemberNo.Contains("JUNIOR")) And data.Fed = OrganisationComboBox.Text
+                               Where (data.RaceName = race1name Or data.RaceName = race2name) And (data.Loftname.ToUpper.Contains("JUNIOR") = True Or data.MemberNo.Contains("JUNIOR")) And data.Fed = OrganisationComboBox.Text
                                Select data
                                Order By data.Velocity Descending
                                Take NumberKoreFlights
@@ -231,13 +231,13 @@ Partial Public Class SchemeLog
 
                         If LeagueRadioButton.Checked = True Then
                             Foundrace1 = From data In DataSet1.RaceResults
-                               Where (data.RaceName = race1num Or data.RaceName = race2num) And (data.League = SchemeComboBox.Text) And data.Fed = OrganisationComboBox.Text
+                               Where (data.RaceName = race1name Or data.RaceName = race2name) And (data.League = SchemeComboBox.Text) And data.Fed = OrganisationComboBox.Text
                                Select data
                                Order By data.Velocity Descending
                                Take NumberKoreFlights
                         End If
 
-                        Dim foundbirds As New List(Of String)
+                        Dim placedMembers As New List(Of String)
 
                         Dim CountFlights As Integer = NumberKoreFlights
 
@@ -252,17 +252,17 @@ Partial Public Class SchemeLog
                             GetSchemeLogRow.Points = CountFlights
 
                             If Founddata.First.FirstBirdCounts = True Then
-                                If foundbirds.Contains(rowRace.MemberNo) = True Then
+                                If placedMembers.Contains(rowRace.MemberNo) = True Then
                                     GetSchemeLogRow.Points = 1
                                 End If
-                                foundbirds.Add(rowRace.MemberNo)
+                                placedMembers.Add(rowRace.MemberNo)
                             End If
 
                             If Founddata.First.SingleBird = True AndAlso Founddata.First.FirstBirdCounts = False Then
-                                If foundbirds.Contains(rowRace.MemberNo) = True Then
+                                If placedMembers.Contains(rowRace.MemberNo) = True Then
                                     GetSchemeLogRow.Points = 0
                                 End If
-                                foundbirds.Add(rowRace.MemberNo)
+                                placedMembers.Add(rowRace.MemberNo)
                             End If
 
                             .GetSchemeLog.Rows.Add(GetSchemeLogRow)
@@ -303,11 +303,11 @@ Partial Public Class SchemeLog
                         Catch ex As Exception
                             GetOverallLogBindingSource.CancelEdit()
 
-                            Dim FoundKort = From data In DataSet1.GetOverallLog
+                            Dim FoundMiddle = From data In DataSet1.GetOverallLog
                                Where data.MemNo = MemNoStr
                                Select data
 
-                            For Each rw In FoundKort
+                            For Each rw In FoundMiddle
                                 rw.Middle = sumPts
                                 GetOverallLogBindingSource.EndEdit()
                             Next
@@ -329,8 +329,8 @@ Partial Public Class SchemeLog
 
 
                     For Each row In myRace
-                        Dim race1num As String = row.Race1
-                        Dim race2num As String = row.Race2
+                        Dim race1name As String = row.Race1
+                        Dim race2name As String = row.Race2
 
                         RaceCounter += 1
 
@@ -338,7 +338,7 @@ Partial Public Class SchemeLog
 
                         If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
                             Foundrace1 = From data In DataSet1.RaceResults
-                               Where (data.RaceName = race1num Or data.RaceName = race2num) And data.Loftname.Contains("JUNIOR") = False And data.Fed = OrganisationComboBox.Text
+                               Where (data.RaceName = race1name Or data.RaceName = race2name) And data.Loftname.Contains("JUNIOR") = False And data.Fed = OrganisationComboBox.Text
                                Select data
                                Order By data.Velocity Descending
                                Take NumberKoreFlights
@@ -346,7 +346,7 @@ Partial Public Class SchemeLog
 
                         If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
                             Foundrace1 = From data In DataSet1.RaceResults
-                               Where (data.RaceName = race1num Or data.RaceName = race2num) And (data.Loftname.ToUpper.Contains("JUNIOR") = True Or data.MemberNo.Contains("JUNIOR")) And data.Fed = OrganisationComboBox.Text
+                               Where (data.RaceName = race1name Or data.RaceName = race2name) And (data.Loftname.ToUpper.Contains("JUNIOR") = True Or data.MemberNo.Contains("JUNIOR")) And data.Fed = OrganisationComboBox.Text
                                Select data
                                Order By data.Velocity Descending
                                Take NumberKoreFlights
@@ -354,13 +354,13 @@ Partial Public Class SchemeLog
 
                         If LeagueRadioButton.Checked = True Then
                             Foundrace1 = From data In DataSet1.RaceResults
-                               Where (data.RaceName = race1num Or data.RaceName = race2num) And (data.League = SchemeComboBox.Text) And data.Fed = OrganisationComboBox.Text
+                               Where (data.RaceName = race1name Or data.RaceName = race2name) And (data.League = SchemeComboBox.Text) And data.Fed = OrganisationComboBox.Text
                                Select data
                                Order By data.Velocity Descending
                                Take NumberKoreFlights
                         End If
 
-                        Dim foundbirds As New List(Of String)
+                        Dim placedMembers As New List(Of String)
 
                         Dim CountFlights As Integer = NumberKoreFlights
 
@@ -375,17 +375,17 @@ Partial Public Class SchemeLog
                             GetSchemeLogRow.Points = CountFlights
 
                             If Founddata.First.FirstBirdCounts = True Then
-                                If foundbirds.Contains(rowRace.MemberNo) = True Then
+                                If placedMembers.Contains(rowRace.MemberNo) = True Then
                                     GetSchemeLogRow.Points = 1
                                 End If
-                                foundbirds.Add(rowRace.MemberNo)
+                                placedMembers.Add(rowRace.MemberNo)
                             End If
 
                             If Founddata.First.SingleBird = True AndAlso Founddata.First.FirstBirdCounts = False Then
-                                If foundbirds.Contains(rowRace.MemberNo) = True Then
+                                If placedMembers.Contains(rowRace.MemberNo) = True Then
                                     GetSchemeLogRow.Points = 0
                                 End If
-                                foundbirds.Add(rowRace.MemberNo)
+                                placedMembers.Add(rowRace.MemberNo)
                             End If
 
                             .GetSchemeLog.Rows.Add(GetSchemeLogRow)
@@ -428,11 +428,11 @@ Partial Public Class SchemeLog
                         Catch ex As Exception
                             GetOverallLogBindingSource.CancelEdit()
 
-                            Dim FoundKort = From data In DataSet1.GetOverallLog
+                            Dim FoundLank = From data In DataSet1.GetOverallLog
                                Where data.MemNo = MemNoStr
                                Select data
 
-                            For Each rw In FoundKort
+                            For Each rw In FoundLank
                                 rw.Lank = sumPts
                                 GetOverallLogBindingSource.EndEdit()
                             Next

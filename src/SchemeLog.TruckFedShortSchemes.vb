@@ -26,8 +26,8 @@ Partial Public Class SchemeLog
             ' RaceCount gives each race its column: the first race fills R1, the second fills R2,
             ' and so on. A race after the sixteenth has no column, so its points are not kept.
             For Each row In QryRace
-                Dim DivPointsFlown = row.Race1
-                Dim DivPointsOpen = row.Race2
+                Dim Race1 = row.Race1
+                Dim Race2 = row.Race2
                 RaceCount = RaceCount + 1
 
                 Dim QryRaceResults As IEnumerable(Of VelriRel.DataSet1.RaceResultsRow) = Nothing
@@ -35,15 +35,15 @@ Partial Public Class SchemeLog
                 ' The birds taken depend on the league choice and on the IncludeJuniors
                 ' setting. In every case only the best Pts results by Velocity are kept.
                 If Me.LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
-                    QryRaceResults = (From R In DataSet1.RaceResults Where (R.RaceName = DivPointsFlown Or R.RaceName = DivPointsOpen) And R.Fed = Me.OrganisationComboBox.Text And R.League <> "JUNIORS" Order By R.Velocity Descending).Take(Pts)
+                    QryRaceResults = (From R In DataSet1.RaceResults Where (R.RaceName = Race1 Or R.RaceName = Race2) And R.Fed = Me.OrganisationComboBox.Text And R.League <> "JUNIORS" Order By R.Velocity Descending).Take(Pts)
                 End If
 
                 If Me.LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
-                    QryRaceResults = (From R In DataSet1.RaceResults Where (R.RaceName = DivPointsFlown Or R.RaceName = DivPointsOpen) And R.Fed = Me.OrganisationComboBox.Text Order By R.Velocity Descending).Take(Pts)
+                    QryRaceResults = (From R In DataSet1.RaceResults Where (R.RaceName = Race1 Or R.RaceName = Race2) And R.Fed = Me.OrganisationComboBox.Text Order By R.Velocity Descending).Take(Pts)
                 End If
 
                 If LeagueRadioButton.Checked = True Then
-                    QryRaceResults = (From R In DataSet1.RaceResults Where (R.RaceName = DivPointsFlown Or R.RaceName = DivPointsOpen) And R.Fed = Me.OrganisationComboBox.Text And R.League = SchemeComboBox.Text Order By R.Velocity Descending).Take(Pts)
+                    QryRaceResults = (From R In DataSet1.RaceResults Where (R.RaceName = Race1 Or R.RaceName = Race2) And R.Fed = Me.OrganisationComboBox.Text And R.League = SchemeComboBox.Text Order By R.Velocity Descending).Take(Pts)
                 End If
 
                 ' The work table holds one race at a time, so the grouped sums below cover only
@@ -91,25 +91,25 @@ Partial Public Class SchemeLog
                         Group XX By XX.MemNo Into Sum(XX.Points) _
                         Order By Sum Descending
 
-                Dim RhinoMemNo As String = ""
-                Dim RhinoName As String = ""
-                Dim Rhinosum As Integer = 0
+                Dim MemberNo As String = ""
+                Dim LoftName As String = ""
+                Dim TotalPoints As Integer = 0
 
                 For Each g In groups
-                    Dim NewPos As String = g.MemNo
-                    Dim QryNames = From NN In DataSet1.Members Where NN.MemberNo = NewPos Select NN
+                    Dim QueryMemberNo As String = g.MemNo
+                    Dim QryNames = From NN In DataSet1.Members Where NN.MemberNo = QueryMemberNo Select NN
                     ' A member gets a new SchemeLog row the first time they score. If the row
                     ' cannot be added, the catch block writes this race's sum into the member's
                     ' existing row instead.
                     Try
-                        RhinoMemNo = g.MemNo
+                        MemberNo = g.MemNo
                         ' The name comes from Members (else from the race result), so the log shows
                         ' the member's registered loft name.
-                        RhinoName = If(QryNames.Any, QryNames.First.LoftName, (From s In DataSet1.GetSchemeLog Where s.MemNo = NewPos).First.MemName)
-                        Rhinosum = g.Sum
+                        LoftName = If(QryNames.Any, QryNames.First.LoftName, (From s In DataSet1.GetSchemeLog Where s.MemNo = QueryMemberNo).First.MemName)
+                        TotalPoints = g.Sum
                         Dim myrow = Me.DataSet1.SchemeLog.NewSchemeLogRow
-                        myrow.MemNo = RhinoMemNo
-                        myrow.MemName = RhinoName
+                        myrow.MemNo = MemberNo
+                        myrow.MemName = LoftName
                         Select Case RaceCount
                             Case 1
                                 myrow.R1 = g.Sum
@@ -147,44 +147,44 @@ Partial Public Class SchemeLog
                         Me.DataSet1.SchemeLog.Rows.Add(myrow)
                         Me.SchemeLogBindingSource.EndEdit()
                     Catch ex As Exception
-                        ' The Rhino values are set before the add, so the catch can still use the
+                        ' These values are set before the add, so the catch can still use the
                         ' member number and sum for the update.
                         Me.SchemeLogBindingSource.CancelEdit()
-                        Dim QrySchemeLog = From C In DataSet1.SchemeLog Where C.MemNo = RhinoMemNo Select C
+                        Dim QrySchemeLog = From C In DataSet1.SchemeLog Where C.MemNo = MemberNo Select C
                         For Each rowd In QrySchemeLog
                             Select Case RaceCount
                                 Case 1
-                                    rowd.R1 = Rhinosum
+                                    rowd.R1 = TotalPoints
                                 Case 2
-                                    rowd.R2 = Rhinosum
+                                    rowd.R2 = TotalPoints
                                 Case 3
-                                    rowd.R3 = Rhinosum
+                                    rowd.R3 = TotalPoints
                                 Case 4
-                                    rowd.R4 = Rhinosum
+                                    rowd.R4 = TotalPoints
                                 Case 5
-                                    rowd.R5 = Rhinosum
+                                    rowd.R5 = TotalPoints
                                 Case 6
-                                    rowd.R6 = Rhinosum
+                                    rowd.R6 = TotalPoints
                                 Case 7
-                                    rowd.R7 = Rhinosum
+                                    rowd.R7 = TotalPoints
                                 Case 8
-                                    rowd.R8 = Rhinosum
+                                    rowd.R8 = TotalPoints
                                 Case 9
-                                    rowd.R9 = Rhinosum
+                                    rowd.R9 = TotalPoints
                                 Case 10
-                                    rowd.R10 = Rhinosum
+                                    rowd.R10 = TotalPoints
                                 Case 11
-                                    rowd.R11 = Rhinosum
+                                    rowd.R11 = TotalPoints
                                 Case 12
-                                    rowd.R12 = Rhinosum
+                                    rowd.R12 = TotalPoints
                                 Case 13
-                                    rowd.R13 = Rhinosum
+                                    rowd.R13 = TotalPoints
                                 Case 14
-                                    rowd.R14 = Rhinosum
+                                    rowd.R14 = TotalPoints
                                 Case 15
-                                    rowd.R15 = Rhinosum
+                                    rowd.R15 = TotalPoints
                                 Case 16
-                                    rowd.R16 = Rhinosum
+                                    rowd.R16 = TotalPoints
                             End Select
                             Me.SchemeLogBindingSource.EndEdit()
                         Next

@@ -56,39 +56,39 @@ Partial Public Class SchemeLog
 
                 ' Emptied for every race so the grouping below sums only this race's birds.
                 DataSet1.GetSchemeLog.Clear()
-                Dim findMore As New List(Of String)
+                Dim PlacedMembers As New List(Of String)
                 ' Points start at MaxPoints and drop by one per bird in speed order. With
                 ' MaxPoints 5 the top five birds get 5, 4, 3, 2 and 1.
                 Dim Points = NoBirds
                 For Each r In Top
-                    Dim Add As DataSet1.GetSchemeLogRow = DataSet1.GetSchemeLog.NewGetSchemeLogRow
-                    Add.MemNo = r.MemberNo
-                    Add.MemName = r.LoftName
+                    Dim NewRow As DataSet1.GetSchemeLogRow = DataSet1.GetSchemeLog.NewGetSchemeLogRow
+                    NewRow.MemNo = r.MemberNo
+                    NewRow.MemName = r.LoftName
                     If Points < 0 Then
                         Points = 0
                     End If
-                    Add.Points = Points
+                    NewRow.Points = Points
 
                     ' Under the first-bird rule a member's fastest bird keeps its full points and
-                    ' each later bird gets 1. findMore is per race, so the rule restarts each
+                    ' each later bird gets 1. PlacedMembers is per race, so the rule restarts each
                     ' race.
                     If SelectedScheme.First.FirstBirdCounts = True Then
-                        If findMore.Contains(r.MemberNo) Then
-                            Add.Points = 1
+                        If PlacedMembers.Contains(r.MemberNo) Then
+                            NewRow.Points = 1
                         End If
-                        findMore.Add(r.MemberNo)
+                        PlacedMembers.Add(r.MemberNo)
                     End If
                     ' Under the single-bird rule only a member's fastest bird scores, and later
                     ' birds get 0. This block runs after the first-bird block and uses the same
-                    ' findMore list.
+                    ' PlacedMembers list.
                     If SelectedScheme.First.SingleBird = True And SelectedScheme.First.FirstBirdCounts = False Then
-                        If findMore.Contains(r.MemberNo) Then
-                            Add.Points = 0
+                        If PlacedMembers.Contains(r.MemberNo) Then
+                            NewRow.Points = 0
                         End If
-                        findMore.Add(r.MemberNo)
+                        PlacedMembers.Add(r.MemberNo)
                     End If
 
-                    DataSet1.GetSchemeLog.Rows.Add(Add)
+                    DataSet1.GetSchemeLog.Rows.Add(NewRow)
                     Points -= 1
                 Next
 
@@ -106,13 +106,13 @@ Partial Public Class SchemeLog
                 ' catch then writes this race's total into rows already holding MemNo. This is how
                 ' one row per member collects points across races.
                 For Each r In Logs
-                    Dim Temp = From q In DataSet1.Members
+                    Dim MemberRows = From q In DataSet1.Members
                                Where q.MemberNo = r.LogMemNo
                                Select q
                     Try
                         ' MemNo is set first so the catch can still find this member's rows.
                         MemNo = r.LogMemNo
-                        Dim Found As DataSet1.MembersRow = Temp.FirstOrDefault
+                        Dim Found As DataSet1.MembersRow = MemberRows.FirstOrDefault
                         MemName = If(Found IsNot Nothing, Found.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = r.LogMemNo).First.MemName)
                         Tot = r.Sum
 
@@ -162,10 +162,10 @@ Partial Public Class SchemeLog
 
                     Catch ex As Exception
                         Me.SchemeLogBindingSource.CancelEdit()
-                        Dim TempWrong = From p In DataSet1.SchemeLog
+                        Dim ExistingRows = From p In DataSet1.SchemeLog
                                         Where p.MemNo = MemNo
                                         Select p
-                        For Each q In TempWrong
+                        For Each q In ExistingRows
                             Select Case pos
                                 Case 1
                                     q.R1 = Tot

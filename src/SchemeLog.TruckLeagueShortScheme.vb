@@ -24,26 +24,26 @@ Partial Public Class SchemeLog
 
         ' MaxPoints does two jobs. It caps how many results are scored per race, and it is the
         ' points given to the first result taken.
-        Dim p1 As Integer = Schm.First.MaxPoints
+        Dim MaxPts As Integer = Schm.First.MaxPoints
         If Schm.Count > 0 Then
-            Dim RecCnt = From in1 In DataSet1.TruckRaceProgram Where in1.Category = "SHORT DISTANCE" Select in1
+            Dim ShortRaces = From in1 In DataSet1.TruckRaceProgram Where in1.Category = "SHORT DISTANCE" Select in1
             Dim Rp = 0
             Dim OrgName As String = OrganisationComboBox.Text
             ' Rp counts races in enumeration order and picks the RN column. Races after the 16th
             ' match no Case, so their points are not recorded.
-            For Each TruckRaces In RecCnt
+            For Each TruckRace In ShortRaces
                 Rp = Rp + 1
-                Dim RaceNo As String = TruckRaces.Race1
-                Dim TLeagueNo As String = TruckRaces.Race2
+                Dim Race1 As String = TruckRace.Race1
+                Dim Race2 As String = TruckRace.Race2
                 ' Only this league's results of the truck race's two races count, ordered by distance,
                 ' highest first. With MaxPoints 0 or below, Take yields nothing.
-                Dim Rslts = (From in1 In DataSet1.RaceResults Where (in1.RaceName = RaceNo Or in1.RaceName = TLeagueNo) And in1.League = OrgName Order By in1.Distance Descending).Take(p1)
+                Dim Rslts = (From in1 In DataSet1.RaceResults Where (in1.RaceName = Race1 Or in1.RaceName = Race2) And in1.League = OrgName Order By in1.Distance Descending).Take(MaxPts)
                 ' Cleared for every race, so the grouping below sums this race only.
                 DataSet1.GetSchemeLog.Clear()
-                Dim MeNoDup As New List(Of String)
+                Dim PlacedMembers As New List(Of String)
                 ' Points fall by one per result taken, whoever owns the bird. With MaxPoints 5 the
                 ' results score 5, 4, 3, 2, 1.
-                Dim P = p1
+                Dim P = MaxPts
                 For Each R In Rslts
                     Dim NewRow As DataSet1.GetSchemeLogRow = DataSet1.GetSchemeLog.NewGetSchemeLogRow
                     NewRow.MemNo = R.MemberNo
@@ -54,35 +54,35 @@ Partial Public Class SchemeLog
                     ' bird scores 1. With MaxPoints 5 and a member 1st and 2nd, that member gets 5
                     ' + 1 = 6, and the 3rd result still gets 3.
                     If Schm.First.FirstBirdCounts = True Then
-                        If MeNoDup.Contains(R.MemberNo) Then
+                        If PlacedMembers.Contains(R.MemberNo) Then
                             NewRow.Points = 1
                         End If
-                        MeNoDup.Add(R.MemberNo)
+                        PlacedMembers.Add(R.MemberNo)
                     End If
                     ' Single-bird: later birds of a member already listed score 0. If neither flag
                     ' is set, every bird keeps its position points (all-bird).
                     If Schm.First.SingleBird = True AndAlso Schm.First.FirstBirdCounts <> True Then
-                        If MeNoDup.Contains(R.MemberNo) Then
+                        If PlacedMembers.Contains(R.MemberNo) Then
                             NewRow.Points = 0
                         End If
-                        MeNoDup.Add(R.MemberNo)
+                        PlacedMembers.Add(R.MemberNo)
                     End If
                     DataSet1.GetSchemeLog.Rows.Add(NewRow)
                     P -= 1
                 Next
                 ' One total per member for this race, largest first.
-                Dim Truck = From in1 In DataSet1.GetSchemeLog Group by MemNo = in1.MemNo Into Sum(in1.Points) Order By Sum Descending
+                Dim MemberTotals = From in1 In DataSet1.GetSchemeLog Group by MemNo = in1.MemNo Into Sum(in1.Points) Order By Sum Descending
                 Dim MemNumber As String = ""
                 Dim MemName As String = ""
                 Dim Sm As Integer = 0
-                For Each TR In Truck
-                    Dim LoftNme = From in1 In DataSet1.Members Where in1.MemberNo = TR.MemNo Select in1
+                For Each TR In MemberTotals
+                    Dim MemberRows = From in1 In DataSet1.Members Where in1.MemberNo = TR.MemNo Select in1
                     Try
                         ' MemNumber and Sm are held outside the Try so that the Catch can write
                         ' them to a row that already exists.
                         MemNumber = TR.MemNo
                         Sm = TR.Sum
-                        MemName = If(LoftNme.Any(), LoftNme.First.LoftName, (From in1 In DataSet1.GetSchemeLog Where in1.MemNo = TR.MemNo).First().MemName)
+                        MemName = If(MemberRows.Any(), MemberRows.First.LoftName, (From in1 In DataSet1.GetSchemeLog Where in1.MemNo = TR.MemNo).First().MemName)
                         Dim NewRow As DataSet1.SchemeLogRow = DataSet1.SchemeLog.NewSchemeLogRow
                         NewRow.MemNo = MemNumber
                         NewRow.MemName = MemName
@@ -174,13 +174,13 @@ Partial Public Class SchemeLog
 
         ' The race count chooses the layout. More than 8 races uses the landscape report with 16
         ' headers; 8 or fewer uses the portrait report with 8.
-        Dim RecCnt1 = From in1 In DataSet1.TruckRaceProgram Where in1.Category = "SHORT DISTANCE" Select in1
+        Dim HeaderRaces = From in1 In DataSet1.TruckRaceProgram Where in1.Category = "SHORT DISTANCE" Select in1
 
         Dim Rp1 As Integer = 0
-        If RecCnt1.Count > 8 Then
-            For Each TruckRaces In RecCnt1
+        If HeaderRaces.Count > 8 Then
+            For Each TruckRace In HeaderRaces
                 ' Column headers show at most the first 6 characters of the race name.
-                Dim RaceName As String = Replace(Mid(TruckRaces.RaceName, 1, 6), "'", "''")
+                Dim RaceName As String = Replace(Mid(TruckRace.RaceName, 1, 6), "'", "''")
                 Rp1 = Rp1 + 1
 
                 Select Case Rp1
@@ -241,9 +241,9 @@ Partial Public Class SchemeLog
             Reports.Show()
         End If
         ' Only one of the two branches can run, so Rp1 is still 0 here.
-        If RecCnt1.Count <= 8 Then
-            For Each TruckRaces In RecCnt1
-                Dim RaceName As String = Replace(Mid(TruckRaces.RaceName, 1, 6), "'", "''")
+        If HeaderRaces.Count <= 8 Then
+            For Each TruckRace In HeaderRaces
+                Dim RaceName As String = Replace(Mid(TruckRace.RaceName, 1, 6), "'", "''")
                 Rp1 = Rp1 + 1
 
                 Select Case Rp1
