@@ -582,4 +582,13 @@ Partial Public Class SchemeLog
         End Try
     End Function
 
+    ''' <summary>
+    ''' The loft name from the member's Members rows or, for a member no longer listed there, the
+    ''' name that the member's results carry in GetSchemeLog.
+    ''' </summary>
+    Private Function LoftNameOf(ByVal MemberRows As IEnumerable(Of DataSet1.MembersRow), ByVal MemNo As String) As String
+        If MemberRows.Any Then Return MemberRows.First.LoftName
+        Return (From g In DataSet1.GetSchemeLog Where g.MemNo = MemNo).First.MemName
+    End Function
+
 End Class

@@ -152,7 +152,7 @@ Partial Public Class SchemeLog
                             ' MemNo is assigned before anything that can throw, because the catch
                             ' finds the member's row by it.
                             _MemberNo = _TotalsRow.MemNo
-                            _LoftName = If(_MemberRows.Any, _MemberRows.First.LoftName, (From _Row In DataSet1.GetSchemeLog Where _Row.MemNo = _TotalsRow.MemNo).First.MemName)
+                            _LoftName = LoftNameOf(_MemberRows, _TotalsRow.MemNo)
                             _TotalPoints = _TotalsRow.Sum
 
                             Dim _SchemeLogRow As DataSet1.SchemeLogRow = DataSet1.SchemeLog.NewSchemeLogRow

@@ -137,7 +137,7 @@ Partial Public Class SchemeLog
 
                     Try
                         MemNo = z.GrpMemNo
-                        MemName = If(SelQuery.Any, SelQuery.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = z.GrpMemNo).First.MemName)
+                        MemName = LoftNameOf(SelQuery, z.GrpMemNo)
                         PointsSum = z.Sum
 
                         Dim LogRow As DataSet1.SchemeLogRow = DataSet1.SchemeLog.NewSchemeLogRow

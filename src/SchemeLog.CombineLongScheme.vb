@@ -141,7 +141,7 @@ Partial Public Class SchemeLog
                     Try
                         MemNo = Result.MemberNo
 
-                        MemName = If(MembersListing.Any, MembersListing.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = Result.MemberNo).First.MemName)
+                        MemName = LoftNameOf(MembersListing, Result.MemberNo)
                         Sum = Result.total
 
                         Dim Lrw As DataSet1.SchemeLogRow

@@ -150,7 +150,7 @@ Partial Public Class SchemeLog
                         ' MemberNo is set first, so the Catch always has the member number to
                         ' look up.
                         MemberNo = Sumch.MemNo
-                        LoftName = If(SumMbr.Any, SumMbr.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = Sumch.MemNo).First.MemName)
+                        LoftName = LoftNameOf(SumMbr, Sumch.MemNo)
                         SumValue = Sumch.Sum
                         'Get the Scores for the Member Numbers
                         Dim F As DataSet1.SchemeLogRow = DataSet1.SchemeLog.NewSchemeLogRow

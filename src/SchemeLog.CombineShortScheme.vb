@@ -104,7 +104,7 @@ Partial Public Class SchemeLog
                     Try
                         Dim SchRow As DataSet1.SchemeLogRow = Me.DataSet1.SchemeLog.NewSchemeLogRow
                         MemberNo = c.MemNo
-                        LoftName = If(MemberRows.Any, MemberRows.First.LoftName, (From g In Me.DataSet1.GetSchemeLog Where g.MemNo = c.MemNo).First.MemName)
+                        LoftName = LoftNameOf(MemberRows, c.MemNo)
                         p1Points = c.Sum
                         SchRow.MemNo = MemberNo
                         SchRow.MemName = LoftName

@@ -132,7 +132,7 @@ Partial Public Class SchemeLog
                     ' member's existing SchemeLog rows instead.
                     Try
                         memno = row1.MemNumber
-                        memname = If(memberRows.Any, memberRows.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = row1.MemNumber).First.MemName)
+                        memname = LoftNameOf(memberRows, row1.MemNumber)
                         total = row1.Sum
                         Dim scheme_log = Me.DataSet1.SchemeLog.NewSchemeLogRow
                         scheme_log.MemNo = memno

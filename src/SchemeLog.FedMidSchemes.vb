@@ -144,7 +144,7 @@ Partial Public Class SchemeLog
                     ' total is not recorded.
                     Try
                         MemberNo = row2.MemNo
-                        MemberLoft = If(Member.Any, Member.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = row2.MemNo).First.MemName)
+                        MemberLoft = LoftNameOf(Member, row2.MemNo)
                         LogSum = row2.Sum
 
                         Dim LogRow As DataSet1.SchemeLogRow = DataSet1.SchemeLog.NewSchemeLogRow

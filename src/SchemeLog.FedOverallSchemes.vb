@@ -124,7 +124,7 @@ Partial Public Class SchemeLog
             For Each x In GetTotals
                 Dim MemberRows = (From Row In DataSet1.Members Where Row.MemberNo = x.MemNo Select Row)
                 Try
-                    MemberNo = x.MemNo : LoftName = If(MemberRows.Any, MemberRows.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = x.MemNo).First.MemName)
+                    MemberNo = x.MemNo : LoftName = LoftNameOf(MemberRows, x.MemNo)
                     TotalPoints = x.Sum
                     Dim row2 As DataSet1.GetOverallLogRow = Me.DataSet1.GetOverallLog.NewGetOverallLogRow
                     row2.MemNo = MemberNo
@@ -218,7 +218,7 @@ Partial Public Class SchemeLog
             For Each x In GetTotals
                 Dim MemberRows = (From Row In DataSet1.Members Where Row.MemberNo = x.MemNo Select Row)
                 Try
-                    MemberNo = x.MemNo : LoftName = If(MemberRows.Any, MemberRows.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = x.MemNo).First.MemName)
+                    MemberNo = x.MemNo : LoftName = LoftNameOf(MemberRows, x.MemNo)
                     TotalPoints = x.Sum
                     Dim row2 As DataSet1.GetOverallLogRow = Me.DataSet1.GetOverallLog.NewGetOverallLogRow
                     row2.MemNo = MemberNo
@@ -309,7 +309,7 @@ Partial Public Class SchemeLog
             For Each x In GetTotals
                 Dim MemberRows = (From Row In DataSet1.Members Where Row.MemberNo = x.MemNo Select Row)
                 Try
-                    MemberNo = x.MemNo : LoftName = If(MemberRows.Any, MemberRows.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = x.MemNo).First.MemName)
+                    MemberNo = x.MemNo : LoftName = LoftNameOf(MemberRows, x.MemNo)
                     TotalPoints = x.Sum
                     Dim row2 As DataSet1.GetOverallLogRow = Me.DataSet1.GetOverallLog.NewGetOverallLogRow
                     row2.MemNo = MemberNo

@@ -164,7 +164,7 @@ Partial Public Class SchemeLog
                     ' CurrentMemNo. If there are none, that member gets nothing for this race.
                     Try
                         CurrentMemNo = G1.MemNo
-                        Curname = If(Member.Any, Member.First.LoftName, (From gl In DataSet1.GetSchemeLog Where gl.MemNo = G1.MemNo).First.MemName)
+                        Curname = LoftNameOf(Member, G1.MemNo)
                         ' CurrentMemNo and CurPoints are set before Rows.Add so the catch block
                         ' can reuse them.
                         CurPoints = G1.Sum

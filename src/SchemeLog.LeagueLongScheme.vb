@@ -138,7 +138,7 @@ Partial Public Class SchemeLog
                     Try
                         ' Set before the Add so the Catch can still use them.
                         MemberNo = L.MemNo
-                        LoftName = If(MemberMe.Any, MemberMe.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = L.MemNo).First.MemName)
+                        LoftName = LoftNameOf(MemberMe, L.MemNo)
                         AddPoints = L.Sum
 
 

@@ -157,7 +157,7 @@ Partial Public Class SchemeLog
 
                     Try
                         memno = rowf.GroupMemNo
-                        memname = If(qrymem.Any, qrymem.First.LoftName, (From g In Me.DataSet1.GetSchemeLog Where g.MemNo = rowmemno).First.MemName)
+                        memname = LoftNameOf(qrymem, rowmemno)
 
                         newsum = rowf.Sum
 

@@ -139,7 +139,7 @@ Partial Public Class SchemeLog
                     ' it to find the member's row.
                     Try
                         MemberNo = Ln.MemNo
-                        sName = If(LoftnmQry.Any(), LoftnmQry.First().LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = DMemNo).First().MemName)
+                        sName = LoftNameOf(LoftnmQry, DMemNo)
                         DNoOfPoints = Ln.Sum
 
                         Dim SchOverallCmp = DataSet1.GetOverallLog.NewGetOverallLogRow
@@ -230,7 +230,7 @@ Partial Public Class SchemeLog
                                                   Select myquery
                     Try
                         MemberNo = LnM.MemNo
-                        sName = If(LoftnmQry.Any(), LoftnmQry.First().LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = DMemNo).First().MemName)
+                        sName = LoftNameOf(LoftnmQry, DMemNo)
                         DNoOfPoints = LnM.Sum
 
                         Dim SchOverallCmp = DataSet1.GetOverallLog.NewGetOverallLogRow
@@ -317,7 +317,7 @@ Partial Public Class SchemeLog
                                                   Select myquery
                     Try
                         MemberNo = LnL.MemNo
-                        sName = If(LoftnmQry.Any(), LoftnmQry.First().LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = DMemNo).First().MemName)
+                        sName = LoftNameOf(LoftnmQry, DMemNo)
                         DNoOfPoints = LnL.Sum
 
                         Dim SchOverallCmp = DataSet1.GetOverallLog.NewGetOverallLogRow

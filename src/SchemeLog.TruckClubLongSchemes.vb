@@ -96,7 +96,7 @@ Partial Public Class SchemeLog
                     Try
                         ' MemberNo is set first so the catch below can find this member's rows.
                         MemberNo = m.MemNo
-                        LoftName = If(p1.Any, p1.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = m.MemNo Select g.MemName).First)
+                        LoftName = LoftNameOf(p1, m.MemNo)
                         totx = m.Sum
                         Dim lrw = DataSet1.SchemeLog.NewSchemeLogRow
                         lrw.MemNo = MemberNo

@@ -128,7 +128,7 @@ Partial Public Class SchemeLog
                     ' this race's figure into it.
                     Try
                         MemberNo = h22.MemNo
-                        Loft = If(MembCursY1.Any, MembCursY1.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = h22.MemNo).First.MemName)
+                        Loft = LoftNameOf(MembCursY1, h22.MemNo)
                         ScAmount = h22.Sum
                         Dim Rsltrec As DataSet1.SchemeLogRow
                         Rsltrec = DataSet1.SchemeLog.NewSchemeLogRow

@@ -99,7 +99,7 @@ Partial Public Class SchemeLog
                     ' catch still knows which member it was handling.
                     Try
                         HandledMemberNo = RR.MemNo
-                        LoftName = If(Mem1Qy.Any(), Mem1Qy(0).LoftName, (From LG In DataSet1.GetSchemeLog Where LG.MemNo = QueryMemberNo Select LG.MemName).First())
+                        LoftName = LoftNameOf(Mem1Qy, QueryMemberNo)
                         TotalPoints = RR.Sum
                         Dim SrRow As DataSet1.GetOverallLogRow = DataSet1.GetOverallLog.NewGetOverallLogRow
                         SrRow.MemNo = HandledMemberNo
@@ -178,7 +178,7 @@ Partial Public Class SchemeLog
                                  Select MQ
                     Try
                         HandledMemberNo = RR.MemNo
-                        LoftName = If(Mem1Qy.Any(), Mem1Qy(0).LoftName, (From LG In DataSet1.GetSchemeLog Where LG.MemNo = QueryMemberNo Select LG.MemName).First())
+                        LoftName = LoftNameOf(Mem1Qy, QueryMemberNo)
                         TotalPoints = RR.Sum
                         Dim SrRow As DataSet1.GetOverallLogRow = DataSet1.GetOverallLog.NewGetOverallLogRow
                         SrRow.MemNo = HandledMemberNo
@@ -256,7 +256,7 @@ Partial Public Class SchemeLog
                                  Select MQ
                     Try
                         HandledMemberNo = RR.MemNo
-                        LoftName = If(Mem1Qy.Any(), Mem1Qy(0).LoftName, (From LG In DataSet1.GetSchemeLog Where LG.MemNo = QueryMemberNo Select LG.MemName).First())
+                        LoftName = LoftNameOf(Mem1Qy, QueryMemberNo)
                         TotalPoints = RR.Sum
                         Dim SrRow As DataSet1.GetOverallLogRow = DataSet1.GetOverallLog.NewGetOverallLogRow
                         SrRow.MemNo = HandledMemberNo

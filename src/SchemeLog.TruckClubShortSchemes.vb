@@ -141,13 +141,8 @@ Partial Public Class SchemeLog
                         ' the member's existing row and write this race's total into it.
                         MemNo = m.MNo
                         MemPoints = m.Sum
-                        Dim mem = (From fb In DataSet1.Members
-                                   Where fb.MemberNo = m.MNo).FirstOrDefault
-                        If mem IsNot Nothing Then
-                            MemName = mem.LoftName
-                        Else
-                            MemName = (From g In DataSet1.GetSchemeLog Where g.MemNo = m.MNo).First.MemName
-                        End If
+                        MemName = LoftNameOf(From fb In DataSet1.Members
+                                   Where fb.MemberNo = m.MNo, m.MNo)
 
                         Dim rows1 As DataSet1.SchemeLogRow
                         rows1 = Me.DataSet1.SchemeLog.NewSchemeLogRow()

@@ -111,7 +111,7 @@ Partial Public Class SchemeLog
                     Try
                         lMemNo = mbr.MemNo
                         lSum = mbr.Sum
-                        lMemName = If(m.Any(), m.First.LoftName, Me.DataSet1.GetSchemeLog.First(Function(p) p.MemNo = mNo).MemName)
+                        lMemName = LoftNameOf(m, mNo)
                         Dim NewRw = Me.DataSet1.SchemeLog.NewSchemeLogRow
                         NewRw.MemNo = lMemNo
                         NewRw.MemName = lMemName

@@ -120,7 +120,7 @@ Partial Public Class SchemeLog
                             ' SavedMemNo is set before the Members lookup, so the Catch can still
                             ' find this member's existing row if the lookup throws.
                             SavedMemNo = M.MemNo
-                            LoftName = If(Mem.Any, Mem.First.LoftName, (From g In Me.DataSet1.GetSchemeLog Where g.MemNo = M.MemNo).First.MemName)
+                            LoftName = LoftNameOf(Mem, M.MemNo)
                             TotalPoints = M.Sum
 
                             Dim Yy As DataSet1.SchemeLogRow = Me.DataSet1.SchemeLog.NewSchemeLogRow

@@ -134,7 +134,7 @@ Partial Public Class SchemeLog
                         ' member was being processed.
                         MemNoSaved = LogRef.MemNo
 
-                        MemNameSaved = If(MemberRows.Any(), MemberRows.First().LoftName, (From g In Me.DataSet1.GetSchemeLog Where g.MemNo = LogRef.MemNo).First().MemName)
+                        MemNameSaved = LoftNameOf(MemberRows, LogRef.MemNo)
                         MemPointsSaved = LogRef.Sum
 
                         Dim SLog = Me.DataSet1.SchemeLog.NewSchemeLogRow()

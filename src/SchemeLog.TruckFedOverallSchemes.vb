@@ -160,7 +160,7 @@ Partial Public Class SchemeLog
                         ' the rows already held for this member number instead of adding a new one.
                         Try
                             MemNoStr = i.MemNo
-                            namestr = If(FoundMem.Any, FoundMem.First.LoftName, (From data In DataSet1.GetSchemeLog Where data.MemNo = RowMemNo Select data.MemName).First)
+                            namestr = LoftNameOf(FoundMem, RowMemNo)
                             sumPts = i.Sum
 
                             Dim GetOverallLogRow As DataSet1.GetOverallLogRow = .GetOverallLog.NewGetOverallLogRow
@@ -290,7 +290,7 @@ Partial Public Class SchemeLog
                                   Select data
                         Try
                             MemNoStr = i.MemNo
-                            namestr = If(FoundMem.Any, FoundMem.First.LoftName, (From data In DataSet1.GetSchemeLog Where data.MemNo = RowMemNo Select data.MemName).First)
+                            namestr = LoftNameOf(FoundMem, RowMemNo)
                             sumPts = i.Sum
 
                             Dim GetOverallLogRow As DataSet1.GetOverallLogRow = .GetOverallLog.NewGetOverallLogRow
@@ -415,7 +415,7 @@ Partial Public Class SchemeLog
                                  Select data
                         Try
                             MemNoStr = i.MemNo
-                            namestr = If(FoundMem.Any, FoundMem.First.LoftName, (From data In DataSet1.GetSchemeLog Where data.MemNo = RowMemNo Select data.MemName).First)
+                            namestr = LoftNameOf(FoundMem, RowMemNo)
                             sumPts = i.Sum
 
                             Dim GetOverallLogRow As DataSet1.GetOverallLogRow = .GetOverallLog.NewGetOverallLogRow

@@ -105,7 +105,7 @@ Partial Public Class SchemeLog
                         MemberNo = g.MemNo
                         ' The name comes from Members (else from the race result), so the log shows
                         ' the member's registered loft name.
-                        LoftName = If(QryNames.Any, QryNames.First.LoftName, (From s In DataSet1.GetSchemeLog Where s.MemNo = QueryMemberNo).First.MemName)
+                        LoftName = LoftNameOf(QryNames, QueryMemberNo)
                         TotalPoints = g.Sum
                         Dim myrow = Me.DataSet1.SchemeLog.NewSchemeLogRow
                         myrow.MemNo = MemberNo

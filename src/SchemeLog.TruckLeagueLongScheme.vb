@@ -112,8 +112,7 @@ Partial Public Class SchemeLog
                     Try
                         ' MemNo is set first so the catch can still find this member's rows.
                         MemNo = r.LogMemNo
-                        Dim Found As DataSet1.MembersRow = MemberRows.FirstOrDefault
-                        MemName = If(Found IsNot Nothing, Found.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = r.LogMemNo).First.MemName)
+                        MemName = LoftNameOf(MemberRows, r.LogMemNo)
                         Tot = r.Sum
 
                         Dim NewLogSeq As DataSet1.SchemeLogRow = DataSet1.SchemeLog.NewSchemeLogRow

@@ -82,7 +82,7 @@ Partial Public Class SchemeLog
                         ' them to a row that already exists.
                         MemNumber = TR.MemNo
                         Sm = TR.Sum
-                        MemName = If(MemberRows.Any(), MemberRows.First.LoftName, (From in1 In DataSet1.GetSchemeLog Where in1.MemNo = TR.MemNo).First().MemName)
+                        MemName = LoftNameOf(MemberRows, TR.MemNo)
                         Dim NewRow As DataSet1.SchemeLogRow = DataSet1.SchemeLog.NewSchemeLogRow
                         NewRow.MemNo = MemNumber
                         NewRow.MemName = MemName

@@ -109,7 +109,7 @@ Partial Public Class SchemeLog
                     Dim Mems = (From memRow In Me.DataSet1.Members Where memRow.MemberNo = CurrentMemNo Select memRow)
                     Try
                         CurrentMemNo = mem.MemNo
-                        MemName = If(Mems.Any(), Mems.First.LoftName, (From g In Me.DataSet1.GetSchemeLog Where g.MemNo = CurrentMemNo).First().MemName)
+                        MemName = LoftNameOf(Mems, CurrentMemNo)
                         MemPoints = mem.Sum
                         Dim slr = Me.DataSet1.SchemeLog.NewSchemeLogRow()
                         slr.MemNo = CurrentMemNo

@@ -140,7 +140,7 @@ Partial Public Class SchemeLog
                         ' MemNo is set before the lookups that can throw, so the Catch searches
                         ' for this member.
                         MemNo = s.MNo
-                        LoftName = If(qMem.Any, qMem.First.LoftName, (From g In Me.DataSet1.GetSchemeLog Where g.MemNo = s.MNo).First.MemName)
+                        LoftName = LoftNameOf(qMem, s.MNo)
                         MemSum = s.Sum
                         Dim r As DataSet1.SchemeLogRow = Me.DataSet1.SchemeLog.NewSchemeLogRow
 

@@ -183,7 +183,7 @@ Partial Public Class SchemeLog
                     ' each member keeps one row across all races.
                     Try
 
-                        MemName = If(MemberRows.Any, MemberRows.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = MemNum).First.MemName)
+                        MemName = LoftNameOf(MemberRows, MemNum)
                         ' Set before the row is built so the Catch below can reuse this member's
                         ' total.
                         CurrentTotal = Row.Sum

@@ -173,7 +173,7 @@ Partial Public Class SchemeLog
                                    Select Members_row)
                     Try
                         MemberNo = line.MemNo
-                        LoftName = If(Members.Any(), Members.First.LoftName, DataSet1.GetSchemeLog.First(Function(g) g.MemNo = LineMemNo).MemName)
+                        LoftName = LoftNameOf(Members, LineMemNo)
                         num = line.Sum
                         Dim NewRow As DataSet1.SchemeLogRow = DataSet1.SchemeLog.NewSchemeLogRow
                         NewRow.MemNo = MemberNo

@@ -144,7 +144,7 @@ Partial Public Class SchemeLog
                         ' MemberNo is set before any step that can throw, so the catch always looks
                         ' up the current member.
                         MemberNo = t.MemNo
-                        LoftName = If(SchMemb.Any, SchMemb.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = t.MemNo).First.MemName)
+                        LoftName = LoftNameOf(SchMemb, t.MemNo)
                         MemPt = t.Sum
                         Dim SR As DataSet1.SchemeLogRow = DataSet1.SchemeLog.NewSchemeLogRow
                         SR.MemNo = MemberNo

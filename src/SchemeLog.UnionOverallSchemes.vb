@@ -168,7 +168,7 @@ Partial Public Class SchemeLog
                         ' gNo is set before the lookup, so the catch sees the current member's
                         ' number.
                         gNo = Col5.MemNo
-                        gName = If(memberRows1.Any, memberRows1.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = memNo1).First.MemName)
+                        gName = LoftNameOf(memberRows1, memNo1)
                         gTotal = Col5.Sum
 
                         Dim newRowGrand = DataSet1.GetOverallLog.NewGetOverallLogRow()
@@ -307,7 +307,7 @@ Partial Public Class SchemeLog
 
                     Try
                         gNo = Col8.MemNo
-                        gName = If(memberRows2.Any, memberRows2.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = memNo2).First.MemName)
+                        gName = LoftNameOf(memberRows2, memNo2)
                         gTotal = Col8.Sum
 
                         Dim newRowGrand1 = DataSet1.GetOverallLog.NewGetOverallLogRow()
@@ -444,7 +444,7 @@ Partial Public Class SchemeLog
 
                     Try
                         gNo = Col11.MemNo
-                        gName = If(memberRows3.Any, memberRows3.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = memNo3).First.MemName)
+                        gName = LoftNameOf(memberRows3, memNo3)
                         gTotal = Col11.Sum
 
                         Dim newRowGrand2 = DataSet1.GetOverallLog.NewGetOverallLogRow()

@@ -149,7 +149,7 @@ Partial Public Class SchemeLog
                     Dim memberRows = From zy In DataSet1.Members Where zy.MemberNo = memb
                     Try
                         MemberNo = RR.MemNo
-                        LoftName = If(memberRows.Any, memberRows.First.LoftName, (From g In DataSet1.GetSchemeLog Where g.MemNo = memb).First.MemName)
+                        LoftName = LoftNameOf(memberRows, memb)
                         theSumme = RR.Sum
                         Dim DataRow As DataSet1.SchemeLogRow
                         DataRow = DataSet1.SchemeLog.NewSchemeLogRow()
