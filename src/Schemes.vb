@@ -127,7 +127,7 @@ Public Class Schemes
             SchemesTableAdapter.Update(Me.DataSet1.Schemes)
         Catch ex As Exception
             MsgBox(ex.Message)
-            If newRow.RowState = System.Data.DataRowState.Added Then
+            If newRow.RowState = DataRowState.Added Then
                 DataSet1.Schemes.Rows.Remove(newRow)
             End If
             SchemesBindingSource.CancelEdit()

@@ -39,7 +39,6 @@ Public Class SetUnionName
 
         Try
             ds.ReadXml(reader)
-            reader.Close()
 
             For Each row As DataRow In ds.Tables(0).Rows
 
