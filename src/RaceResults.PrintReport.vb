@@ -1535,7 +1535,9 @@ Partial Public Class RaceResults
                 If FedRadioButton.Checked = False Then
                     RaceResultsRprtLandscape.ReportDefinition.ReportObjects("FedPools1").ObjectFormat.EnableSuppress = True
                     RaceResultsRprtLandscape.ReportDefinition.ReportObjects("Text4").ObjectFormat.EnableSuppress = True
-
+                Else
+                    RaceResultsRprtLandscape.ReportDefinition.ReportObjects("FedPools1").ObjectFormat.EnableSuppress = False
+                    RaceResultsRprtLandscape.ReportDefinition.ReportObjects("Text4").ObjectFormat.EnableSuppress = False
                 End If
                 ' Only the landscape layouts show the special names. Blank names were replaced
                 ' with "Sp 1" to "Sp 4" above.

@@ -994,6 +994,9 @@ Partial Public Class RaceResults
                 If FedRadioButton.Checked = False Then
                     RaceResultsRprtLandscape.ReportDefinition.ReportObjects("FedPools1").ObjectFormat.EnableSuppress = True
                     RaceResultsRprtLandscape.ReportDefinition.ReportObjects("Text4").ObjectFormat.EnableSuppress = True
+                Else
+                    RaceResultsRprtLandscape.ReportDefinition.ReportObjects("FedPools1").ObjectFormat.EnableSuppress = False
+                    RaceResultsRprtLandscape.ReportDefinition.ReportObjects("Text4").ObjectFormat.EnableSuppress = False
                 End If
 
 
@@ -1046,6 +1049,13 @@ Partial Public Class RaceResults
 
             Velocity = ReportRowsFound.First.Velocity
 
+            Dim Z As Integer
+            Z = 0
+
+            For Each r In DataSet1.TempRaceResults
+                Z = Z + 1
+                r.Position = Z
+            Next
 
             'Remove pool info for club 
 

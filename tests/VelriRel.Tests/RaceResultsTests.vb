@@ -89,6 +89,8 @@ Public Class RaceResultsTests
 
         Form.LandscapeCheckBox.Checked = True
         Assert.Same(VelriRel.Module1.RaceResultsRprtLandscape, Print(Form, Form.UnionRadioButton, "NORTHERN UNION"))
+        ' A division run after it shows the division pools the union run hid.
+        Assert.False(Print(Form, Form.FedRadioButton, "NORTH").ReportDefinition.ReportObjects("FedPools1").ObjectFormat.EnableSuppress)
 
         Form.RaceNameListBox.SelectedIndex = Form.RaceNameListBox.FindStringExact("EMPTY")
         Assert.Null(Print(Form, Form.UnionRadioButton, "NORTHERN UNION"))
@@ -197,6 +199,7 @@ Public Class RaceResultsTests
         Dim Report = Print(Form, Form.UnionRadioButton, "NORTHERN UNION")
         Assert.Equal({"LOFT B1 1", "LOFT A1 2"}, Rows(Report))
         Assert.Equal("'TRUCK 1'", Formula(Report, "RaceName"))
+        Assert.Equal({"LOFT A1 1"}, Rows(Print(Form, Form.ClubRadioButton, "AC")))
         Form.Close()
     End Sub
 
