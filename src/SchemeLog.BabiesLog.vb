@@ -81,16 +81,16 @@ Partial Public Class SchemeLog
                 raceName = raceday.RaceName
                 Dim racesultsduck As IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
                 ' Each organisation button keeps the results of the chosen organisation (the union
-                ' has them all); the league and juniors settings do not change the query. If none of
-                ' Union, Club, Fed or Combine is checked, racesultsduck stays Nothing for the loop
-                ' below.
+                ' has them all); the league setting does not change the query, and with juniors off
+                ' the JUNIORS birds are left out. If none of Union, Club, Fed or Combine is checked,
+                ' racesultsduck stays Nothing for the loop below.
                 If UnionRadioButton.Checked = True Then
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
 
                         ' Keeps only this race's results, orders them by Velocity from highest
                         ' to lowest, and keeps the top bab, so the fastest bird takes the most
                         ' points.
-                        racesultsduck = (From rs In DataSet1.RaceResults Where rs.RaceName = raceday.RaceName _
+                        racesultsduck = (From rs In DataSet1.RaceResults Where rs.RaceName = raceday.RaceName And rs.League <> "JUNIORS" _
                                       Select rs Order By rs.Velocity Descending).Take(bab)
 
                     End If
@@ -109,7 +109,7 @@ Partial Public Class SchemeLog
                 ElseIf ClubRadioButton.Checked = True Then
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
 
-                        racesultsduck = (From rs In DataSet1.RaceResults Where rs.RaceName = raceday.RaceName And rs.Club = OrganisationComboBox.Text _
+                        racesultsduck = (From rs In DataSet1.RaceResults Where rs.RaceName = raceday.RaceName And rs.Club = OrganisationComboBox.Text And rs.League <> "JUNIORS" _
                                      Select rs Order By rs.Velocity Descending).Take(bab)
 
                     End If
@@ -127,7 +127,7 @@ Partial Public Class SchemeLog
                 ElseIf FedRadioButton.Checked = True Then
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
 
-                        racesultsduck = (From rs In DataSet1.RaceResults Where rs.RaceName = raceday.RaceName And rs.Fed = OrganisationComboBox.Text _
+                        racesultsduck = (From rs In DataSet1.RaceResults Where rs.RaceName = raceday.RaceName And rs.Fed = OrganisationComboBox.Text And rs.League <> "JUNIORS" _
                                       Select rs Order By rs.Velocity Descending).Take(bab)
 
                     End If
@@ -145,7 +145,7 @@ Partial Public Class SchemeLog
                 ElseIf CombineRadioButton.Checked = True Then
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
 
-                        racesultsduck = (From rs In DataSet1.RaceResults Where rs.RaceName = raceday.RaceName And (rs.Combine1 = OrganisationComboBox.Text Or rs.Combine2 = OrganisationComboBox.Text) _
+                        racesultsduck = (From rs In DataSet1.RaceResults Where rs.RaceName = raceday.RaceName And (rs.Combine1 = OrganisationComboBox.Text Or rs.Combine2 = OrganisationComboBox.Text) And rs.League <> "JUNIORS" _
                                       Select rs Order By rs.Velocity Descending).Take(bab)
 
                     End If

@@ -70,7 +70,7 @@ Partial Public Class SchemeLog
                         ' MaxPoints birds are kept.
                         _RaceResults = (From RaceResult In DataSet1.RaceResults
                                 Where RaceResult.Club = OrganisationComboBox.Text _
-                        And RaceResult.RaceName = _RaceName
+                        And RaceResult.RaceName = _RaceName And RaceResult.League <> "JUNIORS"
                         Select RaceResult Order By RaceResult.Velocity Descending).Take(_MaxPoints)
                     End If
 

@@ -42,7 +42,7 @@ Partial Public Class SchemeLog
                 If Not LeagueRadioButton.Checked And Not Settings1.Default.IncludeJuniors Then
                     ' Birds with no speed are left out, so they take no place and score nothing.
                     Resultscurs = (From RC In DataSet1.RaceResults
-                    Where (RC.RaceName = K.Race1 Or RC.RaceName = K.Race2) And RC.Club = OrganisationComboBox.Text And RC.Velocity > 0
+                    Where (RC.RaceName = K.Race1 Or RC.RaceName = K.Race2) And RC.Club = OrganisationComboBox.Text And RC.Velocity > 0 And RC.League <> "JUNIORS"
                     Select RC Order By RC.Velocity Descending).Take(MaxPoints)
                 End If
 

@@ -33,9 +33,10 @@ Partial Public Class SchemeLog
                     Dim Race2Qy As IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
                     NewSubID = NewSubID + 1
                     ' These three conditions cover every combination, so Race2Qy is always set.
-                    ' All three rank the club's birds of both races by Velocity.
+                    ' All three rank the club's birds of both races by Velocity; with juniors off,
+                    ' JUNIORS birds are left out.
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
-                        Race2Qy = (From RRO In DataSet1.RaceResults Where RRO.Club = UnitsQy(0).Organisation And (RRO.RaceName = DDR1 Or RRO.RaceName = DDR2) Order By RRO.Velocity Descending
+                        Race2Qy = (From RRO In DataSet1.RaceResults Where RRO.Club = UnitsQy(0).Organisation And (RRO.RaceName = DDR1 Or RRO.RaceName = DDR2) And RRO.League <> "JUNIORS" Order By RRO.Velocity Descending
                                    Select RRO).Take(MaxPts)
                     End If
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
@@ -130,7 +131,7 @@ Partial Public Class SchemeLog
                     Dim Race2Qy As IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
                     NewSubID = NewSubID + 1
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
-                        Race2Qy = (From RRO In DataSet1.RaceResults Where RRO.Club = UnitsQy(0).Organisation And (RRO.RaceName = DDR1 Or RRO.RaceName = DDR2) Order By RRO.Velocity Descending
+                        Race2Qy = (From RRO In DataSet1.RaceResults Where RRO.Club = UnitsQy(0).Organisation And (RRO.RaceName = DDR1 Or RRO.RaceName = DDR2) And RRO.League <> "JUNIORS" Order By RRO.Velocity Descending
                                    Select RRO).Take(MaxPts)
                     End If
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
@@ -208,7 +209,7 @@ Partial Public Class SchemeLog
                     Dim Race2Qy As IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
                     NewSubID = NewSubID + 1
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
-                        Race2Qy = (From RRO In DataSet1.RaceResults Where RRO.Club = UnitsQy(0).Organisation And (RRO.RaceName = DDR1 Or RRO.RaceName = DDR2) Order By RRO.Velocity Descending
+                        Race2Qy = (From RRO In DataSet1.RaceResults Where RRO.Club = UnitsQy(0).Organisation And (RRO.RaceName = DDR1 Or RRO.RaceName = DDR2) And RRO.League <> "JUNIORS" Order By RRO.Velocity Descending
                                    Select RRO).Take(MaxPts)
                     End If
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then

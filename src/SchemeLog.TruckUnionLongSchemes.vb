@@ -37,7 +37,7 @@ Partial Public Class SchemeLog
                 If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
                     ' Takes the MaxPoints fastest birds of the race from every organisation.
                     ' OrderBy is stable, so equal speeds keep their table order.
-                    results = (From row2 In Me.DataSet1.RaceResults.AsEnumerable() Where (row2.RaceName = Race1 Or row2.RaceName = Race2) _
+                    results = (From row2 In Me.DataSet1.RaceResults.AsEnumerable() Where (row2.RaceName = Race1 Or row2.RaceName = Race2) And row2.League <> "JUNIORS" _
                Order By row2.Velocity Descending Select row2 Take (MaxPoints))
                 End If
                 If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then

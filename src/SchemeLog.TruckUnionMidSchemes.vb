@@ -48,14 +48,14 @@ Partial Public Class SchemeLog
                 If Me.LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
                     ' Ordering comes before Take, so the top NumPoints birds are chosen across
                     ' both races together, by velocity.
-                    qRes = From r In Me.DataSet1.RaceResults Where r.RaceName Like N1 & "*" Or r.RaceName Like N2 & "*" _
+                    qRes = From r In Me.DataSet1.RaceResults Where (r.RaceName Like N1 & "*" Or r.RaceName Like N2 & "*") And r.League <> "JUNIORS" _
                            Select r _
                            Order By r.Velocity Descending _
                            Take NumPoints
 
                 End If
                 If Me.LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = True Then
-                    ' With juniors included the birds are ranked the same way.
+                    ' With juniors included the JUNIORS birds are ranked with the others.
                     qRes = From r In Me.DataSet1.RaceResults Where r.RaceName Like N1 & "*" Or r.RaceName Like N2 & "*" _
                             Select r _
                             Order By r.Velocity Descending _

@@ -65,6 +65,9 @@ Public Class SchemeLogTruckTests
     <Fact>
     Public Sub TruckLogScoresTheClubsBirdsOfBothRaces()
         Seed()
+        ' A junior's bird, fastest of all, scores nothing while juniors are left out.
+        VelriRel.Settings1.Default.IncludeJuniors = False
+        Exec("INSERT INTO RaceResults (RaceName, MemberNo, LoftName, RingNo, Letters, [Year], Club, League, Velocity) VALUES ('TRUCK A', '4', 'LOFT J', '4001', 'SA', '2024', 'AC', 'JUNIORS', 1300)")
         Dim Form = Open()
         Form.RadioButton2.Checked = True
         Form.MidRadioButton.Checked = True
