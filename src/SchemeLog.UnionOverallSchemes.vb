@@ -62,8 +62,8 @@ Partial Public Class SchemeLog
                     Dim qroles7 As IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
 
                     ' Exactly one of the three filters below applies, so qroles7 is always set
-                    ' before the loop. With IncludeJuniors set, or in a league run, the distance
-                    ' filter is dropped and every distance counts in this pass.
+                    ' before the loop. Each keeps this pass's distance; with IncludeJuniors off
+                    ' outside a league run, JUNIORS birds are also left out.
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
 
                         ' The highest Velocity ranks first and gets the most points. Take caps
@@ -71,7 +71,7 @@ Partial Public Class SchemeLog
                         qroles7 = _
                             (From myRow7 In DataSet1.RaceResults _
                              Where myRow7.RaceName = raceName1 _
-                             And myRow7.MemberNo = myRow7.MemberNo And Col.Category = "SHORT DISTANCE" _
+                             And myRow7.MemberNo = myRow7.MemberNo And Col.Category = "SHORT DISTANCE" And myRow7.League <> "JUNIORS" _
                              Select myRow7).OrderByDescending(Function(n) n.Velocity).Take(BirdsScore)
 
                     End If
@@ -80,7 +80,7 @@ Partial Public Class SchemeLog
 
                         qroles7 = _
                             (From myRow7 In DataSet1.RaceResults _
-                             Where myRow7.RaceName = raceName1 _
+                             Where myRow7.RaceName = raceName1 And Col.Category = "SHORT DISTANCE" _
                              Select myRow7).OrderByDescending(Function(n) n.Velocity).Take(BirdsScore)
 
                     End If
@@ -90,7 +90,7 @@ Partial Public Class SchemeLog
 
                         qroles7 = _
                                (From myRow7 In DataSet1.RaceResults _
-                                Where myRow7.RaceName = raceName1 _
+                                Where myRow7.RaceName = raceName1 And Col.Category = "SHORT DISTANCE" _
                                 Select myRow7).OrderByDescending(Function(n) n.Velocity).Take(BirdsScore)
 
                     End If
@@ -216,14 +216,13 @@ Partial Public Class SchemeLog
 
                     Dim qroles71 As IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
 
-                    ' Same three-way choice as the first pass, except the non-junior filter
-                    ' selects middle-distance races.
+                    ' Same three-way choice as the first pass, for middle-distance races.
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
 
                         qroles71 = _
                              (From myRow71 In DataSet1.RaceResults _
                               Where myRow71.RaceName = raceName2 _
-                                         And Col11.Category = "MIDDLE DISTANCE" _
+                                         And Col11.Category = "MIDDLE DISTANCE" And myRow71.League <> "JUNIORS" _
                              Select myRow71).OrderByDescending(Function(n) n.Velocity).Take(BirdsScore)
 
                     End If
@@ -232,7 +231,7 @@ Partial Public Class SchemeLog
 
                         qroles71 = _
                              (From myRow71 In DataSet1.RaceResults _
-                              Where myRow71.RaceName = raceName2 _
+                              Where myRow71.RaceName = raceName2 And Col11.Category = "MIDDLE DISTANCE" _
                              Select myRow71).OrderByDescending(Function(n) n.Velocity).Take(BirdsScore)
 
                     End If
@@ -242,7 +241,7 @@ Partial Public Class SchemeLog
 
                         qroles71 = _
                                  (From myRow71 In DataSet1.RaceResults _
-                                  Where myRow71.RaceName = raceName2 _
+                                  Where myRow71.RaceName = raceName2 And Col11.Category = "MIDDLE DISTANCE" _
                                           Select myRow71).OrderByDescending(Function(n) n.Velocity).Take(BirdsScore)
 
                     End If
@@ -354,14 +353,14 @@ Partial Public Class SchemeLog
                     Dim qroles72 As IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
 
                     ' Unlike the earlier passes, this runs for every non-league run. When
-                    ' IncludeJuniors is set, the next block replaces it with the query that has no
-                    ' distance filter.
+                    ' IncludeJuniors is set, the next block replaces it with the query that keeps
+                    ' the JUNIORS birds.
                     If LeagueRadioButton.Checked = False Then
 
                         qroles72 = _
                              (From myRow72 In DataSet1.RaceResults _
                               Where myRow72.RaceName = raceName3 _
-                                         And Col21.Category = "LONG DISTANCE" _
+                                         And Col21.Category = "LONG DISTANCE" And myRow72.League <> "JUNIORS" _
                              Select myRow72).OrderByDescending(Function(n) n.Velocity).Take(BirdsScore)
 
                     End If
@@ -370,7 +369,7 @@ Partial Public Class SchemeLog
 
                         qroles72 = _
                              (From myRow72 In DataSet1.RaceResults _
-                              Where myRow72.RaceName = raceName3 _
+                              Where myRow72.RaceName = raceName3 And Col21.Category = "LONG DISTANCE" _
                              Select myRow72).OrderByDescending(Function(n) n.Velocity).Take(BirdsScore)
 
                     End If
@@ -379,7 +378,7 @@ Partial Public Class SchemeLog
 
                         qroles72 = _
                                  (From myRow72 In DataSet1.RaceResults _
-                                  Where myRow72.RaceName = raceName3 _
+                                  Where myRow72.RaceName = raceName3 And Col21.Category = "LONG DISTANCE" _
                                           Select myRow72).OrderByDescending(Function(n) n.Velocity).Take(BirdsScore)
 
                     End If

@@ -166,6 +166,11 @@ Public Class SchemeLogTests
         ' The union's middle log: the middle race of both clubs, 5 + 4 + 3 + 2 + 1.
         Report = Print(Form.MembersLogRadioButton, Form.UnionRadioButton, "Not Set", Form.MidRadioButton)
         Assert.Equal({"1 8", "3 5", "2 2"}, Rows(Report, "SchemeLog", "MemNo", "R1"))
+        ' Its overall log with juniors included: each column takes only its distance's races.
+        VelriRel.Settings1.Default.IncludeJuniors = True
+        Report = Print(Form.MembersLogRadioButton, Form.UnionRadioButton, "Not Set", Form.OverallRadioButton)
+        VelriRel.Settings1.Default.IncludeJuniors = False
+        Assert.Equal({"2 5 2 4", "1 0 8 5", "3 0 5 0"}, CType(Report.DataSource, DataSet).Tables("GetOverallLog").Rows.Cast(Of DataRow).Select(Function(r) r("MemNo").ToString & " " & r("Kort").ToString & " " & r("Middle").ToString & " " & r("Lank").ToString).ToArray())
         Form.Close()
     End Sub
 End Class
