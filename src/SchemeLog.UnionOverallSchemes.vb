@@ -4,7 +4,7 @@ Partial Public Class SchemeLog
     Inherits Form
 
     ''' <summary>
-    ''' Builds the overall log in three passes over the same races: short-distance races fill Kort,
+    ''' Builds the overall log in three passes, one per distance: short-distance races fill Kort,
     ''' middle-distance Middle and long-distance Lank. Each pass scores into GetSchemeLog, sums per
     ''' member, then merges into GetOverallLog.
     ''' </summary>
@@ -47,10 +47,10 @@ Partial Public Class SchemeLog
             If qroles1.Count > 0 Then
 
 
-                ' Races are limited to the chosen category.
+                ' Races are limited to the chosen category and to this pass's distance.
                 Dim qroles2 As IEnumerable(Of DataSet1.RaceProgramRow) = _
                         From myRow In DataSet1.RaceProgram _
-                            Where (myRow.RaceType = RaceType Or RaceType = "E") _
+                            Where (myRow.RaceType = RaceType Or RaceType = "E") And myRow.Category = "SHORT DISTANCE" _
                                  Select myRow
 
                 Dim SNo1 As Integer = 0
@@ -62,8 +62,8 @@ Partial Public Class SchemeLog
                     Dim qroles7 As IEnumerable(Of DataSet1.RaceResultsRow) = Nothing
 
                     ' Exactly one of the three filters below applies, so qroles7 is always set
-                    ' before the loop. Each keeps this pass's distance; with IncludeJuniors off
-                    ' outside a league run, JUNIORS birds are also left out.
+                    ' before the loop. With IncludeJuniors off outside a league run, JUNIORS birds
+                    ' are left out.
                     If LeagueRadioButton.Checked = False And Settings1.Default.IncludeJuniors = False Then
 
                         ' The highest Velocity ranks first and gets the most points. Take caps
@@ -80,7 +80,7 @@ Partial Public Class SchemeLog
 
                         qroles7 = _
                             (From myRow7 In DataSet1.RaceResults _
-                             Where myRow7.RaceName = raceName1 And Col.Category = "SHORT DISTANCE" _
+                             Where myRow7.RaceName = raceName1 _
                              Select myRow7).OrderByDescending(Function(n) n.Velocity).Take(BirdsScore)
 
                     End If
@@ -90,7 +90,7 @@ Partial Public Class SchemeLog
 
                         qroles7 = _
                                (From myRow7 In DataSet1.RaceResults _
-                                Where myRow7.RaceName = raceName1 And Col.Category = "SHORT DISTANCE" _
+                                Where myRow7.RaceName = raceName1 _
                                 Select myRow7).OrderByDescending(Function(n) n.Velocity).Take(BirdsScore)
 
                     End If
@@ -204,7 +204,7 @@ Partial Public Class SchemeLog
 
                 Dim qroles11 As IEnumerable(Of DataSet1.RaceProgramRow) = _
                         From myRow11 In DataSet1.RaceProgram _
-                            Where (myRow11.RaceType = RaceType Or RaceType = "E") _
+                            Where (myRow11.RaceType = RaceType Or RaceType = "E") And myRow11.Category = "MIDDLE DISTANCE" _
                                 Select myRow11
 
                 Dim SNo5 As Integer = 0
@@ -231,7 +231,7 @@ Partial Public Class SchemeLog
 
                         qroles71 = _
                              (From myRow71 In DataSet1.RaceResults _
-                              Where myRow71.RaceName = raceName2 And Col11.Category = "MIDDLE DISTANCE" _
+                              Where myRow71.RaceName = raceName2 _
                              Select myRow71).OrderByDescending(Function(n) n.Velocity).Take(BirdsScore)
 
                     End If
@@ -241,7 +241,7 @@ Partial Public Class SchemeLog
 
                         qroles71 = _
                                  (From myRow71 In DataSet1.RaceResults _
-                                  Where myRow71.RaceName = raceName2 And Col11.Category = "MIDDLE DISTANCE" _
+                                  Where myRow71.RaceName = raceName2 _
                                           Select myRow71).OrderByDescending(Function(n) n.Velocity).Take(BirdsScore)
 
                     End If
@@ -340,7 +340,7 @@ Partial Public Class SchemeLog
 
                 Dim qroles21 As IEnumerable(Of DataSet1.RaceProgramRow) = _
                        From myRow21 In DataSet1.RaceProgram _
-                           Where (myRow21.RaceType = RaceType Or RaceType = "E") _
+                           Where (myRow21.RaceType = RaceType Or RaceType = "E") And myRow21.Category = "LONG DISTANCE" _
                                Select myRow21
 
                 Dim SNo11 As Integer = 0
@@ -369,7 +369,7 @@ Partial Public Class SchemeLog
 
                         qroles72 = _
                              (From myRow72 In DataSet1.RaceResults _
-                              Where myRow72.RaceName = raceName3 And Col21.Category = "LONG DISTANCE" _
+                              Where myRow72.RaceName = raceName3 _
                              Select myRow72).OrderByDescending(Function(n) n.Velocity).Take(BirdsScore)
 
                     End If
@@ -378,7 +378,7 @@ Partial Public Class SchemeLog
 
                         qroles72 = _
                                  (From myRow72 In DataSet1.RaceResults _
-                                  Where myRow72.RaceName = raceName3 And Col21.Category = "LONG DISTANCE" _
+                                  Where myRow72.RaceName = raceName3 _
                                           Select myRow72).OrderByDescending(Function(n) n.Velocity).Take(BirdsScore)
 
                     End If
